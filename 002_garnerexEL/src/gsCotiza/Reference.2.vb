@@ -1,0 +1,96 @@
+Namespace gsCotiza
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ServiceModel.ServiceContractAttribute(Namespace:="http://com.gs.gsautos.ws.cotizacionEmision", ConfigurationName:="gsCotiza.CotizacionEmisionWS")>  _
+    Public Interface CotizacionEmisionWS
+        
+        ''' <summary>
+        ''' The Action is split across two literals with the break inside "Request". The joined text
+        ''' must read exactly generarCotizacionRequest. This contract expects a named ReplyAction
+        ''' rather than any action.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="http://com.gs.gsautos.ws.cotizacionEmision/CotizacionEmisionWS/generarCotizacionReq"& _ 
+            "uest", ReplyAction:="http://com.gs.gsautos.ws.cotizacionEmision/CotizacionEmisionWS/generarCotizacionResponse"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(response)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(request))>  _
+        Function generarCotizacion(ByVal request As generarCotizacionRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> generarCotizacionResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://com.gs.gsautos.ws.cotizacionEmision/CotizacionEmisionWS/generarCotizacionReq"& _ 
+            "uest", ReplyAction:="http://com.gs.gsautos.ws.cotizacionEmision/CotizacionEmisionWS/generarCotizacionResponse")>  _
+        Function generarCotizacionAsync(ByVal request As generarCotizacionRequest) As System.Threading.Tasks.Task(Of generarCotizacionResponse)
+        
+        ''' <summary>
+        ''' Same split as above, here after "Reque". The joined text must read
+        ''' emitirCotizacionRequest.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="http://com.gs.gsautos.ws.cotizacionEmision/CotizacionEmisionWS/emitirCotizacionReque"& _ 
+            "st", ReplyAction:="http://com.gs.gsautos.ws.cotizacionEmision/CotizacionEmisionWS/emitirCotizacionResponse"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(response)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(request))>  _
+        Function emitirCotizacion(ByVal request As emitirCotizacionRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> emitirCotizacionResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://com.gs.gsautos.ws.cotizacionEmision/CotizacionEmisionWS/emitirCotizacionReque"& _ 
+            "st", ReplyAction:="http://com.gs.gsautos.ws.cotizacionEmision/CotizacionEmisionWS/emitirCotizacionResponse")>  _
+        Function emitirCotizacionAsync(ByVal request As emitirCotizacionRequest) As System.Threading.Tasks.Task(Of emitirCotizacionResponse)
+    End Interface
+    
+    ''' <summary>
+    ''' XmlSerializer writes enum member names as the element text, not their numeric values.
+    ''' Renaming a member changes what is sent. A value from the service with no matching member
+    ''' makes deserialization of the whole reply fail.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2612.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://com.gs.gsautos.ws.cotizacionEmision")>  _
+    Public Enum configuracionProductoEnum
+        
+        RESIDENTE_INDIVIDUAL
+        
+        CAMION_INDIVIDUAL
+    End Enum
+    
+    ''' <summary>
+    ''' Only the names travel on the wire, so member order here carries no meaning for the service.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2612.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://com.gs.gsautos.ws.cotizacionEmision")>  _
+    Public Enum tipoServicio
+        
+        PARTICULAR
+        
+        COMERCIAL
+        
+        PUBLICO_FEDERAL
+    End Enum
+    
+    ''' <summary>
+    ''' The same naming rule applies: each member name is the exact text exchanged with the service.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2612.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://com.gs.gsautos.ws.cotizacionEmision")>  _
+    Public Enum tipoValor
+        
+        VALOR_CONVENIDO
+        
+        VALOR_COMERCIAL
+        
+        VALOR_FACTURA
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2612.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://com.gs.gsautos.ws.cotizacionEmision")>  _
+    Public Enum tipoVehiculo
+        
+        AUTO_PICKUP
+        
+        FRONTERIZO
+        
+        CAMION
+    End Enum
+    
+End Namespace

@@ -1,0 +1,14 @@
+#!/usr/bin/env bash
+# Installs what the back end needs to run on Debian 12, once: MariaDB, nginx, Mono and its
+# FastCGI server. Installs nothing that is already there.
+set -euo pipefail
+need=()
+command -v mariadbd >/dev/null || need+=(mariadb-server)
+command -v nginx >/dev/null || need+=(nginx-light)
+command -v fastcgi-mono-server4 >/dev/null || need+=(mono-fastcgi-server4)
+dpkg -s mono-complete >/dev/null 2>&1 || need+=(mono-complete)
+if [ ${#need[@]} -gt 0 ]; then
+    export DEBIAN_FRONTEND=noninteractive
+    apt-get update -qq
+    apt-get install -y -qq "${need[@]}"
+fi

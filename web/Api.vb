@@ -1,0 +1,122 @@
+Imports System.Web
+Imports Newtonsoft.Json
+
+''' <summary>
+''' The start of the back end: the generic handler behind api.ashx. It reads the job's name
+''' (job) and its arguments from the query string or the form, calls the project's own entry
+''' point and writes back what it returns, with the ByRef message, as JSON:
+''' {"Resultado": ..., "Msg": ...}. Objects, lists and enums are sent as JSON text or by name.
+''' </summary>
+Public Class Api
+    Implements IHttpHandler
+
+    ''' <summary>
+    ''' One line a job: its name and the call it makes. The entry points that are not in the build
+    ''' yet stand below the table; each line moves into it when its part compiles.
+    ''' </summary>
+    Private Shared ReadOnly Trabajos As New Dictionary(Of String, Func(Of Argumentos, Object))(StringComparer.OrdinalIgnoreCase) From {
+    }
+    ' {"Cotizando", Function(a) DAL.Funciones.Cotizando(a("CotizacionID"), a.Valor(Of VO.Enums.TipoPlan)("TipoPlan"), a.Valor(Of VO.Enums.FormaPago)("FormaPago"), a.Valor(Of VO.Enums.SumaAsegurada)("SumaAsegurada"), a.Valor(Of VO.Coberturas)("Cobertura"))},
+    ' {"Emitiendo", Function(a) DAL.Funciones.Emitiendo(a("CotizacionID"), a.Valor(Of VO.Coberturas)("Cobertura"))},
+    ' {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
+    ' {"Continuar", Function(a) DAL.Funciones.Continuar(a("NoCotizacion"), a.Msg, a("UrlOK"), a.Valor(Of VO.Coberturas)("Cobertura"))},
+    ' {"Cancelar", Function(a) DAL.Funciones.Cancelar(a("NoCotizacion"), a.Msg)},
+    ' {"Cancelando", Function(a) DAL.Funciones.Cancelando(a("CotizacionID"))},
+    ' {"Imprimiendo", Function(a) DAL.Funciones.Imprimiendo(a("CotizacionID"))},
+    ' {"Registrando", Function(a) DAL.Funciones.Registrando(a("CotizacionID"))},
+    ' {"RegistrandoCot", Function(a) DAL.Funciones.RegistrandoCot(a("CotizacionID"))},
+    ' {"RegistrandoCaso", Function(a) DAL.Funciones.RegistrandoCaso(a("User"), a("Tipo"), a("Descripcion"), a("Anexo"), a("Cont"))},
+    ' {"RegistrandoOT", Function(a) DAL.Funciones.RegistrandoOT(a("User"), a("Tipo"), a("Comentarios"), a("Nombre"), a("Anexo"), a("Cont"))},
+    ' {"ObteniendoCveAmis", Function(a) DAL.Funciones.ObteniendoCveAmis(a("VersionID"), a("EndPoints"))},
+    ' {"EmitirAE", Function(a) DAL.Funciones.EmitirAE(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
+    ' {"AutoExpedible", Function(a) DAL.Funciones.AutoExpedible(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
+    ' {"PolizaAuto.Inserta", Function(a) EL.PolizaAuto.Instancia.Inserta(a.Valor(Of EL.ObjCotizacion)("obj"), a.Msg)},
+    ' {"PolizaAuto.Actualiza", Function(a) EL.PolizaAuto.Instancia.Actualiza(a("no"), a.Valor(Of EL.ObjCotizacion)("obj"), a.Msg)},
+    ' {"PolizaAuto.ActualizaE", Function(a) EL.PolizaAuto.Instancia.ActualizaE(a("no"), a.Valor(Of EL.ObjPoliza)("obj"), a.Msg)},
+    ' {"PolizaAuto.ActualizaP", Function(a) EL.PolizaAuto.Instancia.ActualizaP(a("no"), a.Valor(Of EL.ObjPoliza)("obj"), a.Msg)},
+    ' {"PolizaAuto.ActualizaA", Function(a) EL.PolizaAuto.Instancia.ActualizaA(a("no"), a.Valor(Of EL.ObjPersona)("obj"), a.Msg)},
+    ' {"PolizaAuto.ActualizaC", Function(a) EL.PolizaAuto.Instancia.ActualizaC(a("no"), a.Valor(Of EL.ObjPersona)("obj"), a.Msg)},
+    ' {"PolizaAuto.ActualizaDa", Function(a) EL.PolizaAuto.Instancia.ActualizaDa(a("no"), a.Valor(Of EL.ObjDireccion)("obj"), a.Msg)},
+    ' {"PolizaAuto.ActualizaDc", Function(a) EL.PolizaAuto.Instancia.ActualizaDc(a("no"), a.Valor(Of EL.ObjDireccion)("obj"), a.Msg)},
+    ' {"PolizaAuto.ActualizaV", Function(a) EL.PolizaAuto.Instancia.ActualizaV(a("no"), a.Valor(Of EL.ObjVehiculo)("obj"), a.Msg)},
+    ' {"PolizaAuto.Adicionales", Function(a) EL.PolizaAuto.Instancia.Adicionales(a("no"), a.Valor(Of EL.ObjAdicionales)("obj"), a.Msg)},
+    ' {"PolizaAuto.Tarjeta", Function(a) EL.PolizaAuto.Instancia.Tarjeta(a("no"), a.Valor(Of EL.ObjTarjeta)("obj"), a.Msg)},
+    ' {"PolizaAuto.Recibo", Function(a) EL.PolizaAuto.Instancia.Recibo(a("no"), a.Valor(Of EL.ObjRecibo)("obj"), a.Msg)},
+    ' {"PolizaDAO.Selecciona", Function(a)
+    '                              Dim Obj As New VO.PolizaVO
+    '                              DAL.PolizaDAO.Instancia.Selecciona(a("CotizacionID"), a.Valor(Of VO.Enums.TipoDocumento)("TipoDocumento"), Obj, a.Msg)
+    '                              Return Obj
+    '                          End Function},
+    ' {"sUsuario.inserta", Function(a) EL.sUsuario.ejecuta.inserta(a.Valor(Of EL.oUsuario)("obj"))},
+    ' {"sUsuario.selecciona", Function(a) EL.sUsuario.ejecuta.selecciona(a("id"))},
+    ' {"sUsuario.logging", Function(a) EL.sUsuario.ejecuta.logging(a("nombre"), a("contrasena"), a("idEmpresa"))},
+    ' {"sRoles.inserta", Function(a) EL.sRoles.ejecuta.inserta(a.Valor(Of EL.oRoles)("obj"))},
+    ' {"sRoles.selecciona", Function(a) EL.sRoles.ejecuta.selecciona(a("id"))},
+    ' {"sMonedas.inserta", Function(a) EL.sMonedas.ejecuta.inserta(a.Valor(Of EL.oMonedas)("obj"))},
+    ' {"sMonedas.ListaMonedas", Function(a) EL.sMonedas.ejecuta.ListaMonedas()},
+    ' {"sAdjuntos.inserta", Function(a) EL.sAdjuntos.ejecuta.inserta(a.Valor(Of EL.oAdjuntos)("obj"))},
+    ' {"sAdjuntos.selecciona", Function(a) EL.sAdjuntos.ejecuta.selecciona(a.Valor(Of EL.oAdjuntos)("obj"))},
+    ' {"sErrorApp.insertaError", Function(a) EL.sErrorApp.ejecuta.insertaError(New Exception(a("mensaje")), a("url"))},
+    ' {"sErrorApp.selecciona", Function(a) EL.sErrorApp.ejecuta.selecciona(a("id"))},
+    ' {"sCatalogo.consultaCatAnio", Function(a) EL.sCatalogo.ejecuta.consultaCatAnio()},
+
+    Public ReadOnly Property IsReusable As Boolean Implements IHttpHandler.IsReusable
+        Get
+            Return True
+        End Get
+    End Property
+
+    Public Sub ProcessRequest(context As HttpContext) Implements IHttpHandler.ProcessRequest
+        Dim a As New Argumentos(context.Request)
+        Dim Trabajo As Func(Of Argumentos, Object) = Nothing
+        context.Response.ContentType = "application/json"
+        If Not Trabajos.TryGetValue(If(a("job"), ""), Trabajo) Then
+            context.Response.StatusCode = 404
+            context.Response.Write(JsonConvert.SerializeObject(New With {.Error = "Trabajo desconocido: " & a("job"), .Trabajos = Trabajos.Keys}))
+            Return
+        End If
+        Try
+            Dim Resultado = Trabajo(a)
+            context.Response.Write(JsonConvert.SerializeObject(New With {Resultado, a.Msg}))
+        Catch ex As Exception
+            context.Response.StatusCode = 500
+            context.Response.Write(JsonConvert.SerializeObject(New With {.Error = ex.ToString()}))
+        End Try
+    End Sub
+End Class
+
+''' <summary>
+''' A request's arguments, read by name from the query string, then from the form.
+''' </summary>
+Public Class Argumentos
+    Private ReadOnly _Request As HttpRequest
+    ''' <summary>
+    ''' Passed to the entry points' ByRef message and written back with their result.
+    ''' </summary>
+    Public Msg As String
+
+    Public Sub New(Request As HttpRequest)
+        _Request = Request
+        Msg = If(Me("Msg"), "")
+    End Sub
+
+    Default Public ReadOnly Property Item(Nombre As String) As String
+        Get
+            Return If(_Request.QueryString(Nombre), _Request.Form(Nombre))
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' An argument as T: an enum by name or number, a number or date as text, any other type
+    ''' from JSON. Nothing when it is not sent.
+    ''' </summary>
+    Public Function Valor(Of T)(Nombre As String) As T
+        Dim v = Me(Nombre)
+        If String.IsNullOrEmpty(v) Then Return Nothing
+        If GetType(T).IsEnum Then Return [Enum].Parse(GetType(T), v, True)
+        If GetType(T).IsPrimitive OrElse GetType(T) Is GetType(Decimal) OrElse GetType(T) Is GetType(Date) Then
+            Return Convert.ChangeType(v, GetType(T), System.Globalization.CultureInfo.InvariantCulture)
+        End If
+        Return JsonConvert.DeserializeObject(Of T)(v)
+    End Function
+End Class

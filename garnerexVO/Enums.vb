@@ -1,2 +1,170 @@
-Namespace Enums
-End Namespace
+''' <summary>
+''' Enumerations shared by the loaders and the insurers' builders. Names that the files spell in
+''' several ways stand as aliases of one value.
+''' </summary>
+Public Class Enums
+    ''' <summary>
+    ''' The value is the AseguradoraID stored in the database.
+    ''' </summary>
+    Public Enum Aseguradora
+        Aba = 1
+        Abastos = Aba
+        GralDeSeguros = 2
+        GRAL_DE_SEGUROS = GralDeSeguros
+        GralSeguros = GralDeSeguros
+        GeneraliSeguros = GralDeSeguros
+        Atlas = 3
+        Axa = 4
+        AxaInd = Axa
+        Bancs = Axa
+        Gnp = 5
+        Hdi = 6
+        Mapfre = 7
+        Qualitas = 8
+        Quality = Qualitas
+        Zurich = 9
+        Ana = 10
+        Afirme = 11
+        BBVA_BANCOMER = 12
+        EL_POTOSÍ = 13
+        SEGUROS_SURA = 14
+        Latino = 15
+        LatinoAmericano = Latino
+        Banorte = 16
+        BAN = Banorte
+        AxaEsp = 41
+        AXA_EMPRESARIAL = AxaEsp
+        AxaEspecializada = AxaEsp
+        GnpOs = 51
+        QualitasEsp = 81
+        QUALITAS_EMPRESARIAL = QualitasEsp
+    End Enum
+
+    Public Enum TipoPlan
+        C = 0
+        Amplia = 1
+        A = Amplia
+        Limitada = 2
+        L = Limitada
+        Plus = 3
+        Elite = 4
+        RC = 5
+        RC20 = 6
+        RC20C = 7
+        RC28 = 8
+        RC28C = 9
+        Esp6M = 10
+        Esp2M = 11
+        Esp3M = 12
+        A3 = 13
+        Int3 = 14
+        C_Plan_C = 15
+        T_Plan_T = 16
+        B_Basico_Heavy = 17
+        PP2_Premium_Heavy = 18
+    End Enum
+
+    Public Enum FormaPago
+        Contado = 0
+        Anual = 1
+        Semestral = 2
+        Trimestral = 3
+        Mensual = 4
+    End Enum
+
+    Public Enum ModoPago
+        Efectivo = 0
+        Contado = Efectivo
+        TranBanc = 1
+        TC = 2
+        TD = 3
+        ModoCobro = 4
+        ModoReferenciado = 5
+    End Enum
+
+    Public Enum SumaAsegurada
+        Comercial = 0
+        Convenido = 1
+        Factura = 2
+        Especial = 3
+        Publico = 5
+        InvalidoConMoto = Publico
+    End Enum
+
+    Public Enum TipoDocumento
+        Cotizacion = 0
+        PreEmision = 1
+        Poliza = 2
+        Emision = 3
+        Cancelacion = 4
+        Comprobante = 5
+        Remesa = 6
+        PreRemesa = 7
+        Emisión = Emision
+        Canelacion = Cancelacion
+    End Enum
+
+    Public Enum Evento
+        Cotizacion = 0
+        Cotizar = 1
+        Cotizador = 2
+        Expedicion = 3
+        Emision = 4
+        EmisiónPersona = 5
+        Impresion = 6
+        ImpresionMasiva = 7
+        RecuperaPdfs = 8
+        Documentos = 9
+        EnviarCobro = 10
+        EnvióEmail = 11
+        Cancelacion = 12
+        CanPrePoliza = 13
+        Contratacion = 14
+        Integracion = 15
+        Recibos = 16
+        Referenciado = 17
+        RespuestaWS = 18
+        WebService = 19
+        ErrorNegocio = 20
+        Cached = 21
+        EjecutarHragmentoDeCodigo = 22
+    End Enum
+
+    Public Enum TipoMensaje
+        Bitacora = 0
+        Log = 1
+        [Error] = 2
+        Errores = 3
+        ErrorCatch = 4
+        ErrorWS = 5
+        Excepcion = 6
+        PolizaExcepcion = 7
+        Advertencia = 8
+        Warning = 9
+        Aviso = 10
+        AvisoUsuario = 11
+        Critico = 12
+        Info = 13
+        Informacion = 14
+        Information = 15
+        Informativo = 16
+        Inicio = 17
+        Normal = 18
+        Aplicacion = 19
+        Sistema = 20
+        Peticion = 21
+        PeticionConError = 22
+        WS_Envio = 23
+        MensajeRespuesta = 24
+        MensajeLogCotizar = 25
+        MensajeReporte = 26
+        Mensaje = 27
+        Comentario = 28
+        Notificación = 29
+        Pantalla = 30
+        Email = 31
+        Catalogo = 32
+        Cotizacion = 33
+        Técnico = 34
+    End Enum
+End Class

@@ -493,7 +493,7 @@ Implements iPolizaFunc
 
     End Function
 
-    Private Function Recibo(no As String, ByRef retObj As iPolizaObj, ByRef msg As String, rec As Integer) As Boolean Implements iPolizaFunc.Recibo
+    Public Function SeleccionaRec(no As String, ByRef retObj As iPolizaObj, ByRef msg As String, rec As Integer) As Boolean Implements iPolizaFunc.Recibo
         Dim vStatus As Boolean = True
         Dim vSql As New Text.StringBuilder
         Dim halfObj As New ObjRecibo

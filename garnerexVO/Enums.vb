@@ -43,9 +43,7 @@ Public Class Enums
     Public Enum TipoPlan
         C = 0
         Amplia = 1
-        A = Amplia
         Limitada = 2
-        L = Limitada
         Plus = 3
         Elite = 4
         RC = 5

@@ -857,8 +857,8 @@ Public Class PolizaDAO
             Dim strVehiculoTipo As Enums.TipoPlan
             Select Case TipoPlan
                 Case "" : strVehiculoTipo = Enums.TipoPlan.C
-                Case "Limitada" : strVehiculoTipo = Enums.TipoPlan.L
-                Case "Amplia" : strVehiculoTipo = Enums.TipoPlan.A
+                Case "Limitada" : strVehiculoTipo = Enums.TipoPlan.Limitada
+                Case "Amplia" : strVehiculoTipo = Enums.TipoPlan.Amplia
                 Case "Plus" : strVehiculoTipo = Enums.TipoPlan.Plus
                 Case "Elite" : strVehiculoTipo = Enums.TipoPlan.Elite
 

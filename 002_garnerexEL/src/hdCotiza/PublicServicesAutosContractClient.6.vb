@@ -17,7 +17,7 @@ Namespace hdCotiza
         Inherits System.ServiceModel.ClientBase(Of garnerex.EL.hdCotiza.PublicServicesAutosContract)
         Implements garnerex.EL.hdCotiza.PublicServicesAutosContract
         
-        Public Function ObtenerMotivosAjuste() As garnerex.VO.MotivosAjuste
+        Public Function ObtenerMotivosAjuste() As garnerex.EL.hdCotiza.MotivosAjuste
             Dim inValue As garnerex.EL.hdCotiza.ObtenerMotivosAjusteRequest = New garnerex.EL.hdCotiza.ObtenerMotivosAjusteRequest()
             ' Every operation appears here in up to three forms. One member implements the
             ' contract and takes the generated request message. A public wrapper builds that
@@ -58,7 +58,7 @@ Namespace hdCotiza
             Return MyBase.Channel.ObtenerParentescos(request)
         End Function
         
-        Public Function ObtenerParentescos() As garnerex.VO.Parentescos
+        Public Function ObtenerParentescos() As garnerex.EL.hdCotiza.Parentescos
             Dim inValue As garnerex.EL.hdCotiza.ObtenerParentescosRequest = New garnerex.EL.hdCotiza.ObtenerParentescosRequest()
             Dim retVal As garnerex.EL.hdCotiza.ObtenerParentescosResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerParentescos(inValue)
             Return retVal.ListaParentescos
@@ -92,7 +92,7 @@ Namespace hdCotiza
         ''' ConductoCobro is copied into the request unchecked. Zero or negative values are
         ''' forwarded as they are.
         ''' </summary>
-        Public Function ObtenerTiposCuenta(ByVal ConductoCobro As Integer) As garnerex.VO.TiposCuenta
+        Public Function ObtenerTiposCuenta(ByVal ConductoCobro As Integer) As garnerex.EL.hdCotiza.TiposCuenta
             Dim inValue As garnerex.EL.hdCotiza.ObtenerTiposCuentaRequest = New garnerex.EL.hdCotiza.ObtenerTiposCuentaRequest()
             inValue.ConductoCobro = ConductoCobro
             ' Under Option Strict, calling ObtenerTiposCuenta(inValue) without the cast would not
@@ -119,7 +119,7 @@ Namespace hdCotiza
             Return MyBase.Channel.ObtenerTiposBeneficiarioPreferente(request)
         End Function
         
-        Public Function ObtenerTiposBeneficiarioPreferente() As garnerex.VO.TiposBeneficiarioPreferente
+        Public Function ObtenerTiposBeneficiarioPreferente() As garnerex.EL.hdCotiza.TiposBeneficiarioPreferente
             Dim inValue As garnerex.EL.hdCotiza.ObtenerTiposBeneficiarioPreferenteRequest = New garnerex.EL.hdCotiza.ObtenerTiposBeneficiarioPreferenteRequest()
             Dim retVal As garnerex.EL.hdCotiza.ObtenerTiposBeneficiarioPreferenteResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerTiposBeneficiarioPreferente(inValue)
             Return retVal.ListaTiposBeneficiarioPreferente
@@ -148,7 +148,7 @@ Namespace hdCotiza
         ''' The postal code travels as a String, so leading zeros reach the service unchanged.
         ''' Nothing or an empty string is forwarded without a check.
         ''' </summary>
-        Public Function ObtenerInfoUbicacion(ByVal CodigoPostal As String) As garnerex.VO.InfoUbicaciones
+        Public Function ObtenerInfoUbicacion(ByVal CodigoPostal As String) As garnerex.EL.hdCotiza.InfoUbicaciones
             Dim inValue As garnerex.EL.hdCotiza.ObtenerInfoUbicacionRequest = New garnerex.EL.hdCotiza.ObtenerInfoUbicacionRequest()
             inValue.CodigoPostal = CodigoPostal
             Dim retVal As garnerex.EL.hdCotiza.ObtenerInfoUbicacionResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerInfoUbicacion(inValue)
@@ -181,7 +181,7 @@ Namespace hdCotiza
         ''' one character and are not interchangeable. A Nothing argument is wrapped without a
         ''' check.
         ''' </summary>
-        Public Function ObtenerMunicipios(ByVal ObtenerMunicipiosRequest As garnerex.EL.hdCotiza.ObtenerMunicipiosRequest) As garnerex.VO.Municipios
+        Public Function ObtenerMunicipios(ByVal ObtenerMunicipiosRequest As garnerex.EL.hdCotiza.ObtenerMunicipiosRequest) As garnerex.EL.hdCotiza.Municipios
             Dim inValue As garnerex.EL.hdCotiza.ObtenerMunicipiosRequest1 = New garnerex.EL.hdCotiza.ObtenerMunicipiosRequest1()
             inValue.ObtenerMunicipiosRequest = ObtenerMunicipiosRequest
             Dim retVal As garnerex.EL.hdCotiza.ObtenerMunicipiosResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerMunicipios(inValue)
@@ -209,7 +209,7 @@ Namespace hdCotiza
             Return MyBase.Channel.ObtenerEstadoCivil(request)
         End Function
         
-        Public Function ObtenerEstadoCivil() As garnerex.VO.EstadosCiviles
+        Public Function ObtenerEstadoCivil() As garnerex.EL.hdCotiza.EstadosCiviles
             Dim inValue As garnerex.EL.hdCotiza.ObtenerEstadoCivilRequest = New garnerex.EL.hdCotiza.ObtenerEstadoCivilRequest()
             Dim retVal As garnerex.EL.hdCotiza.ObtenerEstadoCivilResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerEstadoCivil(inValue)
             Return retVal.ListaEstadosCiviles
@@ -234,7 +234,7 @@ Namespace hdCotiza
             Return MyBase.Channel.ObtenerSexo(request)
         End Function
         
-        Public Function ObtenerSexo() As garnerex.VO.Sexos
+        Public Function ObtenerSexo() As garnerex.EL.hdCotiza.Sexos
             Dim inValue As garnerex.EL.hdCotiza.ObtenerSexoRequest = New garnerex.EL.hdCotiza.ObtenerSexoRequest()
             Dim retVal As garnerex.EL.hdCotiza.ObtenerSexoResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerSexo(inValue)
             Return retVal.ListaSexos
@@ -263,7 +263,7 @@ Namespace hdCotiza
         ''' The return type is PaisesNacionalidad, a different type from the Nacionalidades returned
         ''' by ObtenerNacionalidades, so the two results cannot be swapped.
         ''' </summary>
-        Public Function ObtenerPaises() As garnerex.VO.PaisesNacionalidad
+        Public Function ObtenerPaises() As garnerex.EL.hdCotiza.PaisesNacionalidad
             Dim inValue As garnerex.EL.hdCotiza.ObtenerPaisesRequest = New garnerex.EL.hdCotiza.ObtenerPaisesRequest()
             Dim retVal As garnerex.EL.hdCotiza.ObtenerPaisesResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerPaises(inValue)
             Return retVal.ListaPaises
@@ -288,7 +288,7 @@ Namespace hdCotiza
             Return MyBase.Channel.ObtenerNacionalidades(request)
         End Function
         
-        Public Function ObtenerNacionalidades() As garnerex.VO.Nacionalidades
+        Public Function ObtenerNacionalidades() As garnerex.EL.hdCotiza.Nacionalidades
             Dim inValue As garnerex.EL.hdCotiza.ObtenerNacionalidadesRequest = New garnerex.EL.hdCotiza.ObtenerNacionalidadesRequest()
             Dim retVal As garnerex.EL.hdCotiza.ObtenerNacionalidadesResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerNacionalidades(inValue)
             Return retVal.ListaNacionalidades
@@ -317,7 +317,7 @@ Namespace hdCotiza
         ''' idPais is forwarded as given, with no validation. Nothing or an empty string goes to the
         ''' service as it is.
         ''' </summary>
-        Public Function ObtenerEstados(ByVal idPais As String) As garnerex.VO.Estados
+        Public Function ObtenerEstados(ByVal idPais As String) As garnerex.EL.hdCotiza.Estados
             Dim inValue As garnerex.EL.hdCotiza.ObtenerEstadosRequest = New garnerex.EL.hdCotiza.ObtenerEstadosRequest()
             inValue.idPais = idPais
             Dim retVal As garnerex.EL.hdCotiza.ObtenerEstadosResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerEstados(inValue)
@@ -349,7 +349,7 @@ Namespace hdCotiza
         ''' silently sends the wrong values. The order idCiudad, idEstado, idTipoVehiculo,
         ''' usuarioLogueado is shared by ObtenerZona and both Async overloads.
         ''' </summary>
-        Public Function ObtenerZonas(ByVal idCiudad As String, ByVal idEstado As String, ByVal idTipoVehiculo As String, ByVal usuarioLogueado As String) As garnerex.VO.Zonas
+        Public Function ObtenerZonas(ByVal idCiudad As String, ByVal idEstado As String, ByVal idTipoVehiculo As String, ByVal usuarioLogueado As String) As garnerex.EL.hdCotiza.Zonas
             Dim inValue As garnerex.EL.hdCotiza.ObtenerZonasRequest = New garnerex.EL.hdCotiza.ObtenerZonasRequest()
             inValue.idCiudad = idCiudad
             inValue.idEstado = idEstado
@@ -454,7 +454,7 @@ Namespace hdCotiza
         ''' This wrapper reads the response member TiposVehiculo, not a Lista-prefixed member as the
         ''' other wrappers do.
         ''' </summary>
-        Public Function ObtenerTiposVehiculo(ByVal usuario As String) As garnerex.VO.TiposVehiculo
+        Public Function ObtenerTiposVehiculo(ByVal usuario As String) As garnerex.EL.hdCotiza.TiposVehiculo
             Dim inValue As garnerex.EL.hdCotiza.ObtenerTiposVehiculoRequest = New garnerex.EL.hdCotiza.ObtenerTiposVehiculoRequest()
             inValue.usuario = usuario
             Dim retVal As garnerex.EL.hdCotiza.ObtenerTiposVehiculoResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerTiposVehiculo(inValue)
@@ -486,7 +486,7 @@ Namespace hdCotiza
         ''' ObtenerLugarCirculacionRequest, and it is placed inside ObtenerLugarCirculacionRequest1
         ''' before the call.
         ''' </summary>
-        Public Function ObtenerLugarCirculacion(ByVal ObtenerLugarCirculacionRequest As garnerex.EL.hdCotiza.ObtenerLugarCirculacionRequest) As garnerex.VO.LugaresCirculacion
+        Public Function ObtenerLugarCirculacion(ByVal ObtenerLugarCirculacionRequest As garnerex.EL.hdCotiza.ObtenerLugarCirculacionRequest) As garnerex.EL.hdCotiza.LugaresCirculacion
             Dim inValue As garnerex.EL.hdCotiza.ObtenerLugarCirculacionRequest1 = New garnerex.EL.hdCotiza.ObtenerLugarCirculacionRequest1()
             inValue.ObtenerLugarCirculacionRequest = ObtenerLugarCirculacionRequest
             Dim retVal As garnerex.EL.hdCotiza.ObtenerLugarCirculacionResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerLugarCirculacion(inValue)
@@ -513,7 +513,7 @@ Namespace hdCotiza
             Return MyBase.Channel.ObtenerProveedoresAsistencia(request)
         End Function
         
-        Public Function ObtenerProveedoresAsistencia() As garnerex.VO.ProveedoresAsistencia
+        Public Function ObtenerProveedoresAsistencia() As garnerex.EL.hdCotiza.ProveedoresAsistencia
             Dim inValue As garnerex.EL.hdCotiza.ObtenerProveedoresAsistenciaRequest = New garnerex.EL.hdCotiza.ObtenerProveedoresAsistenciaRequest()
             Dim retVal As garnerex.EL.hdCotiza.ObtenerProveedoresAsistenciaResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerProveedoresAsistencia(inValue)
             Return retVal.ListaProveedoresAsistencia
@@ -542,7 +542,7 @@ Namespace hdCotiza
         ''' The caller's ObtenerDeduciblesRequest is wrapped in ObtenerDeduciblesRequest1, and only
         ''' ListaDeducibles is returned.
         ''' </summary>
-        Public Function ObtenerDeducibles(ByVal ObtenerDeduciblesRequest As garnerex.EL.hdCotiza.ObtenerDeduciblesRequest) As garnerex.VO.Deducibles
+        Public Function ObtenerDeducibles(ByVal ObtenerDeduciblesRequest As garnerex.EL.hdCotiza.ObtenerDeduciblesRequest) As garnerex.EL.hdCotiza.Deducibles
             Dim inValue As garnerex.EL.hdCotiza.ObtenerDeduciblesRequest1 = New garnerex.EL.hdCotiza.ObtenerDeduciblesRequest1()
             inValue.ObtenerDeduciblesRequest = ObtenerDeduciblesRequest
             Dim retVal As garnerex.EL.hdCotiza.ObtenerDeduciblesResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerDeducibles(inValue)
@@ -569,7 +569,7 @@ Namespace hdCotiza
             Return MyBase.Channel.ObtenerFormasPago(request)
         End Function
         
-        Public Function ObtenerFormasPago() As garnerex.VO.FormasPago
+        Public Function ObtenerFormasPago() As garnerex.EL.hdCotiza.FormasPago
             Dim inValue As garnerex.EL.hdCotiza.ObtenerFormasPagoRequest = New garnerex.EL.hdCotiza.ObtenerFormasPagoRequest()
             Dim retVal As garnerex.EL.hdCotiza.ObtenerFormasPagoResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerFormasPago(inValue)
             Return retVal.ListaFormasPago
@@ -594,7 +594,7 @@ Namespace hdCotiza
             Return MyBase.Channel.ObtenerCanalesVenta(request)
         End Function
         
-        Public Function ObtenerCanalesVenta() As garnerex.VO.CanalesVenta
+        Public Function ObtenerCanalesVenta() As garnerex.EL.hdCotiza.CanalesVenta
             Dim inValue As garnerex.EL.hdCotiza.ObtenerCanalesVentaRequest = New garnerex.EL.hdCotiza.ObtenerCanalesVentaRequest()
             Dim retVal As garnerex.EL.hdCotiza.ObtenerCanalesVentaResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerCanalesVenta(inValue)
             Return retVal.ListaCanalesVenta
@@ -623,7 +623,7 @@ Namespace hdCotiza
         ''' The caller's ObtenerCoberturasRequest is wrapped in ObtenerCoberturasRequest1, and only
         ''' ListaCoberturas is returned.
         ''' </summary>
-        Public Function ObtenerCoberturas(ByVal ObtenerCoberturasRequest As garnerex.EL.hdCotiza.ObtenerCoberturasRequest) As garnerex.VO.Coberturas
+        Public Function ObtenerCoberturas(ByVal ObtenerCoberturasRequest As garnerex.EL.hdCotiza.ObtenerCoberturasRequest) As garnerex.EL.hdCotiza.Coberturas
             Dim inValue As garnerex.EL.hdCotiza.ObtenerCoberturasRequest1 = New garnerex.EL.hdCotiza.ObtenerCoberturasRequest1()
             inValue.ObtenerCoberturasRequest = ObtenerCoberturasRequest
             Dim retVal As garnerex.EL.hdCotiza.ObtenerCoberturasResponse = CType(Me,garnerex.EL.hdCotiza.PublicServicesAutosContract).ObtenerCoberturas(inValue)

@@ -156,7 +156,7 @@ Namespace hdCotiza
                 ' Assigning the instance already held raises nothing. Changing members inside the
                 ' held object keeps the same reference, so those changes are never reported
                 ' through this property.
-                If (Object.ReferenceEquals(Me.PaqueteCoberturasField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.PaqueteCoberturasField, value) <> true) Then
                     Me.PaqueteCoberturasField = value
                     Me.RaisePropertyChanged("PaqueteCoberturas")
                 End If
@@ -169,7 +169,7 @@ Namespace hdCotiza
                 Return Me.CaracteristicasVehiculoField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.CaracteristicasVehiculoField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.CaracteristicasVehiculoField, value) <> true) Then
                     Me.CaracteristicasVehiculoField = value
                     Me.RaisePropertyChanged("CaracteristicasVehiculo")
                 End If
@@ -184,7 +184,7 @@ Namespace hdCotiza
             Set
                 ' Cliente and Asegurado are independent references. If both hold one instance, the
                 ' serializer writes it twice, and reading gives back two separate objects.
-                If (Object.ReferenceEquals(Me.ClienteField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.ClienteField, value) <> true) Then
                     Me.ClienteField = value
                     Me.RaisePropertyChanged("Cliente")
                 End If
@@ -200,7 +200,7 @@ Namespace hdCotiza
                 ' Date.Equals compares ticks only, not Kind. Assigning the same clock value as Utc
                 ' over a stored Local value keeps the old Kind and raises nothing. The serializer
                 ' writes the zone suffix or offset from the stored Kind.
-                If (Me.fechaInicioVigenciaField.Equals(value) IsNot True) Then
+                If (Me.fechaInicioVigenciaField.Equals(value) <> true) Then
                     Me.fechaInicioVigenciaField = value
                     Me.RaisePropertyChanged("fechaInicioVigencia")
                 End If
@@ -215,7 +215,7 @@ Namespace hdCotiza
             Set
                 ' Integer members have no unset state. A value never assigned is sent as 0, the
                 ' same as an explicit 0.
-                If (Me.idFormaPagoField.Equals(value) IsNot True) Then
+                If (Me.idFormaPagoField.Equals(value) <> true) Then
                     Me.idFormaPagoField = value
                     Me.RaisePropertyChanged("idFormaPago")
                 End If
@@ -228,7 +228,7 @@ Namespace hdCotiza
                 Return Me.idConductoCobroField
             End Get
             Set
-                If (Me.idConductoCobroField.Equals(value) IsNot True) Then
+                If (Me.idConductoCobroField.Equals(value) <> true) Then
                     Me.idConductoCobroField = value
                     Me.RaisePropertyChanged("idConductoCobro")
                 End If
@@ -241,7 +241,7 @@ Namespace hdCotiza
                 Return Me.InformacionPagoField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.InformacionPagoField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.InformacionPagoField, value) <> true) Then
                     Me.InformacionPagoField = value
                     Me.RaisePropertyChanged("InformacionPago")
                 End If
@@ -254,7 +254,7 @@ Namespace hdCotiza
                 Return Me.InformacionContactoField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.InformacionContactoField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.InformacionContactoField, value) <> true) Then
                     Me.InformacionContactoField = value
                     Me.RaisePropertyChanged("InformacionContacto")
                 End If
@@ -267,7 +267,7 @@ Namespace hdCotiza
                 Return Me.informacionDXNField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.informacionDXNField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.informacionDXNField, value) <> true) Then
                     Me.informacionDXNField = value
                     Me.RaisePropertyChanged("informacionDXN")
                 End If
@@ -283,7 +283,7 @@ Namespace hdCotiza
                 ' Strings are compared by reference, not by text. An equal string built separately
                 ' replaces the field and raises PropertyChanged although the text is unchanged.
                 ' Only the same instance, or Nothing over Nothing, is skipped.
-                If (Object.ReferenceEquals(Me.idEstadoField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.idEstadoField, value) <> true) Then
                     Me.idEstadoField = value
                     Me.RaisePropertyChanged("idEstado")
                 End If
@@ -296,7 +296,7 @@ Namespace hdCotiza
                 Return Me.idCiudadField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.idCiudadField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.idCiudadField, value) <> true) Then
                     Me.idCiudadField = value
                     Me.RaisePropertyChanged("idCiudad")
                 End If
@@ -309,7 +309,7 @@ Namespace hdCotiza
                 Return Me.BeneficiariosField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.BeneficiariosField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.BeneficiariosField, value) <> true) Then
                     Me.BeneficiariosField = value
                     Me.RaisePropertyChanged("Beneficiarios")
                 End If
@@ -322,7 +322,7 @@ Namespace hdCotiza
                 Return Me.BeneficiarioPreferenteField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.BeneficiarioPreferenteField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.BeneficiarioPreferenteField, value) <> true) Then
                     Me.BeneficiarioPreferenteField = value
                     Me.RaisePropertyChanged("BeneficiarioPreferente")
                 End If
@@ -335,7 +335,7 @@ Namespace hdCotiza
                 Return Me.ClausulaBeneficiarioPreferenteField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.ClausulaBeneficiarioPreferenteField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.ClausulaBeneficiarioPreferenteField, value) <> true) Then
                     Me.ClausulaBeneficiarioPreferenteField = value
                     Me.RaisePropertyChanged("ClausulaBeneficiarioPreferente")
                 End If
@@ -348,7 +348,7 @@ Namespace hdCotiza
                 Return Me.claveInternaField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.claveInternaField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.claveInternaField, value) <> true) Then
                     Me.claveInternaField = value
                     Me.RaisePropertyChanged("claveInterna")
                 End If
@@ -361,7 +361,7 @@ Namespace hdCotiza
                 Return Me.cliNipAgenteField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.cliNipAgenteField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.cliNipAgenteField, value) <> true) Then
                     Me.cliNipAgenteField = value
                     Me.RaisePropertyChanged("cliNipAgente")
                 End If
@@ -374,7 +374,7 @@ Namespace hdCotiza
                 Return Me.CondicionesCalculoField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.CondicionesCalculoField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.CondicionesCalculoField, value) <> true) Then
                     Me.CondicionesCalculoField = value
                     Me.RaisePropertyChanged("CondicionesCalculo")
                 End If
@@ -387,7 +387,7 @@ Namespace hdCotiza
                 Return Me.PaqueteEmitirField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.PaqueteEmitirField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.PaqueteEmitirField, value) <> true) Then
                     Me.PaqueteEmitirField = value
                     Me.RaisePropertyChanged("PaqueteEmitir")
                 End If
@@ -400,7 +400,7 @@ Namespace hdCotiza
                 Return Me.IDTipoSumaAseguradaField
             End Get
             Set
-                If (Me.IDTipoSumaAseguradaField.Equals(value) IsNot True) Then
+                If (Me.IDTipoSumaAseguradaField.Equals(value) <> true) Then
                     Me.IDTipoSumaAseguradaField = value
                     Me.RaisePropertyChanged("IDTipoSumaAsegurada")
                 End If
@@ -416,7 +416,7 @@ Namespace hdCotiza
                 ' Decimal.Equals ignores scale. If 100.0 is stored and 100.00 is assigned, the
                 ' field keeps 100.0 and no event is raised, so the value written to the message
                 ' keeps the first scale assigned.
-                If (Me.SumaAseguradaField.Equals(value) IsNot True) Then
+                If (Me.SumaAseguradaField.Equals(value) <> true) Then
                     Me.SumaAseguradaField = value
                     Me.RaisePropertyChanged("SumaAsegurada")
                 End If
@@ -429,7 +429,7 @@ Namespace hdCotiza
                 Return Me.InformacionAdicionalCorredorField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.InformacionAdicionalCorredorField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.InformacionAdicionalCorredorField, value) <> true) Then
                     Me.InformacionAdicionalCorredorField = value
                     Me.RaisePropertyChanged("InformacionAdicionalCorredor")
                 End If
@@ -442,7 +442,7 @@ Namespace hdCotiza
                 Return Me.idCotizacionField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.idCotizacionField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.idCotizacionField, value) <> true) Then
                     Me.idCotizacionField = value
                     Me.RaisePropertyChanged("idCotizacion")
                 End If
@@ -457,7 +457,7 @@ Namespace hdCotiza
             Set
                 ' Same scale rule as SumaAsegurada. If 16 is stored, assigning 16.00 changes
                 ' nothing and raises nothing.
-                If (Me.porcentajeIvaField.Equals(value) IsNot True) Then
+                If (Me.porcentajeIvaField.Equals(value) <> true) Then
                     Me.porcentajeIvaField = value
                     Me.RaisePropertyChanged("porcentajeIva")
                 End If
@@ -470,7 +470,7 @@ Namespace hdCotiza
                 Return Me.tipoPersonaField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.tipoPersonaField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.tipoPersonaField, value) <> true) Then
                     Me.tipoPersonaField = value
                     Me.RaisePropertyChanged("tipoPersona")
                 End If
@@ -483,7 +483,7 @@ Namespace hdCotiza
                 Return Me.idNegocioField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.idNegocioField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.idNegocioField, value) <> true) Then
                     Me.idNegocioField = value
                     Me.RaisePropertyChanged("idNegocio")
                 End If
@@ -496,7 +496,7 @@ Namespace hdCotiza
                 Return Me.ErroresField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.ErroresField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.ErroresField, value) <> true) Then
                     Me.ErroresField = value
                     Me.RaisePropertyChanged("Errores")
                 End If
@@ -509,7 +509,7 @@ Namespace hdCotiza
                 Return Me.AseguradoField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.AseguradoField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.AseguradoField, value) <> true) Then
                     Me.AseguradoField = value
                     Me.RaisePropertyChanged("Asegurado")
                 End If
@@ -522,7 +522,7 @@ Namespace hdCotiza
                 Return Me.IdRamoField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.IdRamoField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.IdRamoField, value) <> true) Then
                     Me.IdRamoField = value
                     Me.RaisePropertyChanged("IdRamo")
                 End If
@@ -535,7 +535,7 @@ Namespace hdCotiza
                 Return Me.AnioPolizaField
             End Get
             Set
-                If (Me.AnioPolizaField.Equals(value) IsNot True) Then
+                If (Me.AnioPolizaField.Equals(value) <> true) Then
                     Me.AnioPolizaField = value
                     Me.RaisePropertyChanged("AnioPoliza")
                 End If
@@ -548,7 +548,7 @@ Namespace hdCotiza
                 Return Me.IdCanalVentaBrokerField
             End Get
             Set
-                If (Me.IdCanalVentaBrokerField.Equals(value) IsNot True) Then
+                If (Me.IdCanalVentaBrokerField.Equals(value) <> true) Then
                     Me.IdCanalVentaBrokerField = value
                     Me.RaisePropertyChanged("IdCanalVentaBroker")
                 End If
@@ -660,7 +660,7 @@ Namespace hdCotiza
                 Return Me.actividadPoliticaField
             End Get
             Set
-                If (Me.actividadPoliticaField.Equals(value) IsNot True) Then
+                If (Me.actividadPoliticaField.Equals(value) <> true) Then
                     Me.actividadPoliticaField = value
                     Me.RaisePropertyChanged("actividadPolitica")
                 End If
@@ -675,7 +675,7 @@ Namespace hdCotiza
             Set
                 ' Strings are compared by reference here and in every string setter of this class,
                 ' so an equal but separate string still raises PropertyChanged.
-                If (Object.ReferenceEquals(Me.apellidoMaternoField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.apellidoMaternoField, value) <> true) Then
                     Me.apellidoMaternoField = value
                     Me.RaisePropertyChanged("apellidoMaterno")
                 End If
@@ -688,7 +688,7 @@ Namespace hdCotiza
                 Return Me.apellidoPaternoField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.apellidoPaternoField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.apellidoPaternoField, value) <> true) Then
                     Me.apellidoPaternoField = value
                     Me.RaisePropertyChanged("apellidoPaterno")
                 End If
@@ -701,7 +701,7 @@ Namespace hdCotiza
                 Return Me.curpField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.curpField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.curpField, value) <> true) Then
                     Me.curpField = value
                     Me.RaisePropertyChanged("curp")
                 End If
@@ -717,7 +717,7 @@ Namespace hdCotiza
                 ' Short holds -32768 to 32767. With Option Strict Off, an Integer outside that
                 ' range is narrowed implicitly on assignment and throws OverflowException before
                 ' this setter runs.
-                If (Me.entidadGubernamentalField.Equals(value) IsNot True) Then
+                If (Me.entidadGubernamentalField.Equals(value) <> true) Then
                     Me.entidadGubernamentalField = value
                     Me.RaisePropertyChanged("entidadGubernamental")
                 End If
@@ -730,7 +730,7 @@ Namespace hdCotiza
                 Return Me.estadoCivilField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.estadoCivilField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.estadoCivilField, value) <> true) Then
                     Me.estadoCivilField = value
                     Me.RaisePropertyChanged("estadoCivil")
                 End If
@@ -745,7 +745,7 @@ Namespace hdCotiza
             Set
                 ' Same Date rule as fechaInicioVigencia: only ticks are compared, so a change of
                 ' Kind alone is not stored. An unset birth date is sent as 0001-01-01.
-                If (Me.fechaNacimientoField.Equals(value) IsNot True) Then
+                If (Me.fechaNacimientoField.Equals(value) <> true) Then
                     Me.fechaNacimientoField = value
                     Me.RaisePropertyChanged("fechaNacimiento")
                 End If
@@ -758,7 +758,7 @@ Namespace hdCotiza
                 Return Me.giroActividadField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.giroActividadField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.giroActividadField, value) <> true) Then
                     Me.giroActividadField = value
                     Me.RaisePropertyChanged("giroActividad")
                 End If
@@ -771,7 +771,7 @@ Namespace hdCotiza
                 Return Me.ocupacionField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.ocupacionField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.ocupacionField, value) <> true) Then
                     Me.ocupacionField = value
                     Me.RaisePropertyChanged("ocupacion")
                 End If
@@ -784,7 +784,7 @@ Namespace hdCotiza
                 Return Me.primerNombreField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.primerNombreField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.primerNombreField, value) <> true) Then
                     Me.primerNombreField = value
                     Me.RaisePropertyChanged("primerNombre")
                 End If
@@ -797,7 +797,7 @@ Namespace hdCotiza
                 Return Me.rfcField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.rfcField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.rfcField, value) <> true) Then
                     Me.rfcField = value
                     Me.RaisePropertyChanged("rfc")
                 End If
@@ -810,7 +810,7 @@ Namespace hdCotiza
                 Return Me.segundoNombreField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.segundoNombreField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.segundoNombreField, value) <> true) Then
                     Me.segundoNombreField = value
                     Me.RaisePropertyChanged("segundoNombre")
                 End If
@@ -825,7 +825,7 @@ Namespace hdCotiza
             Set
                 ' Same Short range rule as entidadGubernamental. A value never assigned is sent as
                 ' 0.
-                If (Me.sexoField.Equals(value) IsNot True) Then
+                If (Me.sexoField.Equals(value) <> true) Then
                     Me.sexoField = value
                     Me.RaisePropertyChanged("sexo")
                 End If
@@ -844,7 +844,7 @@ Namespace hdCotiza
             Set
                 ' Editing fields of the held Direccion keeps the same reference and raises nothing
                 ' here.
-                If (Object.ReferenceEquals(Me.DireccionField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.DireccionField, value) <> true) Then
                     Me.DireccionField = value
                     Me.RaisePropertyChanged("Direccion")
                 End If
@@ -857,7 +857,7 @@ Namespace hdCotiza
                 Return Me.FolioMercantilField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.FolioMercantilField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.FolioMercantilField, value) <> true) Then
                     Me.FolioMercantilField = value
                     Me.RaisePropertyChanged("FolioMercantil")
                 End If
@@ -870,7 +870,7 @@ Namespace hdCotiza
                 Return Me.idTipoPersonaField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.idTipoPersonaField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.idTipoPersonaField, value) <> true) Then
                     Me.idTipoPersonaField = value
                     Me.RaisePropertyChanged("idTipoPersona")
                 End If
@@ -883,7 +883,7 @@ Namespace hdCotiza
                 Return Me.NombreCompletoDelApoderadoField
             End Get
             Set
-                If (Object.ReferenceEquals(Me.NombreCompletoDelApoderadoField, value) IsNot True) Then
+                If (Object.ReferenceEquals(Me.NombreCompletoDelApoderadoField, value) <> true) Then
                     Me.NombreCompletoDelApoderadoField = value
                     Me.RaisePropertyChanged("NombreCompletoDelApoderado")
                 End If

@@ -52,7 +52,7 @@ Namespace gsCotiza
             Dim inValue As garnerex.EL.gsCotiza.generarCotizacionRequest = New garnerex.EL.gsCotiza.generarCotizacionRequest()
             inValue.arg0 = arg0
             Dim retVal As garnerex.EL.gsCotiza.generarCotizacionResponse = CType(Me,garnerex.EL.gsCotiza.CotizacionEmisionWS).generarCotizacion(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -75,7 +75,7 @@ Namespace gsCotiza
             Dim inValue As garnerex.EL.gsCotiza.emitirCotizacionRequest = New garnerex.EL.gsCotiza.emitirCotizacionRequest()
             inValue.arg0 = arg0
             Dim retVal As garnerex.EL.gsCotiza.emitirCotizacionResponse = CType(Me,garnerex.EL.gsCotiza.CotizacionEmisionWS).emitirCotizacion(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _

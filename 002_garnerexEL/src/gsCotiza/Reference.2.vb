@@ -93,4 +93,84 @@ Namespace gsCotiza
         CAMION
     End Enum
     
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="generarCotizacion", WrapperNamespace:="http://com.gs.gsautos.ws.cotizacionEmision", IsWrapped:=true)>  _
+    Partial Public Class generarCotizacionRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://com.gs.gsautos.ws.cotizacionEmision", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public arg0 As garnerex.EL.gsCotiza.cotizacionRequest
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal arg0 As garnerex.EL.gsCotiza.cotizacionRequest)
+            MyBase.New
+            Me.arg0 = arg0
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="generarCotizacionResponse", WrapperNamespace:="http://com.gs.gsautos.ws.cotizacionEmision", IsWrapped:=true)>  _
+    Partial Public Class generarCotizacionResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://com.gs.gsautos.ws.cotizacionEmision", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As garnerex.EL.gsCotiza.guardarCotizacionResponse
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal [return] As garnerex.EL.gsCotiza.guardarCotizacionResponse)
+            MyBase.New
+            Me.[return] = [return]
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirCotizacion", WrapperNamespace:="http://com.gs.gsautos.ws.cotizacionEmision", IsWrapped:=true)>  _
+    Partial Public Class emitirCotizacionRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://com.gs.gsautos.ws.cotizacionEmision", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public arg0 As garnerex.EL.gsCotiza.emisionPolizaRequest
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal arg0 As garnerex.EL.gsCotiza.emisionPolizaRequest)
+            MyBase.New
+            Me.arg0 = arg0
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirCotizacionResponse", WrapperNamespace:="http://com.gs.gsautos.ws.cotizacionEmision", IsWrapped:=true)>  _
+    Partial Public Class emitirCotizacionResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://com.gs.gsautos.ws.cotizacionEmision", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As garnerex.EL.gsCotiza.emisionPolizaResponse
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal [return] As garnerex.EL.gsCotiza.emisionPolizaResponse)
+            MyBase.New
+            Me.[return] = [return]
+        End Sub
+    End Class
+    
 End Namespace

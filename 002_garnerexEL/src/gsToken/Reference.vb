@@ -182,7 +182,7 @@ Namespace gsToken
             Dim inValue As garnerex.EL.gsToken.obtenerTokenRequest = New garnerex.EL.gsToken.obtenerTokenRequest()
             inValue.arg0 = arg0
             Dim retVal As garnerex.EL.gsToken.obtenerTokenResponse = CType(Me,garnerex.EL.gsToken.AutenticacionWS).obtenerToken(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _

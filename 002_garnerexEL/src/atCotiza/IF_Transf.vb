@@ -1125,4 +1125,92 @@ Public Class IF_Transf
         RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
     End Sub
 End Class
+
+''' <summary>
+''' Entries of IF_Transf's arrays. No caller fills or reads their fields; ExtensionData keeps
+''' whatever elements a record carries.
+''' </summary>
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+ System.Runtime.Serialization.DataContractAttribute(Name:="Coberturas2", [Namespace]:="http://systinet.com/wsdl/com/unipaas/seguros_atlas_sa/WSSegAtlas/"),  _
+ System.SerializableAttribute()>  _
+Public Class Coberturas2
+    Inherits Object
+    Implements System.Runtime.Serialization.IExtensibleDataObject
+    
+    <System.NonSerializedAttribute()>  _
+    Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+    
+    Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+        Get
+            Return Me.extensionDataField
+        End Get
+        Set
+            Me.extensionDataField = value
+        End Set
+    End Property
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+ System.Runtime.Serialization.DataContractAttribute(Name:="Contrat1", [Namespace]:="http://systinet.com/wsdl/com/unipaas/seguros_atlas_sa/WSSegAtlas/"),  _
+ System.SerializableAttribute()>  _
+Public Class Contrat1
+    Inherits Object
+    Implements System.Runtime.Serialization.IExtensibleDataObject
+    
+    <System.NonSerializedAttribute()>  _
+    Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+    
+    Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+        Get
+            Return Me.extensionDataField
+        End Get
+        Set
+            Me.extensionDataField = value
+        End Set
+    End Property
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+ System.Runtime.Serialization.DataContractAttribute(Name:="DatosSeguridad2", [Namespace]:="http://systinet.com/wsdl/com/unipaas/seguros_atlas_sa/WSSegAtlas/"),  _
+ System.SerializableAttribute()>  _
+Public Class DatosSeguridad2
+    Inherits Object
+    Implements System.Runtime.Serialization.IExtensibleDataObject
+    
+    <System.NonSerializedAttribute()>  _
+    Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+    
+    Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+        Get
+            Return Me.extensionDataField
+        End Get
+        Set
+            Me.extensionDataField = value
+        End Set
+    End Property
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+ System.Runtime.Serialization.DataContractAttribute(Name:="Recibos3", [Namespace]:="http://systinet.com/wsdl/com/unipaas/seguros_atlas_sa/WSSegAtlas/"),  _
+ System.SerializableAttribute()>  _
+Public Class Recibos3
+    Inherits Object
+    Implements System.Runtime.Serialization.IExtensibleDataObject
+    
+    <System.NonSerializedAttribute()>  _
+    Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+    
+    Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+        Get
+            Return Me.extensionDataField
+        End Get
+        Set
+            Me.extensionDataField = value
+        End Set
+    End Property
+End Class
 End Namespace

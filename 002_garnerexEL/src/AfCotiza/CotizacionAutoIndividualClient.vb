@@ -123,7 +123,7 @@ Namespace AfCotiza
             Dim retVal As garnerex.EL.AfCotiza.cotizarResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).cotizar(inValue)
             ' Only the response's return member reaches the caller. If the service answers with a
             ' SOAP fault, the call above throws FaultException and this line is never reached.
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -228,7 +228,7 @@ Namespace AfCotiza
             Dim retVal As garnerex.EL.AfCotiza.emitirResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).emitir(inValue)
             ' Only the return string comes back; a SOAP fault from the service throws before this
             ' line runs.
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -289,7 +289,7 @@ Namespace AfCotiza
             inValue.idPoliza = idPoliza
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.imprimirPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).imprimirPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -322,7 +322,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.imprimirResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).imprimir(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -359,7 +359,7 @@ Namespace AfCotiza
             ' getListAgentes is this String overload. Calling Me.getListAgentes(inValue) would not
             ' compile.
             Dim retVal As garnerex.EL.AfCotiza.getListAgentesResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListAgentes(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -392,7 +392,7 @@ Namespace AfCotiza
             inValue.idAgente = idAgente
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListNegociosResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListNegocios(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -422,7 +422,7 @@ Namespace AfCotiza
             inValue.idLineaNegocio = idLineaNegocio
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListMarcasResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListMarcas(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -452,7 +452,7 @@ Namespace AfCotiza
             inValue.idTcMarcaVehiculo = idTcMarcaVehiculo
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListEstilosResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListEstilos(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -481,7 +481,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.buscarEstiloResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).buscarEstilo(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -510,7 +510,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.buscarClienteResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).buscarCliente(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -539,7 +539,7 @@ Namespace AfCotiza
             inValue.idNegocio = idNegocio
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListEstadosResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListEstados(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -568,7 +568,7 @@ Namespace AfCotiza
             inValue.idEstado = idEstado
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListMunicipiosResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListMunicipios(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -597,7 +597,7 @@ Namespace AfCotiza
             inValue.idLineaNegocio = idLineaNegocio
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListPaquetesResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListPaquetes(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -626,7 +626,7 @@ Namespace AfCotiza
             inValue.idTipoPoliza = idTipoPoliza
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListFormasDePagoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListFormasDePago(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -656,7 +656,7 @@ Namespace AfCotiza
             ' The cast is required because the interface member is implemented under a prefixed
             ' name; Me.getListMediosDePago(inValue) would not compile.
             Dim retVal As garnerex.EL.AfCotiza.getListMediosDePagoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListMediosDePago(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -685,7 +685,7 @@ Namespace AfCotiza
             ' The cast reaches the prefixed implementation; calling the class member by name with
             ' a request object would not compile.
             Dim retVal As garnerex.EL.AfCotiza.getListBancosResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListBancos(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -713,7 +713,7 @@ Namespace AfCotiza
             inValue.token = token
             ' The cast is what lets a request object reach the prefixed implementation.
             Dim retVal As garnerex.EL.AfCotiza.getListTiposTarjetaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListTiposTarjeta(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -742,7 +742,7 @@ Namespace AfCotiza
             inValue.idMarca = idMarca
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListModelosResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListModelos(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -771,7 +771,7 @@ Namespace AfCotiza
             inValue.idNegocio = idNegocio
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListProductosResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListProductos(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -800,7 +800,7 @@ Namespace AfCotiza
             inValue.idToNegProducto = idToNegProducto
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListTiposPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListTiposPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -829,7 +829,7 @@ Namespace AfCotiza
             inValue.idToNegTipoPoliza = idToNegTipoPoliza
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListLineasNegocioResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListLineasNegocio(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -858,7 +858,7 @@ Namespace AfCotiza
             inValue.idLineaNegocio = idLineaNegocio
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListTiposUsoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListTiposUso(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -886,7 +886,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getReferenciasBancariasResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getReferenciasBancarias(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -915,7 +915,7 @@ Namespace AfCotiza
             inValue.cotizacionCobertura = cotizacionCobertura
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.obtenerCoberturasResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).obtenerCoberturas(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -945,7 +945,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.cotizarEndosoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).cotizarEndoso(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -974,7 +974,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.emitirEndosoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).emitirEndoso(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1003,7 +1003,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.imprimirEndosoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).imprimirEndoso(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1031,7 +1031,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListEndososPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListEndososPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1060,7 +1060,7 @@ Namespace AfCotiza
             inValue.cp = cp
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListColoniasResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListColonias(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1088,7 +1088,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListEndososConRecibosPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListEndososConRecibosPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1116,7 +1116,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListProgramasPagosEndosoPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListProgramasPagosEndosoPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1144,7 +1144,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getIncisosProgPagoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getIncisosProgPago(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1172,7 +1172,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getRecibosPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getRecibosPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1201,7 +1201,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getRecibosPolizaActualResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getRecibosPolizaActual(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1230,7 +1230,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.imprimirReciboResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).imprimirRecibo(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1258,7 +1258,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getMovimientosRecibosPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getMovimientosRecibosPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1286,7 +1286,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListMotivosEndosoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListMotivosEndoso(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1315,7 +1315,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.cancelarPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).cancelarPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1344,7 +1344,7 @@ Namespace AfCotiza
             inValue.token = token
             ' The cast is required to reach the prefixed implementation from this overload.
             Dim retVal As garnerex.EL.AfCotiza.getListTiposEndosoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListTiposEndoso(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1371,7 +1371,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getListFormasDePagoDePolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getListFormasDePagoDePoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1399,7 +1399,7 @@ Namespace AfCotiza
             inValue.codigoPostal = codigoPostal
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getMunicipioByCPResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getMunicipioByCP(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1428,7 +1428,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.cotizarPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).cotizarPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1457,7 +1457,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.emitirPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).emitirPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1485,7 +1485,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.cotizarEndosoConductoCobroResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).cotizarEndosoConductoCobro(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1513,7 +1513,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.cotizarEndosoCambioFormaPagoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).cotizarEndosoCambioFormaPago(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1541,7 +1541,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.cotizarEndosoCambioDatosResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).cotizarEndosoCambioDatos(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1570,7 +1570,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.cotizarEndosoCancelacionPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).cotizarEndosoCancelacionPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1599,7 +1599,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.emitirEndosoConductoCobroResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).emitirEndosoConductoCobro(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1628,7 +1628,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.emitirEndosoCambioFormaPagoResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).emitirEndosoCambioFormaPago(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1656,7 +1656,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.emitirEndosoCambioDatosResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).emitirEndosoCambioDatos(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1685,7 +1685,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.emitirEndosoCancelacionPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).emitirEndosoCancelacionPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1714,7 +1714,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.imprimirCotizacionResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).imprimirCotizacion(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1742,7 +1742,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.cotizarEndosoFlotillaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).cotizarEndosoFlotilla(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1771,7 +1771,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.emitirEndosoFlotillaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).emitirEndosoFlotilla(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1803,7 +1803,7 @@ Namespace AfCotiza
             inValue.restaurarDescuento = restaurarDescuento
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.igualarPrimaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).igualarPrima(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1833,7 +1833,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.obtenerPromocionesTCResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).obtenerPromocionesTC(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1861,7 +1861,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.imprimirAS360Response = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).imprimirAS360(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1890,7 +1890,7 @@ Namespace AfCotiza
             inValue.tipoEjecutaJob = tipoEjecutaJob
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.polizasCanceladasResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).polizasCanceladas(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1919,7 +1919,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.buscarPolizaResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).buscarPoliza(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1947,7 +1947,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.obtenerPolizasCanceladasVitroResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).obtenerPolizasCanceladasVitro(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1976,7 +1976,7 @@ Namespace AfCotiza
             inValue.json = json
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.emisionAutoExpedibleResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).emisionAutoExpedible(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -2005,7 +2005,7 @@ Namespace AfCotiza
             inValue.codigoPostal = codigoPostal
             inValue.token = token
             Dim retVal As garnerex.EL.AfCotiza.getLocationByCPResponse = CType(Me,garnerex.EL.AfCotiza.CotizacionAutoIndividual).getLocationByCP(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _

@@ -496,4 +496,1688 @@ Namespace AfCotiza
             Me.[return] = [return]
         End Sub
     End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idPoliza As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return]() As Byte
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimir", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return]() As Byte
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListAgentes", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListAgentesRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListAgentesResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListAgentesResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListNegocios", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListNegociosRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idAgente As Integer
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListNegociosResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListNegociosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListMarcas", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListMarcasRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idLineaNegocio As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListMarcasResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListMarcasResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListEstilos", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListEstilosRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idTcMarcaVehiculo As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListEstilosResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListEstilosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="buscarEstilo", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class buscarEstiloRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="buscarEstiloResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class buscarEstiloResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="buscarCliente", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class buscarClienteRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="buscarClienteResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class buscarClienteResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListEstados", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListEstadosRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idNegocio As Long
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListEstadosResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListEstadosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListMunicipios", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListMunicipiosRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idEstado As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListMunicipiosResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListMunicipiosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListPaquetes", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListPaquetesRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idLineaNegocio As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListPaquetesResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListPaquetesResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListFormasDePago", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListFormasDePagoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idTipoPoliza As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListFormasDePagoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListFormasDePagoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListMediosDePago", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListMediosDePagoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListMediosDePagoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListMediosDePagoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListBancos", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListBancosRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListBancosResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListBancosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListTiposTarjeta", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListTiposTarjetaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListTiposTarjetaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListTiposTarjetaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListModelos", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListModelosRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idLineaNegocio As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idMarca As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=2),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListModelosResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListModelosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListProductos", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListProductosRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idNegocio As Long
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListProductosResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListProductosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListTiposPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListTiposPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idToNegProducto As Long
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListTiposPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListTiposPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListLineasNegocio", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListLineasNegocioRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idToNegTipoPoliza As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListLineasNegocioResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListLineasNegocioResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListTiposUso", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListTiposUsoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idLineaNegocio As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListTiposUsoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListTiposUsoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getReferenciasBancarias", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getReferenciasBancariasRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getReferenciasBancariasResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getReferenciasBancariasResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="obtenerCoberturas", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class obtenerCoberturasRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public cotizacionCobertura As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="obtenerCoberturasResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class obtenerCoberturasResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndoso", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndoso", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirEndoso", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirEndosoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirEndosoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirEndosoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return]() As Byte
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListEndososPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListEndososPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListEndososPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListEndososPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListColonias", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListColoniasRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public cp As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListColoniasResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListColoniasResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListEndososConRecibosPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListEndososConRecibosPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListEndososConRecibosPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListEndososConRecibosPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListProgramasPagosEndosoPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListProgramasPagosEndosoPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListProgramasPagosEndosoPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListProgramasPagosEndosoPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getIncisosProgPago", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getIncisosProgPagoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getIncisosProgPagoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getIncisosProgPagoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getRecibosPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getRecibosPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getRecibosPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getRecibosPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getRecibosPolizaActual", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getRecibosPolizaActualRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getRecibosPolizaActualResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getRecibosPolizaActualResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirRecibo", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirReciboRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirReciboResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirReciboResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return]() As Byte
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getMovimientosRecibosPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getMovimientosRecibosPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getMovimientosRecibosPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getMovimientosRecibosPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListMotivosEndoso", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListMotivosEndosoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListMotivosEndosoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListMotivosEndosoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cancelarPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cancelarPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cancelarPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cancelarPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListTiposEndoso", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListTiposEndosoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListTiposEndosoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListTiposEndosoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListFormasDePagoDePoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListFormasDePagoDePolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getListFormasDePagoDePolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getListFormasDePagoDePolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getMunicipioByCP", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getMunicipioByCPRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public codigoPostal As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getMunicipioByCPResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getMunicipioByCPResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoConductoCobro", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoConductoCobroRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoConductoCobroResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoConductoCobroResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoCambioFormaPago", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoCambioFormaPagoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoCambioFormaPagoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoCambioFormaPagoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoCambioDatos", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoCambioDatosRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoCambioDatosResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoCambioDatosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoCancelacionPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoCancelacionPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoCancelacionPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoCancelacionPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoConductoCobro", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoConductoCobroRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoConductoCobroResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoConductoCobroResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoCambioFormaPago", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoCambioFormaPagoRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoCambioFormaPagoResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoCambioFormaPagoResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoCambioDatos", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoCambioDatosRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoCambioDatosResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoCambioDatosResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoCancelacionPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoCancelacionPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoCancelacionPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoCancelacionPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirCotizacion", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirCotizacionRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirCotizacionResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirCotizacionResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return]() As Byte
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoFlotilla", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoFlotillaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="cotizarEndosoFlotillaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class cotizarEndosoFlotillaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoFlotilla", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoFlotillaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emitirEndosoFlotillaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emitirEndosoFlotillaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="igualarPrima", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class igualarPrimaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public idtoCotizacion As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public primaIgualacion As Decimal
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=2),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public restaurarDescuento As Boolean
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=3),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="igualarPrimaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class igualarPrimaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="obtenerPromocionesTC", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class obtenerPromocionesTCRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="obtenerPromocionesTCResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class obtenerPromocionesTCResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirAS360", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirAS360Request
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="imprimirAS360Response", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class imprimirAS360Response
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return]() As Byte
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="polizasCanceladas", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class polizasCanceladasRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public tipoEjecutaJob As Integer
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="polizasCanceladasResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class polizasCanceladasResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="buscarPoliza", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class buscarPolizaRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="buscarPolizaResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class buscarPolizaResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="obtenerPolizasCanceladasVitro", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class obtenerPolizasCanceladasVitroRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="obtenerPolizasCanceladasVitroResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class obtenerPolizasCanceladasVitroResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emisionAutoExpedible", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emisionAutoExpedibleRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public json As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="emisionAutoExpedibleResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class emisionAutoExpedibleResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getLocationByCP", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getLocationByCPRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public codigoPostal As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public token As String
+        
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getLocationByCPResponse", WrapperNamespace:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", IsWrapped:=true)>  _
+    Public Class getLocationByCPResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://segurosafirme.com.mx/cotizacion/cotizacionautoindividual", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        Public [return] As String
+        
+    End Class
 End Namespace

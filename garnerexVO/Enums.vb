@@ -62,6 +62,12 @@ Public Class Enums
         T_Plan_T = 16
         B_Basico_Heavy = 17
         PP2_Premium_Heavy = 18
+        Amplio = Amplia
+        Liability = RC
+        AmplioBasico = 19
+        Basico = 20
+        DanosTotales = 21
+        T97 = 22
     End Enum
 
     Public Enum FormaPago
@@ -70,6 +76,7 @@ Public Class Enums
         Semestral = 2
         Trimestral = 3
         Mensual = 4
+        Bimestral = 5
     End Enum
 
     Public Enum ModoPago
@@ -80,6 +87,9 @@ Public Class Enums
         TD = 3
         ModoCobro = 4
         ModoReferenciado = 5
+        Cheque = 6
+        EnLinea = 7
+        DirectoAgente = 8
     End Enum
 
     Public Enum SumaAsegurada
@@ -87,6 +97,7 @@ Public Class Enums
         Convenido = 1
         Factura = 2
         Especial = 3
+        Nueva = 4
         Publico = 5
         InvalidoConMoto = Publico
     End Enum

@@ -599,6 +599,8 @@ Public Module General
 
 
     Public _GestorTipo As String = "AG"
+    Public _Comisionista As String = "0"
+    Public _ComisionistaNuevo As String = "0"
     Public _Captura As Integer = 0
     Public _DocumentoTipo As String = "RFC"
     Public _DescuentoTipo As String = "999"

@@ -1,4 +1,4 @@
-Imports Banorte, System.Net
+Imports garnerex.EL.Banorte, System.Net
 
 Public Class ObjBanorte
     Public Function PreCotizacionBanorte(ByVal Obj As garnerex.VO.PolizaVO) As Banorte.obj.PreCotizacionReq

@@ -120,7 +120,7 @@ Public Class ObjMapfre
                 If (Obj.ModoPago = VO.Enums.ModoPago.Efectivo) Then
                 Else
                     Dim recibo As New ObjRecibo
-                    recibo.SeleccionaRec(Obj.Code, recibo)
+                    PolizaAuto.Instancia.SeleccionaRec(Obj.Code, recibo, "", 0)
                     ' If no receipt is found, all card fields stay empty. VEN is then empty and
                     ' the CDate on the expiry line throws.
                     If (recibo.Count <> 0) Then

@@ -219,4 +219,64 @@ Namespace qTarifa
         
     End Class
     
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class listaTarifasRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="listaTarifas", [Namespace]:="http://tempuri.org/WSQBC/QBCDE", Order:=0)>  _
+        Public Body As listaTarifasRequestBody
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class listaTarifasResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="listaTarifasResponse", [Namespace]:="http://tempuri.org/WSQBC/QBCDE", Order:=0)>  _
+        Public Body As listaTarifasResponseBody
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/WSQBC/QBCDE")>  _
+    Public Class listaTarifasResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public listaTarifasResult As XElement
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class listaMarcasRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="listaMarcas", [Namespace]:="http://tempuri.org/WSQBC/QBCDE", Order:=0)>  _
+        Public Body As listaMarcasRequestBody
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+    Public Class listaMarcasResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="listaMarcasResponse", [Namespace]:="http://tempuri.org/WSQBC/QBCDE", Order:=0)>  _
+        Public Body As listaMarcasResponseBody
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://tempuri.org/WSQBC/QBCDE")>  _
+    Public Class listaMarcasResponseBody
+        
+        <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+        Public listaMarcasResult As XElement
+    End Class
+    
 End Namespace

@@ -1,4 +1,5 @@
 Imports System.Configuration.ConfigurationManager
+Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
 Public Class db

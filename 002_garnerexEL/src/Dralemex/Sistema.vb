@@ -163,6 +163,13 @@ Namespace Dralemex
 
     End Interface
 
+    ''' <summary>
+    ''' Marks the page and catalog helper services (sFuncionamientoPaginas, sGenerica).
+    ''' </summary>
+    Public Interface iFuncionamientoDralemex
+
+    End Interface
+
     Public Interface iCatMovimientosAdministrativos
         Inherits iObjetosDralemex
 

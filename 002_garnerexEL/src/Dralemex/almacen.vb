@@ -196,7 +196,7 @@ Namespace Dralemex
 ''' Libreria de manejo de codigo XML
 ''' </summary>
 Public Class mXML
-    Public Shared Function saveXMLtoFile(path As String, xml As Xml.XmlDocument) As Boolean
+    Public Shared Function saveXMLtoFile(path As String, xml As System.Xml.XmlDocument) As Boolean
         Try
             If System.IO.File.Exists(path) Then
                 System.IO.File.Delete(path)
@@ -207,9 +207,9 @@ Public Class mXML
             Return False
         End Try
     End Function
-    Public Shared Function loadFileToXMLdocument(path As String) As Xml.XmlDocument
+    Public Shared Function loadFileToXMLdocument(path As String) As System.Xml.XmlDocument
         If System.IO.File.Exists(path) Then
-            Dim xml As New Xml.XmlDocument
+            Dim xml As New System.Xml.XmlDocument
             xml.Load(path)
             Return xml
         Else
@@ -223,12 +223,12 @@ Public Class mXML
     ''' <param name="nodoOrigen">Nodo desde el cual se va a buscar el elemento buscado</param>
     ''' <param name="buscarEnHijos">Indica si se buscara el elemento en los nodos hijos de los nodos recorridos</param>
     ''' <returns>Retorna el nodo buscado</returns>
-    Public Shared Function buscaNodo(nombreTagNodo As String, nodoOrigen As Xml.XmlNode, Optional buscarEnHijos As Boolean = True) As Xml.XmlNode
-        For Each n As Xml.XmlNode In nodoOrigen
+    Public Shared Function buscaNodo(nombreTagNodo As String, nodoOrigen As System.Xml.XmlNode, Optional buscarEnHijos As Boolean = True) As System.Xml.XmlNode
+        For Each n As System.Xml.XmlNode In nodoOrigen
             If n.Name.ToLower = nombreTagNodo.ToLower Then
                 Return n
             ElseIf buscarEnHijos Then
-                Dim nh As Xml.XmlNode = buscaNodoEnHijos(nombreTagNodo, n)
+                Dim nh As System.Xml.XmlNode = buscaNodoEnHijos(nombreTagNodo, n)
                 If Not nh Is Nothing Then
                     Return nh
                 End If
@@ -236,12 +236,12 @@ Public Class mXML
         Next
         Return Nothing
     End Function
-    Private Shared Function buscaNodoEnHijos(nombreNodo As String, nodoPadre As Xml.XmlNode) As Xml.XmlNode
-        For Each n As Xml.XmlNode In nodoPadre
+    Private Shared Function buscaNodoEnHijos(nombreNodo As String, nodoPadre As System.Xml.XmlNode) As System.Xml.XmlNode
+        For Each n As System.Xml.XmlNode In nodoPadre
             If n.Name.ToLower = nombreNodo.ToLower Then
                 Return n
             Else
-                Dim nh As Xml.XmlNode = buscaNodoEnHijos(nombreNodo, n)
+                Dim nh As System.Xml.XmlNode = buscaNodoEnHijos(nombreNodo, n)
                 If Not nh Is Nothing Then
                     Return nh
                 End If

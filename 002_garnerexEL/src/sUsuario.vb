@@ -119,7 +119,7 @@ Public Class sUsuario
     Public Sub setEmpleadosUsuarios(id As Integer, lista As List(Of Integer))
         generico.Instancia.Elimina("delete from t_010 where id_cat_usuarios = " & id, strConnectionAdmoniam, False)
         For i As Integer = 0 To lista.Count - 1
-            generico.Instancia.Inserta("insert into t_010 (id_cat_Empleados,id_cat_usuario)values(" & id & "," & lista(i) & ")", strConnectionAdmoniam, False)
+            generico.Instancia.Inserta("insert into t_010 (id_cat_usuarios,id_cat_empleados)values(" & id & "," & lista(i) & ")", strConnectionAdmoniam, False)
         Next
     End Sub
 

@@ -4,8 +4,9 @@ Namespace Global.Dralemex.Admon.Objetos
     ''' </summary>
     Public Module Conexiones
         ''' <summary>
-        ''' The administration database (users, roles, companies); the same one AdmonConnectionString names.
+        ''' The MySQL administration database (users, roles, companies), where
+        ''' JALRILIA_ADMON.ejecutaSentencia runs; the one sRoles and sMonedas reach as admonConnectionStrings.
         ''' </summary>
-        Public Const strConnectionAdmoniam As String = "AdmonConnectionString"
+        Public Const strConnectionAdmoniam As String = "admonConnectionStrings"
     End Module
 End Namespace

@@ -54,7 +54,7 @@ Namespace zCotiza2
             Return MyBase.Channel.getSolicitudCotizacionAutos(request)
         End Function
         
-        Public Function getSolicitudCotizacionAutos(ByVal SOLICITUD_COT_AUTOS_REQ As garnerex.EL.zCotiza.SOLICITUD_COT_AUTOS_REQ_Type) As garnerex.EL.zCotiza.SOLICITUD_COT_AUTOS_RES_Type
+        Public Function getSolicitudCotizacionAutos(ByVal SOLICITUD_COT_AUTOS_REQ As garnerex.EL.zCotiza2.SOLICITUD_COT_AUTOS_REQ_Type) As garnerex.EL.zCotiza2.SOLICITUD_COT_AUTOS_RES_Type
             ' The operation's message contract wraps the payload, so the bare request has to be
             ' placed inside the request message first.
             Dim inValue As garnerex.EL.zCotiza2.getSolicitudCotizacionAutosRequest = New garnerex.EL.zCotiza2.getSolicitudCotizacionAutosRequest()
@@ -75,7 +75,7 @@ Namespace zCotiza2
         ''' Unlike the synchronous call, this returns the wrapping response message, so the caller
         ''' must read SOLICITUD_COT_AUTOS_RES from the result itself.
         ''' </summary>
-        Public Function getSolicitudCotizacionAutosAsync(ByVal SOLICITUD_COT_AUTOS_REQ As garnerex.EL.zCotiza.SOLICITUD_COT_AUTOS_REQ_Type) As System.Threading.Tasks.Task(Of garnerex.EL.zCotiza2.getSolicitudCotizacionAutosResponse)
+        Public Function getSolicitudCotizacionAutosAsync(ByVal SOLICITUD_COT_AUTOS_REQ As garnerex.EL.zCotiza2.SOLICITUD_COT_AUTOS_REQ_Type) As System.Threading.Tasks.Task(Of garnerex.EL.zCotiza2.getSolicitudCotizacionAutosResponse)
             Dim inValue As garnerex.EL.zCotiza2.getSolicitudCotizacionAutosRequest = New garnerex.EL.zCotiza2.getSolicitudCotizacionAutosRequest()
             inValue.SOLICITUD_COT_AUTOS_REQ = SOLICITUD_COT_AUTOS_REQ
             Return CType(Me,garnerex.EL.zCotiza2.SolicitudCotizacionAutosType).getSolicitudCotizacionAutosAsync(inValue)

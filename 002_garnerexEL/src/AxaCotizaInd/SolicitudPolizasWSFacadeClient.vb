@@ -1065,7 +1065,7 @@ Namespace AxaCotizaInd
         Public Function setAppServerAsync(ByVal appServer As String) As System.Threading.Tasks.Task(Of garnerex.EL.AxaCotizaInd.setAppServerResponse)
             Dim inValue As garnerex.EL.AxaCotizaInd.setAppServerRequest = New garnerex.EL.AxaCotizaInd.setAppServerRequest()
             inValue.appServer = appServer
-            Return Me.setAppServerAsync(inValue)
+            Return Me.AxaCotizaInd_SolicitudPolizasWSFacade_setAppServerAsync(inValue)
         End Function
     End Class
     

@@ -1,40 +1,6 @@
 Namespace LatCotizaTax
     
     ''' <summary>
-    ''' Application and user credentials sent with the requests of ICotizadorTaxis.
-    ''' </summary>
-    <System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="Credenciales", [Namespace]:="http://schemas.datacontract.org/2004/07/Latino.Taxis.Modelo.Catalogo")>  _
-    Partial Public Class Credenciales
-        Implements System.Runtime.Serialization.IExtensibleDataObject
-        
-        <System.NonSerializedAttribute()>  _
-        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
-        
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
-            Get
-                Return Me.extensionDataField
-            End Get
-            Set
-                Me.extensionDataField = value
-            End Set
-        End Property
-        
-        <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property IdApp As String
-        
-        <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property PassApp As String
-        
-        <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property Usuario As String
-        
-        <System.Runtime.Serialization.DataMemberAttribute()>  _
-        Public Property Password As String
-    End Class
-    
-    ''' <summary>
     ''' Vehicle data of an issue request, filled by ObjLatinoTax.Auto.
     ''' </summary>
     <System.SerializableAttribute(),  _
@@ -124,28 +90,6 @@ Namespace LatCotizaTax
         
         <System.Runtime.Serialization.DataMemberAttribute()>  _
         Public Property ClaveDomicilio As String
-    End Class
-    
-    ''' <summary>
-    ''' Catalogue entries and lists that no caller reads; ExtensionData keeps what the service sends.
-    ''' </summary>
-    <System.SerializableAttribute(),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Name:="ListProductos", [Namespace]:="http://schemas.datacontract.org/2004/07/Latino.Taxis.Modelo.Listas")>  _
-    Partial Public Class ListProductos
-        Implements System.Runtime.Serialization.IExtensibleDataObject
-        
-        <System.NonSerializedAttribute()>  _
-        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
-        
-        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
-            Get
-                Return Me.extensionDataField
-            End Get
-            Set
-                Me.extensionDataField = value
-            End Set
-        End Property
     End Class
     
     <System.SerializableAttribute(),  _

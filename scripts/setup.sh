@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Installs what the back end needs to run on Debian 12, once: MariaDB, nginx, Mono and its
-# FastCGI server. Installs nothing that is already there.
+# FastCGI server. Installs nothing that is already there. MariaDB gets lower_case_table_names = 1,
+# because the code spells its tables in either case (db.Seleccion upper-cases whole queries).
 set -euo pipefail
 need=()
 command -v mariadbd >/dev/null || need+=(mariadb-server)
@@ -11,4 +12,8 @@ if [ ${#need[@]} -gt 0 ]; then
     export DEBIAN_FRONTEND=noninteractive
     apt-get update -qq
     apt-get install -y -qq "${need[@]}"
+fi
+conf=/etc/mysql/mariadb.conf.d/60-garnerex.cnf
+if [ ! -f "$conf" ]; then
+    printf '[mysqld]\nlower_case_table_names = 1\n' >"$conf"
 fi

@@ -45,9 +45,11 @@ programa() {
     find "$ROOT/$1/bin" -name '*.exe' -path '*net48*' 2>/dev/null | head -1
 }
 
-if ! mariadb-admin ping --silent 2>/dev/null; then
+if ! mariadb-admin ping --silent >/dev/null 2>&1; then
     service mariadb start >"$RUN/mariadb.log" 2>&1
     touch "$RUN/mariadb.started"
+elif [ "$(mariadb -N -e 'SELECT @@lower_case_table_names')" != 1 ]; then
+    service mariadb restart >"$RUN/mariadb.log" 2>&1
 fi
 espera 3306 MariaDB
 

@@ -8,13 +8,41 @@ Imports Newtonsoft.Json
 ''' {"Resultado": ..., "Msg": ...}. Objects, lists and enums are sent as JSON text or by name.
 ''' </summary>
 Public Class Api
-    Implements IHttpHandler
+    Implements IHttpHandler, SessionState.IRequiresSessionState
 
     ''' <summary>
     ''' One line a job: its name and the call it makes. The entry points that are not in the build
     ''' yet stand below the table; each line moves into it when its part compiles.
     ''' </summary>
     Private Shared ReadOnly Trabajos As New Dictionary(Of String, Func(Of Argumentos, Object))(StringComparer.OrdinalIgnoreCase) From {
+        {"PolizaAuto.Inserta", Function(a) EL.PolizaAuto.Instancia.Inserta(a.Valor(Of EL.ObjCotizacion)("obj"), a.Msg)},
+        {"PolizaAuto.Actualiza", Function(a) EL.PolizaAuto.Instancia.Actualiza(a("no"), a.Valor(Of EL.ObjCotizacion)("obj"), a.Msg)},
+        {"PolizaAuto.ActualizaE", Function(a) EL.PolizaAuto.Instancia.ActualizaE(a("no"), a.Valor(Of EL.ObjPoliza)("obj"), a.Msg)},
+        {"PolizaAuto.ActualizaP", Function(a) EL.PolizaAuto.Instancia.ActualizaP(a("no"), a.Valor(Of EL.ObjPoliza)("obj"), a.Msg)},
+        {"PolizaAuto.ActualizaA", Function(a) EL.PolizaAuto.Instancia.ActualizaA(a("no"), a.Valor(Of EL.ObjPersona)("obj"), a.Msg)},
+        {"PolizaAuto.ActualizaC", Function(a) EL.PolizaAuto.Instancia.ActualizaC(a("no"), a.Valor(Of EL.ObjPersona)("obj"), a.Msg)},
+        {"PolizaAuto.ActualizaDa", Function(a) EL.PolizaAuto.Instancia.ActualizaDa(a("no"), a.Valor(Of EL.ObjDireccion)("obj"), a.Msg)},
+        {"PolizaAuto.ActualizaDc", Function(a) EL.PolizaAuto.Instancia.ActualizaDc(a("no"), a.Valor(Of EL.ObjDireccion)("obj"), a.Msg)},
+        {"PolizaAuto.ActualizaV", Function(a) EL.PolizaAuto.Instancia.ActualizaV(a("no"), a.Valor(Of EL.ObjVehiculo)("obj"), a.Msg)},
+        {"PolizaAuto.Adicionales", Function(a) EL.PolizaAuto.Instancia.Adicionales(a("no"), a.Valor(Of EL.ObjAdicionales)("obj"), a.Msg)},
+        {"PolizaAuto.Tarjeta", Function(a) EL.PolizaAuto.Instancia.Tarjeta(a("no"), a.Valor(Of EL.ObjTarjeta)("obj"), a.Msg)},
+        {"PolizaAuto.Recibo", Function(a) EL.PolizaAuto.Instancia.Recibo(a("no"), a.Valor(Of EL.ObjRecibo)("obj"), a.Msg)},
+        {"sUsuario.inserta", Function(a) EL.sUsuario.ejecuta.inserta(a.Valor(Of EL.oUsuario)("obj"))},
+        {"sUsuario.selecciona", Function(a) EL.sUsuario.ejecuta.selecciona(a("id"))},
+        {"sUsuario.setEmpresas", Function(a)
+                                     EL.sUsuario.ejecuta.setEmpresas(a("id"), a.Valor(Of List(Of Integer))("empresas"))
+                                     Return a("id")
+                                 End Function},
+        {"sUsuario.logging", Function(a) EL.sUsuario.ejecuta.logging(a("nombre"), a("contrasena"), a("idEmpresa"))},
+        {"sRoles.inserta", Function(a) EL.sRoles.ejecuta.inserta(a.Valor(Of EL.oRoles)("obj"))},
+        {"sRoles.selecciona", Function(a) EL.sRoles.ejecuta.selecciona(a("id"))},
+        {"sMonedas.inserta", Function(a) EL.sMonedas.ejecuta.inserta(a.Valor(Of EL.oMonedas)("obj"))},
+        {"sMonedas.ListaMonedas", Function(a) EL.sMonedas.ejecuta.ListaMonedas()},
+        {"sAdjuntos.inserta", Function(a) EL.sAdjuntos.ejecuta.inserta(a.Valor(Of EL.oAdjuntos)("obj"))},
+        {"sAdjuntos.selecciona", Function(a) EL.sAdjuntos.ejecuta.selecciona(a.Valor(Of EL.oAdjuntos)("obj"))},
+        {"sErrorApp.insertaError", Function(a) EL.sErrorApp.ejecuta.insertaError(New Exception(a("mensaje")), a("url"))},
+        {"sErrorApp.selecciona", Function(a) EL.sErrorApp.ejecuta.selecciona(a("id"))},
+        {"sCatalogo.consultaCatAnio", Function(a) EL.sCatalogo.ejecuta.consultaCatAnio()}
     }
     ' {"Cotizando", Function(a) DAL.Funciones.Cotizando(a("CotizacionID"), a.Valor(Of VO.Enums.TipoPlan)("TipoPlan"), a.Valor(Of VO.Enums.FormaPago)("FormaPago"), a.Valor(Of VO.Enums.SumaAsegurada)("SumaAsegurada"), a.Valor(Of VO.Coberturas)("Cobertura"))},
     ' {"Emitiendo", Function(a) DAL.Funciones.Emitiendo(a("CotizacionID"), a.Valor(Of VO.Coberturas)("Cobertura"))},
@@ -30,35 +58,11 @@ Public Class Api
     ' {"ObteniendoCveAmis", Function(a) DAL.Funciones.ObteniendoCveAmis(a("VersionID"), a("EndPoints"))},
     ' {"EmitirAE", Function(a) DAL.Funciones.EmitirAE(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
     ' {"AutoExpedible", Function(a) DAL.Funciones.AutoExpedible(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
-    ' {"PolizaAuto.Inserta", Function(a) EL.PolizaAuto.Instancia.Inserta(a.Valor(Of EL.ObjCotizacion)("obj"), a.Msg)},
-    ' {"PolizaAuto.Actualiza", Function(a) EL.PolizaAuto.Instancia.Actualiza(a("no"), a.Valor(Of EL.ObjCotizacion)("obj"), a.Msg)},
-    ' {"PolizaAuto.ActualizaE", Function(a) EL.PolizaAuto.Instancia.ActualizaE(a("no"), a.Valor(Of EL.ObjPoliza)("obj"), a.Msg)},
-    ' {"PolizaAuto.ActualizaP", Function(a) EL.PolizaAuto.Instancia.ActualizaP(a("no"), a.Valor(Of EL.ObjPoliza)("obj"), a.Msg)},
-    ' {"PolizaAuto.ActualizaA", Function(a) EL.PolizaAuto.Instancia.ActualizaA(a("no"), a.Valor(Of EL.ObjPersona)("obj"), a.Msg)},
-    ' {"PolizaAuto.ActualizaC", Function(a) EL.PolizaAuto.Instancia.ActualizaC(a("no"), a.Valor(Of EL.ObjPersona)("obj"), a.Msg)},
-    ' {"PolizaAuto.ActualizaDa", Function(a) EL.PolizaAuto.Instancia.ActualizaDa(a("no"), a.Valor(Of EL.ObjDireccion)("obj"), a.Msg)},
-    ' {"PolizaAuto.ActualizaDc", Function(a) EL.PolizaAuto.Instancia.ActualizaDc(a("no"), a.Valor(Of EL.ObjDireccion)("obj"), a.Msg)},
-    ' {"PolizaAuto.ActualizaV", Function(a) EL.PolizaAuto.Instancia.ActualizaV(a("no"), a.Valor(Of EL.ObjVehiculo)("obj"), a.Msg)},
-    ' {"PolizaAuto.Adicionales", Function(a) EL.PolizaAuto.Instancia.Adicionales(a("no"), a.Valor(Of EL.ObjAdicionales)("obj"), a.Msg)},
-    ' {"PolizaAuto.Tarjeta", Function(a) EL.PolizaAuto.Instancia.Tarjeta(a("no"), a.Valor(Of EL.ObjTarjeta)("obj"), a.Msg)},
-    ' {"PolizaAuto.Recibo", Function(a) EL.PolizaAuto.Instancia.Recibo(a("no"), a.Valor(Of EL.ObjRecibo)("obj"), a.Msg)},
     ' {"PolizaDAO.Selecciona", Function(a)
     '                              Dim Obj As New VO.PolizaVO
     '                              DAL.PolizaDAO.Instancia.Selecciona(a("CotizacionID"), a.Valor(Of VO.Enums.TipoDocumento)("TipoDocumento"), Obj, a.Msg)
     '                              Return Obj
     '                          End Function},
-    ' {"sUsuario.inserta", Function(a) EL.sUsuario.ejecuta.inserta(a.Valor(Of EL.oUsuario)("obj"))},
-    ' {"sUsuario.selecciona", Function(a) EL.sUsuario.ejecuta.selecciona(a("id"))},
-    ' {"sUsuario.logging", Function(a) EL.sUsuario.ejecuta.logging(a("nombre"), a("contrasena"), a("idEmpresa"))},
-    ' {"sRoles.inserta", Function(a) EL.sRoles.ejecuta.inserta(a.Valor(Of EL.oRoles)("obj"))},
-    ' {"sRoles.selecciona", Function(a) EL.sRoles.ejecuta.selecciona(a("id"))},
-    ' {"sMonedas.inserta", Function(a) EL.sMonedas.ejecuta.inserta(a.Valor(Of EL.oMonedas)("obj"))},
-    ' {"sMonedas.ListaMonedas", Function(a) EL.sMonedas.ejecuta.ListaMonedas()},
-    ' {"sAdjuntos.inserta", Function(a) EL.sAdjuntos.ejecuta.inserta(a.Valor(Of EL.oAdjuntos)("obj"))},
-    ' {"sAdjuntos.selecciona", Function(a) EL.sAdjuntos.ejecuta.selecciona(a.Valor(Of EL.oAdjuntos)("obj"))},
-    ' {"sErrorApp.insertaError", Function(a) EL.sErrorApp.ejecuta.insertaError(New Exception(a("mensaje")), a("url"))},
-    ' {"sErrorApp.selecciona", Function(a) EL.sErrorApp.ejecuta.selecciona(a("id"))},
-    ' {"sCatalogo.consultaCatAnio", Function(a) EL.sCatalogo.ejecuta.consultaCatAnio()},
 
     Public ReadOnly Property IsReusable As Boolean Implements IHttpHandler.IsReusable
         Get

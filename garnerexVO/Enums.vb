@@ -66,6 +66,8 @@ Public Class Enums
         Basico = 20
         DanosTotales = 21
         T97 = 22
+        RCPlus = 23
+        Básica = 24
     End Enum
 
     Public Enum FormaPago
@@ -75,6 +77,7 @@ Public Class Enums
         Trimestral = 3
         Mensual = 4
         Bimestral = 5
+        AnuaPAgoUni = Anual
     End Enum
 
     Public Enum ModoPago
@@ -88,6 +91,7 @@ Public Class Enums
         Cheque = 6
         EnLinea = 7
         DirectoAgente = 8
+        Anual = 9
     End Enum
 
     Public Enum SumaAsegurada
@@ -175,5 +179,30 @@ Public Class Enums
         Catalogo = 32
         Cotizacion = 33
         Técnico = 34
+    End Enum
+    ''' <summary>
+    ''' The Status column of Poliza: issued (1) and charged (2).
+    ''' </summary>
+    Public Enum Estatus
+        Inicio = 1
+        Pagado = 2
+    End Enum
+
+    Public Enum Status
+        Cotizada = 0
+    End Enum
+
+    ''' <summary>
+    ''' The Ambiente column of the Config row.
+    ''' </summary>
+    Public Enum TipoAmbiente
+        Desarrollo = 0
+    End Enum
+
+    Public Enum Paquete
+        EXPRESS = 1
+        BASICO = 2
+        BASICO_RC = 3
+        AMPLIA = 4
     End Enum
 End Class

@@ -8,6 +8,7 @@ command -v mariadbd >/dev/null || need+=(mariadb-server)
 command -v nginx >/dev/null || need+=(nginx-light)
 command -v fastcgi-mono-server4 >/dev/null || need+=(mono-fastcgi-server4)
 dpkg -s mono-complete >/dev/null 2>&1 || need+=(mono-complete)
+command -v curl >/dev/null || need+=(curl)
 if [ ${#need[@]} -gt 0 ]; then
     export DEBIAN_FRONTEND=noninteractive
     apt-get update -qq

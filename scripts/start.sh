@@ -25,19 +25,25 @@ fi
 # Waits until something listens on 127.0.0.1:$1.
 espera() {
     for _ in $(seq 1 60); do
-        if (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; then return 0; fi
+        if escucha "$1"; then return 0; fi
         sleep 1
     done
     echo "$2 is not listening on 127.0.0.1:$1 (see run/)"
     return 1
 }
 
-# Runs a program in the background unless its pid file names a live process: name, command...
+escucha() {
+    (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null
+}
+
+# Runs a program in the background unless something already listens on its port, then waits for
+# it: name, port, command...
 arranca() {
-    local nombre=$1; shift
-    if [ -f "$RUN/$nombre.pid" ] && kill -0 "$(cat "$RUN/$nombre.pid")" 2>/dev/null; then return 0; fi
+    local nombre=$1 puerto=$2; shift 2
+    if escucha "$puerto"; then return 0; fi
     nohup "$@" >"$RUN/$nombre.log" 2>&1 &
     echo $! >"$RUN/$nombre.pid"
+    espera "$puerto" "$nombre"
 }
 
 # The first program built under a stub's folder.
@@ -59,18 +65,15 @@ fi
 
 SQLSERVER=$(programa stubs/SqlServer)
 if [ -n "$SQLSERVER" ]; then
-    arranca sqlserver mono "$SQLSERVER"
-    espera 1433 "The SQL Server stand-in"
+    arranca sqlserver 1433 mono "$SQLSERVER"
 fi
 
 ASEGURADORAS=$(programa stubs/Aseguradoras)
 if [ -n "$ASEGURADORAS" ]; then
-    arranca aseguradoras mono "$ASEGURADORAS" "$ASEGURADORAS_PORT"
-    espera "$ASEGURADORAS_PORT" "The insurers' stand-in"
+    arranca aseguradoras "$ASEGURADORAS_PORT" mono "$ASEGURADORAS" "$ASEGURADORAS_PORT"
 fi
 
-arranca fastcgi fastcgi-mono-server4 /applications=/:"$ROOT/web" /socket=tcp:127.0.0.1:"$FCGI_PORT"
-espera "$FCGI_PORT" "The FastCGI server"
+arranca fastcgi "$FCGI_PORT" fastcgi-mono-server4 /applications=/:"$ROOT/web" /socket=tcp:127.0.0.1:"$FCGI_PORT"
 
 cat >"$RUN/nginx.conf" <<CONF
 worker_processes 1;
@@ -97,10 +100,10 @@ http {
     }
 }
 CONF
-if ! { [ -f "$RUN/nginx.pid" ] && kill -0 "$(cat "$RUN/nginx.pid")" 2>/dev/null; }; then
+if ! escucha "$WEB_PORT"; then
     nginx -c "$RUN/nginx.conf" -p "$RUN/nginx"
+    espera "$WEB_PORT" nginx
 fi
-espera "$WEB_PORT" nginx
 
 # The first request starts the ASP.NET application.
 for _ in $(seq 1 60); do

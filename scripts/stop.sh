@@ -8,7 +8,9 @@ if [ -f "$RUN/nginx.pid" ]; then
 fi
 for nombre in fastcgi aseguradoras sqlserver; do
     if [ -f "$RUN/$nombre.pid" ]; then
-        kill "$(cat "$RUN/$nombre.pid")" 2>/dev/null
+        pid=$(cat "$RUN/$nombre.pid")
+        kill "$pid" 2>/dev/null
+        for _ in $(seq 1 20); do kill -0 "$pid" 2>/dev/null || break; sleep 0.5; done
         rm -f "$RUN/$nombre.pid"
     fi
 done

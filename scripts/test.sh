@@ -4,6 +4,9 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
 dotnet build garnerex.sln -nologo -v q
+# The services that the tests use (MariaDB, the stand-ins, the web host), stopped at the end.
+scripts/start.sh
+trap scripts/stop.sh EXIT
 pkgs=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
 runner="$pkgs/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e

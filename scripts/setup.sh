@@ -3,6 +3,11 @@
 # FastCGI server. Installs nothing that is already there. MariaDB gets lower_case_table_names = 1,
 # because the code spells its tables in either case (db.Seleccion upper-cases whole queries).
 set -euo pipefail
+conf=/etc/mysql/mariadb.conf.d/60-garnerex.cnf
+if [ ! -f "$conf" ]; then
+    mkdir -p "$(dirname "$conf")"
+    printf '[mysqld]\nlower_case_table_names = 1\n' >"$conf"
+fi
 need=()
 command -v mariadbd >/dev/null || need+=(mariadb-server)
 command -v nginx >/dev/null || need+=(nginx-light)
@@ -13,8 +18,4 @@ if [ ${#need[@]} -gt 0 ]; then
     export DEBIAN_FRONTEND=noninteractive
     apt-get update -qq
     apt-get install -y -qq "${need[@]}"
-fi
-conf=/etc/mysql/mariadb.conf.d/60-garnerex.cnf
-if [ ! -f "$conf" ]; then
-    printf '[mysqld]\nlower_case_table_names = 1\n' >"$conf"
 fi

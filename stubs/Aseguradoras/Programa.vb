@@ -67,7 +67,19 @@ Public Module Programa
 End Module
 
 ''' <summary>
-''' One insurer's stand-in: the operations it serves, under the path prefix it names.
+''' One insurer's stand-in: the operations it serves, under the path prefix it names. For example:
+''' <code>
+''' Public Class Qualitas
+'''     Implements IAseguradora
+'''     Public ReadOnly Property Prefijo As String = "qualitas" Implements IAseguradora.Prefijo
+'''     Public Function Atiende(Peticion As Peticion) As Object Implements IAseguradora.Atiende
+'''         Select Case Peticion.Operacion
+'''             Case "Emite" : Return New XElement(Peticion.Nombre("EmiteResponse"), ... Peticion.Requerido("poliza") ...)
+'''         End Select
+'''         Return Nothing
+'''     End Function
+''' End Class
+''' </code>
 ''' </summary>
 Public Interface IAseguradora
     ''' <summary>

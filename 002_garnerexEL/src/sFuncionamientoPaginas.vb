@@ -1002,7 +1002,7 @@ Public Class sFuncionamientoPaginas
 
                 If I = 4 Then
                     '### Para asignar la palabra mil
-                    If Mid(Entera, 6, 1) <> "0" Or Mid(Entera, 5, 1) <> "0" Or Mid(Entera, 4, 1) <> "0" Or (Mid(Entera, 6, 1) = "0" And Mid(Entera, 5, 1) = "0" And Mid(Entera, 4, 1) = "0" And Len(Entera) <= 6) Then
+                    If Len(Entera) <= 6 OrElse Mid(Entera, Len(Entera) - 5, 3) <> "000" Then
                         cadena = cadena & "mil "
                     End If
                 End If

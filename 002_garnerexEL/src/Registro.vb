@@ -43,7 +43,7 @@ Public Class Registro
            ._Tipo = VO.Enums.TipoMensaje.Comentario,
            ._Mensaje = strMsgError
         }
-        PolizaAuto.Instancia().InsertaL(ObjLog)
+        PolizaAuto.Instancia().InsertaL(ObjLog, "")
         Return strMsgError
     End Function
 
@@ -85,7 +85,7 @@ Public Class Registro
            ._Tipo = VO.Enums.TipoMensaje.Comentario,
            ._Mensaje = strMsgError
         }
-        PolizaAuto.Instancia().InsertaL(ObjLog)
+        PolizaAuto.Instancia().InsertaL(ObjLog, "")
         Return strMsgError
     End Function
 
@@ -158,7 +158,7 @@ Public Class Registro
            ._Tipo = VO.Enums.TipoMensaje.Comentario,
            ._Mensaje = strMsgError
         }
-        PolizaAuto.Instancia().InsertaL(ObjLog)
+        PolizaAuto.Instancia().InsertaL(ObjLog, "")
         Return strMsgError
     End Function
 
@@ -200,7 +200,7 @@ Public Class Registro
            ._Tipo = VO.Enums.TipoMensaje.Comentario,
            ._Mensaje = strMsgError
         }
-        PolizaAuto.Instancia().InsertaL(ObjLog)
+        PolizaAuto.Instancia().InsertaL(ObjLog, "")
         Return strMsgError
     End Function
 
@@ -331,7 +331,7 @@ Public Class Registro
            ._Tipo = VO.Enums.TipoMensaje.Comentario,
            ._Mensaje = strMsgError
         }
-        PolizaAuto.Instancia().InsertaL(ObjLog)
+        PolizaAuto.Instancia().InsertaL(ObjLog, "")
         Return strMsgError
     End Function
 

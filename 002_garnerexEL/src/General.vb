@@ -28,7 +28,7 @@ Public Module General
     ''' way a missing key does.
     ''' </summary>
     Public smtp_sslt As Integer = System.Configuration.ConfigurationManager.AppSettings("smtp_ssl").ToString
-    Public smtp_ssl As Boolean = True
+    Public smtp_ssl As Boolean = CBool(smtp_sslt)
     ''' <summary>
     ''' Needs numeric text for the same reason as smtp_sslt.
     ''' </summary>

@@ -14,7 +14,7 @@ Public Class Reflexion
         Return miEjecuta
     End Function
     Public Function generaObjeto(ByVal clase As String) As Object
-        Dim tipoClase As Type = System.Type.GetType(clase)
+        Dim tipoClase As Type = If(System.Type.GetType(clase), System.Type.GetType(GetType(Reflexion).Namespace & "." & clase))
         Dim oClase As Object
         If clase.StartsWith("s") Then
             Dim metodoCT As System.Reflection.MethodInfo = tipoClase.GetMethod("ejecuta")

@@ -47,8 +47,8 @@ Public Class Reflexion
 
         For Each Ls As Char In datakey.ToCharArray
             If Ls = "," Then
-                ReDim Preserve llavePrimaria(UBound(llavePrimaria) + 1)
                 llavePrimaria(UBound(llavePrimaria)) = nK
+                ReDim Preserve llavePrimaria(UBound(llavePrimaria) + 1)
                 nK = ""
             Else
                 nK &= Ls.ToString

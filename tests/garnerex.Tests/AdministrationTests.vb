@@ -40,6 +40,16 @@ Public Class AdministrationTests
     End Sub
 
     <Fact>
+    Public Sub ReflexionMakesTheProjectsClassesByName()
+        Dim r = Reflexion.ejecuta()
+        Assert.Same(sMonedas.ejecuta(), r.generaObjeto("sMonedas"))
+        Dim m As oMonedas = r.generaObjeto("oMonedas")
+        m.Clave = "USD"
+        Assert.Equal("USD", r.recuperaValoresPropiedades(m)(r.recuperaNombrePropiedades(m).IndexOf("Clave")))
+        Assert.Equal({"id_002", "id"}, r.obtenLlavePrimaria("id_002,id"))
+    End Sub
+
+    <Fact>
     Public Sub QuitarQueryInjectionDropsCommentMarkers()
         Dim p = sFuncionamientoPaginas.ejecuta()
         Assert.Equal("select id from cat_conexion where claveEmpresa='a' OR 1=1 '", p.quitarQueryInjection("select id from cat_conexion where claveEmpresa='a' OR 1=1 --'"))

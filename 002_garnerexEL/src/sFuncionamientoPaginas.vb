@@ -672,7 +672,7 @@ Public Class sFuncionamientoPaginas
 
 
             Dim k As Integer
-            For k = 0 To gv.HeaderRow.Cells.Count - 1
+            For k = 0 To gv.FooterRow.Cells.Count - 1
                 gv.FooterRow.Cells(k).Style("background-color") = "#A7A9AC"
                 gv.FooterRow.Cells(k).Style("color") = "White"
                 gv.FooterRow.Cells(k).Style("font-size") = "Verdana"

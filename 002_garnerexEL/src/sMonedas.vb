@@ -27,7 +27,7 @@ Public Class sMonedas
         str.Append("INSERT INTO cat_monedas (Clave, Nombre, Simbolo, Predeterminado, Tipo_Cambio, Id_Empresa) VALUES ( ")
         ' Clave is stored with an "MN-" prefix, the same one VerificarClave adds, so callers
         ' pass the bare key.
-        str.Append(" 'MN-" & Replace(mo.Clave, "'", "''") & "' , ' " & Replace(mo.Nombre, "'", "''") & "', ' " & Replace(mo.Simbolo, "'", "''") & "', ")
+        str.Append(" 'MN-" & Replace(mo.Clave, "'", "''") & "' , '" & Replace(mo.Nombre, "'", "''") & "', '" & Replace(mo.Simbolo, "'", "''") & "', ")
 
         str.Append(mo.Predeterminado & ", " & mo.Tipo_Cambio & ", " & mo.Id_Empresa & ")")
         ' The first cell of the first returned row is taken as the new id; no row raises an

@@ -163,7 +163,7 @@ Public Class Registro
     End Function
 
     Function RegistroCaso(User As String, Tpo As String, Descripcion As String, Anexo As String, Cont As String) As String
-        Dim EndPointCrm As String = generico.Instancia().Selecciona("SELECT EndPointCrm FROM Config WHERE Codigo = '" & Replace(Config, "'", "''") & "' ", "AdmonConnectionString").Rows(0).Item("EndPointCrm").ToString()
+        Dim EndPointCrm As String = Funciones.EndPointCrm()
         Dim ObjWs As New wsCrmOT.CrmOTSoapClient(Bindings(EndPointCrm), EndPoint(EndPointCrm))
         Dim strMsgError As String = ""
         Dim CotizacionID As String = ""

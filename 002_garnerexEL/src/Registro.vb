@@ -43,7 +43,7 @@ Public Class Registro
            ._Tipo = VO.Enums.TipoMensaje.Comentario,
            ._Mensaje = strMsgError
         }
-        PolizaAuto.Instancia().InsertaL(ObjLog)
+        PolizaAuto.Instancia().InsertaL(ObjLog, "")
         Return strMsgError
     End Function
 
@@ -85,7 +85,7 @@ Public Class Registro
            ._Tipo = VO.Enums.TipoMensaje.Comentario,
            ._Mensaje = strMsgError
         }
-        PolizaAuto.Instancia().InsertaL(ObjLog)
+        PolizaAuto.Instancia().InsertaL(ObjLog, "")
         Return strMsgError
     End Function
 
@@ -158,12 +158,12 @@ Public Class Registro
            ._Tipo = VO.Enums.TipoMensaje.Comentario,
            ._Mensaje = strMsgError
         }
-        PolizaAuto.Instancia().InsertaL(ObjLog)
+        PolizaAuto.Instancia().InsertaL(ObjLog, "")
         Return strMsgError
     End Function
 
     Function RegistroCaso(User As String, Tpo As String, Descripcion As String, Anexo As String, Cont As String) As String
-        Dim EndPointCrm As String = generico.Instancia().Selecciona("SELECT EndPointCrm FROM Config WHERE Codigo = '" & Replace(Config, "'", "''") & "' ", "AdmonConnectionString").Rows(0).Item("EndPointCrm").ToString()
+        Dim EndPointCrm As String = Funciones.EndPointCrm()
         Dim ObjWs As New wsCrmOT.CrmOTSoapClient(Bindings(EndPointCrm), EndPoint(EndPointCrm))
         Dim strMsgError As String = ""
         Dim CotizacionID As String = ""
@@ -200,7 +200,7 @@ Public Class Registro
            ._Tipo = VO.Enums.TipoMensaje.Comentario,
            ._Mensaje = strMsgError
         }
-        PolizaAuto.Instancia().InsertaL(ObjLog)
+        PolizaAuto.Instancia().InsertaL(ObjLog, "")
         Return strMsgError
     End Function
 
@@ -331,7 +331,7 @@ Public Class Registro
            ._Tipo = VO.Enums.TipoMensaje.Comentario,
            ._Mensaje = strMsgError
         }
-        PolizaAuto.Instancia().InsertaL(ObjLog)
+        PolizaAuto.Instancia().InsertaL(ObjLog, "")
         Return strMsgError
     End Function
 

@@ -60,6 +60,8 @@ Public Class Enums
         T_Plan_T = 16
         B_Basico_Heavy = 17
         PP2_Premium_Heavy = 18
+        CoberturasAdicionales = 19
+        exceso_Responsabilidad_Civil_por_Muerte = 20
     End Enum
 
     Public Enum FormaPago
@@ -78,6 +80,8 @@ Public Class Enums
         TD = 3
         ModoCobro = 4
         ModoReferenciado = 5
+        Anual = Efectivo
+        Menual = Efectivo
     End Enum
 
     Public Enum SumaAsegurada

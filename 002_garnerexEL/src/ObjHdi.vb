@@ -176,7 +176,7 @@ Public Class ObjHdi
         Dim NoTarjeta As String = "0"
 
         Dim Rx As New ObjRecibo
-        PolizaAuto.Instancia.SeleccionaRec(Obj.Code, Rx)
+        PolizaAuto.Instancia.SeleccionaRec(Obj.Code, Rx, "", 0)
         If Rx.Count <> 0 Then
             Vencimiento = Rx._Vencimiento
             idBanco = Rx._CodBanco

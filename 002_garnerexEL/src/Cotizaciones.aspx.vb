@@ -299,6 +299,49 @@ Partial Public Class Cotizaciones
         Return Err
     End Function
 
+    ''' <summary>
+    ''' The quote used when General.Hdiv is not 1, the version whose issue (EmiteHdiEsp) sends the
+    ''' package with its coverages. The package goes through ObtenerPaquetes (ObjHdi.CotizacionHdi2)
+    ''' and the totals and coverages of the first package returned are stored as in CotizaHdi.
+    ''' </summary>
+    Public Function CotizaHdiEsp(CotizacionID As String, AseguradoraID As Integer, ObjPoliza As PolizaVO) As String
+        Dim o As New ObjHdi
+        Dim Err As String = ""
+        Dim Msg As String = ""
+        Try
+            Dim vTemporal As hdCotiza.InformacionPaquetes
+            OnErrorX(Evento.RespuestaWS, TipoMensaje.Informacion, Aseguradora.HDI, CotizacionID, "Inicio", "", True)
+            vTemporal = o.CotizacionHdi2(ObjPoliza)
+            OnErrorX(Evento.RespuestaWS, TipoMensaje.Informacion, Aseguradora.HDI, CotizacionID, "Fin", "", True)
+            Dim s As New Serializar
+            s.GenXML(vTemporal, "CotizacionHdiRes-" & ObjPoliza.Code)
+            If vTemporal.errores IsNot Nothing AndAlso vTemporal.errores.Count <> 0 Then Msg = vTemporal.errores(0).descripcion
+            If Msg <> "" Then
+                Return OnErrorX(Evento.RespuestaWS, TipoMensaje.Advertencia, Aseguradora.HDI, CotizacionID, Msg, "", True)
+            Else
+                Dim NewCotizacionID As String = CotizacionID.Replace("COT", "H" & Left(ObjPoliza.TipoPlan.ToString, 1) & Left(ObjPoliza.FormaPago.ToString, 1))
+
+                Dim Paquete As hdCotiza.PaqueteCoberturas = vTemporal.ListaPaquetes(0)
+                Dim Totales As hdCotiza.Totales = Paquete.Totales
+                Dim Recibos As hdCotiza.Recibos = Paquete.Recibos
+
+                CotizacionCal(NewCotizacionID, CotizacionID, AseguradoraID, CDec(Totales.PrimaTotal), CDec(Recibos.PrimeraExhibicion), CDec(Recibos.Importe),
+                                   ObjPoliza.TipoPlan.ToString, ObjPoliza.FormaPago.ToString, ObjPoliza.SumaAsegurada.ToString,
+                                   CDec(Totales.PrimaNeta), CDec(Totales.Financiamiento), CDec(Totales.DerechoPoliza), CDec(Totales.Descuento), CDec(Totales.IVA), 0, ObjPoliza.Vehiculo.Hdi.Clave, "", "", "")
+
+                For Each Lista As hdCotiza.Coberturas In {Paquete.CoberturasObligatorias, Paquete.CoberturasObligatoriasOpcionales, Paquete.CoberturasOpcionales}
+                    If Lista Is Nothing Then Continue For
+                    For Each cobertura As hdCotiza.Cobertura In Lista
+                        CoberturasCal(NewCotizacionID, CotizacionID, AseguradoraID, CStr(cobertura.Clave), cobertura.Descripcion, 0, CStr(cobertura.SumaAsegurada), 0, CStr(cobertura.Deducible), CDec(cobertura.PrimaNeta), 0, 0, 0, 0, 0, 0, 0)
+                    Next
+                Next
+            End If
+        Catch ex As Exception
+            Return OnErrorX(Evento.RespuestaWS, TipoMensaje.Error, Aseguradora.HDI, CotizacionID, ex.Message, "", True)
+        End Try
+        Return Err
+    End Function
+
 #End Region
 
 #Region "Cotizador Ana"

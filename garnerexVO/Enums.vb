@@ -66,8 +66,10 @@ Public Class Enums
         Basico = 20
         DanosTotales = 21
         T97 = 22
-        CoberturasAdicionales = 23
-        exceso_Responsabilidad_Civil_por_Muerte = 24
+        RCPlus = 23
+        Básica = 24
+        CoberturasAdicionales = 25
+        exceso_Responsabilidad_Civil_por_Muerte = 26
     End Enum
 
     Public Enum FormaPago
@@ -77,6 +79,7 @@ Public Class Enums
         Trimestral = 3
         Mensual = 4
         Bimestral = 5
+        AnuaPAgoUni = Anual
     End Enum
 
     Public Enum ModoPago
@@ -90,7 +93,7 @@ Public Class Enums
         Cheque = 6
         EnLinea = 7
         DirectoAgente = 8
-        Anual = Efectivo
+        Anual = 9
         Menual = Efectivo
     End Enum
 
@@ -179,5 +182,30 @@ Public Class Enums
         Catalogo = 32
         Cotizacion = 33
         Técnico = 34
+    End Enum
+    ''' <summary>
+    ''' The Status column of Poliza: issued (1) and charged (2).
+    ''' </summary>
+    Public Enum Estatus
+        Inicio = 1
+        Pagado = 2
+    End Enum
+
+    Public Enum Status
+        Cotizada = 0
+    End Enum
+
+    ''' <summary>
+    ''' The Ambiente column of the Config row.
+    ''' </summary>
+    Public Enum TipoAmbiente
+        Desarrollo = 0
+    End Enum
+
+    Public Enum Paquete
+        EXPRESS = 1
+        BASICO = 2
+        BASICO_RC = 3
+        AMPLIA = 4
     End Enum
 End Class

@@ -1,3 +1,7 @@
+' The request and reply messages of PublicServicesAutosContract that no other file holds, worked
+' out from the client (PublicServicesAutosContractClient.*.vb): each carries the members that the
+' client sets or reads. A class named X1 wraps the data contract X as the message body; the others
+' travel wrapped under their own name.
 Namespace hdCotiza
 
     <System.ServiceModel.MessageContractAttribute(WrapperName:="ActualizaEstatusCotizResponse", WrapperNamespace:="http://hdi.com.mx/services/public", IsWrapped:=true)>  _

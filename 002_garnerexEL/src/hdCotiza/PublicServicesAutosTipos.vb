@@ -1,3 +1,6 @@
+' The data contracts of PublicServicesAutosContract that no other file holds: the lists the
+' client and the builders use (an item type of its own where the service reference holds none),
+' the address and broker data that ObjHdi fills, and the requests that the client passes on.
 Imports System.Runtime.Serialization
 
 Namespace hdCotiza

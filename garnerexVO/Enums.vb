@@ -68,6 +68,8 @@ Public Class Enums
         T97 = 22
         RCPlus = 23
         Básica = 24
+        CoberturasAdicionales = 25
+        exceso_Responsabilidad_Civil_por_Muerte = 26
     End Enum
 
     Public Enum FormaPago
@@ -92,6 +94,7 @@ Public Class Enums
         EnLinea = 7
         DirectoAgente = 8
         Anual = 9
+        Menual = Efectivo
     End Enum
 
     Public Enum SumaAsegurada

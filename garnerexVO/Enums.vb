@@ -68,6 +68,8 @@ Public Class Enums
         Basico = 20
         DanosTotales = 21
         T97 = 22
+        RCPlus = 23
+        Básica = Basico
     End Enum
 
     Public Enum FormaPago

@@ -200,6 +200,54 @@ Partial Public Class Cotizaciones
     End Function
 
     ''' <summary>
+    ''' Quotes with Afirme. The reply is JSON with the quote id, the premiums, one payment scheme per
+    ''' payment form and the priced coverages. The scheme of the policy's payment form is stored
+    ''' with its receipts. Returns "" when the quote is stored.
+    ''' </summary>
+    Function CotizaAfirme(CotizacionID As String, AseguradoraID As Integer, Obj As VO.PolizaVO) As String
+        Dim Errores As String = ""
+        Try
+            Dim Cliente As New ObjAfirme
+            OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Email, VO.Enums.Aseguradora.Afirme, CotizacionID, "Inicio", "", True)
+            Dim Resp As String = Cliente.Cotizacion(Obj)
+            OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Email, VO.Enums.Aseguradora.Afirme, CotizacionID, "Fin", "", True)
+            Dim SerRes As New Serializar
+            SerRes.GenXML(Resp, "CotizacionAfirmeRes-" & Obj.Code)
+            ' Cliente.Cotizacion signals a refused token with text that starts with "Msg:".
+            If Left(Resp, 4) = "Msg:" Then
+                Errores = OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Pantalla, VO.Enums.Aseguradora.Afirme, CotizacionID, Resp, Obj.TipoPlan.ToString, True)
+            Else
+                Dim ObjResp As Object = (New System.Web.Script.Serialization.JavaScriptSerializer).Deserialize(Of Object)(Resp)
+                Dim IdCotizacion As String = ObjResp("idToCotizacion").ToString
+                Dim Folio As String = ObjResp("folio").ToString
+                Dim PrimaTotalT As Decimal = CDec(ObjResp("primaTotal").ToString)
+                Dim PrimaNetaT As Decimal = CDec(ObjResp("primaNeta").ToString)
+                Dim RecargosT As Decimal = CDec(ObjResp("recargo").ToString)
+                Dim DerechosT As Decimal = CDec(ObjResp("derechoPago").ToString)
+                Dim DescuentosT As Decimal = CDec(ObjResp("descuentos").ToString)
+                Dim IvaT As Decimal = CDec(ObjResp("iva").ToString)
+                ' Only the scheme whose payment form is the policy's is stored; the names come in
+                ' upper case, as ANUAL or MENSUAL.
+                For Each Esquema In ObjResp("esquemaPago")
+                    If UCase(Esquema("formaPago").ToString) = UCase(Obj.FormaPago.ToString) Then
+                        Dim PrimaTotal As Decimal = CDec(Esquema("pagoInicial").ToString)
+                        Dim PrimaSub As Decimal = CDec(Esquema("pagoSubsecuente").ToString)
+                        CotizacionCal(IdCotizacion, CotizacionID, AseguradoraID, PrimaTotalT, PrimaTotal, PrimaSub, Obj.TipoPlan.ToString, Obj.FormaPago.ToString, Obj.SumaAsegurada.ToString, PrimaNetaT, RecargosT, DerechosT, DescuentosT, IvaT, 0, Obj.Vehiculo.Afirme.Clave, Folio, "", "")
+                        AutoRecibo(IdCotizacion, CotizacionID, AseguradoraID, Obj.FechaInicio, PrimaTotal, PrimaSub, Obj.FormaPago)
+                    End If
+                Next
+                For Each Cobertura In ObjResp("coberturas")
+                    Dim PrimaNeta As Decimal = CDec(Cobertura("primaNeta").ToString)
+                    CoberturasCal(IdCotizacion, CotizacionID, AseguradoraID, Cobertura("idCobertura").ToString, Cobertura("descripcion").ToString, 0, Cobertura("sumaAsegurada").ToString, CDec(Cobertura("deducible").ToString), Cobertura("deducible").ToString & "%", PrimaNeta, PrimaNeta.ToString("c"), 0, 0, 0, 0, 0, 0)
+                Next
+            End If
+        Catch ex As Exception
+            Errores = OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Log, VO.Enums.Aseguradora.Afirme, CotizacionID, ex.Message, "", True)
+        End Try
+        Return Errores
+    End Function
+
+    ''' <summary>
     ''' Quotes with Banorte in two steps. Recalcular gives a pre-quote with payment options, and
     ''' Guardar saves the quote built from it. Returns "" when the quote is stored.
     ''' </summary>
@@ -231,7 +279,7 @@ Partial Public Class Cotizaciones
                 Catch ex As Exception
                     Errores = OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Log, VO.Enums.Aseguradora.Banorte, CotizacionID, ex.Message, "", True)
                 End Try
-                If IsNothing(RespCotizacion) Then Mensaje = RespCotizacion.operacion.mensaje
+                If IsNothing(RespCotizacion) Then Mensaje = Errores
                 If Mensaje <> "" Then
                     Errores = OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Pantalla, VO.Enums.Aseguradora.Banorte, CotizacionID, Mensaje, Obj.TipoPlan.ToString, True)
                 Else

@@ -1375,7 +1375,7 @@ Public Class Emisiones
 
                 Dim ultleng As Integer = esquema.count
 
-                For i As Integer = 1 To ultleng
+                For i As Integer = 0 To ultleng - 1
                     Dim inf = esquema(i)
                     Dim noRecibosSubsecuentes As Integer = CInt(inf("noRecibosSubsecuentes").ToString)
                     Dim primerpago As Decimal = CDec(inf("pagoInicial").ToString)

@@ -62,11 +62,11 @@ Public Class Enums
         PP2_Premium_Heavy = 18
         Amplio = Amplia
         Liability = RC
-        AmplioBasico = 19
-        Basico = 20
-        DanosTotales = 21
-        T97 = 22
-        RCPlus = 23
+        AmplioBasico = 200
+        Basico = 201
+        DanosTotales = 202
+        T97 = 203
+        RCPlus = 204
         Básica = Basico
     End Enum
 
@@ -90,6 +90,15 @@ Public Class Enums
         Cheque = 6
         EnLinea = 7
         DirectoAgente = 8
+        Anual = Efectivo
+    End Enum
+
+    ''' <summary>
+    ''' Poliza.Status: 0 while the policy is being bought, 2 once it is charged.
+    ''' </summary>
+    Public Enum Estatus
+        Inicio = 0
+        Pagado = 2
     End Enum
 
     Public Enum SumaAsegurada

@@ -62,12 +62,12 @@ Public Class Enums
         PP2_Premium_Heavy = 18
         Amplio = Amplia
         Liability = RC
-        AmplioBasico = 200
-        Basico = 201
-        DanosTotales = 202
-        T97 = 203
-        RCPlus = 204
-        Básica = Basico
+        AmplioBasico = 19
+        Basico = 20
+        DanosTotales = 21
+        T97 = 22
+        RCPlus = 23
+        Básica = 24
     End Enum
 
     Public Enum FormaPago
@@ -77,6 +77,7 @@ Public Class Enums
         Trimestral = 3
         Mensual = 4
         Bimestral = 5
+        AnuaPAgoUni = Anual
     End Enum
 
     Public Enum ModoPago
@@ -90,15 +91,7 @@ Public Class Enums
         Cheque = 6
         EnLinea = 7
         DirectoAgente = 8
-        Anual = Efectivo
-    End Enum
-
-    ''' <summary>
-    ''' Poliza.Status: 0 while the policy is being bought, 2 once it is charged.
-    ''' </summary>
-    Public Enum Estatus
-        Inicio = 0
-        Pagado = 2
+        Anual = 9
     End Enum
 
     Public Enum SumaAsegurada
@@ -186,5 +179,30 @@ Public Class Enums
         Catalogo = 32
         Cotizacion = 33
         Técnico = 34
+    End Enum
+    ''' <summary>
+    ''' The Status column of Poliza: issued (1) and charged (2).
+    ''' </summary>
+    Public Enum Estatus
+        Inicio = 1
+        Pagado = 2
+    End Enum
+
+    Public Enum Status
+        Cotizada = 0
+    End Enum
+
+    ''' <summary>
+    ''' The Ambiente column of the Config row.
+    ''' </summary>
+    Public Enum TipoAmbiente
+        Desarrollo = 0
+    End Enum
+
+    Public Enum Paquete
+        EXPRESS = 1
+        BASICO = 2
+        BASICO_RC = 3
+        AMPLIA = 4
     End Enum
 End Class

@@ -45,4 +45,8 @@ Public Enum TpoTarjeta
     TD
     TC
     Otra
+    AmericanExpress = Amex
+    Credito = TC
+    Debito = TD
+    Cobro = 6
 End Enum

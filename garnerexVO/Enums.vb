@@ -66,6 +66,14 @@ Public Class Enums
         Basico = 20
         DanosTotales = 21
         T97 = 22
+        Responsabilidad_Civil = RC
+        ResponsabilidadCivil = RC
+        AmpliaPlus = 23
+        AmplioPlus = AmpliaPlus
+        LimitadoPlus = 24
+        PremiumPlus = 25
+        ResponsabilidadCivilPlus = 26
+        FR = 27
     End Enum
 
     Public Enum FormaPago
@@ -75,6 +83,11 @@ Public Class Enums
         Trimestral = 3
         Mensual = 4
         Bimestral = 5
+        Anualizado = Anual
+        AnuaPAgoUni = Anual
+        SemiAnual = Semestral
+        Mensualizado = Mensual
+        Cuatrimestral = 6
     End Enum
 
     Public Enum ModoPago
@@ -88,6 +101,8 @@ Public Class Enums
         Cheque = 6
         EnLinea = 7
         DirectoAgente = 8
+        Anual = 9
+        Normal_Recibos = 10
     End Enum
 
     Public Enum SumaAsegurada
@@ -98,6 +113,8 @@ Public Class Enums
         Nueva = 4
         Publico = 5
         InvalidoConMoto = Publico
+        TC = 6
+        ComercialLimitada = 7
     End Enum
 
     Public Enum TipoDocumento

@@ -361,3 +361,12 @@ End Class
 
 Public Interface IObjIAM
 End Interface
+
+''' <summary>
+''' Ids that ABA's person registry gives back for one person: person, address and transaction.
+''' </summary>
+Public Class PersonaVO
+    Public Property PID As Integer
+    Public Property DID As Integer
+    Public Property TID As Integer
+End Class

@@ -1,6 +1,7 @@
 Imports Microsoft.VisualBasic
 Imports System.Xml.Linq
 Imports garnerex.VO
+Imports garnerex.VO.Enums
 
 ''' <summary>
 ''' Builds the request bodies for the insurer's web service as XElement trees and returns them

@@ -193,4 +193,18 @@ Public Class Enums
         Cotizacion = 33
         Técnico = 34
     End Enum
+
+    ''' <summary>
+    ''' Poliza.Status as the flows write it: 0 quoted or pre-issued, 1 issued, 2 charged.
+    ''' </summary>
+    Public Enum Estatus
+        Inicio = 0
+        PreEmitida = Inicio
+        Pagado = 2
+        Cancelada = 3
+    End Enum
+
+    Public Enum TipoAmbiente
+        Desarrollo = 1
+    End Enum
 End Class

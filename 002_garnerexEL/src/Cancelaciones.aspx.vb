@@ -72,7 +72,7 @@ Public Class Cancelacionesx
         ' cleared and the newly issued pre-policy number.
         If ErrorMsg = "" Then
             Dim Emision As New ObjPoliza
-            Emision._Status = PolizaStatus.PreEmitida
+            Emision._Status = Estatus.PreEmitida
             Emision._NoPoliza = ""
             Emision._NoPrePoliza = NoPrePoliza
             PolizaAuto.Instancia.ActualizaE(CotizacionID, Emision, ErrorMsg)
@@ -128,7 +128,7 @@ Public Class Cancelacionesx
                 ' unchanged and reports no error.
                 If vgEstado = "C" Then
                     Dim Emision As New ObjPoliza
-                    Emision._Status = PolizaStatus.Cancelada
+                    Emision._Status = Estatus.Cancelada
                     PolizaAuto.Instancia.ActualizaE(CotizacionID, Emision, str)
                 End If
             End If

@@ -245,6 +245,59 @@ Partial Public Class Cotizaciones
         CotizaGnp = TError
     End Function
 
+    ''' <summary>
+    ''' Quotes the policy with GNP's preferred line (General.Gnpv 2): ObjGnpPref builds the COTIZACION
+    ''' request, Gnp.Cotizador sends it, and the first PAQUETE of the reply is stored with its
+    ''' coverages under the reply's NUM_COTIZACION, the number EmisionPrefGnp sends back. Returns "" on
+    ''' success, otherwise the OnErrorX text.
+    ''' </summary>
+    Function CotizaGnpPref(CotizacionID As String, AseguradoraID As Integer, ByVal ObjPoliza As PolizaVO) As String
+        Dim TError As String = ""
+        Try
+            Dim oCot As XElement = New ObjGnpPref().CotizacionPrefGnp(ObjPoliza)
+            oCot.Save(Funciones._FileTar & "CotizacionGnpReq-" & ObjPoliza.Code & ".xml")
+
+            Dim msgError As String = ""
+            Funciones.OnErrorX(Evento.Cotizar, TipoMensaje.Técnico, Aseguradora.Gnp, CotizacionID, "Inicio", "", True)
+            Dim resultado As String = Gnp.Cotizador.Instancia.GetCotizar(CotizacionID, Funciones.EliminarSaltosLinea(oCot.ToString, " "), msgError)
+            Funciones.OnErrorX(Evento.Cotizar, TipoMensaje.Técnico, Aseguradora.Gnp, CotizacionID, "Fin", "", True)
+            If msgError = "" Then
+                Dim xmlResultado As XDocument = XDocument.Parse(resultado)
+                xmlResultado.Save(Funciones._FileTar & "CotizacionGnpRes-" & ObjPoliza.Code & ".xml")
+                ' A rejected quote answers ERRORES/ERROR with its DESC_ERROR.
+                Dim oError As XElement = xmlResultado.Root.Elements("ERRORES").Elements("ERROR").Elements("DESC_ERROR").FirstOrDefault
+                If oError IsNot Nothing Then msgError = oError.Value
+            End If
+            If msgError <> "" Then
+                TError = Funciones.OnErrorX(Evento.Cotizar, TipoMensaje.Notificación, Aseguradora.Gnp, CotizacionID, msgError, ObjPoliza.TipoPlan.ToString, True)
+            Else
+                Dim xmlRes As XElement = XElement.Parse(resultado)
+                Dim NumCotizacion As String = xmlRes.<SOLICITUD>.<NUM_COTIZACION>.Value
+                Dim oPaquete As XElement = xmlRes.<PAQUETES>.<PAQUETE>.FirstOrDefault
+                Dim PrimaTotal As Decimal = oPaquete.<PRIMA_TOTAL>.Value
+                Dim PrimerPago As Decimal = oPaquete.<PRIMER_RECIBO>.Value
+                ' A single payment stores zero for later payments, as CotizaGnp does.
+                Dim PagosSubsecuentes As Decimal = If(ObjPoliza.FormaPago = FormaPago.Contado, 0, CDec(oPaquete.<RECIBO_SUBSECUENTE>.Value))
+                CotizacionCal(NumCotizacion, CotizacionID, AseguradoraID, PrimaTotal, PrimerPago, PagosSubsecuentes, ObjPoliza.TipoPlan.ToString, ObjPoliza.FormaPago.ToString, ObjPoliza.SumaAsegurada.ToString,
+                              oPaquete.<PRIMA_NETA>.Value, oPaquete.<RECARGO_FRACC>.Value, oPaquete.<DERECHO_POLIZA>.Value, 0, oPaquete.<IMP_IVA>.Value, 0, ObjPoliza.Vehiculo.Gnp.Clave, "", "", "")
+
+                For Each oCobertura In oPaquete.<COBERTURAS>.<COBERTURA>
+                    Dim strSA As String = oCobertura.<SUMA_ASEGURADA>.Value
+                    Dim strD As String = oCobertura.<DEDUCIBLE>.Value
+                    Dim SumaA As String = If(IsNumeric(strSA), CDec(strSA).ToString("c"), strSA)
+                    ' The deductible travels as a percentage, so 5 is shown as "5%".
+                    Dim Ded As String = If(IsNumeric(strD), CDec(strD / 100).ToString("#%"), strD)
+                    Dim prima As String = oCobertura.<PRIMA>.Value
+                    If IsNumeric(prima) Then prima = CDec(prima).ToString("c")
+                    CoberturasCal(NumCotizacion, CotizacionID, AseguradoraID, oCobertura.<CVE_COBERTURA>.Value, oCobertura.<DESC_COBERTURA>.Value, If(IsNumeric(strSA), CDec(strSA), 0), SumaA, If(IsNumeric(strD), CDec(strD), 0), Ded, 0, prima, 0, 0, 0, 0, 0, 0)
+                Next
+            End If
+        Catch ex As Exception
+            TError = Funciones.OnErrorX(Evento.Cotizar, TipoMensaje.Sistema, Aseguradora.Gnp, CotizacionID, ex.Message, "", True)
+        End Try
+        Return TError
+    End Function
+
 #End Region
 
 End Class

@@ -458,7 +458,8 @@ Public Module Funciones
     End Sub
 
     ''' <summary>
-    ''' Calls CancelacionQualitas whatever the AseguradoraID. A load error in Msg is overwritten.
+    ''' A GNP policy of the preferred line (General.Gnpv 2) is cancelled by CancelacionGnpPref, any
+    ''' other by CancelacionQualitas. A load error in Msg is overwritten.
     ''' </summary>
     Public Function Cancelando(CotizacionID As String) As String
         Dim Msg = ""
@@ -467,7 +468,12 @@ Public Module Funciones
         Dim cClass As New VO.CobroVO
         CobroDAO.Instancia.Selecciona(CotizacionID, cClass, Msg, Obj)
         Dim oClass As New EL.Cancelacionesx
-        Msg = (oClass.CancelacionQualitas(CotizacionID, Obj, cClass.User))
+        EL.General.xCoberturas(Obj.TipoPlan)
+        If Obj.AseguradoraID = Enums.Aseguradora.Gnp AndAlso EL.General.Gnpv = 2 Then
+            Msg = oClass.CancelacionGnpPref(CotizacionID, Obj)
+        Else
+            Msg = (oClass.CancelacionQualitas(CotizacionID, Obj, cClass.User))
+        End If
         Return Msg
     End Function
 End Module

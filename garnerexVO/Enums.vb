@@ -66,14 +66,16 @@ Public Class Enums
         Basico = 20
         DanosTotales = 21
         T97 = 22
+        RCPlus = 23
+        Básica = 24
         Responsabilidad_Civil = RC
         ResponsabilidadCivil = RC
-        AmpliaPlus = 23
+        ResponsabilidadCivilPlus = RCPlus
+        AmpliaPlus = 25
         AmplioPlus = AmpliaPlus
-        LimitadoPlus = 24
-        PremiumPlus = 25
-        ResponsabilidadCivilPlus = 26
-        FR = 27
+        LimitadoPlus = 26
+        PremiumPlus = 27
+        FR = 28
     End Enum
 
     Public Enum FormaPago
@@ -83,8 +85,8 @@ Public Class Enums
         Trimestral = 3
         Mensual = 4
         Bimestral = 5
-        Anualizado = Anual
         AnuaPAgoUni = Anual
+        Anualizado = Anual
         SemiAnual = Semestral
         Mensualizado = Mensual
         Cuatrimestral = 6
@@ -193,18 +195,31 @@ Public Class Enums
         Cotizacion = 33
         Técnico = 34
     End Enum
-
     ''' <summary>
-    ''' Poliza.Status as the flows write it: 0 quoted or pre-issued, 1 issued, 2 charged.
+    ''' The Status column of Poliza: issued or pre-issued (1), charged (2) and cancelled (3).
     ''' </summary>
     Public Enum Estatus
-        Inicio = 0
+        Inicio = 1
         PreEmitida = Inicio
         Pagado = 2
         Cancelada = 3
     End Enum
 
+    Public Enum Status
+        Cotizada = 0
+    End Enum
+
+    ''' <summary>
+    ''' The Ambiente column of the Config row.
+    ''' </summary>
     Public Enum TipoAmbiente
-        Desarrollo = 1
+        Desarrollo = 0
+    End Enum
+
+    Public Enum Paquete
+        EXPRESS = 1
+        BASICO = 2
+        BASICO_RC = 3
+        AMPLIA = 4
     End Enum
 End Class

@@ -1,8 +1,9 @@
 Imports garnerex.VO
 ''' <summary>
 ''' Request builder of the individual Qualitas line (Config.Qualitas). Its movement and OPL
-''' messages are those of ObjQtasEsp; it adds the card charge of the collection service, with the
-''' transaction kind the caller picks, and the OPL cancellation keyed by the user alone.
+''' messages are those of ObjQtasEsp, but with the vehicle's own clave and the plan and payment
+''' codes of ObjQtasRC; it adds the card charge of the collection service, with the transaction
+''' kind the caller picks, and the OPL cancellation keyed by the user alone.
 ''' </summary>
 Public Class ObjQtas
     Inherits ObjQtasEsp
@@ -16,6 +17,18 @@ Public Class ObjQtas
         Credito = 2
         Debito = 3
     End Enum
+
+    Public Overrides Function ClaveAmis(ByVal Obj As PolizaVO) As String
+        Return Obj.Vehiculo.Qualitas.Clave
+    End Function
+
+    Public Overrides Function Paquete(ByVal Tipo As Enums.TipoPlan) As String
+        Return New ObjQtasRC().Paquete(Tipo)
+    End Function
+
+    Public Overrides Function Pago(ByVal Forma As Enums.FormaPago) As String
+        Return New ObjQtasRC().Pago(Forma)
+    End Function
 
     ''' <summary>
     ''' The Cobroenlinea message of ObjQtasRC, sent under the individual line's NoNegocio and with

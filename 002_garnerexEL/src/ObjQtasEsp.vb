@@ -213,7 +213,7 @@ Public Class ObjQtasEsp
     ''' Returns a fixed clave per plan, using the first of each pair when the brand is "NN". Any
     ''' other plan returns Nothing, which leaves ClaveAmis empty.
     ''' </summary>
-    Public Function ClaveAmis(ByVal Obj As PolizaVO) As String
+    Public Overridable Function ClaveAmis(ByVal Obj As PolizaVO) As String
         Select Case Obj.TipoPlan
             Case Enums.TipoPlan.Amplia
                 If Obj.Vehiculo.Qualitas.Marca = "NN" Then
@@ -572,13 +572,13 @@ Public Class ObjQtasEsp
     ''' <summary>
     ''' Returns "1" for every plan.
     ''' </summary>
-    Public Function Paquete(ByVal Tipo As Enums.TipoPlan) As String
+    Public Overridable Function Paquete(ByVal Tipo As Enums.TipoPlan) As String
         Return "1"
     End Function
     ''' <summary>
     ''' Returns "C" for every payment form. insuranceData uses plazo for its per-form codes.
     ''' </summary>
-    Public Function Pago(ByVal Forma As Enums.FormaPago) As String
+    Public Overridable Function Pago(ByVal Forma As Enums.FormaPago) As String
         Return "C"
     End Function
     ''' <summary>

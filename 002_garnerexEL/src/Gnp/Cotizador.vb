@@ -67,6 +67,15 @@ Namespace Gnp
                     Cliente.Headers(HttpRequestHeader.ContentType) = "text/xml; charset=utf-8"
                     Return Cliente.UploadString(GetNuevoAcceso.Url.TrimEnd("/"c) & "/" & Operacion, Solicitud)
                 End Using
+            Catch ex As WebException When ex.Response IsNot Nothing
+                ' A refused request: the service's own message (a fault's faultstring, else the
+                ' text it answered) rather than the HTTP status.
+                Using Lector As New IO.StreamReader(ex.Response.GetResponseStream())
+                    Dim Cuerpo As String = Lector.ReadToEnd()
+                    Dim Falla = System.Text.RegularExpressions.Regex.Match(Cuerpo, "<faultstring>([^<]*)</faultstring>")
+                    Msg = If(Falla.Success, Net.WebUtility.HtmlDecode(Falla.Groups(1).Value), If(Cuerpo.Trim() <> "", Cuerpo.Trim(), ex.Message))
+                End Using
+                Return ""
             Catch ex As Exception
                 Msg = ex.Message
                 Return ""

@@ -1,0 +1,71 @@
+Imports garnerex.EL
+Imports garnerex.VO
+Imports Xunit
+
+''' <summary>
+''' Qualitas: the rules its request builders apply (plan, payment, vehicle key and charge codes).
+''' </summary>
+Public Class QualitasTests
+
+    Friend Shared Function Poliza(Plan As Enums.TipoPlan, Forma As Enums.FormaPago) As PolizaVO
+        Dim Persona = Function() New PersonaClass With {.TpoPersona = "F", .Nombres = "Ana", .RazonSoc = "", .Direccion = New DireccionClass With {.CodigoPostal = "03100", .Calle = "Uno"}, .Adicionales = New AdicionalesClass}
+        Return New PolizaVO With {.Code = "COT1", .TipoDocumento = Enums.TipoDocumento.Cotizacion, .TipoPlan = Plan, .FormaPago = Forma, .Moneda = "0", .NoPoliza = "",
+            .FechaEmision = #1/1/2026#, .FechaInicio = #1/1/2026#, .FechaTermino = #1/1/2027#, .Asegurado = Persona(), .Contratante = Persona(),
+            .Vehiculo = New VehiculoClass With {.Modelo = "2020", .Uso = "1", .Servicio = "1", .Valor = 250000, .Qualitas = New ClavesClass With {.Clave = "00123", .Marca = "NI"}},
+            .Config = New ConfigClass With {
+                .Qualitas = New QualitasClass With {.NoNegocio = "1001", .NoAgente = "12345", .NoTarifa = "LINEA", .Descuento = "0", .Zonificacion = "0", .Ambiente = 0},
+                .QualitasRC = New QualitasClass With {.NoNegocio = "2002", .NoTarifa = "RC", .Descuento = "0", .Derecho = "0"}}}
+    End Function
+
+    Private Function Movimiento(Builder As ObjQtasEsp, Plan As Enums.TipoPlan, Forma As Enums.FormaPago) As XElement
+        Return Builder.CotizacionQualitas(Poliza(Plan, Forma)).<Movimiento>.First()
+    End Function
+
+    <Fact>
+    Public Sub IndividualLineSendsTheVehiclesKeyAndThePlanAndPaymentCodes()
+        Dim Mov = Movimiento(New ObjQtas, Enums.TipoPlan.Amplia, Enums.FormaPago.Mensual)
+        Assert.Equal("1001", Mov.@NoNegocio)
+        Assert.Equal("00123", Mov.<DatosVehiculo>.<ClaveAmis>.Value)
+        ' The check digit of 00123: (0 + 1 + 3) * 3 + (0 + 2) = 14, six short of 20.
+        Assert.Equal("6", Mov.<DatosGenerales>.<ConsideracionesAdicionalesDG>.First(Function(c) c.@NoConsideracion = "1").<ValorRegla>.Value.Trim())
+        Assert.Equal({"01", "M"}, {Mov.<DatosVehiculo>.<Paquete>.Value, Mov.<DatosGenerales>.<FormaPago>.Value})
+
+        Assert.Equal("01", Movimiento(New ObjQtas, Enums.TipoPlan.Limitada, Enums.FormaPago.Anual).<DatosVehiculo>.<Paquete>.Value)
+        Assert.Equal("03", Movimiento(New ObjQtas, Enums.TipoPlan.AmpliaPlus, Enums.FormaPago.Anual).<DatosVehiculo>.<Paquete>.Value)
+        Assert.Equal("04", Movimiento(New ObjQtas, Enums.TipoPlan.RC20, Enums.FormaPago.Anual).<DatosVehiculo>.<Paquete>.Value)
+        For Each Caso In {(Enums.FormaPago.Anual, "A"), (Enums.FormaPago.Semestral, "S"), (Enums.FormaPago.Trimestral, "T"), (Enums.FormaPago.Contado, "C")}
+            Assert.Equal(Caso.Item2, Movimiento(New ObjQtas, Enums.TipoPlan.Amplia, Caso.Item1).<DatosGenerales>.<FormaPago>.Value)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub BusinessLineSendsItsFixedKeyPerPlanAndASinglePayment()
+        Dim Mov = Movimiento(New ObjQtasEsp, Enums.TipoPlan.Amplia, Enums.FormaPago.Mensual)
+        Assert.Equal({"00052", "1", "C"}, {Mov.<DatosVehiculo>.<ClaveAmis>.Value, Mov.<DatosVehiculo>.<Paquete>.Value, Mov.<DatosGenerales>.<FormaPago>.Value})
+        Assert.Equal("00053", Movimiento(New ObjQtasEsp, Enums.TipoPlan.Limitada, Enums.FormaPago.Anual).<DatosVehiculo>.<ClaveAmis>.Value)
+        Dim Pol = Poliza(Enums.TipoPlan.RC, Enums.FormaPago.Anual)
+        Pol.Vehiculo.Qualitas.Marca = "NN"
+        Assert.Equal("00054", New ObjQtasEsp().CotizacionQualitas(Pol)...<ClaveAmis>.Value)
+    End Sub
+
+    <Fact>
+    Public Sub CardChargesCarryTheirKindCardTypeAndPaymentTerm()
+        Dim Cobro As New CobroVO With {.User = "u1",
+            .DatosPoliza = New DatosPolizaClass With {.NoPoliza = "12345678", .Agente = "12345", .NoRecibo = "1"},
+            .DatosTarjeta = New DatosTarjetaClass With {.TipoTarjeta = TpoTarjeta.AmericanExpress, .NoTarjeta = "378282246310005", .CodigoSeguridad = "1234", .IDBanco = "1", .Banco = "B",
+                                                        .FechaExpiracion = New FechaExpiracionClass With {.Mes = "12", .Anio = "30"}},
+            .DatosTarjetahabiente = New DatosTarjetahabienteClass With {.Nombre = "Ana", .Telefono = "1", .Email = "a@b"}}
+        Dim Pol = Poliza(Enums.TipoPlan.Amplia, Enums.FormaPago.Semestral)
+
+        Dim Cargo = New ObjQtas().CobroQualitas(Cobro, Pol, ObjQtas.TpoTrans.Debito).<Transaccion>.First()
+        Assert.Equal({"3", "1001", "378282246310005"}, {Cargo.@TipoTransaccion, Cargo.@NoNegocio, Cargo.<DatosTC>.<NoTarjetaCredito>.Value})
+
+        Dim Coleccion = New ObjQtas().CobroOpl(Cobro, Pol).<Collection>.First()
+        Assert.Equal({"AL", "S", "12345"}, {Coleccion...<type>.Value, Coleccion...<PlazoPago>.Value, Coleccion...<akey>.Value})
+        Cobro.DatosTarjeta.TipoTarjeta = TpoTarjeta.Visa
+        Assert.Equal("CL", New ObjQtas().CobroOpl(Cobro, Pol)...<type>.Value)
+
+        Assert.Equal("u2", New ObjQtas().CobroCanOpl("u2", Pol)...<cuser>.Value)
+    End Sub
+
+End Class

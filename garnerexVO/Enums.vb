@@ -70,6 +70,14 @@ Public Class Enums
         Básica = 24
         CoberturasAdicionales = 25
         exceso_Responsabilidad_Civil_por_Muerte = 26
+        Responsabilidad_Civil = RC
+        ResponsabilidadCivil = RC
+        ResponsabilidadCivilPlus = RCPlus
+        AmpliaPlus = 27
+        AmplioPlus = AmpliaPlus
+        LimitadoPlus = 28
+        PremiumPlus = 29
+        FR = 30
     End Enum
 
     Public Enum FormaPago
@@ -80,6 +88,10 @@ Public Class Enums
         Mensual = 4
         Bimestral = 5
         AnuaPAgoUni = Anual
+        Anualizado = Anual
+        SemiAnual = Semestral
+        Mensualizado = Mensual
+        Cuatrimestral = 6
     End Enum
 
     Public Enum ModoPago
@@ -95,6 +107,7 @@ Public Class Enums
         DirectoAgente = 8
         Anual = 9
         Menual = Efectivo
+        Normal_Recibos = 10
     End Enum
 
     Public Enum SumaAsegurada
@@ -105,6 +118,8 @@ Public Class Enums
         Nueva = 4
         Publico = 5
         InvalidoConMoto = Publico
+        TC = 6
+        ComercialLimitada = 7
     End Enum
 
     Public Enum TipoDocumento
@@ -184,11 +199,13 @@ Public Class Enums
         Técnico = 34
     End Enum
     ''' <summary>
-    ''' The Status column of Poliza: issued (1) and charged (2).
+    ''' The Status column of Poliza: issued or pre-issued (1), charged (2) and cancelled (3).
     ''' </summary>
     Public Enum Estatus
         Inicio = 1
+        PreEmitida = Inicio
         Pagado = 2
+        Cancelada = 3
     End Enum
 
     Public Enum Status

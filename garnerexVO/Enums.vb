@@ -66,6 +66,16 @@ Public Class Enums
         Basico = 20
         DanosTotales = 21
         T97 = 22
+        Amplisima = 23
+        Plan_A = 24
+        Plan_C = 25
+        Plan_D = 26
+        Estandar = 27
+        PlanR = 28
+        Integral = 29
+        Anual = 30
+        Mensual = 31
+        Trimestral = 32
     End Enum
 
     Public Enum FormaPago
@@ -75,6 +85,7 @@ Public Class Enums
         Trimestral = 3
         Mensual = 4
         Bimestral = 5
+        Cuatrimestral = 6
     End Enum
 
     Public Enum ModoPago
@@ -88,6 +99,9 @@ Public Class Enums
         Cheque = 6
         EnLinea = 7
         DirectoAgente = 8
+        Aplicado = 9
+        Direccion = 10
+        SinTarjeta = 11
     End Enum
 
     Public Enum SumaAsegurada
@@ -97,6 +111,7 @@ Public Class Enums
         Especial = 3
         Nueva = 4
         Publico = 5
+        Valor_Fijo = 6
         InvalidoConMoto = Publico
     End Enum
 

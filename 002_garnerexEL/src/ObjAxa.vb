@@ -117,7 +117,7 @@ Public Class ObjAxa
     ''' </summary>
     Public Function Vehiculo(ByVal Obj As garnerex.VO.PolizaVO) As Bancs.riskInfo()
         Dim typeOfSumInsured As String = "CV"
-        If Obj.SumaAsegurada = garnerex.VO.Enums.SumaAsegurada.FacturaOriginal Then typeOfSumInsured = "IV"
+        If Obj.SumaAsegurada = garnerex.VO.Enums.SumaAsegurada.Factura Then typeOfSumInsured = "IV"
 
 
         Dim riskInfo(0) As Bancs.riskInfo
@@ -167,7 +167,7 @@ Public Class ObjAxa
         risk.RFV = "0"
         risk.typeOfSumInsured = typeOfSumInsured
 
-        If Obj.SumaAsegurada = garnerex.VO.Enums.SumaAsegurada.FacturaOriginal Then
+        If Obj.SumaAsegurada = garnerex.VO.Enums.SumaAsegurada.Factura Then
             ' Convert.ToInt32 rounds halves to even, so 150000.5 is sent as 150000.
             risk.invoiceAgreedValue = Convert.ToInt32(Obj.Vehiculo.Valor)
             ' The invoice date and value are sent only for original-invoice cover, with the date
@@ -195,9 +195,9 @@ Public Class ObjAxa
         Dim NumCot As Integer = 0
         Select Case Tipo
             Case garnerex.VO.Enums.TipoPlan.Amplia : NumCot = 8
-            Case garnerex.VO.Enums.TipoPlan.Responsabilidad : NumCot = 5
+            Case garnerex.VO.Enums.TipoPlan.RC : NumCot = 5
             Case garnerex.VO.Enums.TipoPlan.Amplisima : NumCot = 15
-            Case garnerex.VO.Enums.TipoPlan.Basica : NumCot = 4
+            Case garnerex.VO.Enums.TipoPlan.Basico : NumCot = 4
         End Select
 
         ' Any plan not listed above leaves NumCot at 0, and the one-slot array cannot hold the
@@ -217,7 +217,7 @@ Public Class ObjAxa
                 CovInfo(7) = Cobertura("RT", -1, General.CobRT)
                 CovInfo(8) = Cobertura("EDDP", -1, -1)
 
-            Case garnerex.VO.Enums.TipoPlan.Responsabilidad
+            Case garnerex.VO.Enums.TipoPlan.RC
                 CovInfo(5) = Cobertura("RT", -1, General.CobRT)
 
             Case garnerex.VO.Enums.TipoPlan.Amplisima
@@ -233,7 +233,7 @@ Public Class ObjAxa
                 CovInfo(14) = Cobertura("RBIE", 25000, 25)
                 CovInfo(15) = Cobertura("RCP", 3000000, -1)
 
-            Case garnerex.VO.Enums.TipoPlan.Basica
+            Case garnerex.VO.Enums.TipoPlan.Basico
 
         End Select
 
@@ -487,9 +487,9 @@ Public Class ObjAxa
         Paquete = ""
         Select Case Tipo
             Case garnerex.VO.Enums.TipoPlan.Amplia : Paquete = "AM"
-            Case garnerex.VO.Enums.TipoPlan.Responsabilidad : Paquete = "ES"
+            Case garnerex.VO.Enums.TipoPlan.RC : Paquete = "ES"
             Case garnerex.VO.Enums.TipoPlan.Amplisima : Paquete = "AP"
-            Case garnerex.VO.Enums.TipoPlan.Basica : Paquete = "BA"
+            Case garnerex.VO.Enums.TipoPlan.Basico : Paquete = "BA"
         End Select
 
     End Function
@@ -499,7 +499,7 @@ Public Class ObjAxa
     Public Function FreccPago(ByVal Tipo As garnerex.VO.Enums.FormaPago) As Bancs.paymentFrequency
         FreccPago = Bancs.paymentFrequency.Anual
         Select Case Tipo
-            Case garnerex.VO.Enums.FormaPago.AnualCob : FreccPago = Bancs.paymentFrequency.Anual
+            Case garnerex.VO.Enums.FormaPago.Anual : FreccPago = Bancs.paymentFrequency.Anual
             Case garnerex.VO.Enums.FormaPago.Semestral : FreccPago = Bancs.paymentFrequency.Semestral
             Case garnerex.VO.Enums.FormaPago.Cuatrimestral : FreccPago = Bancs.paymentFrequency.Cuatrimestral
             Case garnerex.VO.Enums.FormaPago.Trimestral : FreccPago = Bancs.paymentFrequency.Trimestral

@@ -1,7 +1,7 @@
 Imports garnerex.VO
 Imports System.Xml.Linq
 Imports garnerex.VO.Enums
-Imports Axa
+Imports garnerex.EL.Axa
 
 Public Class ObjAxaInd
     Public Function Claves(ByVal ID As Integer, ByRef Marca As String, ByRef Tipo As String, ByRef Clase As String, ByRef Tarifa As String, ByRef SubRamo As String, ByRef TipoVehiculo As String, _

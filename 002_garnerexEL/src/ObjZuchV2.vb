@@ -58,14 +58,14 @@ Public Class ObjZuchV2
                     Case VO.Enums.TipoPlan.Amplia : Paquete = 416
                     Case VO.Enums.TipoPlan.Limitada : Paquete = 417
                     Case VO.Enums.TipoPlan.Integral : Paquete = 416
-                    Case VO.Enums.TipoPlan.ResponsabilidadCivil : Paquete = 418
+                    Case VO.Enums.TipoPlan.RC : Paquete = 418
                 End Select
             Else 'Motocicleta
                 Select Case Tipo
                     Case VO.Enums.TipoPlan.Amplia : Paquete = 419
                     Case VO.Enums.TipoPlan.Limitada : Paquete = 420
                     Case VO.Enums.TipoPlan.Integral : Paquete = 419
-                    Case VO.Enums.TipoPlan.ResponsabilidadCivil : Paquete = 421
+                    Case VO.Enums.TipoPlan.RC : Paquete = 421
                 End Select
             End If
         Else
@@ -74,14 +74,14 @@ Public Class ObjZuchV2
                     Case VO.Enums.TipoPlan.Amplia : Paquete = 215
                     Case VO.Enums.TipoPlan.Limitada : Paquete = 216
                     Case VO.Enums.TipoPlan.Integral : Paquete = 215
-                    Case VO.Enums.TipoPlan.ResponsabilidadCivil : Paquete = 217
+                    Case VO.Enums.TipoPlan.RC : Paquete = 217
                 End Select
             Else 'Motocicleta
                 Select Case Tipo
                     Case VO.Enums.TipoPlan.Amplia : Paquete = 218
                     Case VO.Enums.TipoPlan.Limitada : Paquete = 219
                     Case VO.Enums.TipoPlan.Integral : Paquete = 218
-                    Case VO.Enums.TipoPlan.ResponsabilidadCivil : Paquete = 220
+                    Case VO.Enums.TipoPlan.RC : Paquete = 220
                 End Select
             End If
         End If

@@ -26,6 +26,18 @@ Namespace SecureBancsWS
         
         '''<remarks/>
         ReQuotation
+        
+        '''<remarks/>
+        Cotizar
+        
+        '''<remarks/>
+        Consultar
+        
+        '''<remarks/>
+        Emitir
+        
+        '''<remarks/>
+        Actualizar
     End Enum
     
     '''<remarks/>
@@ -71,6 +83,18 @@ Namespace SecureBancsWS
         
         '''<remarks/>
         Cash
+        
+        '''<remarks/>
+        Anual
+        
+        '''<remarks/>
+        Semestral
+        
+        '''<remarks/>
+        Cuatrimestral
+        
+        '''<remarks/>
+        Trimestral
     End Enum
     
     '''<remarks/>
@@ -99,6 +123,9 @@ Namespace SecureBancsWS
         
         '''<remarks/>
         PayrollDiscount
+        
+        '''<remarks/>
+        Credito
     End Enum
     
     '''<remarks/>
@@ -190,6 +217,9 @@ Namespace SecureBancsWS
         '''<remarks/>
         <System.Xml.Serialization.XmlEnumAttribute("1012")>  _
         Item1012
+        
+        '''<remarks/>
+        Autos
     End Enum
     
     '''<remarks/>

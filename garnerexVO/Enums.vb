@@ -66,16 +66,18 @@ Public Class Enums
         Basico = 20
         DanosTotales = 21
         T97 = 22
-        Amplisima = 23
-        Plan_A = 24
-        Plan_C = 25
-        Plan_D = 26
-        Estandar = 27
-        PlanR = 28
-        Integral = 29
-        Anual = 30
-        Mensual = 31
-        Trimestral = 32
+        RCPlus = 23
+        Básica = 24
+        Amplisima = 25
+        Plan_A = 26
+        Plan_C = 27
+        Plan_D = 28
+        Estandar = 29
+        PlanR = 30
+        Integral = 31
+        Anual = 32
+        Mensual = 33
+        Trimestral = 34
     End Enum
 
     Public Enum FormaPago
@@ -85,6 +87,7 @@ Public Class Enums
         Trimestral = 3
         Mensual = 4
         Bimestral = 5
+        AnuaPAgoUni = Anual
         Cuatrimestral = 6
     End Enum
 
@@ -99,9 +102,10 @@ Public Class Enums
         Cheque = 6
         EnLinea = 7
         DirectoAgente = 8
-        Aplicado = 9
-        Direccion = 10
-        SinTarjeta = 11
+        Anual = 9
+        Aplicado = 10
+        Direccion = 11
+        SinTarjeta = 12
     End Enum
 
     Public Enum SumaAsegurada
@@ -190,5 +194,30 @@ Public Class Enums
         Catalogo = 32
         Cotizacion = 33
         Técnico = 34
+    End Enum
+    ''' <summary>
+    ''' The Status column of Poliza: issued (1) and charged (2).
+    ''' </summary>
+    Public Enum Estatus
+        Inicio = 1
+        Pagado = 2
+    End Enum
+
+    Public Enum Status
+        Cotizada = 0
+    End Enum
+
+    ''' <summary>
+    ''' The Ambiente column of the Config row.
+    ''' </summary>
+    Public Enum TipoAmbiente
+        Desarrollo = 0
+    End Enum
+
+    Public Enum Paquete
+        EXPRESS = 1
+        BASICO = 2
+        BASICO_RC = 3
+        AMPLIA = 4
     End Enum
 End Class

@@ -88,16 +88,21 @@ Public Class Zurich
     End Function
 
     ''' <summary>
-    ''' The issue of a quoted folio: the policy number is the folio after a leading 1.
+    ''' The issue of a quoted folio: the policy number is the folio after a leading 1. A field
+    ''' left empty fails the service's schema check, which answers with a fault that names the
+    ''' service and the element.
     ''' </summary>
     Private Function Emite(Peticion As Peticion) As XElement
         Dim Folio = Numero(Peticion.Valor("folio_cotizacion"))
-        Dim Falta = If(Folio = 0, "folio_cotizacion", If(String.IsNullOrEmpty(Peticion.Valor("num_serie")), "num_serie", If(String.IsNullOrEmpty(Peticion.Valor("rfc")), "rfc", "")))
-        Dim Respuesta As New XElement("WSEmisionPolizaAutosRes", New XElement(Mx + "status", If(Falta = "", 0, 1)),
-                                      New XElement(Mx + "mensaje", If(Falta = "", "", "Dato requerido: " & Falta)),
-                                      New XElement(Mx + "num_response", 1), New XElement(Mx + "folio_cotizacion", Folio))
-        If Falta = "" Then Respuesta.Add(New XElement(Mx + "numPoliza", 1000000000L + Folio))
-        Return Respuesta
+        For Each Campo In {"folio_cotizacion", "num_serie", "rfc"}
+            If String.IsNullOrEmpty(Peticion.Valor(Campo)) OrElse (Campo = "folio_cotizacion" AndAlso Folio = 0) Then
+                Throw New Falla("http://XXXXXX/ZurichWS/WSEmisionPolizaAutos/service: cvc-simple-type 1: element {" & Mx.NamespaceName & "}" &
+                                Campo & " value '" & Peticion.Valor(Campo) & "' is not a valid instance of its type")
+            End If
+        Next
+        Return New XElement("WSEmisionPolizaAutosRes", New XElement(Mx + "status", 0), New XElement(Mx + "mensaje", ""),
+                            New XElement(Mx + "num_response", 1), New XElement(Mx + "folio_cotizacion", Folio),
+                            New XElement(Mx + "numPoliza", 1000000000L + Folio))
     End Function
 
     Private Function ImprimePoliza(Peticion As Peticion) As XElement

@@ -78,6 +78,16 @@ Public Class Enums
         LimitadoPlus = 28
         PremiumPlus = 29
         FR = 30
+        Amplisima = 31
+        Plan_A = 32
+        Plan_C = 33
+        Plan_D = 34
+        Estandar = 35
+        PlanR = 36
+        Integral = 37
+        Anual = 38
+        Mensual = 39
+        Trimestral = 40
     End Enum
 
     Public Enum FormaPago
@@ -108,6 +118,9 @@ Public Class Enums
         Anual = 9
         Menual = Efectivo
         Normal_Recibos = 10
+        Aplicado = 11
+        Direccion = 12
+        SinTarjeta = 13
     End Enum
 
     Public Enum SumaAsegurada
@@ -117,9 +130,10 @@ Public Class Enums
         Especial = 3
         Nueva = 4
         Publico = 5
+        Valor_Fijo = 6
         InvalidoConMoto = Publico
-        TC = 6
-        ComercialLimitada = 7
+        TC = 7
+        ComercialLimitada = 8
     End Enum
 
     Public Enum TipoDocumento

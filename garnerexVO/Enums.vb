@@ -70,6 +70,24 @@ Public Class Enums
         Básica = 24
         CoberturasAdicionales = 25
         exceso_Responsabilidad_Civil_por_Muerte = 26
+        Responsabilidad_Civil = RC
+        ResponsabilidadCivil = RC
+        ResponsabilidadCivilPlus = RCPlus
+        AmpliaPlus = 27
+        AmplioPlus = AmpliaPlus
+        LimitadoPlus = 28
+        PremiumPlus = 29
+        FR = 30
+        Amplisima = 31
+        Plan_A = 32
+        Plan_C = 33
+        Plan_D = 34
+        Estandar = 35
+        PlanR = 36
+        Integral = 37
+        Anual = 38
+        Mensual = 39
+        Trimestral = 40
     End Enum
 
     Public Enum FormaPago
@@ -80,6 +98,10 @@ Public Class Enums
         Mensual = 4
         Bimestral = 5
         AnuaPAgoUni = Anual
+        Anualizado = Anual
+        SemiAnual = Semestral
+        Mensualizado = Mensual
+        Cuatrimestral = 6
     End Enum
 
     Public Enum ModoPago
@@ -95,6 +117,10 @@ Public Class Enums
         DirectoAgente = 8
         Anual = 9
         Menual = Efectivo
+        Normal_Recibos = 10
+        Aplicado = 11
+        Direccion = 12
+        SinTarjeta = 13
     End Enum
 
     Public Enum SumaAsegurada
@@ -104,7 +130,10 @@ Public Class Enums
         Especial = 3
         Nueva = 4
         Publico = 5
+        Valor_Fijo = 6
         InvalidoConMoto = Publico
+        TC = 7
+        ComercialLimitada = 8
     End Enum
 
     Public Enum TipoDocumento
@@ -184,11 +213,13 @@ Public Class Enums
         Técnico = 34
     End Enum
     ''' <summary>
-    ''' The Status column of Poliza: issued (1) and charged (2).
+    ''' The Status column of Poliza: issued or pre-issued (1), charged (2) and cancelled (3).
     ''' </summary>
     Public Enum Estatus
         Inicio = 1
+        PreEmitida = Inicio
         Pagado = 2
+        Cancelada = 3
     End Enum
 
     Public Enum Status

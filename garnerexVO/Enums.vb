@@ -60,6 +60,16 @@ Public Class Enums
         T_Plan_T = 16
         B_Basico_Heavy = 17
         PP2_Premium_Heavy = 18
+        Full = 100
+        Residente = 101
+        PlanEspecial = 102
+        RCADM = 103
+        RCA = 104
+        RCyRobo = 105
+        RC_RT = 106
+        RC_DM15 = 107
+        Agenda = 108
+        RE = 109
     End Enum
 
     Public Enum FormaPago
@@ -78,6 +88,7 @@ Public Class Enums
         TD = 3
         ModoCobro = 4
         ModoReferenciado = 5
+        Anual = Efectivo
     End Enum
 
     Public Enum SumaAsegurada
@@ -87,6 +98,45 @@ Public Class Enums
         Especial = 3
         Publico = 5
         InvalidoConMoto = Publico
+        FactValor = Factura
+        Valor = Factura
+    End Enum
+
+    ''' <summary>
+    ''' Latino's own state keys for the State of Mexico municipalities it prices apart
+    ''' (ObjLatino.Estado), numbered after the 32 states.
+    ''' </summary>
+    Public Enum EdosLatino
+        Atizapan = 33
+        Coacalco = 34
+        Cuatitlan_Izcalli = 35
+        Ecatepec = 36
+        Huixquilucan = 37
+        Ixtapaluca = 38
+        Lerma = 39
+        Naucalpan = 40
+        Nezahualcoyotl = 41
+        Tecamac = 42
+        Tlalnepantla = 43
+        Toluca = 44
+        Zumpango = 45
+    End Enum
+
+    ''' <summary>
+    ''' General de Seguros' package ids (paqueteDTO.id), as ObjGralSeguros.Paquete sends them.
+    ''' </summary>
+    Public Enum Paquete
+        EXPRESS = 1
+        AMPLIA = 2
+        BASICO = 4
+        BASICO_RC = 10
+    End Enum
+
+    ''' <summary>
+    ''' ObjPoliza._Status: 0 while the policy is only quoted.
+    ''' </summary>
+    Public Enum Status
+        Cotizada = 0
     End Enum
 
     Public Enum TipoDocumento

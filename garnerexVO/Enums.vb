@@ -70,6 +70,12 @@ Public Class Enums
         RC_DM15 = 107
         Agenda = 108
         RE = 109
+        Amplio = Amplia
+        Liability = RC
+        AmplioBasico = 19
+        Basico = 20
+        DanosTotales = 21
+        T97 = 22
     End Enum
 
     Public Enum FormaPago
@@ -78,6 +84,7 @@ Public Class Enums
         Semestral = 2
         Trimestral = 3
         Mensual = 4
+        Bimestral = 5
     End Enum
 
     Public Enum ModoPago
@@ -89,6 +96,9 @@ Public Class Enums
         ModoCobro = 4
         ModoReferenciado = 5
         Anual = Efectivo
+        Cheque = 6
+        EnLinea = 7
+        DirectoAgente = 8
     End Enum
 
     Public Enum SumaAsegurada
@@ -96,6 +106,7 @@ Public Class Enums
         Convenido = 1
         Factura = 2
         Especial = 3
+        Nueva = 4
         Publico = 5
         InvalidoConMoto = Publico
         FactValor = Factura

@@ -98,7 +98,6 @@ Public Class Enums
         TD = 3
         ModoCobro = 4
         ModoReferenciado = 5
-        Anual = Efectivo
         Cheque = 6
         EnLinea = 7
         DirectoAgente = 8
@@ -135,23 +134,6 @@ Public Class Enums
         Tlalnepantla = 43
         Toluca = 44
         Zumpango = 45
-    End Enum
-
-    ''' <summary>
-    ''' General de Seguros' package ids (paqueteDTO.id), as ObjGralSeguros.Paquete sends them.
-    ''' </summary>
-    Public Enum Paquete
-        EXPRESS = 1
-        AMPLIA = 2
-        BASICO = 4
-        BASICO_RC = 10
-    End Enum
-
-    ''' <summary>
-    ''' ObjPoliza._Status: 0 while the policy is only quoted.
-    ''' </summary>
-    Public Enum Status
-        Cotizada = 0
     End Enum
 
     Public Enum TipoDocumento

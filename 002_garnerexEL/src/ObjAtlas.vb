@@ -328,7 +328,7 @@ Public Class ObjAtlas
     End Function
 
     Public Function CoberturasEmi(ByVal TP As TipoPlan) As Modelo.DetCoberEA()
-        Dim NumCob As Integer = 1
+        Dim NumCob As Integer = 6
         ' Prefixes are compared on four characters, so "WILLI" matches "WILL" and "GFLEX" matches
         ' "GFLE". CoberturasCot builds the same slot layout for the quote type, so a slot change
         ' here needs the matching change there.
@@ -337,9 +337,9 @@ Public Class ObjAtlas
         ElseIf Left(General.Config, 4) = Left("CAEM", 4) OrElse Left(General.Config, 4) = Left("WILLI", 4) Then
             NumCob = 10
         End If
-        ' The upper bound NumCob gives NumCob+1 slots: 14 for ANCA, 11 for CAEM or WILL, and 2 for
-        ' any other prefix. Every index written below must fit the size chosen here for the same
-        ' prefix.
+        ' The upper bound NumCob gives NumCob+1 slots: 14 for ANCA, 11 for CAEM or WILL, and 7 for
+        ' any other prefix, whose general coverages, RT and DM take slots 0 to 6. Every index
+        ' written below must fit the size chosen here for the same prefix.
         Dim ListCob(NumCob) As Modelo.DetCoberEA
 
         If (Left(General.Config, 4) <> Left("ANCA", 4) AndAlso Left(General.Config, 4) <> Left("CAEM", 4)) OrElse Left(General.Config, 4) = Left("WILLI", 4) Then
@@ -507,15 +507,15 @@ Public Class ObjAtlas
 
     Public Function CoberturasCot(ByVal TP As TipoPlan) As Modelo.Coberturas1()
 
-        Dim NumCob As Integer = 1
+        Dim NumCob As Integer = 6
         If Left(General.Config, 4) = Left("ANCA", 4) Then
             NumCob = 13
         ElseIf Left(General.Config, 4) = Left("CAEM", 4) OrElse Left(General.Config, 4) = Left("WILLI", 4) Then
             NumCob = 10
         End If
-        ' The upper bound NumCob gives NumCob+1 slots: 14 for ANCA, 11 for CAEM or WILL, and 2 for
-        ' any other prefix. Every index written below must fit the size chosen here for the same
-        ' prefix.
+        ' The upper bound NumCob gives NumCob+1 slots: 14 for ANCA, 11 for CAEM or WILL, and 7 for
+        ' any other prefix, whose general coverages, RT and DM take slots 0 to 6. Every index
+        ' written below must fit the size chosen here for the same prefix.
         Dim ListCob(NumCob) As Modelo.Coberturas1
 
         If (Left(General.Config, 4) <> Left("ANCA", 4) AndAlso Left(General.Config, 4) <> Left("CAEM", 4)) OrElse Left(General.Config, 4) = Left("WILLI", 4) Then

@@ -285,9 +285,10 @@ Public Class ObjAtlasEsp
     End Function
 
     Public Function CoberturasEmi(ByVal TP As TipoPlan, ByVal Prod As Integer) As atCotiza.DetCoberEA()
-        Dim PlEsp As Integer = 0
+        Dim PlEsp As Integer = 5
         ' Only the first four characters of Config choose the client. Any other value leaves
-        ' PlEsp at 0 and adds no client-specific coverages.
+        ' PlEsp at 5, room for DM, RT and the four general coverages, and adds no client-specific
+        ' coverages.
         Select Case Left(Config, 4)
             Case Left("DALRIREX", 4)
                 PlEsp = 6
@@ -498,7 +499,7 @@ Public Class ObjAtlasEsp
     End Function
 
     Public Function CoberturasCot(ByVal TP As TipoPlan, ByVal Prod As Integer) As atCotiza.Coberturas1()
-        Dim PlEsp As Integer = 0
+        Dim PlEsp As Integer = 5
         Select Case Left(Config, 4)
             Case Left("DALRIREX", 4)
                 PlEsp = 6

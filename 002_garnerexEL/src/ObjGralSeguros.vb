@@ -33,6 +33,7 @@ Public Class ObjGralSeguros
         .idFormaPago = FPago(Obj.FormaPago),
         .idPaquete = Paquete(Obj.TipoPlan),
         .inicioVigencia = Obj.FechaInicio,
+        .inicioVigenciaSpecified = True,
         .idCliente = 0,
         .datosIncisoEmision = InsisoE(Obj),
         .cliente = Cliente(Obj)

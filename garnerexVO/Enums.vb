@@ -60,6 +60,16 @@ Public Class Enums
         T_Plan_T = 16
         B_Basico_Heavy = 17
         PP2_Premium_Heavy = 18
+        Full = 100
+        Residente = 101
+        PlanEspecial = 102
+        RCADM = 103
+        RCA = 104
+        RCyRobo = 105
+        RC_RT = 106
+        RC_DM15 = 107
+        Agenda = 108
+        RE = 109
         Amplio = Amplia
         Liability = RC
         AmplioBasico = 19
@@ -134,6 +144,28 @@ Public Class Enums
         InvalidoConMoto = Publico
         TC = 7
         ComercialLimitada = 8
+        FactValor = Factura
+        Valor = Factura
+    End Enum
+
+    ''' <summary>
+    ''' Latino's own state keys for the State of Mexico municipalities it prices apart
+    ''' (ObjLatino.Estado), numbered after the 32 states.
+    ''' </summary>
+    Public Enum EdosLatino
+        Atizapan = 33
+        Coacalco = 34
+        Cuatitlan_Izcalli = 35
+        Ecatepec = 36
+        Huixquilucan = 37
+        Ixtapaluca = 38
+        Lerma = 39
+        Naucalpan = 40
+        Nezahualcoyotl = 41
+        Tecamac = 42
+        Tlalnepantla = 43
+        Toluca = 44
+        Zumpango = 45
     End Enum
 
     Public Enum TipoDocumento

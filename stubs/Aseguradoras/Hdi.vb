@@ -8,8 +8,8 @@ Imports System.Text
 ''' ObtenerPaquetes (quote), EmitirMultiCotizacion, EmitirCotizacion, PagarEmitirCotizacionBroker
 ''' and PagarEmitirCotizacion (issue), ObtenerPolizaPDF, ObtenerPolizaYReciboPDF and
 ''' ObtenerPolizaSinRecibosPDF (print). Premiums come from the vehicle's value (the insured sum
-''' sent, else its model year), the package and the coverages sent; policy numbers from the
-''' request's own data. A request that lacks what the operation needs gets HDI's error in the
+''' sent, else its model year and key), the package and the coverages sent, priced with the
+''' stand-ins' car tariff (ContratoWcf); policy numbers from the request's own data. A request that lacks what the operation needs gets HDI's error in the
 ''' answer (errores, or CcReturMsg for a payment); a print request without a policy gets a fault.
 ''' </summary>
 Public Class Hdi
@@ -47,14 +47,14 @@ Public Class Hdi
     ''' </summary>
     Private Function TipoVehiculo(Peticion As Peticion) As XElement
         Dim Clave = Peticion.Requerido("IdVehiculo")
-        Dim Numero = Firma(Clave)
+        Dim Numero = Folio(0, 900, Clave)
         Return E("ObtenerTipoVehiculoResponse",
                  E("DatosTpoVehiculo",
                    E("CamCatalogoFabricante", Clave),
-                   E("TabMarca", 100 + Numero Mod 900),
+                   E("TabMarca", 100 + Numero),
                    E("CamDescripcionTipo", "TIPO " & Clave),
                    E("CamVersion", "VERSION " & Clave),
-                   E("TabTipoTransmision", 1 + Numero Mod 2),
+                   E("TabTipoTransmision", Folio(1, 2, Clave)),
                    E("TabTipoVehiculo", 4579)))
     End Function
 
@@ -69,13 +69,13 @@ Public Class Hdi
         If Texto(Vehiculo, "idVehiculo") = "" Then Errores.Add("El vehículo (idVehiculo) es obligatorio.")
         If Modelo <= 0 Then Errores.Add("El modelo del vehículo (idModelo) es obligatorio.")
         Dim FormaPago = Entero(Texto(m, "idFormaPago"))
-        If Recibos(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
+        If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
         Dim Lista = Hijos(Hijo(m, "paquetes"))
         If Lista.Count = 0 Then Errores.Add("No se envió ningún paquete a tarificar.")
 
         Dim Paquetes As New XElement(ns + "Paquetes")
         If Errores.Count = 0 Then
-            Dim Valor = ValorVehiculo(Decimal_(Texto(m, "SumaAsegurada")), Modelo)
+            Dim Valor = ValorAuto(Decimal_(Texto(m, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
             For Each Paquete In Lista
                 Dim Id = Entero(Texto(Paquete, "IdPaquete"))
                 If Plan(Id) = "" Then
@@ -114,13 +114,13 @@ Public Class Hdi
         If Texto(Vehiculo, "idVehiculo") = "" Then Errores.Add("El vehículo (idVehiculo) es obligatorio.")
         If Modelo <= 0 Then Errores.Add("El modelo del vehículo (idModelo) es obligatorio.")
         Dim FormaPago = Entero(Texto(m, "idFormaPago"))
-        If Recibos(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
+        If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
         Dim Lista = Hijos(Hijo(m, "paquetesConCambios"))
         If Lista.Count = 0 Then Errores.Add("No se envió ningún paquete a tarificar.")
 
         Dim ListaPaquetes As New XElement(ns + "ListaPaquetes")
         If Errores.Count = 0 Then
-            Dim Valor = ValorVehiculo(Decimal_(Texto(m, "SumaAsegurada")), Modelo)
+            Dim Valor = ValorAuto(Decimal_(Texto(m, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
             For Each Paquete In Lista
                 Dim Id = Entero(Texto(Paquete, "Clave"))
                 If Plan(Id) = "" Then
@@ -191,9 +191,9 @@ Public Class Hdi
             Dim Id = Entero(Texto(Paquete, "idPaquete"))
             If Plan(Id) = "" Then Errores.Add("El paquete " & Id & " no existe.")
             Dim FormaPago = Entero(Texto(Datos, "idFormaPago"))
-            If Recibos(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
+            If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
             If Errores.Count = 0 Then
-                Dim Valor = ValorVehiculo(Decimal_(Texto(Datos, "sumaAsegurada")), Modelo)
+                Dim Valor = ValorAuto(Decimal_(Texto(Datos, "sumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
                 Dim Condiciones = Hijo(Paquete, "condiciones")
                 Dim t = Tarifica(CoberturasDelPlan(Plan(Id), Valor, Decimal_(Texto(Condiciones, "DeducibleDM")), Decimal_(Texto(Condiciones, "DeducibleRT"))),
                                  Valor, Decimal_(Texto(Datos, "Descuento")), FormaPago, 0)
@@ -247,13 +247,13 @@ Public Class Hdi
         Dim Antes = Errores.Count
         ValidaEmision(Texto(Vehiculo, "idVehiculo"), Modelo, Texto(Vehiculo, "numeroSerie"), Cliente, Errores)
         Dim FormaPago = Entero(Texto(Datos, "idFormaPago"))
-        If Recibos(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
+        If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
         Dim Paquete = Hijo(Datos, "PaqueteEmitir")
         Dim Id = Entero(Texto(Paquete, "IdPaquete"))
         If Plan(Id) = "" Then Errores.Add("El paquete " & Id & " no existe.")
         If Errores.Count <> Antes Then Return Nothing
 
-        Dim Valor = ValorVehiculo(Decimal_(Texto(Datos, "SumaAsegurada")), Modelo)
+        Dim Valor = ValorAuto(Decimal_(Texto(Datos, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
         Dim Coberturas As List(Of Cobertura)
         Dim Descuento As Decimal
         Dim ConCoberturas = Hijo(Datos, "PaqueteCoberturas")
@@ -312,7 +312,7 @@ Public Class Hdi
                        E("Origen", "HDI"),
                        E("Total", Num(If(p Is Nothing, 0D, p.Tarifa.Total))))
         If Errores.Count <> 0 Then Return E("PagarEmitirCotizacionBrokerResponse", Error_)
-        Dim Autorizacion = (Firma(Tarjeta & p.Poliza) Mod 1000000).ToString("D6")
+        Dim Autorizacion = Folio(100000, 900000, Tarjeta, p.Poliza).ToString()
         Return E("PagarEmitirCotizacionBrokerResponse", Error_,
                  E("RespuestaPagoBanco",
                    E("FechaDePago", p.Inicio),
@@ -348,9 +348,8 @@ Public Class Hdi
         End Sub
 
         Public Sub New(Serie As String, Rfc As String, Inicio As String, Paquete As Integer, Tarifa As Tarificacion, Agencia As String)
-            Dim n = Firma(Serie & "|" & Rfc & "|" & Inicio & "|" & Paquete)
-            Poliza = (n Mod 10000000000L).ToString("D10")
-            Cotizacion = (Firma(Poliza) Mod 100000000L).ToString("D8")
+            Poliza = Folio(1000000000L, 9000000000L, Serie, Rfc, Inicio, Paquete).ToString()
+            Cotizacion = Folio(10000000L, 90000000L, Poliza).ToString()
             Me.Inicio = Inicio
             Me.Tarifa = Tarifa
             Me.Agencia = Agencia
@@ -412,7 +411,7 @@ Public Class Hdi
     ''' Receipts a year of each payment form (contado, semestral, trimestral, mensual); 0 for an
     ''' unknown form.
     ''' </summary>
-    Private Shared Function Recibos(IdFormaPago As Integer) As Integer
+    Private Shared Function Exhibiciones(IdFormaPago As Integer) As Integer
         Select Case IdFormaPago
             Case 326 : Return 1
             Case 327 : Return 2
@@ -420,14 +419,6 @@ Public Class Hdi
             Case 324 : Return 12
         End Select
         Return 0
-    End Function
-
-    ''' <summary>
-    ''' The vehicle's value: the insured sum sent, else one from its model year.
-    ''' </summary>
-    Private Shared Function ValorVehiculo(SumaAsegurada As Decimal, Modelo As Integer) As Decimal
-        If SumaAsegurada > 0 Then Return SumaAsegurada
-        Return Math.Max(60000D, 120000D + 15000D * (Modelo - 2010))
     End Function
 
     ''' <summary>
@@ -458,37 +449,33 @@ Public Class Hdi
     End Function
 
     ''' <summary>
-    ''' Prices the coverages: Daños Materiales 2.4% of the value less 0.1 point a deductible
-    ''' point, Robo Total 1.2% less 0.05 a point, other insured sums 0.05%, assistance at no
-    ''' premium. Then the discount, the surcharge of the payment form (semestral 3%, trimestral
-    ''' 5%, mensual 7%), the policy fee of 560, VAT (the percentage sent, else 16%) and the
-    ''' receipts: the fee goes in the first.
+    ''' Prices the coverages with the stand-ins' car tariff (ContratoWcf.PrimaCobertura): Daños
+    ''' Materiales and Robo Total on the vehicle's value, liability and medical expenses on their
+    ''' sums insured. Then the discount, the surcharge of the payment form, the policy fee, VAT (the
+    ''' percentage sent, else the tariff's) and the receipts: the fee goes in the first.
     ''' </summary>
     Private Shared Function Tarifica(Coberturas As List(Of Cobertura), Valor As Decimal, PorcentajeDescuento As Decimal, IdFormaPago As Integer, PorcentajeIva As Decimal) As Tarificacion
         Dim t As New Tarificacion With {.Coberturas = Coberturas}
         For Each c In Coberturas
+            Dim Tipo As String
             Select Case c.Clave
-                Case 233 : c.Prima = Math.Round(Valor * Math.Max(0.004D, 0.024D - 0.001D * c.Deducible), 2)
-                Case 236 : c.Prima = Math.Round(Valor * Math.Max(0.002D, 0.012D - 0.0005D * c.Deducible), 2)
-                Case Else : c.Prima = Math.Round(c.SumaAsegurada * 0.0005D, 2)
+                Case 233 : Tipo = "DM"
+                Case 236 : Tipo = "RT"
+                Case 253, 264, 266, 267, 366 : Tipo = "RC"
+                Case 235, 239, 269 : Tipo = "GM"
+                Case Else : Tipo = ""
             End Select
+            c.Prima = PrimaCobertura(Tipo, Valor, c.SumaAsegurada, c.Deducible)
         Next
-        If PorcentajeIva <= 0 Then PorcentajeIva = 16
-        t.NumeroRecibos = Math.Max(1, Recibos(IdFormaPago))
-        Dim Recargo As Decimal
-        Select Case t.NumeroRecibos
-            Case 2 : Recargo = 0.03D
-            Case 4 : Recargo = 0.05D
-            Case 12 : Recargo = 0.07D
-        End Select
+        Dim TasaIva = If(PorcentajeIva > 0, PorcentajeIva / 100, Iva)
+        t.NumeroRecibos = Math.Max(1, Exhibiciones(IdFormaPago))
         t.PrimaNeta = Coberturas.Sum(Function(c) c.Prima)
         t.Descuento = Math.Round(t.PrimaNeta * PorcentajeDescuento / 100, 2)
-        t.Financiamiento = Math.Round((t.PrimaNeta - t.Descuento) * Recargo, 2)
-        t.Derecho = 560D
-        t.Iva = Math.Round((t.PrimaNeta - t.Descuento + t.Financiamiento + t.Derecho) * PorcentajeIva / 100, 2)
+        t.Financiamiento = Math.Round((t.PrimaNeta - t.Descuento) * TasaRecargo(t.NumeroRecibos), 2)
+        t.Derecho = Derecho
+        t.Iva = Math.Round((t.PrimaNeta - t.Descuento + t.Financiamiento + t.Derecho) * TasaIva, 2)
         t.Total = t.PrimaNeta - t.Descuento + t.Financiamiento + t.Derecho + t.Iva
-        Dim Derecho = Math.Round(t.Derecho * (1 + PorcentajeIva / 100), 2)
-        t.Subsecuente = Math.Round((t.Total - Derecho) / t.NumeroRecibos, 2)
+        t.Subsecuente = Math.Round((t.Total - Math.Round(t.Derecho * (1 + TasaIva), 2)) / t.NumeroRecibos, 2)
         t.PrimerRecibo = t.Total - t.Subsecuente * (t.NumeroRecibos - 1)
         Return t
     End Function
@@ -539,17 +526,6 @@ Public Class Hdi
 
     Private Shared Function Num(d As Decimal) As String
         Return d.ToString("0.##", Mx)
-    End Function
-
-    ''' <summary>
-    ''' A stable number from a text (32-bit FNV-1a), for numbers that the same request always gets.
-    ''' </summary>
-    Private Shared Function Firma(s As String) As Long
-        Dim h As ULong = 2166136261UL
-        For Each b In Encoding.UTF8.GetBytes(s)
-            h = ((h Xor b) * 16777619UL) Mod 4294967296UL
-        Next
-        Return CLng(h)
     End Function
 
     Private Shared Function Luhn(Numero As String) As Boolean

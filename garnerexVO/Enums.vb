@@ -1,16 +1,18 @@
 ''' <summary>
 ''' Enumerations shared by the loaders and the insurers' builders. Names that the files spell in
-''' several ways stand as aliases of one value.
+''' several ways stand as aliases of one value. Members stand in ascending order of value, each
+''' alias placed so that ToString, which the flow stores and sends, gives the first name (Amplia,
+''' Anual, Publico ...): Mono searches an enum's names in declaration order when they are sorted.
 ''' </summary>
 Public Class Enums
     ''' <summary>
     ''' The value is the AseguradoraID stored in the database.
     ''' </summary>
     Public Enum Aseguradora
-        Aba = 1
         Abastos = Aba
-        GralDeSeguros = 2
+        Aba = 1
         GRAL_DE_SEGUROS = GralDeSeguros
+        GralDeSeguros = 2
         GralSeguros = GralDeSeguros
         GeneraliSeguros = GralDeSeguros
         Atlas = 3
@@ -32,9 +34,9 @@ Public Class Enums
         LatinoAmericano = Latino
         Banorte = 16
         BAN = Banorte
-        AxaEsp = 41
         AXA_EMPRESARIAL = AxaEsp
         AxaEspecializada = AxaEsp
+        AxaEsp = 41
         GnpOs = 51
         QualitasEsp = 81
         QUALITAS_EMPRESARIAL = QualitasEsp
@@ -42,11 +44,15 @@ Public Class Enums
 
     Public Enum TipoPlan
         C = 0
+        Amplio = Amplia
         Amplia = 1
         Limitada = 2
         Plus = 3
         Elite = 4
         RC = 5
+        Liability = RC
+        Responsabilidad_Civil = RC
+        ResponsabilidadCivil = RC
         RC20 = 6
         RC20C = 7
         RC28 = 8
@@ -60,31 +66,17 @@ Public Class Enums
         T_Plan_T = 16
         B_Basico_Heavy = 17
         PP2_Premium_Heavy = 18
-        Full = 100
-        Residente = 101
-        PlanEspecial = 102
-        RCADM = 103
-        RCA = 104
-        RCyRobo = 105
-        RC_RT = 106
-        RC_DM15 = 107
-        Agenda = 108
-        RE = 109
-        Amplio = Amplia
-        Liability = RC
         AmplioBasico = 19
         Basico = 20
         DanosTotales = 21
         T97 = 22
+        ResponsabilidadCivilPlus = RCPlus
         RCPlus = 23
         Básica = 24
         CoberturasAdicionales = 25
         exceso_Responsabilidad_Civil_por_Muerte = 26
-        Responsabilidad_Civil = RC
-        ResponsabilidadCivil = RC
-        ResponsabilidadCivilPlus = RCPlus
-        AmpliaPlus = 27
         AmplioPlus = AmpliaPlus
+        AmpliaPlus = 27
         LimitadoPlus = 28
         PremiumPlus = 29
         FR = 30
@@ -98,25 +90,36 @@ Public Class Enums
         Anual = 38
         Mensual = 39
         Trimestral = 40
+        Full = 100
+        Residente = 101
+        PlanEspecial = 102
+        RCADM = 103
+        RCA = 104
+        RCyRobo = 105
+        RC_RT = 106
+        RC_DM15 = 107
+        Agenda = 108
+        RE = 109
     End Enum
 
     Public Enum FormaPago
         Contado = 0
-        Anual = 1
-        Semestral = 2
-        Trimestral = 3
-        Mensual = 4
-        Bimestral = 5
         AnuaPAgoUni = Anual
+        Anual = 1
         Anualizado = Anual
         SemiAnual = Semestral
+        Semestral = 2
+        Trimestral = 3
         Mensualizado = Mensual
+        Mensual = 4
+        Bimestral = 5
         Cuatrimestral = 6
     End Enum
 
     Public Enum ModoPago
-        Efectivo = 0
         Contado = Efectivo
+        Efectivo = 0
+        Menual = Efectivo
         TranBanc = 1
         TC = 2
         TD = 3
@@ -126,7 +129,6 @@ Public Class Enums
         EnLinea = 7
         DirectoAgente = 8
         Anual = 9
-        Menual = Efectivo
         Normal_Recibos = 10
         Aplicado = 11
         Direccion = 12
@@ -137,15 +139,15 @@ Public Class Enums
         Comercial = 0
         Convenido = 1
         Factura = 2
-        Especial = 3
-        Nueva = 4
-        Publico = 5
-        Valor_Fijo = 6
-        InvalidoConMoto = Publico
-        TC = 7
-        ComercialLimitada = 8
         FactValor = Factura
         Valor = Factura
+        Especial = 3
+        Nueva = 4
+        InvalidoConMoto = Publico
+        Publico = 5
+        Valor_Fijo = 6
+        TC = 7
+        ComercialLimitada = 8
     End Enum
 
     ''' <summary>
@@ -172,13 +174,13 @@ Public Class Enums
         Cotizacion = 0
         PreEmision = 1
         Poliza = 2
+        Emisión = Emision
         Emision = 3
         Cancelacion = 4
+        Canelacion = Cancelacion
         Comprobante = 5
         Remesa = 6
         PreRemesa = 7
-        Emisión = Emision
-        Canelacion = Cancelacion
     End Enum
 
     Public Enum Evento
@@ -248,8 +250,8 @@ Public Class Enums
     ''' The Status column of Poliza: issued or pre-issued (1), charged (2) and cancelled (3).
     ''' </summary>
     Public Enum Estatus
-        Inicio = 1
         PreEmitida = Inicio
+        Inicio = 1
         Pagado = 2
         Cancelada = 3
     End Enum

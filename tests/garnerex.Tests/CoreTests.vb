@@ -35,3 +35,19 @@ Public Class CoreTests
     End Sub
 
 End Class
+
+''' <summary>
+''' The flow stores and sends plans, payments and sums insured by name (PolizaCot, the insurers'
+''' requests): an alias must not take the name's place.
+''' </summary>
+Public Class EnumsTests
+
+    <Fact>
+    Public Sub AliasesKeepTheNamesTheFlowStores()
+        Assert.Equal("Amplia Limitada RC", String.Join(" ", Enums.TipoPlan.Amplio.ToString, Enums.TipoPlan.Limitada.ToString, Enums.TipoPlan.Liability.ToString))
+        Assert.Equal("Anual Semestral Mensual", String.Join(" ", Enums.FormaPago.AnuaPAgoUni.ToString, Enums.FormaPago.SemiAnual.ToString, Enums.FormaPago.Mensualizado.ToString))
+        Assert.Equal("Factura Publico", String.Join(" ", Enums.SumaAsegurada.Valor.ToString, Enums.SumaAsegurada.InvalidoConMoto.ToString))
+        Assert.Equal("Efectivo Qualitas AxaEsp", String.Join(" ", Enums.ModoPago.Contado.ToString, Enums.Aseguradora.Quality.ToString, Enums.Aseguradora.AXA_EMPRESARIAL.ToString))
+    End Sub
+
+End Class

@@ -475,7 +475,7 @@ Public Class Hdi
         t.Derecho = Derecho
         t.Iva = Math.Round((t.PrimaNeta - t.Descuento + t.Financiamiento + t.Derecho) * TasaIva, 2)
         t.Total = t.PrimaNeta - t.Descuento + t.Financiamiento + t.Derecho + t.Iva
-        t.Subsecuente = Math.Round((t.Total - Math.Round(t.Derecho * (1 + TasaIva), 2)) / t.NumeroRecibos, 2)
+        If t.NumeroRecibos > 1 Then t.Subsecuente = Math.Round((t.Total - Math.Round(t.Derecho * (1 + TasaIva), 2)) / t.NumeroRecibos, 2)
         t.PrimerRecibo = t.Total - t.Subsecuente * (t.NumeroRecibos - 1)
         Return t
     End Function

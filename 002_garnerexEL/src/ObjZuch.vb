@@ -228,9 +228,9 @@ Public Class ObjZuch
     _Req.edad = Obj.Asegurado.Edad
     _Req.genero = Obj.Asegurado.Genero
     _Req.estadoCivil = 7
-    _Req.ocupacion = DescOcupacion(9, Obj.Asegurado.Adicionales.Ocupacion)
-    _Req.giro = DescGiro(9, Obj.Asegurado.Adicionales.Giro)
-    _Req.nacionalidad = DescNacionalidad(9, Obj.Asegurado.Adicionales.Nacionalidad)
+    _Req.ocupacion = Val(DescOcupacion(9, Obj.Asegurado.Adicionales.Ocupacion))
+    _Req.giro = Val(DescGiro(9, Obj.Asegurado.Adicionales.Giro))
+    _Req.nacionalidad = Val(DescNacionalidad(9, Obj.Asegurado.Adicionales.Nacionalidad))
     _Req.id_moneda = "0"
     ' Eight digits, year then month then day.
     _Req.fecha_inicio = Format(Obj.FechaInicio, "yyyyMMdd")

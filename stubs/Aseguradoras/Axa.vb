@@ -30,7 +30,7 @@ Public Class Axa
             Case "createSolicitudPolizasInmediata" : Return Fachada(Peticion, Emite(Solicitud(Peticion)))
             Case "getPDFPoliza"
                 Dim Poliza = Peticion.Requerido("poliza")
-                Return Fachada(Peticion, Convert.ToBase64String(PdfPoliza.Documento("AXA - Póliza " & Poliza)))
+                Return Fachada(Peticion, Convert.ToBase64String(Pdf("AXA - Póliza " & Poliza, {"Póliza: " & Poliza})))
             Case "token", "tokenizar" : Return Pagos(Peticion)
         End Select
         Return Nothing
@@ -39,8 +39,8 @@ Public Class Axa
 #Region "Bancs"
     ''' <summary>
     ''' Cotizar (or its English name) prices the vehicle; Actualizar re-prices the quote number
-    ''' sent; Emitir issues it. The premium comes from the value (invoice value sent, else one from
-    ''' the model year), the package's rate and the payment frequency's surcharge.
+    ''' sent; Emitir issues it. The premium comes from the value (invoice value sent, else the
+    ''' stand-ins' car value), the package's rate and the payment frequency's surcharge.
     ''' </summary>
     Private Function Bancs(Peticion As Peticion) As XElement
         Dim Operacion = If(Peticion.Valor("typeOperation"), "")
@@ -54,14 +54,14 @@ Public Class Axa
         If String.IsNullOrEmpty(Clave) Then Return ErrorBancs("vehicleCode requerido")
         If Modelo = 0 Then Return ErrorBancs("model requerido")
         Dim Valor = Numero(Peticion.Valor("invoiceAgreedValue"))
-        If Valor = 0 Then Valor = ValorModelo(Modelo)
+        Valor = ValorAuto(Valor, CInt(Modelo), Clave)
         Dim Paquete = If(Peticion.Valor("package"), "")
         Dim Neta = Math.Round(Valor * Tasa(Paquete), 2)
         Dim Frecuencia = If(Peticion.Valor("paymentFrequency"), "")
-        Dim Recargo = Math.Round(Neta * RecargoFrecuencia(Frecuencia), 2)
-        Dim Derechos = 450D
+        Dim Recargo = Math.Round(Neta * TasaRecargo(Partes(Frecuencia)), 2)
+        Dim Derechos = Derecho
         Dim Iva = Math.Round((Neta + Recargo + Derechos) * 0.16D, 2)
-        If String.IsNullOrEmpty(Poliza) Then Poliza = "C" & Zurich.Folio6(Clave & Modelo & Valor & Paquete)
+        If String.IsNullOrEmpty(Poliza) Then Poliza = "C" & Folio(100000, 900000, Clave, Modelo, Valor, Paquete)
 
         ' Each cover's premium is its weight's share of the net premium (material damage, theft
         ' and liability weigh most); material damage, theft and glass are insured for the vehicle's
@@ -117,7 +117,7 @@ Public Class Axa
         Dim Poliza = Text.RegularExpressions.Regex.Match(Filtro, "numero_poliza=\[(.+)\]").Groups(1).Value
         If Poliza = "" Then Throw New Falla("filtrop sin numero_poliza en getDocument.")
         Dim Ruta = Path.Combine(Path.GetTempPath(), "axa-poliza-" & String.Join("_", Poliza.Split(Path.GetInvalidFileNameChars())) & ".pdf")
-        File.WriteAllBytes(Ruta, PdfPoliza.Documento("AXA - Póliza " & Poliza, "Agente: " & Peticion.Valor("AgentId"), "Rama: " & Peticion.Valor("Rama")))
+        File.WriteAllBytes(Ruta, Pdf("AXA - Póliza " & Poliza, {"Agente: " & Peticion.Valor("AgentId"), "Rama: " & Peticion.Valor("Rama")}))
         Return New XElement(Visor + "getDocumentResponse", New XElement("downloadDocumentResponse", New XElement("DownloadDocumentUrl", New Uri(Ruta).AbsoluteUri)))
     End Function
 #End Region
@@ -143,7 +143,7 @@ Public Class Axa
 
     ''' <summary>
     ''' A quote: the totals, the first receipt and the later receipts together, and the covers.
-    ''' The vehicle's value is the one sent, else one from the model year.
+    ''' The vehicle's value is the one sent, else the stand-ins' car value.
     ''' </summary>
     Private Function CotizaExpress(Sol As XElement) As String
         Dim Poliza = Sol.Element("Poliza")
@@ -151,14 +151,14 @@ Public Class Axa
         Dim Marca = Valor(Poliza, "Marca")
         If Marca = "" OrElse Modelo = 0 Then Return Errores(If(Marca = "", "Marca requerida", "Modelo requerido"))
         Dim ValorAuto = Numero(Valor(Poliza, "Valor"))
-        If ValorAuto = 0 Then ValorAuto = ValorModelo(Modelo)
+        ValorAuto = ContratoWcf.ValorAuto(ValorAuto, CInt(Modelo), Marca & Valor(Poliza, "Tipo"))
         Dim Paquete = Valor(Poliza, "Paquete")
         Dim Neta = Math.Round(ValorAuto * Tasa(Paquete), 2)
         Dim Forma = Valor(Poliza, "FormaPago")
         Dim Recibos = If(Forma = "SEMESTRAL", 2, If(Forma = "TRIMESTRAL", 4, If(Forma = "MENSUAL", 12, 1)))
-        Dim Recargo = Math.Round(Neta * {0D, 0.04D, 0.06D, 0.08D}({1, 2, 4, 12}.ToList().IndexOf(Recibos)), 2)
-        Dim Derechos = 450D
-        Dim Folio = "C" & Zurich.Folio6(Marca & Valor(Poliza, "Tipo") & Modelo & ValorAuto & Forma & Paquete)
+        Dim Recargo = Math.Round(Neta * TasaRecargo(Recibos), 2)
+        Dim Derechos = Derecho
+        Dim NoCot = "C" & Folio(100000, 900000, Marca, Valor(Poliza, "Tipo"), Modelo, ValorAuto, Forma, Paquete)
         Dim Total = Importe(Neta, Derechos, Recargo)
         Dim Primero = Importe(Math.Round(Neta / Recibos, 2), Derechos, Math.Round(Recargo / Recibos, 2))
         Dim Despues = Importe(Neta - Math.Round(Neta / Recibos, 2), 0D, Recargo - Math.Round(Recargo / Recibos, 2))
@@ -170,7 +170,7 @@ Public Class Axa
             Cobertura("Responsabilidad Civil", 1000 * Numero(Valor(Poliza, "RCPersonas")), 0, Neta * 0.15D),
             Cobertura("Gastos Médicos", Numero(Valor(Poliza, "GastosMedicos")), 0, Neta * 0.05D))
         Return New XElement("Respuesta", New XElement("Poliza",
-                   New XElement("Generales", New XElement("Numero-Poliza", Folio)),
+                   New XElement("Generales", New XElement("Numero-Poliza", NoCot)),
                    New XElement("CondicionesEmision", New XElement("RecibosSubsecuentes", Recibos - 1),
                                 New XElement("Importes-Recibos", Total, Primero, Despues)),
                    Coberturas)).ToString(SaveOptions.DisableFormatting)
@@ -198,9 +198,9 @@ Public Class Axa
         Dim Serie = Valor(Generales?.Element("Vehiculo"), "Serie")
         If Rfc = "" Then Return Errores("RFC del titular requerido")
         If Serie = "" Then Return Errores("Serie del vehículo requerida")
-        Dim Folio = Zurich.Folio6(Rfc & Serie)
+        Dim NoPol = Folio(100000, 900000, Rfc, Serie)
         Return New XElement("Respuesta", New XElement("Poliza", New XElement("Generales",
-                   New XElement("Numero-Poliza", "AX" & Folio), New XElement("IndiceTarifa", "IT" & Folio)))).ToString(SaveOptions.DisableFormatting)
+                   New XElement("Numero-Poliza", "AX" & NoPol), New XElement("IndiceTarifa", "IT" & NoPol)))).ToString(SaveOptions.DisableFormatting)
     End Function
 
     Private Function Errores(Mensaje As String) As String
@@ -222,16 +222,12 @@ Public Class Axa
         If Peticion.Operacion = "token" Then
             Dim Referencia = CStr(Cuerpo("referencia"))
             If String.IsNullOrEmpty(Referencia) Then Throw New Falla("referencia requerida")
-            Return New JObject(New JProperty("access_token", "AT" & Zurich.Folio6(Referencia)), New JProperty("token_type", "Bearer")).ToString()
+            Return New JObject(New JProperty("access_token", "AT" & Folio(100000, 900000, Referencia)), New JProperty("token_type", "Bearer")).ToString()
         End If
         Dim Pan = CStr(Cuerpo.SelectToken("data.datosTarjeta.PAN"))
         Dim Ref = CStr(Cuerpo.SelectToken("data.referencia"))
         If String.IsNullOrEmpty(Pan) OrElse Pan.Length < 4 Then Throw New Falla("datosTarjeta.PAN requerido")
-        Return New JObject(New JProperty("data", New JObject(New JProperty("token", "TK" & Zurich.Folio6(Ref) & Pan.Substring(Pan.Length - 4))))).ToString()
-    End Function
-
-    Private Shared Function ValorModelo(Modelo As Decimal) As Decimal
-        Return Math.Max(30000D, 90000D + 5000D * (Modelo - 2000))
+        Return New JObject(New JProperty("data", New JObject(New JProperty("token", "TK" & Folio(100000, 900000, Ref) & Pan.Substring(Pan.Length - 4))))).ToString()
     End Function
 
     ''' <summary>
@@ -247,13 +243,16 @@ Public Class Axa
         End Select
     End Function
 
-    Private Shared Function RecargoFrecuencia(Frecuencia As String) As Decimal
+    ''' <summary>
+    ''' Receipts a year of a Bancs payment frequency (its Spanish or English name).
+    ''' </summary>
+    Private Shared Function Partes(Frecuencia As String) As Integer
         Select Case Frecuencia
-            Case "Semestral", "SemiAnnual" : Return 0.04D
-            Case "Cuatrimestral" : Return 0.05D
-            Case "Trimestral", "Quarterly" : Return 0.06D
-            Case "Monthly" : Return 0.08D
-            Case Else : Return 0D
+            Case "Semestral", "SemiAnnual" : Return 2
+            Case "Cuatrimestral" : Return 3
+            Case "Trimestral", "Quarterly" : Return 4
+            Case "Monthly" : Return 12
+            Case Else : Return 1
         End Select
     End Function
 

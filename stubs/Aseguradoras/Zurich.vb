@@ -29,7 +29,7 @@ Public Class Zurich
 
     ''' <summary>
     ''' The quote: every package of the vehicle's family, each with the four payment forms. The
-    ''' value is the fixed amount sent, else one worked out from the model year; the folio comes
+    ''' value is the fixed amount sent, else the stand-ins' car value; the folio comes
     ''' from the vehicle key, model and postal code sent.
     ''' </summary>
     Private Function Cotiza(Peticion As Peticion, Raiz As String, ns As XNamespace) As XElement
@@ -41,12 +41,12 @@ Public Class Zurich
             Return New XElement(Raiz, New XElement(ns + "status", 1), New XElement(ns + "mensaje", "Dato requerido: " & Falta))
         End If
         Dim Valor = Numero(Peticion.Valor("monto_asegurado"))
-        If Valor = 0 Then Valor = Math.Max(30000D, 80000D + 6000D * (Modelo - 2000))
+        Valor = ValorAuto(Valor, CInt(Modelo), Clave)
         Dim Familia = If(Numero(Peticion.Valor("id_tipoValor")) = 2, 416, 215) + If(Numero(Peticion.Valor("tipoVehiculo")) = 1, 0, 3)
-        Dim Folio = Folio6(Clave & Modelo & CP)
+        Dim FolioCot = Folio(100000, 900000, Clave, Modelo, CP)
         Dim Respuesta As New XElement(Raiz, New XElement(ns + "status", 0), New XElement(ns + "mensaje", ""),
                                       New XElement(ns + "num_response", Numero(Peticion.Valor("num_req"))),
-                                      New XElement(ns + "folio_cotizacion", Folio))
+                                      New XElement(ns + "folio_cotizacion", FolioCot))
         For p = 0 To 2
             Dim Tasa = {0.042D, 0.028D, 0.011D}(p)
             Dim Neta = Math.Round(Valor * Tasa, 2)
@@ -72,12 +72,12 @@ Public Class Zurich
 
     ''' <summary>
     ''' One payment form: C annual, S semiannual, T quarterly, M monthly, with its surcharge,
-    ''' 500 of fees on the first payment and 16% of tax.
+    ''' the fees on the first payment and 16% of tax.
     ''' </summary>
     Private Function FormaPago(ns As XNamespace, Forma As String, Neta As Decimal) As XElement
         Dim Pagos = {1, 2, 4, 12}("CSTM".IndexOf(Forma))
-        Dim Recargos = Math.Round(Neta * {0D, 0.05D, 0.07D, 0.09D}("CSTM".IndexOf(Forma)), 2)
-        Dim Derechos = 500D
+        Dim Recargos = Math.Round(Neta * TasaRecargo(Pagos), 2)
+        Dim Derechos = Derecho
         Dim Iva = Math.Round((Neta + Recargos + Derechos) * 0.16D, 2)
         Dim Total = Neta + Recargos + Derechos + Iva
         Dim Subsecuente = Math.Round((Neta + Recargos) * 1.16D / Pagos, 2)
@@ -108,14 +108,14 @@ Public Class Zurich
     Private Function ImprimePoliza(Peticion As Peticion) As XElement
         Dim Poliza = Numero(Peticion.Valor("poliza"))
         Dim Res As New XElement("WSImpresionPolizaRes", New XElement("codigoresp", If(Poliza = 0, 1, 0)), New XElement("mensage", If(Poliza = 0, "Póliza requerida", "OK")))
-        If Poliza <> 0 Then Res.Add(New XElement("poliza", Convert.ToBase64String(PdfPoliza.Documento("Zurich - Póliza " & Poliza, "Agente: " & Peticion.Valor("agente"), "Endoso: " & Peticion.Valor("endoso")))))
+        If Poliza <> 0 Then Res.Add(New XElement("poliza", Convert.ToBase64String(Pdf("Zurich - Póliza " & Poliza, {"Agente: " & Peticion.Valor("agente"), "Endoso: " & Peticion.Valor("endoso")}))))
         Return New XElement("getWSImpresionPolizaAutosResponse", Res)
     End Function
 
     Private Function ImprimeRecibo(Peticion As Peticion) As XElement
         Dim Poliza = Numero(Peticion.Valor("poliza"))
         Dim Res As New XElement("WSImpresionReciboRes", New XElement("codigoresp", If(Poliza = 0, 1, 0)), New XElement("mensage", If(Poliza = 0, "Póliza requerida", "0")))
-        If Poliza <> 0 Then Res.Add(New XElement("recibo", Convert.ToBase64String(PdfPoliza.Documento("Zurich - Recibo de la póliza " & Poliza, "Agente: " & Peticion.Valor("agente"), "Endoso: " & Peticion.Valor("endoso")))))
+        If Poliza <> 0 Then Res.Add(New XElement("recibo", Convert.ToBase64String(Pdf("Zurich - Recibo de la póliza " & Poliza, {"Agente: " & Peticion.Valor("agente"), "Endoso: " & Peticion.Valor("endoso")}))))
         Return New XElement("getWSImpresionrecibosAutosResponse", Res)
     End Function
 
@@ -124,14 +124,4 @@ Public Class Zurich
         Return If(Decimal.TryParse(Texto, Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, n), n, 0D)
     End Function
 
-    ''' <summary>
-    ''' A six-digit number that the same text always gives.
-    ''' </summary>
-    Friend Shared Function Folio6(Texto As String) As Integer
-        Dim h As Integer = 0
-        For Each c In Texto
-            h = (h * 31 + AscW(c)) Mod 900000
-        Next
-        Return 100000 + h
-    End Function
 End Class

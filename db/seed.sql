@@ -92,7 +92,7 @@ INSERT INTO CodPostal (d_codigo, d_asenta, D_mnpio, d_estado, d_ciudad, c_estado
   FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM CodPostal WHERE d_codigo = '06600');
 
 INSERT IGNORE INTO cEstado (Codigo, Nombre, Codigo5, Codigo1, Cod1, Cod2, Cod3, Cod4, Cod5, Cod6, Cod7, Cod8, Cod9, Cod10, Cod11, Cod12, Cod13, Cod14, Cod15, Cod16) VALUES
-  ('09', 'CIUDAD DE MÉXICO', 'DF', '9', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', 'DF');
+  ('09', 'CIUDAD DE MÉXICO', '09', '9', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', '09', 'DF');
 
 -- One row in each of the other name-to-code catalogs.
 INSERT IGNORE INTO cNacionalidad (Nombre, Cod1, Cod2, Cod3, Cod4, Cod5, Cod6, Cod7, Cod8, Cod9, Cod10, Cod11, Cod12, Cod13, Cod14, Cod15, Cod16) VALUES

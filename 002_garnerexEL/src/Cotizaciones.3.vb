@@ -15,6 +15,9 @@ Partial Public Class Cotizaciones
     ''' </summary>
     Public Function CotizaZurich2(ByVal CotizacionID As String, ByVal AseguradoraID As Integer, ByVal Obj As VO.PolizaVO) As String
         Dim sr As New zCotiza2.SolicitudCotizacionAutosTypeClient(Funciones.BindingsS(Obj.Config.Zurich.EndPointCot, General.TimeMaxCot), Funciones.EndPoint(Obj.Config.Zurich.EndPointCot))
+        ' BindingsS asks for HTTP Basic credentials, as with every other client built on it.
+        sr.ClientCredentials.UserName.UserName = Obj.Config.Zurich.User
+        sr.ClientCredentials.UserName.Password = Obj.Config.Zurich.Pass
         Dim ErrorNo As String = ""
         Dim ResponseS As New zCotiza2.SOLICITUD_COT_AUTOS_RES_Type
 

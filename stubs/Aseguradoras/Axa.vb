@@ -189,8 +189,8 @@ Public Class Axa
     End Function
 
     ''' <summary>
-    ''' An issue: the policy number and the rate index come from the holder's RFC and the vehicle's
-    ''' serial number sent.
+    ''' An issue: the policy number and the rate index come from the product, the holder's RFC and
+    ''' the vehicle's serial number sent.
     ''' </summary>
     Private Function Emite(Sol As XElement) As String
         Dim Generales = Sol.Element("Poliza")?.Element("Generales")
@@ -198,7 +198,7 @@ Public Class Axa
         Dim Serie = Valor(Generales?.Element("Vehiculo"), "Serie")
         If Rfc = "" Then Return Errores("RFC del titular requerido")
         If Serie = "" Then Return Errores("Serie del vehículo requerida")
-        Dim NoPol = Folio(100000, 900000, Rfc, Serie)
+        Dim NoPol = Folio(100000, 900000, Valor(Sol, "NombreProducto"), Rfc, Serie)
         Return New XElement("Respuesta", New XElement("Poliza", New XElement("Generales",
                    New XElement("Numero-Poliza", "AX" & NoPol), New XElement("IndiceTarifa", "IT" & NoPol)))).ToString(SaveOptions.DisableFormatting)
     End Function

@@ -33,3 +33,54 @@ Public Class ZurichTests
     End Sub
 
 End Class
+
+''' <summary>
+''' Zurich's jobs through the started back end (api.ashx and the insurers' stand-in), with the seed
+''' Config (Zurich's first version, General.Zurv = 1): quote, issue and print of the policy and its
+''' receipt, and an issue that Zurich refuses.
+''' </summary>
+Public Class ZurichJobTests
+
+    ''' <summary>
+    ''' The plan asked for is stored with every payment form Zurich prices, under the folio plus the
+    ''' first letters of plan and form; the first and later payments add up to the total.
+    ''' </summary>
+    <Fact>
+    Public Sub CotizandoGuardaCadaFormaDePagoDelPlan()
+        Dim No = FlujoAxaZurich.Cotiza("Amplia", "Anual")
+        Dim Filas = FlujoAxaZurich.Consulta("SELECT Cotizacion, Version, TipoPlan, TipoPago, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago, SubPago, ClaveAmis FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1 ORDER BY CotizacionID", No, 9).Rows.Cast(Of DataRow).ToList()
+        Assert.Equal({"AA", "AS", "AT", "AM"}, Filas.Select(Function(r) r("Version").ToString()))
+        Assert.Equal({"Anual", "Semestral", "Trimestral", "Mensual"}, Filas.Select(Function(r) r("TipoPago").ToString()))
+        For Each r In Filas
+            Dim Pagos = {1, 2, 4, 12}(Filas.IndexOf(r))
+            Assert.Equal(CDec(r("PrimaNeta")) + CDec(r("Recargo")) + CDec(r("Derecho")) + CDec(r("Impuesto")), CDec(r("TotalPagar")))
+            Assert.Equal(CDec(r("TotalPagar")), CDec(r("PrimerPago")) + (Pagos - 1) * CDec(r("SubPago")))
+            Assert.Equal({"Amplia", "7001"}, {r("TipoPlan").ToString(), r("ClaveAmis").ToString()})
+        Next
+        Assert.Equal({"1", "2", "3", "4"}, FlujoAxaZurich.Consulta("SELECT Clave FROM PolizaCob WHERE Cotizacion = @p0 AND NoCotizacion = @p1 ORDER BY CoberturaID", Filas(0)("Cotizacion").ToString() & "A", No).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+    End Sub
+
+    <Fact>
+    Public Sub EmitiendoNumeraLaPolizaEImprimiendoTraePolizaYRecibo()
+        Dim No = FlujoAxaZurich.ListaParaEmitir(9, "PELJ850412AB1")
+        Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Pol = Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")
+        Assert.Matches("^1[0-9]{9}$", Pol("NoPoliza").ToString())
+        Assert.EndsWith(Pol("NoPrePoliza").ToString(), Pol("NoPoliza").ToString())
+
+        Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Log = FlujoAxaZurich.Consulta("SELECT Evento, Tipo, Mensaje FROM PolizaLog WHERE NoCotizacion = @p0", No).Rows.Cast(Of DataRow)
+        Assert.Equal(2, Log.Count(Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin"))
+        Assert.DoesNotContain(Log, Function(r) r("Tipo").ToString() = "Error")
+    End Sub
+
+    <Fact>
+    Public Sub UnaEmisionQueZurichRechazaVuelveYNoSeGuarda()
+        Dim No = FlujoAxaZurich.ListaParaEmitir(9, "")
+        Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
+        Assert.Contains("}rfc value", Msg)
+        Assert.Equal("", Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")("NoPoliza").ToString())
+        Assert.Equal(1, FlujoAxaZurich.Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Evento = @p1 AND Tipo = @p2", No, "Expedicion", "Aplicacion").Rows.Count)
+    End Sub
+
+End Class

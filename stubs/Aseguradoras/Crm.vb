@@ -42,7 +42,8 @@ Public Class Crm
     End Function
 
     ''' <summary>
-    ''' A quote or a policy: the XML that ObjGadu built, whose number must be the one sent.
+    ''' A quote or a policy: the XML that ObjGadu built, whose Code (the broker's quote number) must
+    ''' be the one sent.
     ''' </summary>
     Private Function RegistraDocumento(Peticion As Peticion, Raiz As String) As String
         Peticion.Requerido("User")
@@ -55,7 +56,7 @@ Public Class Crm
         End Try
         If Documento.Name.LocalName <> Raiz Then Return Registro("", Peticion, "Se esperaba " & Raiz & " y llegó " & Documento.Name.LocalName & ".")
         Dim Datos = Documento.Element("Documento")
-        Dim NoDocumento = If(Datos Is Nothing, "", CStr(Datos.Element("NoCotizacion")))
+        Dim NoDocumento = If(Datos Is Nothing, "", CStr(Datos.Element("Code")))
         If NoDocumento <> NoCotizacion Then Return Registro("", Peticion, "El documento " & NoDocumento & " no es la cotización " & NoCotizacion & ".")
         If Raiz = "Cotizacion" Then Return Registro("C-" & NoCotizacion, Peticion)
         Dim NoPoliza = CStr(Datos.Element("NoPoliza"))

@@ -60,6 +60,16 @@ Public Class Enums
         T_Plan_T = 16
         B_Basico_Heavy = 17
         PP2_Premium_Heavy = 18
+        Full = 100
+        Residente = 101
+        PlanEspecial = 102
+        RCADM = 103
+        RCA = 104
+        RCyRobo = 105
+        RC_RT = 106
+        RC_DM15 = 107
+        Agenda = 108
+        RE = 109
         Amplio = Amplia
         Liability = RC
         AmplioBasico = 19
@@ -68,6 +78,26 @@ Public Class Enums
         T97 = 22
         RCPlus = 23
         Básica = 24
+        CoberturasAdicionales = 25
+        exceso_Responsabilidad_Civil_por_Muerte = 26
+        Responsabilidad_Civil = RC
+        ResponsabilidadCivil = RC
+        ResponsabilidadCivilPlus = RCPlus
+        AmpliaPlus = 27
+        AmplioPlus = AmpliaPlus
+        LimitadoPlus = 28
+        PremiumPlus = 29
+        FR = 30
+        Amplisima = 31
+        Plan_A = 32
+        Plan_C = 33
+        Plan_D = 34
+        Estandar = 35
+        PlanR = 36
+        Integral = 37
+        Anual = 38
+        Mensual = 39
+        Trimestral = 40
     End Enum
 
     Public Enum FormaPago
@@ -78,6 +108,10 @@ Public Class Enums
         Mensual = 4
         Bimestral = 5
         AnuaPAgoUni = Anual
+        Anualizado = Anual
+        SemiAnual = Semestral
+        Mensualizado = Mensual
+        Cuatrimestral = 6
     End Enum
 
     Public Enum ModoPago
@@ -92,6 +126,11 @@ Public Class Enums
         EnLinea = 7
         DirectoAgente = 8
         Anual = 9
+        Menual = Efectivo
+        Normal_Recibos = 10
+        Aplicado = 11
+        Direccion = 12
+        SinTarjeta = 13
     End Enum
 
     Public Enum SumaAsegurada
@@ -101,7 +140,32 @@ Public Class Enums
         Especial = 3
         Nueva = 4
         Publico = 5
+        Valor_Fijo = 6
         InvalidoConMoto = Publico
+        TC = 7
+        ComercialLimitada = 8
+        FactValor = Factura
+        Valor = Factura
+    End Enum
+
+    ''' <summary>
+    ''' Latino's own state keys for the State of Mexico municipalities it prices apart
+    ''' (ObjLatino.Estado), numbered after the 32 states.
+    ''' </summary>
+    Public Enum EdosLatino
+        Atizapan = 33
+        Coacalco = 34
+        Cuatitlan_Izcalli = 35
+        Ecatepec = 36
+        Huixquilucan = 37
+        Ixtapaluca = 38
+        Lerma = 39
+        Naucalpan = 40
+        Nezahualcoyotl = 41
+        Tecamac = 42
+        Tlalnepantla = 43
+        Toluca = 44
+        Zumpango = 45
     End Enum
 
     Public Enum TipoDocumento
@@ -181,11 +245,13 @@ Public Class Enums
         Técnico = 34
     End Enum
     ''' <summary>
-    ''' The Status column of Poliza: issued (1) and charged (2).
+    ''' The Status column of Poliza: issued or pre-issued (1), charged (2) and cancelled (3).
     ''' </summary>
     Public Enum Estatus
         Inicio = 1
+        PreEmitida = Inicio
         Pagado = 2
+        Cancelada = 3
     End Enum
 
     Public Enum Status

@@ -57,3 +57,66 @@ Public Class AdministrationTests
     End Sub
 
 End Class
+
+''' <summary>
+''' The administration jobs on the MySQL side (db/admon.sql on the MariaDB that scripts/test.sh
+''' starts), through the services the start calls. Names carry a fresh suffix, so runs don't meet.
+''' </summary>
+Public Class AdministrationJobsTests
+
+    Private ReadOnly Sufijo As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+
+    <Fact>
+    Public Sub UsuarioEntraSoloConSuContrasenaYEnSusEmpresas()
+        Dim u As New oUsuario With {.nombre = "u" & Sufijo, .psw = "clave", .idrol = 1, .idEstatus = oUsuario.tiposEstatus.Activo}
+        u.id = sUsuario.ejecuta.inserta(u)
+        sUsuario.ejecuta.setEmpresas(u.id, New List(Of Integer) From {7})
+        Assert.Equal(u.id, sUsuario.ejecuta.logging(u.nombre, "clave", 7).id)
+        Assert.Null(sUsuario.ejecuta.logging(u.nombre, "otra", 7))
+        Assert.Null(sUsuario.ejecuta.logging(u.nombre, "clave", 8))
+    End Sub
+
+    <Fact>
+    Public Sub RolSeCreaCambiaYBorra()
+        Dim r As New oRoles With {.rol = "r" & Sufijo, .descripcion = "uno"}
+        r.id = sRoles.ejecuta.inserta(r)
+        r.descripcion = "dos"
+        sRoles.ejecuta.actualiza(r)
+        Assert.Equal("dos", CType(sRoles.ejecuta.selecciona(r.id), oRoles).descripcion)
+        sRoles.ejecuta.elimina(r.id)
+        Assert.Null(sRoles.ejecuta.selecciona(r.id))
+    End Sub
+
+    <Fact>
+    Public Sub MonedaPredeterminadaYClave()
+        Dim m As New oMonedas With {.Clave = Sufijo, .Nombre = "Prueba", .Simbolo = "$", .Tipo_Cambio = 2}
+        m.id = sMonedas.ejecuta.inserta(m)
+        sMonedas.ejecuta.setPredeterminado(m.id)
+        Dim p = sMonedas.ejecuta.ObtenerPRedetermiando()
+        Assert.Equal({"MN-" & Sufijo, "Prueba"}, {p.Clave, p.Nombre})
+        Assert.True(sMonedas.ejecuta.VerificarClave(Sufijo))
+    End Sub
+
+    <Fact>
+    Public Sub AdjuntoSeAgregaListaYQuita()
+        Dim a As New oAdjuntos("id", "t_anexos", "id_referencia", Sufijo) With {.anexo = "poliza.pdf", .descripcion = "Poliza", .tamano = 10}
+        Dim id = sAdjuntos.ejecuta.inserta(a)
+        Assert.Equal("POLIZA.PDF", CType(sAdjuntos.ejecuta.selecciona(a)(0), oAdjuntos).anexo)
+        sAdjuntos.ejecuta.eliminaPorIdTabla(New oAdjuntos("id", "t_anexos", "id_referencia", Sufijo, id.ToString))
+        Assert.Empty(sAdjuntos.ejecuta.selecciona(a))
+    End Sub
+
+    <Fact>
+    Public Sub ErrorSeEscribeYSeLee()
+        Dim id = sErrorApp.ejecuta.insertaError(New InvalidOperationException("falla " & Sufijo), "/prueba.aspx")
+        Dim e As oErrorApp = sErrorApp.ejecuta.selecciona(id)
+        Assert.Equal("FALLA " & Sufijo.ToUpper, e.titulo)
+    End Sub
+
+    <Fact>
+    Public Sub UnidadDeMedidaSeGuardaYSeNombra()
+        Dim id = sCatalogos.ejecuta.setUnidadMedida("kilo" & Sufijo, "peso", EL.Dralemex.sDralemex.tipoUnidadesMedicion.peso)
+        Assert.Equal(("KILO" & Sufijo).ToUpper, sGenerica.ejecuta.setUnidadMedida(id))
+    End Sub
+
+End Class

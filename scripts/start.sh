@@ -12,6 +12,9 @@ FCGI_PORT=${FCGI_PORT:-9000}
 ASEGURADORAS_PORT=${ASEGURADORAS_PORT:-8085}
 export MONO_IOMAP=all
 mkdir -p "$RUN/nginx"
+# The web's working folders: event and request/response files (Mensajes, Tarifas), policy
+# documents (PolizasTmp) and the front end's uploads for cases and work orders (CotizacionTmp).
+mkdir -p "$ROOT/web/Mensajes" "$ROOT/web/Tarifas" "$ROOT/web/PolizasTmp" "$ROOT/web/CotizacionTmp"
 
 bash "$ROOT/scripts/setup.sh"
 

@@ -43,6 +43,12 @@ Public Class Api
         {"sErrorApp.insertaError", Function(a) EL.sErrorApp.ejecuta.insertaError(New Exception(a("mensaje")), a("url"))},
         {"sErrorApp.selecciona", Function(a) EL.sErrorApp.ejecuta.selecciona(a("id"))},
         {"sCatalogo.consultaCatAnio", Function(a) EL.sCatalogo.ejecuta.consultaCatAnio()},
+        {"Continuar", Function(a) DAL.Funciones.Continuar(a("NoCotizacion"), a.Msg, a("UrlOK"), a.Valor(Of VO.Coberturas)("Cobertura"))},
+        {"Registrando", Function(a) DAL.Funciones.Registrando(a("CotizacionID"))},
+        {"RegistrandoCot", Function(a) DAL.Funciones.RegistrandoCot(a("CotizacionID"))},
+        {"RegistrandoCaso", Function(a) DAL.Funciones.RegistrandoCaso(a("User"), a("Tipo"), a("Descripcion"), a("Anexo"), a("Cont"))},
+        {"RegistrandoOT", Function(a) DAL.Funciones.RegistrandoOT(a("User"), a("Tipo"), a("Comentarios"), a("Nombre"), a("Anexo"), a("Cont"))},
+        {"ObteniendoCveAmis", Function(a) DAL.Funciones.ObteniendoCveAmis(a("VersionID"), a("EndPoints"))},
         {"Cotizando", Function(a) DAL.Funciones.Cotizando(a("CotizacionID"), a.Valor(Of VO.Enums.TipoPlan)("TipoPlan"), a.Valor(Of VO.Enums.FormaPago)("FormaPago"), a.Valor(Of VO.Enums.SumaAsegurada)("SumaAsegurada"), a.Valor(Of VO.Coberturas)("Cobertura"))},
         {"Funciones.SelCotizacion", Function(a) EL.Funciones.SelCotizacion(a("IDCotizacion"), a("NoCotizacion"))},
         {"Emitiendo", Function(a) DAL.Funciones.Emitiendo(a("CotizacionID"), a.Valor(Of VO.Coberturas)("Cobertura"))},
@@ -54,14 +60,8 @@ Public Class Api
                                  End Function}
     }
     ' {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
-    ' {"Continuar", Function(a) DAL.Funciones.Continuar(a("NoCotizacion"), a.Msg, a("UrlOK"), a.Valor(Of VO.Coberturas)("Cobertura"))},
     ' {"Cancelar", Function(a) DAL.Funciones.Cancelar(a("NoCotizacion"), a.Msg)},
     ' {"Cancelando", Function(a) DAL.Funciones.Cancelando(a("CotizacionID"))},
-    ' {"Registrando", Function(a) DAL.Funciones.Registrando(a("CotizacionID"))},
-    ' {"RegistrandoCot", Function(a) DAL.Funciones.RegistrandoCot(a("CotizacionID"))},
-    ' {"RegistrandoCaso", Function(a) DAL.Funciones.RegistrandoCaso(a("User"), a("Tipo"), a("Descripcion"), a("Anexo"), a("Cont"))},
-    ' {"RegistrandoOT", Function(a) DAL.Funciones.RegistrandoOT(a("User"), a("Tipo"), a("Comentarios"), a("Nombre"), a("Anexo"), a("Cont"))},
-    ' {"ObteniendoCveAmis", Function(a) DAL.Funciones.ObteniendoCveAmis(a("VersionID"), a("EndPoints"))},
     ' {"EmitirAE", Function(a) DAL.Funciones.EmitirAE(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
     ' {"AutoExpedible", Function(a) DAL.Funciones.AutoExpedible(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
 

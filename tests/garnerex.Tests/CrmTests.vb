@@ -1,0 +1,93 @@
+Imports Newtonsoft.Json.Linq
+Imports Xunit
+
+''' <summary>
+''' CRM registration and vehicle codes through the started back end (api.ashx, the CRM stand-in
+''' under the seed Config's EndPointCrm and UrlWeb): what the CRM answers is logged in PolizaLog,
+''' or kept by Registro in the web's Tarifas folder.
+''' </summary>
+Public Class CrmJobTests
+
+    ''' <summary>The web folder the back end serves (CotizacionTmp, Tarifas).</summary>
+    Private Shared ReadOnly Web As String = If(Environment.GetEnvironmentVariable("GARNEREX_WEB"),
+        IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "web")))
+
+    Private ReadOnly Sufijo As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+
+    Private Shared Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
+        Using Conexion As New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("AdmonConnectionString").ConnectionString)
+            Dim Comando As New SqlClient.SqlCommand(Sql, Conexion)
+            For i = 0 To Valores.Length - 1
+                Comando.Parameters.AddWithValue("@p" & i, Valores(i))
+            Next
+            Dim Tabla As New DataTable
+            Using Adaptador As New SqlClient.SqlDataAdapter(Comando)
+                Adaptador.Fill(Tabla)
+            End Using
+            Return Tabla
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The quote's registration reached the CRM and came back without an error.
+    ''' </summary>
+    Private Shared Sub Registrado(No As String)
+        Dim Log = Consulta("SELECT Evento, Tipo, Mensaje FROM PolizaLog WHERE NoCotizacion = @p0", No).Rows.Cast(Of DataRow)
+        Assert.Contains(Log, Function(r) r("Evento").ToString() = "WebService" AndAlso r("Mensaje").ToString() = "Fin")
+        Assert.DoesNotContain(Log, Function(r) r("Tipo").ToString() = "Error")
+    End Sub
+
+    <Fact>
+    Public Sub ObteniendoCveAmisAnswersTheVersionsCodes()
+        Dim UrlWeb = Consulta("SELECT UrlWeb FROM Config").Rows(0)(0).ToString()
+        Dim Codigos = CType(Servidor.Trabajo("ObteniendoCveAmis", "VersionID", "1001", "EndPoints", UrlWeb)("Resultado"), JArray)
+        Assert.Equal(18, Codigos.Count)
+        Assert.Equal({"AMI", "01001"}, {Codigos(0)("ID").ToString(), Codigos(0)("Cve").ToString()})
+        Assert.Empty(CType(Servidor.Trabajo("ObteniendoCveAmis", "VersionID", "0", "EndPoints", UrlWeb)("Resultado"), JArray))
+    End Sub
+
+    <Fact>
+    Public Sub RegistrandoCotSendsTheQuoteAndAnswersItsUser()
+        Dim No = Servidor.NuevaCotizacion()
+        Assert.Equal("TEST", Servidor.Trabajo("RegistrandoCot", "CotizacionID", No)("Resultado").ToString())
+        Registrado(No)
+    End Sub
+
+    <Fact>
+    Public Sub RegistrandoSendsTheNumberedPolicy()
+        Dim No = Servidor.NuevaCotizacion()
+        Dim Poliza As New JObject From {{"_NoPoliza", "P" & No.Substring(3)}, {"_Status", 1}}
+        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.ActualizaE", "no", No, "obj", Poliza.ToString())("Resultado")))
+        Assert.Equal("TEST", Servidor.Trabajo("Registrando", "CotizacionID", No)("Resultado").ToString())
+        Registrado(No)
+    End Sub
+
+    ''' <summary>
+    ''' A file as the front end leaves it in CotizacionTmp for a case or a work order.
+    ''' </summary>
+    Private Function Anexo() As String
+        Dim Nombre = "anexo" & Sufijo & ".txt"
+        IO.Directory.CreateDirectory(IO.Path.Combine(Web, "CotizacionTmp"))
+        IO.File.WriteAllText(IO.Path.Combine(Web, "CotizacionTmp", Nombre), "foto del choque")
+        Return Nombre
+    End Function
+
+    <Fact>
+    Public Sub RegistrandoCasoCarriesItsAttachment()
+        Dim Anexo = Me.Anexo()
+        Assert.Equal("RL53", Servidor.Trabajo("RegistrandoCaso", "User", "RL53", "Tipo", "Siniestro", "Descripcion", "Caso" & Sufijo, "Anexo", Anexo, "Cont", "text/plain")("Resultado").ToString())
+        Dim Caso = XElement.Load(IO.Path.Combine(Web, "Tarifas", "RegistroCasoResp-Caso" & Sufijo & ".xml"))
+        Assert.Equal({"", "Otro:" & Anexo & " (15 bytes)"}, {Caso.Element("Error").Value, Caso.Attribute("Archivos").Value})
+        Assert.StartsWith("CASO-Siniestro-", Caso.Attribute("Registrado").Value)
+    End Sub
+
+    <Fact>
+    Public Sub RegistrandoOTCarriesItsAttachment()
+        Dim Anexo = Me.Anexo()
+        Assert.Equal("RL53", Servidor.Trabajo("RegistrandoOT", "User", "RL53", "Tipo", "Endoso", "Comentarios", "OT" & Sufijo, "Nombre", "Juan", "Anexo", Anexo, "Cont", "text/plain")("Resultado").ToString())
+        Dim OT = XElement.Load(IO.Path.Combine(Web, "Tarifas", "RegistroOTResp-OT" & Sufijo & ".xml"))
+        Assert.Equal({"", "Otro:" & Anexo & " (15 bytes)"}, {OT.Element("Error").Value, OT.Attribute("Archivos").Value})
+        Assert.StartsWith("OT-Endoso-", OT.Attribute("Registrado").Value)
+    End Sub
+
+End Class

@@ -1,15 +1,16 @@
 #!/usr/bin/env bash
 # Starts the back end on this machine: MariaDB and its database (db/setup.sh), the SQL Server
 # stand-in (stubs/SqlServer, 127.0.0.1:1433), the insurers' stand-in (stubs/Aseguradoras), the
-# FastCGI server with web/ and nginx in front of it; then prints the address. Logs and pid files
-# go to run/. scripts/stop.sh stops what this started.
-# Ports: WEB_PORT (8080), FCGI_PORT (9000), ASEGURADORAS_PORT (8085).
+# mail server, the FastCGI server with web/ and nginx in front of it; then prints the address.
+# Logs and pid files go to run/. scripts/stop.sh stops what this started.
+# Ports: WEB_PORT (8080), FCGI_PORT (9000), ASEGURADORAS_PORT (8085), SMTP_PORT (25, Web.config's smtp_port).
 set -euo pipefail
 ROOT=$(cd "$(dirname "$0")/.." && pwd)
 RUN=$ROOT/run
 WEB_PORT=${WEB_PORT:-8080}
 FCGI_PORT=${FCGI_PORT:-9000}
 ASEGURADORAS_PORT=${ASEGURADORAS_PORT:-8085}
+SMTP_PORT=${SMTP_PORT:-25}
 export MONO_IOMAP=all
 mkdir -p "$RUN/nginx"
 # The web's working folders: event and request/response files (Mensajes, Tarifas), policy
@@ -75,6 +76,10 @@ ASEGURADORAS=$(programa stubs/Aseguradoras)
 if [ -n "$ASEGURADORAS" ]; then
     arranca aseguradoras "$ASEGURADORAS_PORT" mono "$ASEGURADORAS" "$ASEGURADORAS_PORT"
 fi
+
+# Mail (General.smtp_*): Debian's aiosmtpd keeps each message it receives as a file in run/correo
+# (a Maildir: new/ holds the messages).
+arranca correo "$SMTP_PORT" /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:"$SMTP_PORT" -c aiosmtpd.handlers.Mailbox "$RUN/correo"
 
 arranca fastcgi "$FCGI_PORT" fastcgi-mono-server4 /applications=/:"$ROOT/web" /socket=tcp:127.0.0.1:"$FCGI_PORT"
 

@@ -1,12 +1,12 @@
 #!/usr/bin/env bash
-# Stops what scripts/start.sh started: nginx, the FastCGI server, the stand-ins, and MariaDB
-# when start.sh was the one that started it.
+# Stops what scripts/start.sh started: nginx, the FastCGI server, the stand-ins and the mail server,
+# and MariaDB when start.sh was the one that started it.
 ROOT=$(cd "$(dirname "$0")/.." && pwd)
 RUN=$ROOT/run
 if [ -f "$RUN/nginx.pid" ]; then
     nginx -c "$RUN/nginx.conf" -p "$RUN/nginx" -s quit 2>/dev/null || kill "$(cat "$RUN/nginx.pid")" 2>/dev/null
 fi
-for nombre in fastcgi aseguradoras sqlserver; do
+for nombre in fastcgi aseguradoras correo sqlserver; do
     if [ -f "$RUN/$nombre.pid" ]; then
         pid=$(cat "$RUN/$nombre.pid")
         kill "$pid" 2>/dev/null

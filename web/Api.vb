@@ -49,6 +49,7 @@ Public Class Api
         {"RegistrandoCaso", Function(a) DAL.Funciones.RegistrandoCaso(a("User"), a("Tipo"), a("Descripcion"), a("Anexo"), a("Cont"))},
         {"RegistrandoOT", Function(a) DAL.Funciones.RegistrandoOT(a("User"), a("Tipo"), a("Comentarios"), a("Nombre"), a("Anexo"), a("Cont"))},
         {"ObteniendoCveAmis", Function(a) DAL.Funciones.ObteniendoCveAmis(a("VersionID"), a("EndPoints"))},
+        {"Registro.EnvioPoliza", Function(a) New EL.Registro().EnvioPoliza(a("CotizacionID"), a("Cuerpo"), If(a("CCO"), ""))},
         {"Cotizando", Function(a) DAL.Funciones.Cotizando(a("CotizacionID"), a.Valor(Of VO.Enums.TipoPlan)("TipoPlan"), a.Valor(Of VO.Enums.FormaPago)("FormaPago"), a.Valor(Of VO.Enums.SumaAsegurada)("SumaAsegurada"), a.Valor(Of VO.Coberturas)("Cobertura"))},
         {"Funciones.SelCotizacion", Function(a) EL.Funciones.SelCotizacion(a("IDCotizacion"), a("NoCotizacion"))},
         {"Emitiendo", Function(a) DAL.Funciones.Emitiendo(a("CotizacionID"), a.Valor(Of VO.Coberturas)("Cobertura"))},

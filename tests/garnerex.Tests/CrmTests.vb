@@ -91,3 +91,31 @@ Public Class CrmJobTests
     End Sub
 
 End Class
+
+''' <summary>
+''' The policy's mail to the customer (Registro.EnvioPoliza) through the started back end: the mail
+''' server that scripts/start.sh runs keeps each message as a file in run/correo/new.
+''' </summary>
+Public Class MailJobTests
+
+    Private Shared ReadOnly Raiz As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
+    Private Shared ReadOnly Web As String = If(Environment.GetEnvironmentVariable("GARNEREX_WEB"), IO.Path.Combine(Raiz, "web"))
+    Private Shared ReadOnly Correo As String = If(Environment.GetEnvironmentVariable("GARNEREX_CORREO"), IO.Path.Combine(Raiz, "run", "correo"))
+
+    <Fact>
+    Public Sub EnvioPolizaMailsThePolicyToTheCustomer()
+        Dim No = Servidor.NuevaCotizacion()
+        Dim NoPoliza = "P" & No.Substring(3)
+        Dim Poliza As New JObject From {{"_NoPoliza", NoPoliza}, {"_Status", 1}}
+        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.ActualizaE", "no", No, "obj", Poliza.ToString())("Resultado")))
+        Dim Pdf = "P000" & NoPoliza.PadLeft(20, "0"c) & ".PDF"
+        IO.Directory.CreateDirectory(IO.Path.Combine(Web, "PolizasTmp"))
+        IO.File.WriteAllText(IO.Path.Combine(Web, "PolizasTmp", Pdf), "%PDF-1.4 " & NoPoliza)
+
+        Assert.Equal("", Servidor.Trabajo("Registro.EnvioPoliza", "CotizacionID", No, "Cuerpo", "Estimado cliente: le enviamos su poliza " & NoPoliza & ".")("Resultado").ToString())
+        Dim Mensaje = IO.Directory.GetFiles(IO.Path.Combine(Correo, "new")).Select(Function(f) IO.File.ReadAllText(f)).Single(Function(t) t.Contains(NoPoliza & "."))
+        Assert.Contains("X-RcptTo: juan@localhost", Mensaje)
+        Assert.Contains("filename=" & Pdf, Mensaje)
+    End Sub
+
+End Class

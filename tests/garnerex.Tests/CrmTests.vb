@@ -112,8 +112,8 @@ Public Class MailJobTests
         IO.Directory.CreateDirectory(IO.Path.Combine(Web, "PolizasTmp"))
         IO.File.WriteAllText(IO.Path.Combine(Web, "PolizasTmp", Pdf), "%PDF-1.4 " & NoPoliza)
 
-        Assert.Equal("", Servidor.Trabajo("Registro.EnvioPoliza", "CotizacionID", No, "Cuerpo", "Estimado cliente: le enviamos su poliza " & NoPoliza & ".")("Resultado").ToString())
-        Dim Mensaje = IO.Directory.GetFiles(IO.Path.Combine(Correo, "new")).Select(Function(f) IO.File.ReadAllText(f)).Single(Function(t) t.Contains(NoPoliza & "."))
+        Assert.Equal("", Servidor.Trabajo("Registro.EnvioPoliza", "CotizacionID", No, "Cuerpo", "<p>Estimado cliente: le enviamos su poliza <b>" & NoPoliza & "</b>.</p>")("Resultado").ToString())
+        Dim Mensaje = IO.Directory.GetFiles(IO.Path.Combine(Correo, "new")).Select(Function(f) IO.File.ReadAllText(f)).Single(Function(t) t.Contains("<b>" & NoPoliza & "</b>"))
         Assert.Contains("X-RcptTo: juan@localhost", Mensaje)
         Assert.Contains("filename=" & Pdf, Mensaje)
     End Sub

@@ -43,6 +43,53 @@ Public Class Api
         {"sErrorApp.insertaError", Function(a) EL.sErrorApp.ejecuta.insertaError(New Exception(a("mensaje")), a("url"))},
         {"sErrorApp.selecciona", Function(a) EL.sErrorApp.ejecuta.selecciona(a("id"))},
         {"sCatalogo.consultaCatAnio", Function(a) EL.sCatalogo.ejecuta.consultaCatAnio()},
+        {"sUsuario.actualiza", Function(a)
+                                   EL.sUsuario.ejecuta.actualiza(a.Valor(Of EL.oUsuario)("obj"))
+                                   Return ""
+                               End Function},
+        {"sUsuario.elimina", Function(a)
+                                 EL.sUsuario.ejecuta.elimina(a("id"))
+                                 Return ""
+                             End Function},
+        {"sUsuario.setEmpleadosUsuarios", Function(a)
+                                              EL.sUsuario.ejecuta.setEmpleadosUsuarios(a("id"), a.Valor(Of List(Of Integer))("empleados"))
+                                              Return a("id")
+                                          End Function},
+        {"sUsuario.getEmpleado", Function(a) EL.sUsuario.ejecuta.getEmpleado(a("id"))},
+        {"sRoles.actualiza", Function(a)
+                                 EL.sRoles.ejecuta.actualiza(a.Valor(Of EL.oRoles)("obj"))
+                                 Return ""
+                             End Function},
+        {"sRoles.elimina", Function(a)
+                               EL.sRoles.ejecuta.elimina(a("id"))
+                               Return ""
+                           End Function},
+        {"sMonedas.setPredeterminado", Function(a)
+                                           EL.sMonedas.ejecuta.setPredeterminado(a("id"))
+                                           Return ""
+                                       End Function},
+        {"sMonedas.ObtenerPRedetermiando", Function(a) EL.sMonedas.ejecuta.ObtenerPRedetermiando()},
+        {"sMonedas.VerificarClave", Function(a) EL.sMonedas.ejecuta.VerificarClave(a("clave"))},
+        {"sAdjuntos.seleccionaPorIdTabla", Function(a) EL.sAdjuntos.ejecuta.seleccionaPorIdTabla(a.Valor(Of EL.oAdjuntos)("obj"))},
+        {"sAdjuntos.eliminaPorIdTabla", Function(a)
+                                            EL.sAdjuntos.ejecuta.eliminaPorIdTabla(a.Valor(Of EL.oAdjuntos)("obj"))
+                                            Return ""
+                                        End Function},
+        {"sCatalogo.consultaCatSalarioArt", Function(a) EL.sCatalogo.ejecuta.consultaCatSalarioArt()},
+        {"sCatalogo.consultaCatVariables", Function(a) EL.sCatalogo.ejecuta.consultaCatVariables()},
+        {"sCatalogo.consultaCatFunciones", Function(a) EL.sCatalogo.ejecuta.consultaCatFunciones()},
+        {"sCatalogo.consultaCatPercepDeduc", Function(a) EL.sCatalogo.ejecuta.consultaCatPercepDeduc()},
+        {"sCatalogos.setUnidadMedida", Function(a) EL.sCatalogos.ejecuta.setUnidadMedida(a("nombre"), a("detalle"), a.Valor(Of EL.Dralemex.sDralemex.tipoUnidadesMedicion)("tipo"))},
+        {"sGenerica.setUnidadMedida", Function(a) EL.sGenerica.ejecuta.setUnidadMedida(a("id"))},
+        {"db.crearBaseDatos", Function(a) EL.db.ejecuta.crearBaseDatos(a("nombre"))},
+        {"db.asignaUsuarioDB", Function(a) EL.db.ejecuta.asignaUsuarioDB(a("nombre"), a("usr"), a("psw"))},
+        {"Reflexion.inserta", Function(a)
+                                  Dim Servicio = EL.Reflexion.ejecuta.generaObjeto(a("servicio"))
+                                  Dim Obj = JsonConvert.DeserializeObject(a("obj"), EL.Reflexion.ejecuta.generaObjeto(a("clase")).GetType())
+                                  Return EL.Reflexion.ejecuta.ejecutaComando(Servicio, New Object() {Obj}, "inserta")
+                              End Function},
+        {"Reflexion.selecciona", Function(a) EL.Reflexion.ejecuta.ejecutaComando(EL.Reflexion.ejecuta.generaObjeto(a("servicio")), New Object() {CInt(a("id"))}, "selecciona")},
+        {"sFuncionamientoPaginas.montoALetra", Function(a) EL.sFuncionamientoPaginas.ejecuta.montoALetra(a("numero"), If(a("moneda"), "Pesos"), If(a("strFin"), "M.N."))},
         {"Continuar", Function(a) DAL.Funciones.Continuar(a("NoCotizacion"), a.Msg, a("UrlOK"), a.Valor(Of VO.Coberturas)("Cobertura"))},
         {"Registrando", Function(a) DAL.Funciones.Registrando(a("CotizacionID"))},
         {"RegistrandoCot", Function(a) DAL.Funciones.RegistrandoCot(a("CotizacionID"))},

@@ -83,7 +83,7 @@ INSERT IGNORE INTO Aseguradora (AseguradoraID, Nombre, Utilidad, NoProveedor, No
 -- Numbering: quote numbers COT000001 ..., policy numbers P000001 ...
 INSERT IGNORE INTO CodSecNum (Type, NextRec, Format) VALUES
   ('Cotizacion', 1, 'COT######'),
-  ('Poliza', 1, 'P######');
+  ('Poliza', 1, 'POL######');
 
 -- A sample postal code (06600, Juárez, Cuauhtémoc) and its state.
 INSERT INTO CodPostal (d_codigo, d_asenta, D_mnpio, d_estado, d_ciudad, c_estado, c_cve_ciudad, c_mnpio, c_ciudad, c_clave, id_asenta_cpcons, id_asenta_cpmun, Automovil, PickUp)

@@ -80,7 +80,7 @@ INSERT IGNORE INTO Aseguradora (AseguradoraID, Nombre, Utilidad, NoProveedor, No
   (15, 'LATINO', 0.10, 'PROV015', 'CLI015'),
   (16, 'BANORTE', 0.10, 'PROV016', 'CLI016');
 
--- Numbering: quote numbers COT000001 ..., policy numbers P000001 ...
+-- Numbering: quote numbers COT000001 ..., policy numbers POL000001 ...
 INSERT IGNORE INTO CodSecNum (Type, NextRec, Format) VALUES
   ('Cotizacion', 1, 'COT######'),
   ('Poliza', 1, 'POL######');

@@ -11,8 +11,7 @@ Public Class Api
     Implements IHttpHandler, SessionState.IRequiresSessionState
 
     ''' <summary>
-    ''' One line a job: its name and the call it makes. The entry points that are not in the build
-    ''' yet stand below the table; each line moves into it when its part compiles.
+    ''' One line a job: its name and the call it makes.
     ''' </summary>
     Private Shared ReadOnly Trabajos As New Dictionary(Of String, Func(Of Argumentos, Object))(StringComparer.OrdinalIgnoreCase) From {
         {"PolizaAuto.Inserta", Function(a) EL.PolizaAuto.Instancia.Inserta(a.Valor(Of EL.ObjCotizacion)("obj"), a.Msg)},
@@ -51,19 +50,19 @@ Public Class Api
                                      Dim Obj As New VO.PolizaVO
                                      DAL.PolizaDAO.Instancia.Selecciona(a("CotizacionID"), a.Valor(Of VO.Enums.TipoDocumento)("TipoDocumento"), Obj, a.Msg)
                                      Return Obj
-                                 End Function}
+                                 End Function},
+        {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
+        {"Continuar", Function(a) DAL.Funciones.Continuar(a("NoCotizacion"), a.Msg, a("UrlOK"), a.Valor(Of VO.Coberturas)("Cobertura"))},
+        {"Cancelar", Function(a) DAL.Funciones.Cancelar(a("NoCotizacion"), a.Msg)},
+        {"Cancelando", Function(a) DAL.Funciones.Cancelando(a("CotizacionID"))},
+        {"Registrando", Function(a) DAL.Funciones.Registrando(a("CotizacionID"))},
+        {"RegistrandoCot", Function(a) DAL.Funciones.RegistrandoCot(a("CotizacionID"))},
+        {"RegistrandoCaso", Function(a) DAL.Funciones.RegistrandoCaso(a("User"), a("Tipo"), a("Descripcion"), a("Anexo"), a("Cont"))},
+        {"RegistrandoOT", Function(a) DAL.Funciones.RegistrandoOT(a("User"), a("Tipo"), a("Comentarios"), a("Nombre"), a("Anexo"), a("Cont"))},
+        {"ObteniendoCveAmis", Function(a) DAL.Funciones.ObteniendoCveAmis(a("VersionID"), a("EndPoints"))},
+        {"EmitirAE", Function(a) DAL.Funciones.EmitirAE(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
+        {"AutoExpedible", Function(a) DAL.Funciones.AutoExpedible(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))}
     }
-    ' {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
-    ' {"Continuar", Function(a) DAL.Funciones.Continuar(a("NoCotizacion"), a.Msg, a("UrlOK"), a.Valor(Of VO.Coberturas)("Cobertura"))},
-    ' {"Cancelar", Function(a) DAL.Funciones.Cancelar(a("NoCotizacion"), a.Msg)},
-    ' {"Cancelando", Function(a) DAL.Funciones.Cancelando(a("CotizacionID"))},
-    ' {"Registrando", Function(a) DAL.Funciones.Registrando(a("CotizacionID"))},
-    ' {"RegistrandoCot", Function(a) DAL.Funciones.RegistrandoCot(a("CotizacionID"))},
-    ' {"RegistrandoCaso", Function(a) DAL.Funciones.RegistrandoCaso(a("User"), a("Tipo"), a("Descripcion"), a("Anexo"), a("Cont"))},
-    ' {"RegistrandoOT", Function(a) DAL.Funciones.RegistrandoOT(a("User"), a("Tipo"), a("Comentarios"), a("Nombre"), a("Anexo"), a("Cont"))},
-    ' {"ObteniendoCveAmis", Function(a) DAL.Funciones.ObteniendoCveAmis(a("VersionID"), a("EndPoints"))},
-    ' {"EmitirAE", Function(a) DAL.Funciones.EmitirAE(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
-    ' {"AutoExpedible", Function(a) DAL.Funciones.AutoExpedible(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
 
     Public ReadOnly Property IsReusable As Boolean Implements IHttpHandler.IsReusable
         Get

@@ -12,6 +12,8 @@ FCGI_PORT=${FCGI_PORT:-9000}
 ASEGURADORAS_PORT=${ASEGURADORAS_PORT:-8085}
 export MONO_IOMAP=all
 mkdir -p "$RUN/nginx"
+# The folders the application writes to under web/ (Server.MapPath): messages, rates, documents.
+mkdir -p "$ROOT/web/Mensajes" "$ROOT/web/Tarifas" "$ROOT/web/CotizacionTmp" "$ROOT/web/PolizasTmp" "$ROOT/web/docs"
 
 bash "$ROOT/scripts/setup.sh"
 

@@ -13,9 +13,8 @@ ASEGURADORAS_PORT=${ASEGURADORAS_PORT:-8085}
 SMTP_PORT=${SMTP_PORT:-25}
 export MONO_IOMAP=all
 mkdir -p "$RUN/nginx"
-# The web's working folders: event and request/response files (Mensajes, Tarifas), policy
-# documents (PolizasTmp) and the front end's uploads for cases and work orders (CotizacionTmp).
-mkdir -p "$ROOT/web/Mensajes" "$ROOT/web/Tarifas" "$ROOT/web/PolizasTmp" "$ROOT/web/CotizacionTmp"
+# The folders the application writes to under web/ (Server.MapPath): messages, rates, documents.
+mkdir -p "$ROOT/web/Mensajes" "$ROOT/web/Tarifas" "$ROOT/web/CotizacionTmp" "$ROOT/web/PolizasTmp" "$ROOT/web/docs"
 
 bash "$ROOT/scripts/setup.sh"
 

@@ -11,8 +11,7 @@ Public Class Api
     Implements IHttpHandler, SessionState.IRequiresSessionState
 
     ''' <summary>
-    ''' One line a job: its name and the call it makes. The entry points that are not in the build
-    ''' yet stand below the table; each line moves into it when its part compiles.
+    ''' One line a job: its name and the call it makes.
     ''' </summary>
     Private Shared ReadOnly Trabajos As New Dictionary(Of String, Func(Of Argumentos, Object))(StringComparer.OrdinalIgnoreCase) From {
         {"PolizaAuto.Inserta", Function(a) EL.PolizaAuto.Instancia.Inserta(a.Valor(Of EL.ObjCotizacion)("obj"), a.Msg)},
@@ -105,13 +104,13 @@ Public Class Api
                                      Dim Obj As New VO.PolizaVO
                                      DAL.PolizaDAO.Instancia.Selecciona(a("CotizacionID"), a.Valor(Of VO.Enums.TipoDocumento)("TipoDocumento"), Obj, a.Msg)
                                      Return Obj
-                                 End Function}
+                                 End Function},
+        {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
+        {"Cancelar", Function(a) DAL.Funciones.Cancelar(a("NoCotizacion"), a.Msg)},
+        {"Cancelando", Function(a) DAL.Funciones.Cancelando(a("CotizacionID"))},
+        {"EmitirAE", Function(a) DAL.Funciones.EmitirAE(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
+        {"AutoExpedible", Function(a) DAL.Funciones.AutoExpedible(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))}
     }
-    ' {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
-    ' {"Cancelar", Function(a) DAL.Funciones.Cancelar(a("NoCotizacion"), a.Msg)},
-    ' {"Cancelando", Function(a) DAL.Funciones.Cancelando(a("CotizacionID"))},
-    ' {"EmitirAE", Function(a) DAL.Funciones.EmitirAE(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
-    ' {"AutoExpedible", Function(a) DAL.Funciones.AutoExpedible(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
 
     Public ReadOnly Property IsReusable As Boolean Implements IHttpHandler.IsReusable
         Get

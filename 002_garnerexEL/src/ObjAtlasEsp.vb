@@ -303,11 +303,12 @@ Public Class ObjAtlasEsp
             Case TipoPlan.Amplia
                 TL = PlEsp
             Case TipoPlan.RC
-                TL = 5
+                TL = If(Left(Config, 4) = Left("OBDANOR", 4), 6, 5)
             Case TipoPlan.Limitada
                 TL = PlEsp
             Case Else
-                TL = 4
+                ' OBDANOR adds two coverages after the four general ones.
+                TL = If(Left(Config, 4) = Left("OBDANOR", 4), 5, 4)
         End Select
 
         ' Dim DatoCobE(TL) gives TL+1 slots, numbered 0 to TL. For Amplia under DALRIREX, TL
@@ -514,11 +515,12 @@ Public Class ObjAtlasEsp
             Case TipoPlan.Amplia
                 TL = PlEsp
             Case TipoPlan.RC
-                TL = 5
+                TL = If(Left(Config, 4) = Left("OBDANOR", 4), 6, 5)
             Case TipoPlan.Limitada
                 TL = PlEsp
             Case Else
-                TL = 4
+                ' OBDANOR adds two coverages after the four general ones.
+                TL = If(Left(Config, 4) = Left("OBDANOR", 4), 5, 4)
         End Select
 
         ' Sized and filled the same way as in CoberturasEmi. Keep both in step so quote and

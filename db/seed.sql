@@ -59,7 +59,7 @@ VALUES ('LOCAL', 1,
   'http://127.0.0.1:8085/afirme/token', 'http://127.0.0.1:8085/afirme/cotizacion', 'agente', 'clave', 0, 1000,
   1, 1, 1, 12345, 'agente', 'clave',
   'token', 0, '12345', 'http://127.0.0.1:8085/latino/cotizacion', 'garnerex', 1,
-  'http://127.0.0.1:8085/latino/servicio', 'garnerex', 1);
+  'http://127.0.0.1:8085/latino/servicio', '1', 1);
 
 -- Insurers: the numbers of VO.Enums.Aseguradora; Utilidad is the broker's share of a receipt.
 INSERT IGNORE INTO Aseguradora (AseguradoraID, Nombre, Utilidad, NoProveedor, NoCliente) VALUES

@@ -55,3 +55,42 @@ Public Class AnaTests
     End Sub
 
 End Class
+
+''' <summary>
+''' ANA's jobs through the started back end and the insurers' stand-in.
+''' </summary>
+Public Class AnaJobTests
+
+    <Fact>
+    Public Sub CotizandoStoresThePremiumItsCoveragesAndReceipts()
+        Dim No = Pedido.Cotiza("Amplia", "Semestral")
+        Dim Cot = Pedido.Cotizacion(No, 10)
+        Assert.StartsWith("AAS", Cot("Cotizacion").ToString())
+        Assert.Equal(CDec(Cot("PrimaNeta")) + CDec(Cot("Recargo")) + CDec(Cot("Derecho")) + CDec(Cot("Impuesto")), CDec(Cot("TotalPagar")))
+        Assert.Equal(CDec(Cot("TotalPagar")), CDec(Cot("PrimerPago")) + CDec(Cot("SubPago")))
+        Assert.Equal(6, Pedido.Consulta("SELECT Clave FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Count)
+        Assert.Equal(2, Pedido.Consulta("SELECT ResumenID FROM PolizaRes WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub EmitiendoNumbersThePolicyAndImprimiendoFetchesIt()
+        Dim No = Pedido.Cotiza("Amplia", "Anual")
+        Assert.Equal("", Pedido.Elige(No, 10, "3N1CN7AD0LL800001"))
+        Dim Pol = Pedido.Poliza(No)
+        Assert.Matches("^AN[0-9]+$", Pol("NoPoliza").ToString())
+        Assert.Equal(1, CInt(Pol("Status")))
+        Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Log = Pedido.Bitacora(No)
+        Assert.Contains(Log, Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin")
+        Assert.DoesNotContain(Log, Function(r) r("Evento").ToString() = "Impresion" AndAlso r("Tipo").ToString() = "Error")
+    End Sub
+
+    <Fact>
+    Public Sub AnIssueWithoutSerialNumberIsRefused()
+        Dim No = Pedido.Cotiza("Amplia", "Anual")
+        Dim Msg = Pedido.Elige(No, 10, "")
+        Assert.Contains("serie", Msg)
+        Pedido.Rechazada(No, Msg)
+    End Sub
+
+End Class

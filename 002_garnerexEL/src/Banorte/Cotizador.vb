@@ -134,10 +134,11 @@ Namespace Banorte
         End Function
 
         Private Function Enviar(Of T As obj.Resultado)(Metodo As String, Ruta As String, Cuerpo As Object, Oficina As String, ByRef Msg As String) As T
+            ' The issuing office goes in the query string.
+            If Oficina <> "" Then Ruta &= "?oficina=" & Uri.EscapeDataString(Oficina)
             Dim Peticion As HttpWebRequest = CType(WebRequest.Create(New Configuracion().URL.TrimEnd("/"c) & "/" & Ruta), HttpWebRequest)
             Peticion.Method = Metodo
             Peticion.Accept = "application/json"
-            If Oficina <> "" Then Peticion.Headers.Add("oficina", Oficina)
             If Cuerpo IsNot Nothing Then
                 Dim Datos As Byte() = Encoding.UTF8.GetBytes(JsonConvert.SerializeObject(Cuerpo))
                 Peticion.ContentType = "application/json; charset=utf-8"

@@ -55,14 +55,19 @@ Namespace Banorte
         End Function
 
         ''' <summary>
-        ''' Amplia and Limitada keep their name; every other plan is civil liability only.
+        ''' Amplia and Limitada keep their name; every other plan is civil liability only. The plan
+        ''' comes as its enum name, and a name that stands for the same value (Amplio) is the same plan.
         ''' </summary>
         Public Function Paquete(Plan As String) As String
-            Select Case Plan
-                Case "Amplia" : Return "AMPLIA"
-                Case "Limitada" : Return "LIMITADA"
+            Select Case Tipo(Plan)
+                Case VO.Enums.TipoPlan.Amplia : Return "AMPLIA"
+                Case VO.Enums.TipoPlan.Limitada : Return "LIMITADA"
                 Case Else : Return "RESPONSABILIDAD CIVIL"
             End Select
+        End Function
+
+        Private Function Tipo(Plan As String) As VO.Enums.TipoPlan
+            Return CType([Enum].Parse(GetType(VO.Enums.TipoPlan), Plan), VO.Enums.TipoPlan)
         End Function
 
         Public Function Pago(Forma As String) As String
@@ -76,9 +81,9 @@ Namespace Banorte
         ''' item, which differs between the test and production environments.
         ''' </summary>
         Public Function Coberturas(S As Sumas, Plan As String, Producto As obj.cProducto, Asistencia As Integer) As List(Of obj.Coberturas)
-            Dim Lista As New List(Of obj.Coberturas)
-            Lista.Add(New obj.Coberturas("1", Plan = "Amplia", "DAÑOS MATERIALES", S.DañosMateriales.SumaAsegurada, S.DañosMateriales.Deducible))
-            Lista.Add(New obj.Coberturas("2", Plan = "Amplia" OrElse Plan = "Limitada", "ROBO TOTAL", S.RoboTotal.SumaAsegurada, S.RoboTotal.Deducible))
+            Dim Lista As New List(Of obj.Coberturas), Tp = Tipo(Plan)
+            Lista.Add(New obj.Coberturas("1", Tp = VO.Enums.TipoPlan.Amplia, "DAÑOS MATERIALES", S.DañosMateriales.SumaAsegurada, S.DañosMateriales.Deducible))
+            Lista.Add(New obj.Coberturas("2", Tp = VO.Enums.TipoPlan.Amplia OrElse Tp = VO.Enums.TipoPlan.Limitada, "ROBO TOTAL", S.RoboTotal.SumaAsegurada, S.RoboTotal.Deducible))
             Lista.Add(New obj.Coberturas("3", True, "RESPONSABILIDAD CIVIL", S.ResponsabilidadCivil.SumaAsegurada, S.ResponsabilidadCivil.Deducible))
             Lista.Add(New obj.Coberturas("4", Producto = obj.cProducto.CARROS_AUTOS, "EXTENSIÓN DE RESPONSABILIDAD CIVIL", S.RespCivil.Extencion, 0))
             Lista.Add(New obj.Coberturas("5", True, "GASTOS MÉDICOS OCUPANTES", S.GastosMedicos.SumaAsegurada, S.GastosMedicos.Deducible))

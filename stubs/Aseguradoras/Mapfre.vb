@@ -192,6 +192,6 @@ Public Class Mapfre
     ''' </summary>
     Private Function Imprime(Partes As String()) As Byte()
         If Partes.Length < 4 OrElse Partes(2) = "" Then Throw New Falla("Falta la póliza a imprimir.")
-        Return DocumentoPdf.Crea("MAPFRE - Póliza " & Partes(2), {If(Partes(3) = "referencia", "Pago referenciado", "Pago con tarjeta")})
+        Return PdfPoliza.Documento("MAPFRE - Póliza " & Partes(2), {If(Partes(3) = "referencia", "Pago referenciado", "Pago con tarjeta")})
     End Function
 End Class

@@ -111,7 +111,7 @@ INSERT IGNORE INTO Modelo (ModeloID, MarcaID, Nombre, Clave15, Clave15c) VALUES
 INSERT IGNORE INTO CveAmis (VersionID, ID, Cve) VALUES
   (1001, 'AMI', '12345'), (1001, 'QUA', '12345'), (1001, 'ABA', '5001'), (1001, 'GNP', 'NI0001'),
   (1001, 'ZUR', '7001'), (1001, 'AXA', 'A1001'), (1001, 'ATL', '1001'), (1001, 'HDI', '3001'),
-  (1001, 'MAP', '4001'), (1001, 'GSE', '2001'), (1001, 'ANA', '6001'), (1001, 'AFI', '8001'),
+  (1001, 'MAP', '1234501'), (1001, 'GSE', '2001'), (1001, 'ANA', '6001'), (1001, 'AFI', '8001'),
   (1001, 'LAT', '9001'), (1001, 'BAN', '1601'), (1001, 'USO', '1'), (1001, 'SER', '1'),
   (1001, 'TV', '1'), (1001, 'CV', '1');
 INSERT INTO VersionAXA (Clave, AñoIni, AñoFin, ClaveTipo, ClaveMarca, ClaveModelo, ClaveLinea)

@@ -47,13 +47,15 @@ Public Class Api
         {"Funciones.SelCotizacion", Function(a) EL.Funciones.SelCotizacion(a("IDCotizacion"), a("NoCotizacion"))},
         {"Emitiendo", Function(a) DAL.Funciones.Emitiendo(a("CotizacionID"), a.Valor(Of VO.Coberturas)("Cobertura"))},
         {"Imprimiendo", Function(a) DAL.Funciones.Imprimiendo(a("CotizacionID"))},
+        {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
+        {"EmitirAE", Function(a) DAL.Funciones.EmitirAE(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
+        {"AutoExpedible", Function(a) DAL.Funciones.AutoExpedible(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
         {"PolizaDAO.Selecciona", Function(a)
                                      Dim Obj As New VO.PolizaVO
                                      DAL.PolizaDAO.Instancia.Selecciona(a("CotizacionID"), a.Valor(Of VO.Enums.TipoDocumento)("TipoDocumento"), Obj, a.Msg)
                                      Return Obj
                                  End Function}
     }
-    ' {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
     ' {"Continuar", Function(a) DAL.Funciones.Continuar(a("NoCotizacion"), a.Msg, a("UrlOK"), a.Valor(Of VO.Coberturas)("Cobertura"))},
     ' {"Cancelar", Function(a) DAL.Funciones.Cancelar(a("NoCotizacion"), a.Msg)},
     ' {"Cancelando", Function(a) DAL.Funciones.Cancelando(a("CotizacionID"))},
@@ -62,8 +64,6 @@ Public Class Api
     ' {"RegistrandoCaso", Function(a) DAL.Funciones.RegistrandoCaso(a("User"), a("Tipo"), a("Descripcion"), a("Anexo"), a("Cont"))},
     ' {"RegistrandoOT", Function(a) DAL.Funciones.RegistrandoOT(a("User"), a("Tipo"), a("Comentarios"), a("Nombre"), a("Anexo"), a("Cont"))},
     ' {"ObteniendoCveAmis", Function(a) DAL.Funciones.ObteniendoCveAmis(a("VersionID"), a("EndPoints"))},
-    ' {"EmitirAE", Function(a) DAL.Funciones.EmitirAE(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
-    ' {"AutoExpedible", Function(a) DAL.Funciones.AutoExpedible(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
 
     Public ReadOnly Property IsReusable As Boolean Implements IHttpHandler.IsReusable
         Get

@@ -935,7 +935,7 @@ Public Class Impresiones
                 End Try
                 If Msj2 <> "" Then
                     sError = Funciones.OnErrorX(VO.Enums.Evento.Impresion, VO.Enums.TipoMensaje.Advertencia, VO.Enums.Aseguradora.BAN, CotizacionID, Msj2, "", False)
-                Else
+                ElseIf Not IsNothing(Str) Then
                     Dim resP As String = ("P016" & ObjPol.NoPoliza.PadLeft(20, "0") & ".PDF")
                     Funciones.OnErrorX(VO.Enums.Evento.RecuperaPdfs, VO.Enums.TipoMensaje.Bitacora, VO.Enums.Aseguradora.BAN, CotizacionID, "Inicio", "", True)
                     Dim writeStreamB As FileStream = Nothing

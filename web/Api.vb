@@ -100,6 +100,9 @@ Public Class Api
         {"Funciones.SelCotizacion", Function(a) EL.Funciones.SelCotizacion(a("IDCotizacion"), a("NoCotizacion"))},
         {"Emitiendo", Function(a) DAL.Funciones.Emitiendo(a("CotizacionID"), a.Valor(Of VO.Coberturas)("Cobertura"))},
         {"Imprimiendo", Function(a) DAL.Funciones.Imprimiendo(a("CotizacionID"))},
+        {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
+        {"EmitirAE", Function(a) DAL.Funciones.EmitirAE(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
+        {"AutoExpedible", Function(a) DAL.Funciones.AutoExpedible(a("CotizacionID"), a.Valor(Of EL.ObjAfirme.Expedible)("Json"))},
         {"PolizaDAO.Selecciona", Function(a)
                                      Dim Obj As New VO.PolizaVO
                                      DAL.PolizaDAO.Instancia.Selecciona(a("CotizacionID"), a.Valor(Of VO.Enums.TipoDocumento)("TipoDocumento"), Obj, a.Msg)

@@ -20,6 +20,8 @@ End Enum
 Public Class Falla
     Inherits Exception
     Public ReadOnly Property DeCliente As Boolean
+    ''' <summary>The fault's detail element, for a service that declares typed faults; or Nothing.</summary>
+    Public Property Detalle As XElement
 
     Public Sub New(Mensaje As String, Optional DeCliente As Boolean = True)
         MyBase.New(Mensaje)
@@ -168,11 +170,13 @@ Public Module Soap
             Dim env = Peticion.Soap12
             Fault = New XElement(env + "Fault",
                                  New XElement(env + "Code", New XElement(env + "Value", "env:" & If(Falla.DeCliente, "Sender", "Receiver"))),
-                                 New XElement(env + "Reason", New XElement(env + "Text", New XAttribute(XNamespace.Xml + "lang", "es"), Falla.Message)))
+                                 New XElement(env + "Reason", New XElement(env + "Text", New XAttribute(XNamespace.Xml + "lang", "es"), Falla.Message)),
+                                 If(Falla.Detalle Is Nothing, Nothing, New XElement(env + "Detail", Falla.Detalle)))
         Else
             Fault = New XElement(Peticion.Soap11 + "Fault",
                                  New XElement("faultcode", "soap:" & If(Falla.DeCliente, "Client", "Server")),
-                                 New XElement("faultstring", Falla.Message))
+                                 New XElement("faultstring", Falla.Message),
+                                 If(Falla.Detalle Is Nothing, Nothing, New XElement("detail", Falla.Detalle)))
         End If
         Dim Version = If(Peticion Is Nothing OrElse Peticion.Version = VersionSoap.Ninguna, VersionSoap.Soap11, Peticion.Version)
         Envia(Response, 500, If(Version = VersionSoap.Soap12, "application/soap+xml; charset=utf-8", "text/xml; charset=utf-8"), Sobre(Version, Fault))

@@ -109,8 +109,12 @@ Public Class Aba
         Throw New Falla("Forma de pago " & Fp & " no valida.")
     End Function
 
+    Private Shared ReadOnly Nombres As New Dictionary(Of String, String) From {
+        {"1", "Daños Materiales"}, {"2", "Robo Total"}, {"3", "Responsabilidad Civil"}, {"4", "Gastos Médicos Ocupantes"}, {"41", "Extensión de Responsabilidad Civil"},
+        {"42", "Asistencia legal"}, {"49", "Accidentes al Conductor"}, {"116", "Asistencia en Viaje"}, {"473", "RC Fallecimiento"}, {"552", "RC Extranjero"}, {"561", "RC Personas Obligatoria"}}
+
     ''' <summary>
-    ''' Rates each selected coverage: damage 3% and theft 1% of the sum (the commercial value from
+    ''' Rates each coverage sent (and names it): damage 3% and theft 1% of the sum (the commercial value from
     ''' the model year when none is sent), every other coverage 0.05% of its sum; the package scales
     ''' the damage and theft rates (1 plus 25%, 2 in full, 3 and 460 without them).
     ''' </summary>
@@ -137,6 +141,12 @@ Public Class Aba
             End Select
             Dim Prima = Math.Round(Suma * Tasa * CDec(1 - Descuento), 2)
             Dim Iva = Math.Round(Prima * 0.16D, 2)
+            Dim Ded = CDec(Val(Cob.<DPCT>.Value))
+            Cob.SetElementValue("SEL", 1)
+            Cob.SetElementValue("DESC", If(Nombres.ContainsKey(Cob.<COBID>.Value), Nombres(Cob.<COBID>.Value), "Cobertura " & Cob.<COBID>.Value))
+            Cob.SetElementValue("SADESC", If(Suma = 0, "Amparada", Suma.ToString("$#,##0", CultureInfo.InvariantCulture)))
+            Cob.SetElementValue("DPCT", Ded)
+            Cob.SetElementValue("DEDESC", If(Ded = 0, "NO APLICA", (Ded * 100).ToString("0.##", CultureInfo.InvariantCulture) & " %"))
             Cob.SetElementValue("SUMAASEG", Suma)
             Cob.SetElementValue("PNETA", Prima)
             Cob.SetElementValue("IVA", Iva)

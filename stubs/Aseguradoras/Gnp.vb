@@ -108,7 +108,7 @@ Public Class Gnp
             End If
             Dim Coberturas = New XElement("Coberturas")
             For Each Cob In Solicitud...<Cobertura>
-                Coberturas.Add(New XElement("Cobertura", New XElement("Nombre", Cob.<clave>.Value), New XElement("Suma_Asegurada", Cob.<sumaasegurada>.Value),
+                Coberturas.Add(New XElement("Cobertura", New XElement("Nombre", "Cobertura " & Cob.<clave>.Value), New XElement("Suma_Asegurada", Cob.<sumaasegurada>.Value),
                                             New XElement("Deducible", Cob.<deducible>.Value), New XElement("Prima", If(Cob.<clave>.Value = "0000001273", T.PrimaNeta, 0))))
             Next
             Return New XElement("Cotizacion", New XElement("General", New XElement("Cotizacion", Numero)),

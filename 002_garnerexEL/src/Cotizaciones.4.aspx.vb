@@ -9,7 +9,7 @@ Partial Public Class Cotizaciones
     ''' with no case come back unchanged.
     ''' </summary>
     Public Function DescCoberturaQ(ByVal Clave As String) As String
-        Select Case Clave
+        Select Case Val(Clave)
             Case 1
                 Clave = "Daños Materiales"
             Case 2

@@ -78,7 +78,9 @@ INSERT IGNORE INTO Aseguradora (AseguradoraID, Nombre, Utilidad, NoProveedor, No
   (13, 'EL POTOSI', 0.10, 'PROV013', 'CLI013'),
   (14, 'SEGUROS SURA', 0.10, 'PROV014', 'CLI014'),
   (15, 'LATINO', 0.10, 'PROV015', 'CLI015'),
-  (16, 'BANORTE', 0.10, 'PROV016', 'CLI016');
+  (16, 'BANORTE', 0.10, 'PROV016', 'CLI016'),
+  (51, 'GNP', 0.10, 'PROV005', 'CLI005'),
+  (81, 'QUALITAS EMPRESARIAL', 0.10, 'PROV008', 'CLI008');
 
 -- Numbering: quote numbers COT000001 ..., policy numbers P000001 ...
 INSERT IGNORE INTO CodSecNum (Type, NextRec, Format) VALUES

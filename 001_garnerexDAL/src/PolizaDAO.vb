@@ -862,7 +862,7 @@ Public Class PolizaDAO
                 Case "Plus" : strVehiculoTipo = Enums.TipoPlan.Plus
                 Case "Elite" : strVehiculoTipo = Enums.TipoPlan.Elite
 
-                Case "RespCivil" : strVehiculoTipo = Enums.TipoPlan.RC
+                Case "RespCivil", "RC" : strVehiculoTipo = Enums.TipoPlan.RC
                 Case "RC20" : strVehiculoTipo = Enums.TipoPlan.RC20
                 Case "RC20c" : strVehiculoTipo = Enums.TipoPlan.RC20C
                 Case "RC28" : strVehiculoTipo = Enums.TipoPlan.RC28

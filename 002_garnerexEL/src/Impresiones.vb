@@ -625,14 +625,14 @@ Public Class Impresiones
             Dim RecibosFD As String = ""
             Dim CaratulaFD As String = ""
             Dim ConvenioFD As String = ""
-            ' The layouts are the same as in ImprimeQualitas, but here ConvenioFD is read first
-            ' and PolizaFD last.
+            ' The layouts are the same as in ImprimeQualitas, and as there the highest index is
+            ' read first, so a short reply sets no field (the caratula) before the fallback.
             Dim ResponseQ() As String = Split(CStr(imp), "|")
             Try
-                ConvenioFD = ResponseQ(0)
-                CaratulaFD = ResponseQ(1)
-                RecibosFD = ResponseQ(2)
                 PolizaFD = ResponseQ(3)
+                RecibosFD = ResponseQ(2)
+                CaratulaFD = ResponseQ(1)
+                ConvenioFD = ResponseQ(0)
             Catch exCaratula As Exception
                 Try
                     PolizaFD = ResponseQ(2)

@@ -15,8 +15,11 @@ Public Class Gnp
     Public ReadOnly Property Prefijo As String = "gnp" Implements IAseguradora.Prefijo
 
     Public Function Atiende(Peticion As Peticion) As Object Implements IAseguradora.Atiende
-        If Peticion.Ruta.StartsWith("/pdf") Then
-            Return PdfPoliza.Documento("GNP", "Documento: " & Peticion.Valor("doc"), "Poliza: " & Peticion.Valor("poliza"), "Intermediario: " & Peticion.Valor("int"))
+        If Peticion.Ruta.StartsWith("/pdf/") Then
+            ' /pdf/document/policy/intermediary: the addresses carry no query, since the print
+            ' flow reads them out of XML whose "&amp;" it drops.
+            Dim Partes = Peticion.Ruta.Split("/"c).Select(Function(p) Uri.UnescapeDataString(p)).ToArray()
+            Return PdfPoliza.Documento("GNP", "Documento: " & Partes(2), "Poliza: " & Partes(3), "Intermediario: " & If(Partes.Length > 4, Partes(4), ""))
         End If
         If Peticion.Ruta.StartsWith("/pref/") Then Return Preferente(Peticion, Peticion.Ruta.Substring(6))
         Select Case Peticion.Operacion
@@ -40,7 +43,7 @@ Public Class Gnp
     End Function
 
     Private Function Pdf(Peticion As Peticion, Documento As String, Poliza As String, Intermediario As String) As String
-        Return ContratoWcf.Direccion() & "/gnp/pdf?doc=" & Documento & "&poliza=" & Uri.EscapeDataString(Poliza) & "&int=" & Uri.EscapeDataString(If(Intermediario, ""))
+        Return ContratoWcf.Direccion() & "/gnp/pdf/" & Documento & "/" & Uri.EscapeDataString(Poliza) & "/" & Uri.EscapeDataString(If(Intermediario, ""))
     End Function
 
     Private Function Requerido(Nodo As XElement, Nombre As String) As String

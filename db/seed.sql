@@ -111,7 +111,7 @@ INSERT IGNORE INTO Marca (MarcaID, Nombre, Clave1, Clave1s, Clave5, Clave6, Clav
 INSERT IGNORE INTO Modelo (ModeloID, MarcaID, Nombre, Clave15, Clave15c) VALUES
   (1, 1, 'VERSA', 'VERSA', 'VERSA');
 INSERT IGNORE INTO CveAmis (VersionID, ID, Cve) VALUES
-  (1001, 'AMI', '12345'), (1001, 'QUA', '12345'), (1001, 'ABA', '5001'), (1001, 'GNP', 'NI0001'),
+  (1001, 'AMI', '12345'), (1001, 'QUA', '12345'), (1001, 'ABA', '5001'), (1001, 'GNP', 'AUT010203'),
   (1001, 'ZUR', '7001'), (1001, 'AXA', 'A1001'), (1001, 'ATL', '1001'), (1001, 'HDI', '3001'),
   (1001, 'MAP', '4001'), (1001, 'GSE', '2001'), (1001, 'ANA', '6001'), (1001, 'AFI', '8001'),
   (1001, 'LAT', '9001'), (1001, 'BAN', '1601'), (1001, 'USO', '1'), (1001, 'SER', '1'),

@@ -1658,7 +1658,9 @@ Public Class Emisiones
         End Try
 
         If Msg = "" Then
-            Dim ObjPoliza As New ObjPoliza With {._Status = 1, ._NoPoliza = NoPoliza}
+            ' The number also stands as the pre-policy, the IdT that CobroGnpPref sends to the
+            ' payment page.
+            Dim ObjPoliza As New ObjPoliza With {._Status = 1, ._NoPoliza = NoPoliza, ._NoPrePoliza = NoPoliza}
             PolizaAuto.Instancia.ActualizaE(CotizacionID, ObjPoliza, Msg)
         End If
 

@@ -47,15 +47,15 @@ Public Class Api
         {"Funciones.SelCotizacion", Function(a) EL.Funciones.SelCotizacion(a("IDCotizacion"), a("NoCotizacion"))},
         {"Emitiendo", Function(a) DAL.Funciones.Emitiendo(a("CotizacionID"), a.Valor(Of VO.Coberturas)("Cobertura"))},
         {"Imprimiendo", Function(a) DAL.Funciones.Imprimiendo(a("CotizacionID"))},
+        {"Cancelar", Function(a) DAL.Funciones.Cancelar(a("NoCotizacion"), a.Msg)},
+        {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
         {"PolizaDAO.Selecciona", Function(a)
                                      Dim Obj As New VO.PolizaVO
                                      DAL.PolizaDAO.Instancia.Selecciona(a("CotizacionID"), a.Valor(Of VO.Enums.TipoDocumento)("TipoDocumento"), Obj, a.Msg)
                                      Return Obj
                                  End Function}
     }
-    ' {"Cobrando", Function(a) DAL.Funciones.Cobrando(a("CotizacionID"), a("Url"))},
     ' {"Continuar", Function(a) DAL.Funciones.Continuar(a("NoCotizacion"), a.Msg, a("UrlOK"), a.Valor(Of VO.Coberturas)("Cobertura"))},
-    ' {"Cancelar", Function(a) DAL.Funciones.Cancelar(a("NoCotizacion"), a.Msg)},
     ' {"Cancelando", Function(a) DAL.Funciones.Cancelando(a("CotizacionID"))},
     ' {"Registrando", Function(a) DAL.Funciones.Registrando(a("CotizacionID"))},
     ' {"RegistrandoCot", Function(a) DAL.Funciones.RegistrandoCot(a("CotizacionID"))},

@@ -167,9 +167,12 @@ Public Class Aba
         Inciso.SetElementValue("BON", 0)
         Dim Recibos = New XElement("RECIBOS")
         Dim Meses = 12 \ N
+        ' The last receipt takes what rounding leaves, so the receipts add up to the totals.
+        Dim RestoNeta = PNeta, RestoRec = Rec, RestoIva = IvaT
         For i = 0 To N - 1
-            Dim Neta = Math.Round(PNeta / N, 2), R = Math.Round(Rec / N, 2), D = If(i = 0, Der, 0D)
-            Dim Iva = Math.Round((Neta + R + D) * 0.16D, 2)
+            Dim Neta = If(i = N - 1, RestoNeta, Math.Round(PNeta / N, 2)), R = If(i = N - 1, RestoRec, Math.Round(Rec / N, 2)), D = If(i = 0, Der, 0D)
+            Dim Iva = If(i = N - 1, RestoIva, Math.Round((Neta + R + D) * 0.16D, 2))
+            RestoNeta -= Neta : RestoRec -= R : RestoIva -= Iva
             Recibos.Add(New XElement("RECIBO", New XElement("INIVIG", Inicio.AddMonths(i * Meses).ToString("yyyy-MM-dd")),
                                      New XElement("FINVIG", If(i = N - 1, Fin, Inicio.AddMonths((i + 1) * Meses)).ToString("yyyy-MM-dd")),
                                      New XElement("PNETA", Neta), New XElement("DER", D), New XElement("REC", R), New XElement("IVA", Iva),

@@ -100,13 +100,18 @@ Public Class Qualitas
             Importes(Mov.<Primas>.First(), PrimaNeta, Derecho, Recargo, Impuesto, Comision)
 
             Dim Meses = Math.Max(1, ((Termino.Year - Inicio.Year) * 12 + Termino.Month - Inicio.Month) \ Pagos)
+            ' The policy fee goes with the first receipt; the rest is shared equally, the last
+            ' receipt taking what rounding leaves, so the receipts add up to the premiums.
+            Dim Resto = {PrimaNeta, Recargo, Impuesto - Derecho * 0.16D, Comision}
             For n = 0 To Pagos - 1
                 Dim Recibo = New XElement("Recibos", New XAttribute("NoRecibo", n + 1),
                                           New XElement("FechaInicio", Inicio.AddMonths(n * Meses).ToString("yyyy-MM-dd")),
                                           New XElement("FechaTermino", If(n = Pagos - 1, Termino, Inicio.AddMonths((n + 1) * Meses)).ToString("yyyy-MM-dd")))
-                ' The policy fee goes with the first receipt; the rest is shared equally.
-                Importes(Recibo, Math.Round(PrimaNeta / Pagos, 2), If(n = 0, Derecho, 0), Math.Round(Recargo / Pagos, 2),
-                         Math.Round((PrimaNeta + Recargo) / Pagos * 0.16D + If(n = 0, Derecho * 0.16D, 0), 2), Math.Round(Comision / Pagos, 2))
+                Dim Parte = {PrimaNeta, Recargo, Impuesto - Derecho * 0.16D, Comision}.Select(Function(v, i) If(n = Pagos - 1, Resto(i), Math.Round(v / Pagos, 2))).ToArray()
+                For i = 0 To 3
+                    Resto(i) -= Parte(i)
+                Next
+                Importes(Recibo, Parte(0), If(n = 0, Derecho, 0), Parte(1), Parte(2) + If(n = 0, Derecho * 0.16D, 0), Parte(3))
                 Mov.<CodigoError>.First().AddBeforeSelf(Recibo)
             Next
         Next

@@ -48,3 +48,42 @@ Public Class AbaTests
     End Sub
 
 End Class
+
+''' <summary>
+''' ABA's jobs through the started back end and the insurers' stand-in.
+''' </summary>
+Public Class AbaJobTests
+
+    <Fact>
+    Public Sub CotizandoStoresThePremiumSelectedCoveragesAndReceipts()
+        Dim No = Cotiza("Amplia", "Semestral")
+        Dim Cot = Cotizacion(No, 1)
+        Assert.Equal(CDec(Cot("TotalPagar")), CDec(Cot("PrimerPago")) + CDec(Cot("SubPago")))
+        Assert.Equal(2, Consulta("SELECT PrimaTotal FROM PolizaRes WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Count)
+        Assert.Equal("Robo Total", Consulta("SELECT Descripcion FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1 AND Clave = '2'", No, Cot("Cotizacion").ToString()).Rows(0)(0).ToString())
+    End Sub
+
+    <Fact>
+    Public Sub EmitiendoRegistersThePartiesAndNumbersThePolicy()
+        Dim No = ListaParaEmitir(1, "Credito")
+        Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Pol = Poliza(No)
+        Assert.Equal(Cotizacion(No, 1)("Cotizacion").ToString(), Pol("NoPrePoliza").ToString())
+        Assert.Matches("^1[0-9]{8}$", Pol("NoPoliza").ToString())
+
+        Dim Url = Servidor.Trabajo("Cobrando", "CotizacionID", No, "Url", "http://127.0.0.1/pago")("Resultado").ToString()
+        Dim Datos = Text.Encoding.Default.GetString(Convert.FromBase64String(Url.Substring(Url.IndexOf("?alt=") + 5)))
+        Assert.StartsWith("veI=" & Pol("NoPrePoliza").ToString() & "+za=" & Pol("NoPoliza").ToString() & "+", Datos)
+
+        Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
+        Assert.Contains("RecuperaPdfs Bitacora Fin", Bitacora(No))
+    End Sub
+
+    <Fact>
+    Public Sub AQuoteWithAPaymentFormAbaHasNotComesBackAndNothingIsStored()
+        Dim No = Cotiza("Amplia", "Anual")
+        Assert.Empty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 1", No).Rows)
+        Assert.Contains("Cotizar Notificación Falta FP.", Bitacora(No))
+    End Sub
+
+End Class

@@ -1,5 +1,6 @@
 Imports garnerex.EL
 Imports garnerex.VO
+Imports Newtonsoft.Json.Linq
 Imports Xunit
 
 ''' <summary>
@@ -51,6 +52,51 @@ Public Class GnpTests
         Dim Base = {"1273", "1285", "0904", "0906", "1452", "1268"}
         Assert.Equal(Base.Concat({"0916", "1288", "1289"}).OrderBy(Function(c) c), Claves(Enums.TipoPlan.Plus).Where(Function(c) c <> "0893").OrderBy(Function(c) c))
         Assert.Equal(Base.OrderBy(Function(c) c), Claves(Enums.TipoPlan.RC).Where(Function(c) c <> "0893").OrderBy(Function(c) c))
+    End Sub
+
+End Class
+
+''' <summary>
+''' GNP's jobs through the started back end and the insurers' stand-in, with the seed Config (its
+''' first version, General.Gnpv = 1).
+''' </summary>
+Public Class GnpJobTests
+
+    <Fact>
+    Public Sub CotizandoStoresThePremiumAndCoverages()
+        Dim No = Cotiza("Amplia", "Semestral")
+        Dim Cot = Cotizacion(No, 5)
+        Assert.True(CDec(Cot("PrimaNeta")) > 0)
+        Assert.Equal(CDec(Cot("TotalPagar")), CDec(Cot("PrimerPago")) + CDec(Cot("SubPago")))
+        Assert.NotEmpty(Consulta("SELECT Descripcion FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows)
+    End Sub
+
+    <Fact>
+    Public Sub EmitiendoIssuesACashPolicyAndImprimiendoFetchesItsDocuments()
+        Dim No = ListaParaEmitir(5, "Contado")
+        Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Pol = Poliza(No)
+        Assert.Matches("^5[0-9]{8}$", Pol("NoPoliza").ToString())
+        Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
+        Assert.Equal(2, Bitacora(No).Where(Function(l) l = "RecuperaPdfs Bitacora Fin").Count())
+        Assert.DoesNotContain(Bitacora(No), Function(l) l.StartsWith("Impresion Error"))
+    End Sub
+
+    <Fact>
+    Public Sub ACardPolicyIsPreIssuedAndCobrandoSendsItToThePaymentPage()
+        Dim No = ListaParaEmitir(5, "Credito")
+        Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Pol = Poliza(No)
+        Assert.Equal({".", Cotizacion(No, 5)("Cotizacion").ToString()}, {Pol("NoPoliza").ToString(), Pol("NoPrePoliza").ToString()})
+        Dim Url = Servidor.Trabajo("Cobrando", "CotizacionID", No, "Url", "http://127.0.0.1/pago")("Resultado").ToString()
+        Assert.Contains("TipOP=P&IdT=" & Pol("NoPrePoliza").ToString() & "&Mac=", Url)
+    End Sub
+
+    <Fact>
+    Public Sub AQuoteWithoutPaymentFormComesBackAndNothingIsStored()
+        Dim No = Cotiza("Amplia", "Contado")
+        Assert.Empty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 5", No).Rows)
+        Assert.Contains("Cotizar Notificación Falta FormaPago.", Bitacora(No))
     End Sub
 
 End Class

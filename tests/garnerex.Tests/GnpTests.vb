@@ -93,6 +93,19 @@ Public Class GnpJobTests
     End Sub
 
     <Fact>
+    Public Sub AnInsuredOf80OrMoreIsNotQuoted()
+        Dim No = "COT80" & DateTime.Now.ToString("HHmmssfff")
+        Dim Obj As New JObject From {{"No", No}, {"App", "TEST"}, {"FechaExpedicion", Today}, {"FechaInicial", Today}, {"FechaFinal", Today.AddYears(1)},
+            {"Nacimiento", New Date(1945, 4, 12)}, {"Edad", 80}, {"Descripcion", "VERSA SENSE"}, {"CP", "06600"}, {"Sexo", "Masculino"},
+            {"TipoID", 2}, {"MarcaID", 1}, {"ModeloID", 1}, {"AñoID", 2020}, {"VersionID", 1001},
+            {"_Nombre", "Juan Perez"}, {"_Correo", "juan@localhost"}, {"_Telefono", "5555555555"}, {"_Valor", 250000}, {"_Vin", "3N1CN7AD0LL800001"}, {"_Pasajeros", 5}}
+        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.Inserta", "obj", Obj.ToString())("Resultado")))
+        Servidor.Trabajo("Cotizando", "CotizacionID", No, "TipoPlan", "Amplia", "FormaPago", "Semestral", "SumaAsegurada", "Comercial")
+        Assert.Empty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 5", No).Rows)
+        Assert.NotEmpty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 8", No).Rows)
+    End Sub
+
+    <Fact>
     Public Sub AQuoteWithoutPaymentFormComesBackAndNothingIsStored()
         Dim No = Cotiza("Amplia", "Contado")
         Assert.Empty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 5", No).Rows)

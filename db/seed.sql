@@ -78,7 +78,9 @@ INSERT IGNORE INTO Aseguradora (AseguradoraID, Nombre, Utilidad, NoProveedor, No
   (13, 'EL POTOSI', 0.10, 'PROV013', 'CLI013'),
   (14, 'SEGUROS SURA', 0.10, 'PROV014', 'CLI014'),
   (15, 'LATINO', 0.10, 'PROV015', 'CLI015'),
-  (16, 'BANORTE', 0.10, 'PROV016', 'CLI016');
+  (16, 'BANORTE', 0.10, 'PROV016', 'CLI016'),
+  (51, 'GNP', 0.10, 'PROV005', 'CLI005'),
+  (81, 'QUALITAS EMPRESARIAL', 0.10, 'PROV008', 'CLI008');
 
 -- Numbering: quote numbers COT000001 ..., policy numbers POL000001 ...
 INSERT IGNORE INTO CodSecNum (Type, NextRec, Format) VALUES
@@ -109,7 +111,7 @@ INSERT IGNORE INTO Marca (MarcaID, Nombre, Clave1, Clave1s, Clave5, Clave6, Clav
 INSERT IGNORE INTO Modelo (ModeloID, MarcaID, Nombre, Clave15, Clave15c) VALUES
   (1, 1, 'VERSA', 'VERSA', 'VERSA');
 INSERT IGNORE INTO CveAmis (VersionID, ID, Cve) VALUES
-  (1001, 'AMI', '12345'), (1001, 'QUA', '12345'), (1001, 'ABA', '5001'), (1001, 'GNP', 'NI0001'),
+  (1001, 'AMI', '12345'), (1001, 'QUA', '12345'), (1001, 'ABA', '5001'), (1001, 'GNP', 'AUT010203'),
   (1001, 'ZUR', '7001'), (1001, 'AXA', 'A1001'), (1001, 'ATL', '1001'), (1001, 'HDI', '3001'),
   (1001, 'MAP', '1234501'), (1001, 'GSE', '2001'), (1001, 'ANA', '6001'), (1001, 'AFI', '8001'),
   (1001, 'LAT', '9001'), (1001, 'BAN', '1601'), (1001, 'USO', '1'), (1001, 'SER', '1'),

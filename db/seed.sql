@@ -79,6 +79,7 @@ INSERT IGNORE INTO Aseguradora (AseguradoraID, Nombre, Utilidad, NoProveedor, No
   (14, 'SEGUROS SURA', 0.10, 'PROV014', 'CLI014'),
   (15, 'LATINO', 0.10, 'PROV015', 'CLI015'),
   (16, 'BANORTE', 0.10, 'PROV016', 'CLI016'),
+  (41, 'AXA EMPRESARIAL', 0.10, 'PROV041', 'CLI041'),
   (51, 'GNP', 0.10, 'PROV005', 'CLI005'),
   (81, 'QUALITAS EMPRESARIAL', 0.10, 'PROV008', 'CLI008');
 

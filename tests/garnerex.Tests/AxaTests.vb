@@ -130,9 +130,9 @@ End Class
 ''' What AXA's and Zurich's job tests share: reading the database the back end writes, a quote
 ''' through Cotizando, and a quote chosen with one insurer and made ready to issue.
 ''' </summary>
-Public Module FlujoAxaZurich
+Public NotInheritable Class FlujoAxaZurich
 
-    Public Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
+    Public Shared Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
         Using Conexion As New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("AdmonConnectionString").ConnectionString)
             Dim Comando As New SqlClient.SqlCommand(Sql, Conexion)
             For i = 0 To Valores.Length - 1
@@ -146,7 +146,7 @@ Public Module FlujoAxaZurich
         End Using
     End Function
 
-    Public Function Cotiza(Plan As String, Forma As String) As String
+    Public Shared Function Cotiza(Plan As String, Forma As String) As String
         Dim No = Servidor.NuevaCotizacion()
         Assert.Equal("", Servidor.Trabajo("Cotizando", "CotizacionID", No, "TipoPlan", Plan, "FormaPago", Forma, "SumaAsegurada", "Comercial")("Resultado").ToString())
         Return No
@@ -156,7 +156,7 @@ Public Module FlujoAxaZurich
     ''' A yearly Amplia quote chosen with this insurer, the contracting party (with this RFC), the
     ''' vehicle and a card saved.
     ''' </summary>
-    Public Function ListaParaEmitir(Aseguradora As Integer, Rfc As String) As String
+    Public Shared Function ListaParaEmitir(Aseguradora As Integer, Rfc As String) As String
         Dim No = Cotiza("Amplia", "Anual")
         Dim Id = Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1 ORDER BY CotizacionID", No, Aseguradora).Rows(0)(0)
         Assert.Equal("", Servidor.Trabajo("Funciones.SelCotizacion", "IDCotizacion", Id.ToString(), "NoCotizacion", No)("Resultado").ToString())
@@ -173,4 +173,4 @@ Public Module FlujoAxaZurich
         Return No
     End Function
 
-End Module
+End Class

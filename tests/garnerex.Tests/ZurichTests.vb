@@ -74,11 +74,15 @@ Public Class ZurichJobTests
         Assert.DoesNotContain(Log, Function(r) r("Tipo").ToString() = "Error")
     End Sub
 
+    ''' <summary>
+    ''' Continuing the purchase issues first; Zurich's schema fault comes back without the
+    ''' service's address and element namespace, and nothing is stored.
+    ''' </summary>
     <Fact>
     Public Sub UnaEmisionQueZurichRechazaVuelveYNoSeGuarda()
         Dim No = FlujoAxaZurich.ListaParaEmitir(9, "")
-        Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
-        Assert.Contains("}rfc value", Msg)
+        Dim Msg = Servidor.Trabajo("Continuar", "NoCotizacion", No, "UrlOK", "http://127.0.0.1/pago_req.aspx")("Msg").ToString()
+        Assert.StartsWith("rfc value", Msg)
         Assert.Equal("", Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")("NoPoliza").ToString())
         Assert.Equal(1, FlujoAxaZurich.Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Evento = @p1 AND Tipo = @p2", No, "Expedicion", "Aplicacion").Rows.Count)
     End Sub

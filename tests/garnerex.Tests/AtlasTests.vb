@@ -88,8 +88,8 @@ End Class
 ''' back end before an issue: a quote request saved and quoted, one insurer's quote chosen, the
 ''' insured, the vehicle and a card saved.
 ''' </summary>
-Friend Module Pedido
-    Public Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
+Friend NotInheritable Class Pedido
+    Public Shared Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
         Using Conexion As New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("AdmonConnectionString").ConnectionString)
             Dim Comando As New SqlClient.SqlCommand(Sql, Conexion)
             For i = 0 To Valores.Length - 1
@@ -103,17 +103,17 @@ Friend Module Pedido
         End Using
     End Function
 
-    Public Function Cotiza(Plan As String, Forma As String, Optional Suma As String = "Comercial") As String
+    Public Shared Function Cotiza(Plan As String, Forma As String, Optional Suma As String = "Comercial") As String
         Dim No = Servidor.NuevaCotizacion()
         Assert.Equal("", Servidor.Trabajo("Cotizando", "CotizacionID", No, "TipoPlan", Plan, "FormaPago", Forma, "SumaAsegurada", Suma)("Resultado").ToString())
         Return No
     End Function
 
-    Public Function Cotizacion(No As String, Aseguradora As Integer) As DataRow
+    Public Shared Function Cotizacion(No As String, Aseguradora As Integer) As DataRow
         Return Consulta("SELECT CotizacionID, Cotizacion, PrimaNeta, Recargo, Derecho, Descuento, Impuesto, TotalPagar, PrimerPago, SubPago, SumaAsegurada FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1 ORDER BY CotizacionID", No, Aseguradora).Rows(0)
     End Function
 
-    Public Function Elige(No As String, Aseguradora As Integer, Serie As String) As String
+    Public Shared Function Elige(No As String, Aseguradora As Integer, Serie As String) As String
         Assert.Equal("", Servidor.Trabajo("Funciones.SelCotizacion", "IDCotizacion", Cotizacion(No, Aseguradora)("CotizacionID").ToString(), "NoCotizacion", No)("Resultado").ToString())
         Dim Persona As New JObject From {{"No", No}, {"RazonSoc", ""}, {"Nombre", "JUAN"}, {"ApellidoP", "PEREZ"}, {"ApellidoM", "LOPEZ"}, {"Correo", "juan@localhost"}, {"Telefono", "12345678"},
             {"Celular", ""}, {"Rfc", "PELJ850412AB1"}, {"Nacimiento", New Date(1985, 4, 12)}, {"Ocupacion", "EMPLEADO"}, {"Edad", 40}, {"TipoRFC", "F"}, {"FechaConstitucion", New Date(1900, 1, 1)}, {"Lada", "55"}}
@@ -128,22 +128,22 @@ Friend Module Pedido
         Return Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
     End Function
 
-    Public Function Poliza(No As String) As JToken
+    Public Shared Function Poliza(No As String) As JToken
         Return Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")
     End Function
 
-    Public Function Bitacora(No As String) As List(Of DataRow)
+    Public Shared Function Bitacora(No As String) As List(Of DataRow)
         Return Consulta("SELECT Evento, Tipo, Mensaje FROM PolizaLog WHERE NoCotizacion = @p0", No).Rows.Cast(Of DataRow).ToList()
     End Function
 
     ''' <summary>
     ''' An issue the insurer refused: its message came back, was logged, and the policy has no number.
     ''' </summary>
-    Public Sub Rechazada(No As String, Msg As String)
+    Public Shared Sub Rechazada(No As String, Msg As String)
         Assert.Equal("", Poliza(No)("NoPoliza").ToString())
         Assert.Contains(Bitacora(No), Function(r) r("Tipo").ToString() = "Aplicacion" AndAlso r("Mensaje").ToString() = Msg)
     End Sub
-End Module
+End Class
 
 ''' <summary>
 ''' Atlas's jobs through the started back end and the insurers' stand-in, with the seed Config

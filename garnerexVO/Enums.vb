@@ -42,25 +42,29 @@ Public Class Enums
         QUALITAS_EMPRESARIAL = QualitasEsp
     End Enum
 
+    ''' <summary>
+    ''' The first values follow the CRM service's TipoPlan (wsAutos) and the numbers ObjGnpPref
+    ''' reads: Limitada 1, Amplia 2, Plus 3, RC 4 ... Elite 13.
+    ''' </summary>
     Public Enum TipoPlan
         C = 0
+        Limitada = 1
+        Amplia = 2
         Amplio = Amplia
-        Amplia = 1
-        Limitada = 2
         Plus = 3
-        Elite = 4
-        RC = 5
         Liability = RC
+        RC = 4
         Responsabilidad_Civil = RC
         ResponsabilidadCivil = RC
-        RC20 = 6
-        RC20C = 7
-        RC28 = 8
-        RC28C = 9
-        Esp6M = 10
-        Esp2M = 11
-        Esp3M = 12
-        A3 = 13
+        RC20 = 5
+        RC20C = 6
+        RC28 = 7
+        RC28C = 8
+        Esp6M = 9
+        Esp2M = 10
+        Esp3M = 11
+        A3 = 12
+        Elite = 13
         Int3 = 14
         C_Plan_C = 15
         T_Plan_T = 16

@@ -1,5 +1,6 @@
 Imports garnerex.EL
 Imports garnerex.VO
+Imports Newtonsoft.Json.Linq
 Imports Xunit
 
 ''' <summary>
@@ -25,6 +26,64 @@ Public Class AfirmeTests
         Dim A As New ObjAfirme
         Dim Tamano = Function(Plan As Enums.TipoPlan) A.Coberturas(New PolizaVO With {.TipoPlan = Plan}).Length
         Assert.Equal({10, 9, 8}, {Tamano(Enums.TipoPlan.AmplioBasico), Tamano(Enums.TipoPlan.Amplio), Tamano(Enums.TipoPlan.RC)})
+    End Sub
+
+End Class
+
+''' <summary>
+''' Afirme's jobs through the started back end (api.ashx and the insurers' stand-in): quote; issue
+''' and print; the auto-expedible issue; an issue that Afirme refuses.
+''' </summary>
+Public Class AfirmeJobTests
+
+    <Fact>
+    Public Sub CotizandoStoresAfirmesPremiumCoveragesAndReceipts()
+        Dim No = MapfreJobTests.Cotiza()
+        Dim Cot = MapfreJobTests.Consulta("SELECT Cotizacion, PrimaNeta, Recargo, Derecho, Descuento, Impuesto, TotalPagar, PrimerPago FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 11", No).Rows(0)
+        Assert.True(CDec(Cot("PrimaNeta")) > 0)
+        Assert.Equal(CDec(Cot("PrimaNeta")) + CDec(Cot("Recargo")) + CDec(Cot("Derecho")) + CDec(Cot("Impuesto")), CDec(Cot("TotalPagar")))
+        ' The quote id is the request's number; an annual payment is one receipt of the whole premium.
+        Assert.Equal(Right(No, 9), Cot("Cotizacion").ToString())
+        Dim Recibos = MapfreJobTests.Consulta("SELECT PrimaTotal FROM PolizaRes WHERE Cotizacion = @p0", Cot("Cotizacion").ToString())
+        Assert.Equal(1, Recibos.Rows.Count)
+        Assert.Equal(CDec(Cot("TotalPagar")), CDec(Recibos.Rows(0)(0)))
+        Dim Coberturas = MapfreJobTests.Consulta("SELECT PrimaNeta FROM PolizaCob WHERE Cotizacion = @p0", Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow)
+        Assert.Equal(CDec(Cot("PrimaNeta")), Coberturas.Sum(Function(r) CDec(r(0))))
+    End Sub
+
+    <Fact>
+    Public Sub EmitiendoNumbersThePolicyAndImprimiendoFetchesIt()
+        Dim No = MapfreJobTests.Cotiza()
+        MapfreJobTests.ListaParaEmitir(No, Enums.Aseguradora.Afirme, "PELJ850412AB1", "3N1CN7AD0LL800001")
+        Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Pol = MapfreJobTests.Poliza(No)
+        Assert.Equal({"11" & Right(No, 9), Right(No, 9)}, {Pol("NoPoliza").ToString(), Pol("NoPrePoliza").ToString()})
+        Assert.Equal(1, CInt(Pol("Status")))
+
+        Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
+        MapfreJobTests.Impreso(No)
+    End Sub
+
+    <Fact>
+    Public Sub EmitirAEGivesBackTheResultsMessage()
+        Dim No = Servidor.NuevaCotizacion()
+        Dim Expedible As New JObject From {{"numeroSerie", "3N1CN7AD0LL800001"}, {"rfcCliente", "PELJ850412AB1"}, {"nombreRazonSocial", "JUAN PEREZ"},
+            {"claveAmis", 8001}, {"modelo", 2020}, {"primaTotal", 5321.5}, {"numeroPoliza", 4321}}
+        Assert.Equal("Póliza 4321 expedida a JUAN PEREZ por 5321.50.", Servidor.Trabajo("EmitirAE", "CotizacionID", No, "Json", Expedible.ToString())("Resultado").ToString())
+        Expedible("numeroSerie") = ""
+        Assert.Equal("Falta numeroSerie.", Servidor.Trabajo("EmitirAE", "CotizacionID", No, "Json", Expedible.ToString())("Resultado").ToString())
+    End Sub
+
+    <Fact>
+    Public Sub AnIssueAfirmeRefusesComesBackAndThePolicyIsNotNumbered()
+        Dim No = MapfreJobTests.Cotiza()
+        MapfreJobTests.ListaParaEmitir(No, Enums.Aseguradora.Afirme, "PELJ850412AB1", "")
+        Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
+        Assert.Contains("numeroSerie", Msg)
+        ' The quote step before the issue leaves the quote's id and no number.
+        Dim Pol = MapfreJobTests.Poliza(No)
+        Assert.Equal({".", "0"}, {Pol("NoPoliza").ToString(), Pol("Status").ToString()})
+        Assert.Equal(1, MapfreJobTests.Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Tipo = @p1 AND Mensaje = @p2", No, "Sistema", Msg).Rows.Count)
     End Sub
 
 End Class

@@ -50,3 +50,54 @@ Public Class BanorteTests
     End Sub
 
 End Class
+
+''' <summary>
+''' Banorte's jobs through the started back end (api.ashx and the insurers' stand-in): quote (pre-quote
+''' then quote); issue and print; an issue that Banorte refuses. Banorte's office and agent come from
+''' the user RL53's row, and its issue takes the request's number as an Integer, so the requests here
+''' are RL53's with nine digits.
+''' </summary>
+Public Class BanorteJobTests
+
+    Private Shared Function Cotiza() As String
+        Return MapfreJobTests.Cotiza("RL53", "COT" & New Random().Next(100000000, 999999999))
+    End Function
+
+    <Fact>
+    Public Sub CotizandoStoresBanortesPremiumAndCoverages()
+        Dim No = Cotiza()
+        Dim Cot = MapfreJobTests.Consulta("SELECT Cotizacion, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 16", No).Rows(0)
+        Assert.Equal("16" & Right(No, 9), Cot("Cotizacion").ToString())
+        Assert.True(CDec(Cot("PrimaNeta")) > 0)
+        Assert.Equal(CDec(Cot("PrimaNeta")) + CDec(Cot("Recargo")) + CDec(Cot("Derecho")) + CDec(Cot("Impuesto")), CDec(Cot("TotalPagar")))
+        ' The first payment comes from the pre-quote's option for the same payment form.
+        Assert.Equal(CDec(Cot("TotalPagar")), CDec(Cot("PrimerPago")))
+        Dim Coberturas = MapfreJobTests.Consulta("SELECT Clave, PrimaNeta FROM PolizaCob WHERE Cotizacion = @p0", Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow)
+        Assert.Contains(Coberturas, Function(r) r("Clave").ToString() = "1")
+        Assert.Equal(CDec(Cot("PrimaNeta")), Coberturas.Sum(Function(r) CDec(r("PrimaNeta"))))
+    End Sub
+
+    <Fact>
+    Public Sub EmitiendoNumbersThePolicyAndImprimiendoFetchesIt()
+        Dim No = Cotiza()
+        MapfreJobTests.ListaParaEmitir(No, Enums.Aseguradora.Banorte, "PELJ850412AB1", "3N1CN7AD0LL800001")
+        Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Pol = MapfreJobTests.Poliza(No)
+        Assert.Equal("1DB-16" & Right(No, 9), Pol("NoPoliza").ToString())
+        Assert.Equal(1, CInt(Pol("Status")))
+
+        Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
+        MapfreJobTests.Impreso(No)
+    End Sub
+
+    <Fact>
+    Public Sub AnIssueBanorteRefusesComesBackAndNothingIsStored()
+        Dim No = Cotiza()
+        MapfreJobTests.ListaParaEmitir(No, Enums.Aseguradora.Banorte, "PELJ850412AB1", "")
+        Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
+        Assert.Contains("numSerie", Msg)
+        Assert.Equal("", MapfreJobTests.Poliza(No)("NoPoliza").ToString())
+        Assert.Equal(1, MapfreJobTests.Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Tipo = @p1 AND Mensaje = @p2", No, "Aplicacion", Msg).Rows.Count)
+    End Sub
+
+End Class

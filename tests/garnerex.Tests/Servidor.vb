@@ -27,11 +27,11 @@ Public Module Servidor
 
     ''' <summary>
     ''' Saves a quote request for the seeded vehicle version and postal code, under a number of its
-    ''' own, and answers that number.
+    ''' own (or No), for the user App, and answers that number.
     ''' </summary>
-    Public Function NuevaCotizacion() As String
-        Dim No = "COT" & DateTime.Now.ToString("HHmmssfff") & New Random().Next(100, 999)
-        Dim Obj As New JObject From {{"No", No}, {"App", "TEST"}, {"FechaExpedicion", Today}, {"FechaInicial", Today}, {"FechaFinal", Today.AddYears(1)},
+    Public Function NuevaCotizacion(Optional App As String = "TEST", Optional No As String = Nothing) As String
+        If No Is Nothing Then No = "COT" & DateTime.Now.ToString("HHmmssfff") & New Random().Next(100, 999)
+        Dim Obj As New JObject From {{"No", No}, {"App", App}, {"FechaExpedicion", Today}, {"FechaInicial", Today}, {"FechaFinal", Today.AddYears(1)},
             {"Nacimiento", New Date(1985, 4, 12)}, {"Edad", 40}, {"Descripcion", "VERSA SENSE"}, {"CP", "06600"}, {"Sexo", "Masculino"},
             {"TipoID", 2}, {"MarcaID", 1}, {"ModeloID", 1}, {"AñoID", 2020}, {"VersionID", 1001},
             {"_Nombre", "Juan Perez"}, {"_Correo", "juan@localhost"}, {"_Telefono", "5555555555"}, {"_Valor", 250000}, {"_Vin", "3N1CN7AD0LL800001"}, {"_Pasajeros", 5}}

@@ -59,7 +59,7 @@ VALUES ('LOCAL', 1,
   'http://127.0.0.1:8085/afirme/token', 'http://127.0.0.1:8085/afirme/cotizacion', 'agente', 'clave', 0, 1000,
   1, 1, 1, 12345, 'agente', 'clave',
   'token', 0, '12345', 'http://127.0.0.1:8085/latino/cotizacion', 'garnerex', 1,
-  'http://127.0.0.1:8085/latino/servicio', 'garnerex', 1);
+  'http://127.0.0.1:8085/latino/servicio', '1', 1);
 
 -- Insurers: the numbers of VO.Enums.Aseguradora; Utilidad is the broker's share of a receipt.
 INSERT IGNORE INTO Aseguradora (AseguradoraID, Nombre, Utilidad, NoProveedor, NoCliente) VALUES
@@ -78,12 +78,15 @@ INSERT IGNORE INTO Aseguradora (AseguradoraID, Nombre, Utilidad, NoProveedor, No
   (13, 'EL POTOSI', 0.10, 'PROV013', 'CLI013'),
   (14, 'SEGUROS SURA', 0.10, 'PROV014', 'CLI014'),
   (15, 'LATINO', 0.10, 'PROV015', 'CLI015'),
-  (16, 'BANORTE', 0.10, 'PROV016', 'CLI016');
+  (16, 'BANORTE', 0.10, 'PROV016', 'CLI016'),
+  (41, 'AXA EMPRESARIAL', 0.10, 'PROV041', 'CLI041'),
+  (51, 'GNP', 0.10, 'PROV005', 'CLI005'),
+  (81, 'QUALITAS EMPRESARIAL', 0.10, 'PROV008', 'CLI008');
 
--- Numbering: quote numbers COT000001 ..., policy numbers P000001 ...
+-- Numbering: quote numbers COT000001 ..., policy numbers POL000001 ...
 INSERT IGNORE INTO CodSecNum (Type, NextRec, Format) VALUES
   ('Cotizacion', 1, 'COT######'),
-  ('Poliza', 1, 'P######');
+  ('Poliza', 1, 'POL######');
 
 -- A sample postal code (06600, Juárez, Cuauhtémoc) and its state.
 INSERT INTO CodPostal (d_codigo, d_asenta, D_mnpio, d_estado, d_ciudad, c_estado, c_cve_ciudad, c_mnpio, c_ciudad, c_clave, id_asenta_cpcons, id_asenta_cpmun, Automovil, PickUp)
@@ -109,7 +112,7 @@ INSERT IGNORE INTO Marca (MarcaID, Nombre, Clave1, Clave1s, Clave5, Clave6, Clav
 INSERT IGNORE INTO Modelo (ModeloID, MarcaID, Nombre, Clave15, Clave15c) VALUES
   (1, 1, 'VERSA', 'VERSA', 'VERSA');
 INSERT IGNORE INTO CveAmis (VersionID, ID, Cve) VALUES
-  (1001, 'AMI', '12345'), (1001, 'QUA', '12345'), (1001, 'ABA', '5001'), (1001, 'GNP', 'NI0001'),
+  (1001, 'AMI', '12345'), (1001, 'QUA', '12345'), (1001, 'ABA', '5001'), (1001, 'GNP', 'AUT010203'),
   (1001, 'ZUR', '7001'), (1001, 'AXA', 'A1001'), (1001, 'ATL', '1001'), (1001, 'HDI', '3001'),
   (1001, 'MAP', '1234501'), (1001, 'GSE', '2001'), (1001, 'ANA', '6001'), (1001, 'AFI', '8001'),
   (1001, 'LAT', '9001'), (1001, 'BAN', '1601'), (1001, 'USO', '1'), (1001, 'SER', '1'),

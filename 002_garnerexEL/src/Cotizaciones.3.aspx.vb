@@ -305,6 +305,7 @@ Partial Public Class Cotizaciones
                     Dim PrimaTotal As Decimal = Pagos(0).primaPrimerPago
                     Dim PrimaSub As Decimal = Pagos(0).primaPagoSubsecuente
                     CotizacionCal(NPoliza, CotizacionID, AseguradoraID, PrimaTotalT, PrimaTotal, PrimaSub, Obj.TipoPlan.ToString, Obj.FormaPago.ToString, Obj.SumaAsegurada.ToString, PrimaNetaT, RecargosT, DerechosT, GastoE, IvaT, 0, Obj.Vehiculo.Banorte.Clave, "", "", "")
+                    AutoRecibo(NPoliza, CotizacionID, AseguradoraID, Obj.FechaInicio, PrimaTotal, PrimaSub, Obj.FormaPago)
                     For Each Item As Banorte.obj.Items In RespCotizacion.data.polizas(0).certificado.items
                         Dim ClaveCobertura As String = CStr(Item.indice)
                         Dim NombreCobertura As String = Item.nombreTipoCobertura

@@ -91,6 +91,8 @@ Partial Public Class Cotizaciones
                 ''Cotizacion
                 CotizacionCal(Idcotiza, CotizacionID, AseguradoraID, PrimaTotal, PrimaTotalPrimerRecibo, PrimaTotalXReciboAdicional, ObjPoliza.TipoPlan.ToString,
                               ObjPoliza.FormaPago.ToString, ObjPoliza.SumaAsegurada.ToString, PrimaNeta, Recargos, Derechos, Comision1P, Iva, Comision, ObjPoliza.Vehiculo.Mapfre.Clave, ObjPoliza.Config.Mapfre.contrato, "", "")
+                ' The receipts of the payment form: the first and each additional one.
+                AutoRecibo(Idcotiza, CotizacionID, AseguradoraID, ObjPoliza.FechaInicio, PrimaTotalPrimerRecibo, PrimaTotalXReciboAdicional, ObjPoliza.FormaPago)
                 Dim coberturas As List(Of XElement) = ResRootDoc.Root.Descendants("coberturas").ToList()
                 For count As Integer = 0 To coberturas.Count - 1
                     ' Assigning the element to a String takes its text. A missing element gives

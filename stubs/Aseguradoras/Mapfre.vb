@@ -61,14 +61,13 @@ Public Class Mapfre
     End Function
 
     ''' <summary>
-    ''' A number of eight digits that the request's text always gives the same.
+    ''' Mapfre numbers quotes and policies from one sequence, which goes on from the stand-in's start
+    ''' time (in seconds), so numbers do not repeat across runs.
     ''' </summary>
-    Private Function Numero(Texto As String) As String
-        Dim h As UInteger = 2166136261UI
-        For Each c In Texto
-            h = CUInt((CULng(h Xor AscW(c)) * 16777619UL) And &HFFFFFFFFUL)
-        Next
-        Return (h Mod 100000000UI).ToString("00000000")
+    Private Shared Ultimo As Long = CLng(Math.Floor((DateTime.UtcNow - New DateTime(2026, 1, 1)).TotalSeconds))
+
+    Private Function Consecutivo() As String
+        Return (Threading.Interlocked.Increment(Ultimo) Mod 100000000L).ToString("00000000")
     End Function
 
     Private Function Dec(Valor As Decimal) As String
@@ -125,7 +124,7 @@ Public Class Mapfre
         Return <XML>
                    <param><result>true</result></param>
                    <data>
-                       <cotizacion NUM_POLIZA=<%= "7" & Numero(Xml.ToString(SaveOptions.DisableFormatting)) %>>
+                       <cotizacion NUM_POLIZA=<%= "7" & Consecutivo() %>>
                            <Totales>
                                <total_prima_neta><%= Dec(PrimaNeta) %></total_prima_neta>
                                <total_derechos><%= Dec(Derechos) %></total_derechos>
@@ -161,7 +160,7 @@ Public Class Mapfre
             Atributo(Datos, "FEC_VCTO_TARJETA")
         End If
         If Pol.<TERCEROS>.Elements().Count() = 0 Then Throw New Falla("Faltan los terceros de la póliza.")
-        Dim NumPoliza = "0" & Numero(Rfc & "|" & Serie & "|" & Datos.@FEC_EFEC_POLIZA) & "007"
+        Dim NumPoliza = "0" & Consecutivo() & "007"
         Return <XML>
                    <data>
                        <param><result>true</result></param>

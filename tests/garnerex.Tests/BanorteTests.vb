@@ -64,7 +64,7 @@ Public Class BanorteJobTests
     End Function
 
     <Fact>
-    Public Sub CotizandoStoresBanortesPremiumAndCoverages()
+    Public Sub CotizandoStoresBanortesPremiumCoveragesAndReceipts()
         Dim No = Cotiza()
         Dim Cot = MapfreJobTests.Consulta("SELECT Cotizacion, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 16", No).Rows(0)
         Assert.Equal("16" & Right(No, 9), Cot("Cotizacion").ToString())
@@ -75,6 +75,9 @@ Public Class BanorteJobTests
         Dim Coberturas = MapfreJobTests.Consulta("SELECT Clave, PrimaNeta FROM PolizaCob WHERE Cotizacion = @p0", Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow)
         Assert.Contains(Coberturas, Function(r) r("Clave").ToString() = "1")
         Assert.Equal(CDec(Cot("PrimaNeta")), Coberturas.Sum(Function(r) CDec(r("PrimaNeta"))))
+        Dim Recibos = MapfreJobTests.Consulta("SELECT PrimaTotal FROM PolizaRes WHERE Cotizacion = @p0", Cot("Cotizacion").ToString())
+        Assert.Equal(1, Recibos.Rows.Count)
+        Assert.Equal(CDec(Cot("PrimerPago")), CDec(Recibos.Rows(0)(0)))
     End Sub
 
     <Fact>

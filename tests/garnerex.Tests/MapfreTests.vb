@@ -169,7 +169,7 @@ Public Class MapfreJobTests
     End Sub
 
     <Fact>
-    Public Sub CotizandoStoresMapfresPremiumAndCoverages()
+    Public Sub CotizandoStoresMapfresPremiumCoveragesAndReceipts()
         Dim No = Cotiza()
         Dim Cot = Consulta("SELECT Cotizacion, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago, ClaveAmis FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 7", No).Rows(0)
         Assert.True(CDec(Cot("PrimaNeta")) > 0)
@@ -180,6 +180,9 @@ Public Class MapfreJobTests
         Dim Claves = Consulta("SELECT Clave FROM PolizaCob WHERE Cotizacion = @p0", Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString())
         Assert.Contains("4000", Claves)
         Assert.Contains("4001", Claves)
+        Dim Recibos = Consulta("SELECT PrimaTotal FROM PolizaRes WHERE Cotizacion = @p0", Cot("Cotizacion").ToString())
+        Assert.Equal(1, Recibos.Rows.Count)
+        Assert.Equal(CDec(Cot("PrimerPago")), CDec(Recibos.Rows(0)(0)))
     End Sub
 
     <Fact>

@@ -65,7 +65,7 @@ Public Class AbaJobTests
 
     <Fact>
     Public Sub EmitiendoRegistersThePartiesAndNumbersThePolicy()
-        Dim No = ListaParaEmitir(1, "Credito")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 1, "Credito")
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
         Dim Pol = Poliza(No)
         Assert.Equal(Cotizacion(No, 1)("Cotizacion").ToString(), Pol("NoPrePoliza").ToString())
@@ -76,14 +76,14 @@ Public Class AbaJobTests
         Assert.StartsWith("veI=" & Pol("NoPrePoliza").ToString() & "+za=" & Pol("NoPoliza").ToString() & "+", Datos)
 
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-        Assert.Contains("RecuperaPdfs Bitacora Fin", Bitacora(No))
+        Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Tipo").ToString() = "Bitacora" AndAlso r("Mensaje").ToString() = "Fin")
     End Sub
 
     <Fact>
     Public Sub AQuoteWithAPaymentFormAbaHasNotComesBackAndNothingIsStored()
         Dim No = Cotiza("Amplia", "Anual")
         Assert.Empty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 1", No).Rows)
-        Assert.Contains("Cotizar Notificación Falta FP.", Bitacora(No))
+        Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "Cotizar" AndAlso r("Tipo").ToString() = "Notificación" AndAlso r("Mensaje").ToString() = "Falta FP.")
     End Sub
 
 End Class

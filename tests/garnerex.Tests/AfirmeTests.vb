@@ -38,30 +38,30 @@ Public Class AfirmeJobTests
 
     <Fact>
     Public Sub CotizandoStoresAfirmesPremiumCoveragesAndReceipts()
-        Dim No = MapfreJobTests.Cotiza()
-        Dim Cot = MapfreJobTests.Consulta("SELECT Cotizacion, PrimaNeta, Recargo, Derecho, Descuento, Impuesto, TotalPagar, PrimerPago FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 11", No).Rows(0)
+        Dim No = Cotiza()
+        Dim Cot = Cotizacion(No, 11)
         Assert.True(CDec(Cot("PrimaNeta")) > 0)
         Assert.Equal(CDec(Cot("PrimaNeta")) + CDec(Cot("Recargo")) + CDec(Cot("Derecho")) + CDec(Cot("Impuesto")), CDec(Cot("TotalPagar")))
         ' The quote id is the request's number; an annual payment is one receipt of the whole premium.
         Assert.Equal(Right(No, 9), Cot("Cotizacion").ToString())
-        Dim Recibos = MapfreJobTests.Consulta("SELECT PrimaTotal FROM PolizaRes WHERE Cotizacion = @p0", Cot("Cotizacion").ToString())
+        Dim Recibos = Consulta("SELECT PrimaTotal FROM PolizaRes WHERE Cotizacion = @p0", Cot("Cotizacion").ToString())
         Assert.Equal(1, Recibos.Rows.Count)
         Assert.Equal(CDec(Cot("TotalPagar")), CDec(Recibos.Rows(0)(0)))
-        Dim Coberturas = MapfreJobTests.Consulta("SELECT PrimaNeta FROM PolizaCob WHERE Cotizacion = @p0", Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow)
+        Dim Coberturas = Consulta("SELECT PrimaNeta FROM PolizaCob WHERE Cotizacion = @p0", Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow)
         Assert.Equal(CDec(Cot("PrimaNeta")), Coberturas.Sum(Function(r) CDec(r(0))))
     End Sub
 
     <Fact>
     Public Sub EmitiendoNumbersThePolicyAndImprimiendoFetchesIt()
-        Dim No = MapfreJobTests.Cotiza()
-        MapfreJobTests.ListaParaEmitir(No, Enums.Aseguradora.Afirme, "PELJ850412AB1", "3N1CN7AD0LL800001")
+        Dim No = Cotiza()
+        ListaParaEmitir(No, Enums.Aseguradora.Afirme)
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
-        Dim Pol = MapfreJobTests.Poliza(No)
+        Dim Pol = Poliza(No)
         Assert.Equal({"11" & Right(No, 9), Right(No, 9)}, {Pol("NoPoliza").ToString(), Pol("NoPrePoliza").ToString()})
         Assert.Equal(1, CInt(Pol("Status")))
 
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-        MapfreJobTests.Impreso(No)
+        Impreso(No)
     End Sub
 
     <Fact>
@@ -76,14 +76,14 @@ Public Class AfirmeJobTests
 
     <Fact>
     Public Sub AnIssueAfirmeRefusesComesBackAndThePolicyIsNotNumbered()
-        Dim No = MapfreJobTests.Cotiza()
-        MapfreJobTests.ListaParaEmitir(No, Enums.Aseguradora.Afirme, "PELJ850412AB1", "")
+        Dim No = Cotiza()
+        ListaParaEmitir(No, Enums.Aseguradora.Afirme, Serie:="")
         Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
         Assert.Contains("numeroSerie", Msg)
         ' The quote step before the issue leaves the quote's id and no number.
-        Dim Pol = MapfreJobTests.Poliza(No)
+        Dim Pol = Poliza(No)
         Assert.Equal({".", "0"}, {Pol("NoPoliza").ToString(), Pol("Status").ToString()})
-        Assert.Equal(1, MapfreJobTests.Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Tipo = @p1 AND Mensaje = @p2", No, "Sistema", Msg).Rows.Count)
+        Assert.Equal(1, Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Tipo = @p1 AND Mensaje = @p2", No, "Sistema", Msg).Rows.Count)
     End Sub
 
 End Class

@@ -63,34 +63,34 @@ Public Class AnaJobTests
 
     <Fact>
     Public Sub CotizandoStoresThePremiumItsCoveragesAndReceipts()
-        Dim No = Pedido.Cotiza("Amplia", "Semestral")
-        Dim Cot = Pedido.Cotizacion(No, 10)
+        Dim No = Cotiza("Amplia", "Semestral")
+        Dim Cot = Cotizacion(No, 10)
         Assert.StartsWith("AAS", Cot("Cotizacion").ToString())
         Assert.Equal(CDec(Cot("PrimaNeta")) + CDec(Cot("Recargo")) + CDec(Cot("Derecho")) + CDec(Cot("Impuesto")), CDec(Cot("TotalPagar")))
         Assert.Equal(CDec(Cot("TotalPagar")), CDec(Cot("PrimerPago")) + CDec(Cot("SubPago")))
-        Assert.Equal(6, Pedido.Consulta("SELECT Clave FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Count)
-        Assert.Equal(2, Pedido.Consulta("SELECT ResumenID FROM PolizaRes WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Count)
+        Assert.Equal(6, Consulta("SELECT Clave FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Count)
+        Assert.Equal(2, Consulta("SELECT ResumenID FROM PolizaRes WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Count)
     End Sub
 
     <Fact>
     Public Sub EmitiendoNumbersThePolicyAndImprimiendoFetchesIt()
-        Dim No = Pedido.Cotiza("Amplia", "Anual")
-        Assert.Equal("", Pedido.Elige(No, 10, "3N1CN7AD0LL800001"))
-        Dim Pol = Pedido.Poliza(No)
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), 10)
+        Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Pol = Poliza(No)
         Assert.Matches("^AN[0-9]+$", Pol("NoPoliza").ToString())
         Assert.Equal(1, CInt(Pol("Status")))
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-        Dim Log = Pedido.Bitacora(No)
+        Dim Log = Bitacora(No)
         Assert.Contains(Log, Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin")
         Assert.DoesNotContain(Log, Function(r) r("Evento").ToString() = "Impresion" AndAlso r("Tipo").ToString() = "Error")
     End Sub
 
     <Fact>
     Public Sub AnIssueWithoutSerialNumberIsRefused()
-        Dim No = Pedido.Cotiza("Amplia", "Anual")
-        Dim Msg = Pedido.Elige(No, 10, "")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), 10, Serie:="")
+        Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
         Assert.Contains("serie", Msg)
-        Pedido.Rechazada(No, Msg)
+        Rechazada(No, Msg)
     End Sub
 
 End Class

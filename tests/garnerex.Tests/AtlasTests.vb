@@ -1,7 +1,6 @@
 Imports garnerex.EL
 Imports garnerex.VO
 Imports garnerex.VO.Enums
-Imports Newtonsoft.Json.Linq
 Imports Xunit
 
 ''' <summary>
@@ -84,68 +83,6 @@ Public Class AtlasTests
 End Class
 
 ''' <summary>
-''' The steps that the jobs of Atlas, Latino, ANA and General de Seguros take through the started
-''' back end before an issue: a quote request saved and quoted, one insurer's quote chosen, the
-''' insured, the vehicle and a card saved.
-''' </summary>
-Friend NotInheritable Class Pedido
-    Public Shared Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
-        Using Conexion As New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("AdmonConnectionString").ConnectionString)
-            Dim Comando As New SqlClient.SqlCommand(Sql, Conexion)
-            For i = 0 To Valores.Length - 1
-                Comando.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            Dim Tabla As New DataTable
-            Using Adaptador As New SqlClient.SqlDataAdapter(Comando)
-                Adaptador.Fill(Tabla)
-            End Using
-            Return Tabla
-        End Using
-    End Function
-
-    Public Shared Function Cotiza(Plan As String, Forma As String, Optional Suma As String = "Comercial") As String
-        Dim No = Servidor.NuevaCotizacion()
-        Assert.Equal("", Servidor.Trabajo("Cotizando", "CotizacionID", No, "TipoPlan", Plan, "FormaPago", Forma, "SumaAsegurada", Suma)("Resultado").ToString())
-        Return No
-    End Function
-
-    Public Shared Function Cotizacion(No As String, Aseguradora As Integer) As DataRow
-        Return Consulta("SELECT CotizacionID, Cotizacion, PrimaNeta, Recargo, Derecho, Descuento, Impuesto, TotalPagar, PrimerPago, SubPago, SumaAsegurada FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1 ORDER BY CotizacionID", No, Aseguradora).Rows(0)
-    End Function
-
-    Public Shared Function Elige(No As String, Aseguradora As Integer, Serie As String) As String
-        Assert.Equal("", Servidor.Trabajo("Funciones.SelCotizacion", "IDCotizacion", Cotizacion(No, Aseguradora)("CotizacionID").ToString(), "NoCotizacion", No)("Resultado").ToString())
-        Dim Persona As New JObject From {{"No", No}, {"RazonSoc", ""}, {"Nombre", "JUAN"}, {"ApellidoP", "PEREZ"}, {"ApellidoM", "LOPEZ"}, {"Correo", "juan@localhost"}, {"Telefono", "12345678"},
-            {"Celular", ""}, {"Rfc", "PELJ850412AB1"}, {"Nacimiento", New Date(1985, 4, 12)}, {"Ocupacion", "EMPLEADO"}, {"Edad", 40}, {"TipoRFC", "F"}, {"FechaConstitucion", New Date(1900, 1, 1)}, {"Lada", "55"}}
-        For Each Job In {"PolizaAuto.ActualizaA", "PolizaAuto.ActualizaC"}
-            Assert.True(CBool(Servidor.Trabajo(Job, "no", No, "obj", Persona.ToString())("Resultado")))
-        Next
-        Dim Vehiculo As New JObject From {{"No", No}, {"NoSerie", Serie}, {"Placas", "ABC1234"}, {"NoMotor", "M1"}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.ActualizaV", "no", No, "obj", Vehiculo.ToString())("Resultado")))
-        Dim Tarjeta As New JObject From {{"No", No}, {"ModoPago", "Credito"}, {"CodBanco", "1"}, {"Banco", "BANCO"}, {"Titular", "JUAN PEREZ"}, {"NoTarjeta", "4111111111111111"},
-            {"Vencimiento", "1230"}, {"Mes", "12"}, {"Anio", "30"}, {"CodSeguridad", "123"}, {"Tipo", "VISA"}, {"TipoTarjeta", 1}, {"Meses", 0}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.Tarjeta", "no", No, "obj", Tarjeta.ToString())("Resultado")))
-        Return Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
-    End Function
-
-    Public Shared Function Poliza(No As String) As JToken
-        Return Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")
-    End Function
-
-    Public Shared Function Bitacora(No As String) As List(Of DataRow)
-        Return Consulta("SELECT Evento, Tipo, Mensaje FROM PolizaLog WHERE NoCotizacion = @p0", No).Rows.Cast(Of DataRow).ToList()
-    End Function
-
-    ''' <summary>
-    ''' An issue the insurer refused: its message came back, was logged, and the policy has no number.
-    ''' </summary>
-    Public Shared Sub Rechazada(No As String, Msg As String)
-        Assert.Equal("", Poliza(No)("NoPoliza").ToString())
-        Assert.Contains(Bitacora(No), Function(r) r("Tipo").ToString() = "Aplicacion" AndAlso r("Mensaje").ToString() = Msg)
-    End Sub
-End Class
-
-''' <summary>
 ''' Atlas's jobs through the started back end and the insurers' stand-in, with the seed Config
 ''' (Atlas's first version, General.Atlv = 1).
 ''' </summary>
@@ -153,36 +90,36 @@ Public Class AtlasJobTests
 
     <Fact>
     Public Sub CotizandoStoresThePlanItsCoveragesAndReceipts()
-        Dim No = Pedido.Cotiza("Amplia", "Semestral")
-        Dim Cot = Pedido.Cotizacion(No, 3)
+        Dim No = Cotiza("Amplia", "Semestral")
+        Dim Cot = Cotizacion(No, 3)
         Assert.True(CDec(Cot("PrimaNeta")) > 0)
         Assert.Equal(CDec(Cot("PrimaNeta")) + CDec(Cot("Recargo")) + CDec(Cot("Derecho")) - CDec(Cot("Descuento")) + CDec(Cot("Impuesto")), CDec(Cot("TotalPagar")))
         Assert.Equal(CDec(Cot("TotalPagar")), CDec(Cot("PrimerPago")) + CDec(Cot("SubPago")))
-        Dim Coberturas = Pedido.Consulta("SELECT Clave FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToList()
+        Dim Coberturas = Consulta("SELECT Clave FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToList()
         Assert.Contains("1", Coberturas)
         Assert.Contains("2", Coberturas)
-        Assert.Equal(2, Pedido.Consulta("SELECT ResumenID FROM PolizaRes WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Count)
+        Assert.Equal(2, Consulta("SELECT ResumenID FROM PolizaRes WHERE NoCotizacion = @p0 AND Cotizacion = @p1", No, Cot("Cotizacion").ToString()).Rows.Count)
     End Sub
 
     <Fact>
     Public Sub EmitiendoNumbersThePolicyAndImprimiendoFetchesItsFourDocuments()
-        Dim No = Pedido.Cotiza("Amplia", "Anual")
-        Assert.Equal("", Pedido.Elige(No, 3, "3N1CN7AD0LL800001"))
-        Dim Pol = Pedido.Poliza(No)
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), 3)
+        Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Pol = Poliza(No)
         Assert.Matches("^[0-9]+$", Pol("NoPoliza").ToString())
         Assert.Equal({1, 3}, {CInt(Pol("Status")), CInt(Pol("AseguradoraID"))})
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-        Dim Log = Pedido.Bitacora(No)
+        Dim Log = Bitacora(No)
         Assert.Equal(4, Log.Where(Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin").Count())
         Assert.DoesNotContain(Log, Function(r) r("Tipo").ToString() = "Error" OrElse r("Tipo").ToString() = "Advertencia")
     End Sub
 
     <Fact>
     Public Sub AnIssueWithoutSerialNumberIsRefused()
-        Dim No = Pedido.Cotiza("Amplia", "Anual")
-        Dim Msg = Pedido.Elige(No, 3, "")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), 3, Serie:="")
+        Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
         Assert.Contains("Serie", Msg)
-        Pedido.Rechazada(No, Msg)
+        Rechazada(No, Msg)
     End Sub
 
 End Class

@@ -1,6 +1,5 @@
 Imports garnerex.EL
 Imports garnerex.VO
-Imports Newtonsoft.Json.Linq
 Imports Xunit
 
 ''' <summary>
@@ -85,16 +84,16 @@ Public Class AxaJobTests
 
     <Fact>
     Public Sub CotizandoGuardaLaPrimaDeAxaYDeSuLineaDeNegocios()
-        Dim No = FlujoAxaZurich.Cotiza("Amplia", "Semestral")
-        Dim Axa = FlujoAxaZurich.Consulta("SELECT Cotizacion, TipoPlan, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago, SubPago, ClaveAmis FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1", No, 4).Rows(0)
+        Dim No = Cotiza("Amplia", "Semestral")
+        Dim Axa = Cotizacion(No, 4)
         Assert.True(CDec(Axa("Recargo")) > 0)
         Assert.Equal(CDec(Axa("PrimaNeta")) + CDec(Axa("Recargo")) + CDec(Axa("Derecho")) + CDec(Axa("Impuesto")), CDec(Axa("TotalPagar")))
         Assert.Equal(Math.Round(CDec(Axa("TotalPagar")) / 2, 2, MidpointRounding.AwayFromZero), CDec(Axa("PrimerPago")))
         Assert.Equal("A1001", Axa("ClaveAmis").ToString())
         Assert.Equal({"RC", "SERVAS", "GMO", "DL", "RCP", "DM", "CRI", "RT", "EDDP"},
-                     FlujoAxaZurich.Consulta("SELECT Clave FROM PolizaCob WHERE Cotizacion = @p0 AND NoCotizacion = @p1 ORDER BY CoberturaID", Axa("Cotizacion"), No).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+                     Consulta("SELECT Clave FROM PolizaCob WHERE Cotizacion = @p0 AND NoCotizacion = @p1 ORDER BY CoberturaID", Axa("Cotizacion"), No).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
 
-        Dim Linea = FlujoAxaZurich.Consulta("SELECT TipoPlan, TipoPago, TotalPagar FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1", No, 41).Rows(0)
+        Dim Linea = Cotizacion(No, 41)
         Assert.Equal({"RC", "Anual"}, {Linea("TipoPlan").ToString(), Linea("TipoPago").ToString()})
         Assert.True(CDec(Linea("TotalPagar")) > 0)
     End Sub
@@ -103,74 +102,22 @@ Public Class AxaJobTests
     <InlineData(4)>
     <InlineData(41)>
     Public Sub EmitiendoNumeraLaPolizaEImprimiendoTraeSuDocumento(Aseguradora As Integer)
-        Dim No = FlujoAxaZurich.ListaParaEmitir(Aseguradora, "PELJ850412AB1")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), Aseguradora)
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
-        Dim Pol = Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")
+        Dim Pol = Poliza(No)
         Assert.Matches("^AX[0-9]{6}$", Pol("NoPoliza").ToString())
         Assert.Equal(1, CInt(Pol("Status")))
 
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-        Dim Log = FlujoAxaZurich.Consulta("SELECT Evento, Tipo, Mensaje FROM PolizaLog WHERE NoCotizacion = @p0", No)
-        Assert.Contains(Log.Rows.Cast(Of DataRow), Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin")
-        Assert.DoesNotContain(Log.Rows.Cast(Of DataRow), Function(r) r("Tipo").ToString() = "Error")
+        Impreso(No)
     End Sub
 
     <Fact>
     Public Sub UnaEmisionQueAxaRechazaVuelveYNoSeGuarda()
-        Dim No = FlujoAxaZurich.ListaParaEmitir(41, "")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), 41, Rfc:="")
         Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
         Assert.Equal("RFC del titular requerido", Msg)
-        Assert.Equal("", Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")("NoPoliza").ToString())
-        Assert.Equal(1, FlujoAxaZurich.Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Tipo = @p1 AND Mensaje = @p2", No, "Aplicacion", Msg).Rows.Count)
+        Rechazada(No, Msg)
     End Sub
-
-End Class
-
-''' <summary>
-''' What AXA's and Zurich's job tests share: reading the database the back end writes, a quote
-''' through Cotizando, and a quote chosen with one insurer and made ready to issue.
-''' </summary>
-Public NotInheritable Class FlujoAxaZurich
-
-    Public Shared Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
-        Using Conexion As New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("AdmonConnectionString").ConnectionString)
-            Dim Comando As New SqlClient.SqlCommand(Sql, Conexion)
-            For i = 0 To Valores.Length - 1
-                Comando.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            Dim Tabla As New DataTable
-            Using Adaptador As New SqlClient.SqlDataAdapter(Comando)
-                Adaptador.Fill(Tabla)
-            End Using
-            Return Tabla
-        End Using
-    End Function
-
-    Public Shared Function Cotiza(Plan As String, Forma As String) As String
-        Dim No = Servidor.NuevaCotizacion()
-        Assert.Equal("", Servidor.Trabajo("Cotizando", "CotizacionID", No, "TipoPlan", Plan, "FormaPago", Forma, "SumaAsegurada", "Comercial")("Resultado").ToString())
-        Return No
-    End Function
-
-    ''' <summary>
-    ''' A yearly Amplia quote chosen with this insurer, the contracting party (with this RFC), the
-    ''' vehicle and a card saved.
-    ''' </summary>
-    Public Shared Function ListaParaEmitir(Aseguradora As Integer, Rfc As String) As String
-        Dim No = Cotiza("Amplia", "Anual")
-        Dim Id = Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1 ORDER BY CotizacionID", No, Aseguradora).Rows(0)(0)
-        Assert.Equal("", Servidor.Trabajo("Funciones.SelCotizacion", "IDCotizacion", Id.ToString(), "NoCotizacion", No)("Resultado").ToString())
-        Dim Persona As New JObject From {{"No", No}, {"RazonSoc", ""}, {"Nombre", "JUAN"}, {"ApellidoP", "PEREZ"}, {"ApellidoM", "LOPEZ"}, {"Correo", "juan@localhost"}, {"Telefono", "12345678"},
-            {"Celular", ""}, {"Rfc", Rfc}, {"Nacimiento", New Date(1985, 4, 12)}, {"Ocupacion", "EMPLEADO"}, {"Edad", 40}, {"TipoRFC", "F"}, {"FechaConstitucion", New Date(1900, 1, 1)}, {"Lada", "55"}}
-        For Each Job In {"PolizaAuto.ActualizaA", "PolizaAuto.ActualizaC"}
-            Assert.True(CBool(Servidor.Trabajo(Job, "no", No, "obj", Persona.ToString())("Resultado")))
-        Next
-        Dim Vehiculo As New JObject From {{"No", No}, {"NoSerie", "3N1CN7AD0LL800001"}, {"Placas", "ABC1234"}, {"NoMotor", "M1"}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.ActualizaV", "no", No, "obj", Vehiculo.ToString())("Resultado")))
-        Dim Tarjeta As New JObject From {{"No", No}, {"ModoPago", "Credito"}, {"CodBanco", "1"}, {"Banco", "BANCO"}, {"Titular", "JUAN PEREZ LOPEZ"}, {"NoTarjeta", "4111111111111111"},
-            {"Vencimiento", "1230"}, {"Mes", "12"}, {"Anio", "30"}, {"CodSeguridad", "123"}, {"Tipo", "VISA"}, {"TipoTarjeta", 1}, {"Meses", 0}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.Tarjeta", "no", No, "obj", Tarjeta.ToString())("Resultado")))
-        Return No
-    End Function
 
 End Class

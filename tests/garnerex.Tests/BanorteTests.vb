@@ -60,22 +60,22 @@ End Class
 Public Class BanorteJobTests
 
     Private Shared Function Cotiza() As String
-        Return MapfreJobTests.Cotiza("RL53", "COT" & New Random().Next(100000000, 999999999))
+        Return Servidor.Cotiza(App:="RL53", No:="COT" & New Random().Next(100000000, 999999999))
     End Function
 
     <Fact>
     Public Sub CotizandoStoresBanortesPremiumCoveragesAndReceipts()
         Dim No = Cotiza()
-        Dim Cot = MapfreJobTests.Consulta("SELECT Cotizacion, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 16", No).Rows(0)
+        Dim Cot = Cotizacion(No, 16)
         Assert.Equal("16" & Right(No, 9), Cot("Cotizacion").ToString())
         Assert.True(CDec(Cot("PrimaNeta")) > 0)
         Assert.Equal(CDec(Cot("PrimaNeta")) + CDec(Cot("Recargo")) + CDec(Cot("Derecho")) + CDec(Cot("Impuesto")), CDec(Cot("TotalPagar")))
         ' The first payment comes from the pre-quote's option for the same payment form.
         Assert.Equal(CDec(Cot("TotalPagar")), CDec(Cot("PrimerPago")))
-        Dim Coberturas = MapfreJobTests.Consulta("SELECT Clave, PrimaNeta FROM PolizaCob WHERE Cotizacion = @p0", Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow)
+        Dim Coberturas = Consulta("SELECT Clave, PrimaNeta FROM PolizaCob WHERE Cotizacion = @p0", Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow)
         Assert.Contains(Coberturas, Function(r) r("Clave").ToString() = "1")
         Assert.Equal(CDec(Cot("PrimaNeta")), Coberturas.Sum(Function(r) CDec(r("PrimaNeta"))))
-        Dim Recibos = MapfreJobTests.Consulta("SELECT PrimaTotal FROM PolizaRes WHERE Cotizacion = @p0", Cot("Cotizacion").ToString())
+        Dim Recibos = Consulta("SELECT PrimaTotal FROM PolizaRes WHERE Cotizacion = @p0", Cot("Cotizacion").ToString())
         Assert.Equal(1, Recibos.Rows.Count)
         Assert.Equal(CDec(Cot("PrimerPago")), CDec(Recibos.Rows(0)(0)))
     End Sub
@@ -83,24 +83,23 @@ Public Class BanorteJobTests
     <Fact>
     Public Sub EmitiendoNumbersThePolicyAndImprimiendoFetchesIt()
         Dim No = Cotiza()
-        MapfreJobTests.ListaParaEmitir(No, Enums.Aseguradora.Banorte, "PELJ850412AB1", "3N1CN7AD0LL800001")
+        ListaParaEmitir(No, Enums.Aseguradora.Banorte)
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
-        Dim Pol = MapfreJobTests.Poliza(No)
+        Dim Pol = Poliza(No)
         Assert.Equal("1DB-16" & Right(No, 9), Pol("NoPoliza").ToString())
         Assert.Equal(1, CInt(Pol("Status")))
 
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-        MapfreJobTests.Impreso(No)
+        Impreso(No)
     End Sub
 
     <Fact>
     Public Sub AnIssueBanorteRefusesComesBackAndNothingIsStored()
         Dim No = Cotiza()
-        MapfreJobTests.ListaParaEmitir(No, Enums.Aseguradora.Banorte, "PELJ850412AB1", "")
+        ListaParaEmitir(No, Enums.Aseguradora.Banorte, Serie:="")
         Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
         Assert.Contains("numSerie", Msg)
-        Assert.Equal("", MapfreJobTests.Poliza(No)("NoPoliza").ToString())
-        Assert.Equal(1, MapfreJobTests.Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Tipo = @p1 AND Mensaje = @p2", No, "Aplicacion", Msg).Rows.Count)
+        Rechazada(No, Msg)
     End Sub
 
 End Class

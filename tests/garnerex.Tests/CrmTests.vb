@@ -14,25 +14,11 @@ Public Class CrmJobTests
 
     Private ReadOnly Sufijo As String = Guid.NewGuid().ToString("N").Substring(0, 8)
 
-    Private Shared Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
-        Using Conexion As New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("AdmonConnectionString").ConnectionString)
-            Dim Comando As New SqlClient.SqlCommand(Sql, Conexion)
-            For i = 0 To Valores.Length - 1
-                Comando.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            Dim Tabla As New DataTable
-            Using Adaptador As New SqlClient.SqlDataAdapter(Comando)
-                Adaptador.Fill(Tabla)
-            End Using
-            Return Tabla
-        End Using
-    End Function
-
     ''' <summary>
     ''' The quote's registration reached the CRM and came back without an error.
     ''' </summary>
     Private Shared Sub Registrado(No As String)
-        Dim Log = Consulta("SELECT Evento, Tipo, Mensaje FROM PolizaLog WHERE NoCotizacion = @p0", No).Rows.Cast(Of DataRow)
+        Dim Log = Bitacora(No)
         Assert.Contains(Log, Function(r) r("Evento").ToString() = "WebService" AndAlso r("Mensaje").ToString() = "Fin")
         Assert.DoesNotContain(Log, Function(r) r("Tipo").ToString() = "Error")
     End Sub

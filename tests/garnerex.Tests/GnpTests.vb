@@ -1,6 +1,5 @@
 Imports garnerex.EL
 Imports garnerex.VO
-Imports Newtonsoft.Json.Linq
 Imports Xunit
 
 ''' <summary>
@@ -73,18 +72,18 @@ Public Class GnpJobTests
 
     <Fact>
     Public Sub EmitiendoIssuesACashPolicyAndImprimiendoFetchesItsDocuments()
-        Dim No = ListaParaEmitir(5, "Contado")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 5, "Contado")
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
         Dim Pol = Poliza(No)
         Assert.Matches("^5[0-9]{8}$", Pol("NoPoliza").ToString())
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-        Assert.Equal(2, Bitacora(No).Where(Function(l) l = "RecuperaPdfs Bitacora Fin").Count())
-        Assert.DoesNotContain(Bitacora(No), Function(l) l.StartsWith("Impresion Error"))
+        Assert.Equal(2, Bitacora(No).Where(Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Tipo").ToString() = "Bitacora" AndAlso r("Mensaje").ToString() = "Fin").Count())
+        Assert.DoesNotContain(Bitacora(No), Function(r) r("Evento").ToString() = "Impresion" AndAlso r("Tipo").ToString() = "Error")
     End Sub
 
     <Fact>
     Public Sub ACardPolicyIsPreIssuedAndCobrandoSendsItToThePaymentPage()
-        Dim No = ListaParaEmitir(5, "Credito")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 5, "Credito")
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
         Dim Pol = Poliza(No)
         Assert.Equal({".", Cotizacion(No, 5)("Cotizacion").ToString()}, {Pol("NoPoliza").ToString(), Pol("NoPrePoliza").ToString()})
@@ -94,12 +93,7 @@ Public Class GnpJobTests
 
     <Fact>
     Public Sub AnInsuredOf80OrMoreIsNotQuoted()
-        Dim No = "COT80" & DateTime.Now.ToString("HHmmssfff")
-        Dim Obj As New JObject From {{"No", No}, {"App", "TEST"}, {"FechaExpedicion", Today}, {"FechaInicial", Today}, {"FechaFinal", Today.AddYears(1)},
-            {"Nacimiento", New Date(1945, 4, 12)}, {"Edad", 80}, {"Descripcion", "VERSA SENSE"}, {"CP", "06600"}, {"Sexo", "Masculino"},
-            {"TipoID", 2}, {"MarcaID", 1}, {"ModeloID", 1}, {"AñoID", 2020}, {"VersionID", 1001},
-            {"_Nombre", "Juan Perez"}, {"_Correo", "juan@localhost"}, {"_Telefono", "5555555555"}, {"_Valor", 250000}, {"_Vin", "3N1CN7AD0LL800001"}, {"_Pasajeros", 5}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.Inserta", "obj", Obj.ToString())("Resultado")))
+        Dim No = Servidor.NuevaCotizacion(Edad:=80)
         Servidor.Trabajo("Cotizando", "CotizacionID", No, "TipoPlan", "Amplia", "FormaPago", "Semestral", "SumaAsegurada", "Comercial")
         Assert.Empty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 5", No).Rows)
         Assert.NotEmpty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 8", No).Rows)
@@ -109,7 +103,7 @@ Public Class GnpJobTests
     Public Sub AQuoteWithoutPaymentFormComesBackAndNothingIsStored()
         Dim No = Cotiza("Amplia", "Contado")
         Assert.Empty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 5", No).Rows)
-        Assert.Contains("Cotizar Notificación Falta FormaPago.", Bitacora(No))
+        Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "Cotizar" AndAlso r("Tipo").ToString() = "Notificación" AndAlso r("Mensaje").ToString() = "Falta FormaPago.")
     End Sub
 
 End Class

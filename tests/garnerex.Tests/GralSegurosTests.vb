@@ -48,8 +48,8 @@ Public Class GralSegurosJobTests
 
     <Fact>
     Public Sub CotizandoStoresEveryPackageAndPaymentForm()
-        Dim No = Pedido.Cotiza("Amplia", "Semestral")
-        Dim Filas = Pedido.Consulta("SELECT Cotizacion, TotalPagar, PrimerPago, SubPago FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 2", No).Rows.Cast(Of DataRow).ToList()
+        Dim No = Cotiza("Amplia", "Semestral")
+        Dim Filas = Consulta("SELECT Cotizacion, TotalPagar, PrimerPago, SubPago FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 2", No).Rows.Cast(Of DataRow).ToList()
         ' Four packages, four payment forms each, all under the insurer's one quote number.
         Assert.Equal(16, Filas.Count)
         Assert.Single(Filas.Select(Function(r) r("Cotizacion").ToString()).Distinct())
@@ -58,21 +58,21 @@ Public Class GralSegurosJobTests
 
     <Fact>
     Public Sub EmitiendoNumbersThePolicyAndStoresItsDocuments()
-        Dim No = Pedido.Cotiza("Amplia", "Anual")
-        Assert.Equal("", Pedido.Elige(No, 2, "3N1CN7AD0LL800001"))
-        Dim Pol = Pedido.Poliza(No)
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), 2)
+        Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
+        Dim Pol = Poliza(No)
         Assert.Matches("^[0-9]+$", Pol("NoPoliza").ToString())
-        Dim Documentos = Pedido.Consulta("SELECT Nombre, Url FROM PolizaDoc WHERE NoCotizacion = @p0 AND NoPoliza = @p1", No, Pol("NoPoliza").ToString())
+        Dim Documentos = Consulta("SELECT Nombre, Url FROM PolizaDoc WHERE NoCotizacion = @p0 AND NoPoliza = @p1", No, Pol("NoPoliza").ToString())
         Assert.Equal(3, Documentos.Rows.Count)
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
     End Sub
 
     <Fact>
     Public Sub AnIssueWithoutSerialNumberIsRefused()
-        Dim No = Pedido.Cotiza("Amplia", "Anual")
-        Dim Msg = Pedido.Elige(No, 2, "")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), 2, Serie:="")
+        Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
         Assert.Contains("serie", Msg)
-        Pedido.Rechazada(No, Msg)
+        Rechazada(No, Msg)
     End Sub
 
 End Class

@@ -1,6 +1,5 @@
 Imports garnerex.EL
 Imports garnerex.VO
-Imports Newtonsoft.Json.Linq
 Imports Xunit
 
 ' The tests of every part set the shared General settings (Config, CobSA, CobDM ...) that the
@@ -87,50 +86,10 @@ End Class
 ''' </summary>
 Public Class HdiJobTests
 
-    Private Shared Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
-        Using Conexion As New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("AdmonConnectionString").ConnectionString)
-            Dim Comando As New SqlClient.SqlCommand(Sql, Conexion)
-            For i = 0 To Valores.Length - 1
-                Comando.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            Dim Tabla As New DataTable
-            Using Adaptador As New SqlClient.SqlDataAdapter(Comando)
-                Adaptador.Fill(Tabla)
-            End Using
-            Return Tabla
-        End Using
-    End Function
-
-    Private Shared Function Cotiza(Plan As String, Forma As String) As String
-        Dim No = Servidor.NuevaCotizacion()
-        Assert.Equal("", Servidor.Trabajo("Cotizando", "CotizacionID", No, "TipoPlan", Plan, "FormaPago", Forma, "SumaAsegurada", "Comercial")("Resultado").ToString())
-        Return No
-    End Function
-
-    ''' <summary>
-    ''' A quote chosen with HDI, the contracting party (with this e-mail), the vehicle and a card saved.
-    ''' </summary>
-    Private Shared Function ListaParaEmitir(Correo As String) As String
-        Dim No = Cotiza("Amplia", "Semestral")
-        Dim Id = Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1", No, 6).Rows(0)(0)
-        Assert.Equal("", Servidor.Trabajo("Funciones.SelCotizacion", "IDCotizacion", Id.ToString(), "NoCotizacion", No)("Resultado").ToString())
-        Dim Persona As New JObject From {{"No", No}, {"RazonSoc", ""}, {"Nombre", "JUAN"}, {"ApellidoP", "PEREZ"}, {"ApellidoM", "LOPEZ"}, {"Correo", Correo}, {"Telefono", "12345678"},
-            {"Celular", ""}, {"Rfc", "PELJ850412AB1"}, {"Nacimiento", New Date(1985, 4, 12)}, {"Ocupacion", "EMPLEADO"}, {"Edad", 40}, {"TipoRFC", "F"}, {"FechaConstitucion", New Date(1900, 1, 1)}, {"Lada", "55"}}
-        For Each Job In {"PolizaAuto.ActualizaA", "PolizaAuto.ActualizaC"}
-            Assert.True(CBool(Servidor.Trabajo(Job, "no", No, "obj", Persona.ToString())("Resultado")))
-        Next
-        Dim Vehiculo As New JObject From {{"No", No}, {"NoSerie", "3N1CN7AD0LL800001"}, {"Placas", "ABC1234"}, {"NoMotor", "M1"}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.ActualizaV", "no", No, "obj", Vehiculo.ToString())("Resultado")))
-        Dim Tarjeta As New JObject From {{"No", No}, {"ModoPago", "Credito"}, {"CodBanco", "1"}, {"Banco", "BANCO"}, {"Titular", "JUAN PEREZ"}, {"NoTarjeta", "4111111111111111"},
-            {"Vencimiento", "1230"}, {"Mes", "12"}, {"Anio", "30"}, {"CodSeguridad", "123"}, {"Tipo", "VISA"}, {"TipoTarjeta", 1}, {"Meses", 0}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.Tarjeta", "no", No, "obj", Tarjeta.ToString())("Resultado")))
-        Return No
-    End Function
-
     <Fact>
     Public Sub CotizandoStoresHdisPremiumAndCoverages()
         Dim No = Cotiza("Amplia", "Anual")
-        Dim Cot = Consulta("SELECT Cotizacion, PrimaNeta, Recargo, Derecho, Descuento, Impuesto, TotalPagar, PrimerPago, ClaveAmis FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1", No, 6).Rows(0)
+        Dim Cot = Cotizacion(No, 6)
         Assert.True(CDec(Cot("PrimaNeta")) > 0)
         Assert.Equal(CDec(Cot("PrimaNeta")) + CDec(Cot("Recargo")) + CDec(Cot("Derecho")) - CDec(Cot("Descuento")) + CDec(Cot("Impuesto")), CDec(Cot("TotalPagar")))
         Assert.Equal(CDec(Cot("TotalPagar")), CDec(Cot("PrimerPago")))
@@ -141,26 +100,22 @@ Public Class HdiJobTests
 
     <Fact>
     Public Sub EmitiendoNumbersThePolicyAndImprimiendoFetchesItsDocument()
-        Dim No = ListaParaEmitir("juan@localhost")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 6)
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
-        Dim Pol = Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")
+        Dim Pol = Poliza(No)
         Assert.Matches("^[0-9]{10}$", Pol("NoPoliza").ToString())
         Assert.Equal(1, CInt(Pol("Status")))
 
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-        Dim Log = Consulta("SELECT Evento, Tipo, Mensaje FROM PolizaLog WHERE NoCotizacion = @p0", No)
-        Assert.Contains(Log.Rows.Cast(Of DataRow), Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin")
-        Assert.DoesNotContain(Log.Rows.Cast(Of DataRow), Function(r) r("Tipo").ToString() = "Error")
+        Impreso(No)
     End Sub
 
     <Fact>
     Public Sub AnIssueHdiRefusesComesBackAndNothingIsStored()
-        Dim No = ListaParaEmitir("")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 6, Correo:="")
         Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
         Assert.Contains("correo", Msg)
-        Dim Pol = Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")
-        Assert.Equal("", Pol("NoPoliza").ToString())
-        Assert.Equal(1, Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Tipo = @p1 AND Mensaje = @p2", No, "Aplicacion", Msg).Rows.Count)
+        Rechazada(No, Msg)
     End Sub
 
 End Class

@@ -68,38 +68,38 @@ Public Class LatinoJobTests
 
     <Fact>
     Public Sub CotizandoPricesACarAndATaxiAndKeepsTheirQuoteNumbers()
-        Dim Coche = Pedido.Cotiza("Amplia", "Semestral")
-        Dim Cot = Pedido.Cotizacion(Coche, 15)
+        Dim Coche = Cotiza("Amplia", "Semestral")
+        Dim Cot = Cotizacion(Coche, 15)
         Assert.True(CDec(Cot("PrimerPago")) > 0 AndAlso CDec(Cot("PrimerPago")) < CDec(Cot("TotalPagar")))
-        Assert.Contains("DM", Pedido.Consulta("SELECT Clave FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1", Coche, Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+        Assert.Contains("DM", Consulta("SELECT Clave FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1", Coche, Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
         ' Guardar's quote number is kept as the pre-policy number.
         Assert.Equal("C" & Cot("Cotizacion").ToString(), Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", Coche, "TipoDocumento", "Cotizacion")("Resultado")("NoPrePoliza").ToString())
 
-        Dim Taxi = Pedido.Cotiza("RC", "Anual", "Publico")
-        Cot = Pedido.Cotizacion(Taxi, 15)
+        Dim Taxi = Cotiza("RC", "Anual", "Publico")
+        Cot = Cotizacion(Taxi, 15)
         Assert.Equal({"Publico", CDec(Cot("TotalPagar")).ToString()}, {Cot("SumaAsegurada").ToString(), CDec(Cot("PrimerPago")).ToString()})
-        Assert.Contains("RCV", Pedido.Consulta("SELECT Clave FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1", Taxi, Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+        Assert.Contains("RCV", Consulta("SELECT Clave FROM PolizaCob WHERE NoCotizacion = @p0 AND Cotizacion = @p1", Taxi, Cot("Cotizacion").ToString()).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
     End Sub
 
     <Fact>
     Public Sub EmitiendoNumbersACarAndATaxiAndImprimiendoFetchesTheDocuments()
         For Each Caso In {("Amplia", "Comercial"), ("RC", "Publico")}
-            Dim No = Pedido.Cotiza(Caso.Item1, "Anual", Caso.Item2)
-            Assert.Equal("", Pedido.Elige(No, 15, "3N1CN7AD0LL800001"))
-            Dim Pol = Pedido.Poliza(No)
+            Dim No = ListaParaEmitir(Cotiza(Caso.Item1, "Anual", Caso.Item2), 15)
+            Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
+            Dim Pol = Poliza(No)
             Assert.Matches("^15[0-9]{10}$", Pol("NoPoliza").ToString())
             Assert.Equal(1, CInt(Pol("Status")))
             Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-            Assert.Contains(Pedido.Bitacora(No), Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin")
+            Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin")
         Next
     End Sub
 
     <Fact>
     Public Sub AnIssueWithoutSerialNumberIsRefused()
-        Dim No = Pedido.Cotiza("Amplia", "Anual")
-        Dim Msg = Pedido.Elige(No, 15, "")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), 15, Serie:="")
+        Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
         Assert.Contains("NumeroSerie", Msg)
-        Pedido.Rechazada(No, Msg)
+        Rechazada(No, Msg)
     End Sub
 
 End Class

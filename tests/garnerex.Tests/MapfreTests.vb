@@ -1,6 +1,5 @@
 Imports garnerex.EL
 Imports garnerex.VO
-Imports Newtonsoft.Json.Linq
 Imports Xunit
 
 ''' <summary>
@@ -111,67 +110,14 @@ End Class
 
 ''' <summary>
 ''' Mapfre's jobs through the started back end (api.ashx and the insurers' stand-in): quote; issue,
-''' card charge and print; an issue that Mapfre refuses. The preparation of an issue is shared with
-''' Afirme's and Banorte's job tests.
+''' card charge and print; an issue that Mapfre refuses.
 ''' </summary>
 Public Class MapfreJobTests
-
-    Friend Shared Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
-        Using Conexion As New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("AdmonConnectionString").ConnectionString)
-            Dim Comando As New SqlClient.SqlCommand(Sql, Conexion)
-            For i = 0 To Valores.Length - 1
-                Comando.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            Dim Tabla As New DataTable
-            Using Adaptador As New SqlClient.SqlDataAdapter(Comando)
-                Adaptador.Fill(Tabla)
-            End Using
-            Return Tabla
-        End Using
-    End Function
-
-    Friend Shared Function Cotiza(Optional App As String = "TEST", Optional No As String = Nothing) As String
-        No = Servidor.NuevaCotizacion(App, No)
-        Assert.Equal("", Servidor.Trabajo("Cotizando", "CotizacionID", No, "TipoPlan", "Amplia", "FormaPago", "Anual", "SumaAsegurada", "Comercial")("Resultado").ToString())
-        Return No
-    End Function
-
-    ''' <summary>
-    ''' The quote of insurer Aseguradora chosen, both parties (with this RFC), the vehicle (with this
-    ''' serial) and a credit card saved.
-    ''' </summary>
-    Friend Shared Sub ListaParaEmitir(No As String, Aseguradora As Enums.Aseguradora, Rfc As String, Serie As String)
-        Dim Id = Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1", No, CInt(Aseguradora)).Rows(0)(0)
-        Assert.Equal("", Servidor.Trabajo("Funciones.SelCotizacion", "IDCotizacion", Id.ToString(), "NoCotizacion", No)("Resultado").ToString())
-        Dim Persona As New JObject From {{"No", No}, {"RazonSoc", ""}, {"Nombre", "JUAN"}, {"ApellidoP", "PEREZ"}, {"ApellidoM", "LOPEZ"}, {"Correo", "juan@localhost"}, {"Telefono", "12345678"},
-            {"Celular", ""}, {"Rfc", Rfc}, {"Nacimiento", New Date(1985, 4, 12)}, {"Ocupacion", "EMPLEADO"}, {"Edad", 40}, {"TipoRFC", "F"}, {"FechaConstitucion", New Date(1900, 1, 1)}, {"Lada", "55"}}
-        For Each Job In {"PolizaAuto.ActualizaA", "PolizaAuto.ActualizaC"}
-            Assert.True(CBool(Servidor.Trabajo(Job, "no", No, "obj", Persona.ToString())("Resultado")))
-        Next
-        Dim Vehiculo As New JObject From {{"No", No}, {"NoSerie", Serie}, {"Placas", "ABC1234"}, {"NoMotor", "M1"}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.ActualizaV", "no", No, "obj", Vehiculo.ToString())("Resultado")))
-        Dim Tarjeta As New JObject From {{"No", No}, {"ModoPago", "Credito"}, {"CodBanco", "1"}, {"Banco", "BANCO"}, {"Titular", "JUAN PEREZ"}, {"NoTarjeta", "4111111111111111"},
-            {"Vencimiento", "1230"}, {"Mes", "12"}, {"Anio", "30"}, {"CodSeguridad", "123"}, {"Tipo", "Visa"}, {"TipoTarjeta", 1}, {"Meses", 0}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.Tarjeta", "no", No, "obj", Tarjeta.ToString())("Resultado")))
-    End Sub
-
-    Friend Shared Function Poliza(No As String) As JToken
-        Return Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")
-    End Function
-
-    ''' <summary>
-    ''' The log of No: its Imprimiendo fetched the document, and nothing was logged as an error.
-    ''' </summary>
-    Friend Shared Sub Impreso(No As String)
-        Dim Log = Consulta("SELECT Evento, Tipo, Mensaje FROM PolizaLog WHERE NoCotizacion = @p0", No).Rows.Cast(Of DataRow)
-        Assert.Contains(Log, Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin")
-        Assert.DoesNotContain(Log, Function(r) r("Tipo").ToString() = "Error")
-    End Sub
 
     <Fact>
     Public Sub CotizandoStoresMapfresPremiumCoveragesAndReceipts()
         Dim No = Cotiza()
-        Dim Cot = Consulta("SELECT Cotizacion, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago, ClaveAmis FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 7", No).Rows(0)
+        Dim Cot = Cotizacion(No, 7)
         Assert.True(CDec(Cot("PrimaNeta")) > 0)
         Assert.Equal(CDec(Cot("PrimaNeta")) + CDec(Cot("Recargo")) + CDec(Cot("Derecho")) + CDec(Cot("Impuesto")), CDec(Cot("TotalPagar")))
         Assert.Equal(CDec(Cot("TotalPagar")), CDec(Cot("PrimerPago")))
@@ -188,7 +134,7 @@ Public Class MapfreJobTests
     <Fact>
     Public Sub EmitiendoNumbersThePolicyCobrandoChargesItAndImprimiendoFetchesIt()
         Dim No = Cotiza()
-        ListaParaEmitir(No, Enums.Aseguradora.Mapfre, "PELJ850412AB1", "3N1CN7AD0LL800001")
+        ListaParaEmitir(No, Enums.Aseguradora.Mapfre)
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
         Assert.Matches("^0[0-9]{8}007$", Poliza(No)("NoPoliza").ToString())
         Assert.Equal(1, CInt(Poliza(No)("Status")))
@@ -203,11 +149,10 @@ Public Class MapfreJobTests
     <Fact>
     Public Sub AnIssueMapfreRefusesComesBackAndNothingIsStored()
         Dim No = Cotiza()
-        ListaParaEmitir(No, Enums.Aseguradora.Mapfre, "", "3N1CN7AD0LL800001")
+        ListaParaEmitir(No, Enums.Aseguradora.Mapfre, Rfc:="")
         Dim Msg = Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString()
         Assert.Contains("COD_DOCUM", Msg)
-        Assert.Equal("", Poliza(No)("NoPoliza").ToString())
-        Assert.Equal(1, MapfreJobTests.Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Tipo = @p1 AND Mensaje = @p2", No, "Aplicacion", Msg).Rows.Count)
+        Rechazada(No, Msg)
     End Sub
 
 End Class

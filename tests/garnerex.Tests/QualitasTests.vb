@@ -1,6 +1,5 @@
 Imports garnerex.EL
 Imports garnerex.VO
-Imports Newtonsoft.Json.Linq
 Imports Xunit
 
 ''' <summary>
@@ -72,72 +71,6 @@ Public Class QualitasTests
 End Class
 
 ''' <summary>
-''' What the job tests of Qualitas, GNP and ABA share: the started back end's database, and a quote
-''' made, chosen and completed through the handler as the purchase pages do it.
-''' </summary>
-Friend Module Compra
-    Public Function Consulta(Sql As String, ParamArray Valores() As Object) As DataTable
-        Using Conexion As New SqlClient.SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("AdmonConnectionString").ConnectionString)
-            Dim Comando As New SqlClient.SqlCommand(Sql, Conexion)
-            For i = 0 To Valores.Length - 1
-                Comando.Parameters.AddWithValue("@p" & i, Valores(i))
-            Next
-            Dim Tabla As New DataTable
-            Using Adaptador As New SqlClient.SqlDataAdapter(Comando)
-                Adaptador.Fill(Tabla)
-            End Using
-            Return Tabla
-        End Using
-    End Function
-
-    Public Function Cotiza(Plan As String, Forma As String) As String
-        Dim No = Servidor.NuevaCotizacion()
-        Assert.Equal("", Servidor.Trabajo("Cotizando", "CotizacionID", No, "TipoPlan", Plan, "FormaPago", Forma, "SumaAsegurada", "Comercial")("Resultado").ToString())
-        Return No
-    End Function
-
-    Public Function Cotizacion(No As String, Aseguradora As Integer) As DataRow
-        Return Consulta("SELECT CotizacionID, Cotizacion, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago, SubPago, ClaveAmis FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1", No, Aseguradora).Rows(0)
-    End Function
-
-    ''' <summary>
-    ''' A quote chosen with this insurer, both parties, the vehicle (with this serial number) and the
-    ''' payment (Contado, or Credito with a card) saved.
-    ''' </summary>
-    Public Function ListaParaEmitir(Aseguradora As Integer, Modo As String, Optional Forma As String = "Semestral", Optional Serie As String = "3N1CN7AD0LL800001") As String
-        Dim No = Cotiza("Amplia", Forma)
-        Assert.Equal("", Servidor.Trabajo("Funciones.SelCotizacion", "IDCotizacion", Cotizacion(No, Aseguradora)("CotizacionID").ToString(), "NoCotizacion", No)("Resultado").ToString())
-        Dim Persona As New JObject From {{"No", No}, {"RazonSoc", "JUAN PEREZ LOPEZ"}, {"Nombre", "JUAN"}, {"ApellidoP", "PEREZ"}, {"ApellidoM", "LOPEZ"}, {"Correo", "juan@localhost"}, {"Telefono", "12345678"},
-            {"Celular", ""}, {"Rfc", "PELJ850412AB1"}, {"Nacimiento", New Date(1985, 4, 12)}, {"Ocupacion", "EMPLEADO"}, {"Edad", 40}, {"TipoRFC", "F"}, {"FechaConstitucion", New Date(1900, 1, 1)}, {"Lada", "55"}}
-        Dim Direccion As New JObject From {{"No", No}, {"Nacionalidad", "MEXICANA"}, {"Entidad", "CDMX"}, {"Direccion", "REFORMA"}, {"Colonia", "JUAREZ"}, {"Delegacion", "CUAUHTEMOC"},
-            {"Estado", "CDMX"}, {"NoInt", ""}, {"NoExt", "10"}, {"CodPostal", "06600"}}
-        For Each Job In {"PolizaAuto.ActualizaA", "PolizaAuto.ActualizaC"}
-            Assert.True(CBool(Servidor.Trabajo(Job, "no", No, "obj", Persona.ToString())("Resultado")))
-        Next
-        For Each Job In {"PolizaAuto.ActualizaDa", "PolizaAuto.ActualizaDc"}
-            Assert.True(CBool(Servidor.Trabajo(Job, "no", No, "obj", Direccion.ToString())("Resultado")))
-        Next
-        Dim Vehiculo As New JObject From {{"No", No}, {"NoSerie", Serie}, {"Placas", "ABC1234"}, {"NoMotor", "M1"}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.ActualizaV", "no", No, "obj", Vehiculo.ToString())("Resultado")))
-        Dim Tarjeta As New JObject From {{"No", No}, {"ModoPago", Modo}, {"CodBanco", "1"}, {"Banco", "BANCO"}, {"Titular", "JUAN PEREZ"}, {"NoTarjeta", "4111111111111111"},
-            {"Vencimiento", "1230"}, {"Mes", "12"}, {"Anio", "30"}, {"CodSeguridad", "123"}, {"Tipo", "VISA"}, {"TipoTarjeta", 1}, {"Meses", 0}}
-        Assert.True(CBool(Servidor.Trabajo("PolizaAuto.Tarjeta", "no", No, "obj", Tarjeta.ToString())("Resultado")))
-        Return No
-    End Function
-
-    Public Function Poliza(No As String) As JToken
-        Return Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")
-    End Function
-
-    ''' <summary>
-    ''' The log lines of the quote request: "Evento Tipo Mensaje".
-    ''' </summary>
-    Public Function Bitacora(No As String) As List(Of String)
-        Return Consulta("SELECT Evento, Tipo, Mensaje FROM PolizaLog WHERE NoCotizacion = @p0 ORDER BY LogID", No).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0)) & " " & CStr(r(1)) & " " & CStr(r(2))).ToList()
-    End Function
-End Module
-
-''' <summary>
 ''' Qualitas' jobs through the started back end and the insurers' stand-in, with the seed Config
 ''' (OplQualitas 0: the default charge).
 ''' </summary>
@@ -157,43 +90,43 @@ Public Class QualitasJobTests
 
     <Fact>
     Public Sub EmitiendoNumbersThePolicyAndImprimiendoFetchesItsDocuments()
-        Dim No = ListaParaEmitir(8, "Contado")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 8, "Contado")
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
         Dim Pol = Poliza(No)
         Assert.Matches("^[0-9]{8}$", Pol("NoPoliza").ToString())
         Assert.Equal("04" & Pol("NoPoliza").ToString() & "000000", Pol("NoPrePoliza").ToString())
 
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-        Assert.Contains("RecuperaPdfs Bitacora Fin", Bitacora(No))
-        Assert.DoesNotContain(Bitacora(No), Function(l) l.StartsWith("Impresion Error"))
+        Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Tipo").ToString() = "Bitacora" AndAlso r("Mensaje").ToString() = "Fin")
+        Assert.DoesNotContain(Bitacora(No), Function(r) r("Evento").ToString() = "Impresion" AndAlso r("Tipo").ToString() = "Error")
     End Sub
 
     <Fact>
     Public Sub CobrandoChargesTheCard()
-        Dim No = ListaParaEmitir(8, "Credito")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 8, "Credito")
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
         Assert.Equal("", Servidor.Trabajo("Cobrando", "CotizacionID", No, "Url", "http://127.0.0.1/pago")("Resultado").ToString())
         Assert.Equal(2, CInt(Poliza(No)("Status")))
-        Assert.Contains("EnviarCobro Info ", Bitacora(No))
+        Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "EnviarCobro" AndAlso r("Tipo").ToString() = "Info" AndAlso r("Mensaje").ToString() = "")
     End Sub
 
     <Fact>
     Public Sub CancelarTakesThePolicyBackToAPrePolicy()
-        Dim No = ListaParaEmitir(8, "Contado")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 8, "Contado")
         Servidor.Trabajo("Emitiendo", "CotizacionID", No)
         Dim Numero = Poliza(No)("NoPoliza").ToString()
         Assert.Equal("", Servidor.Trabajo("Cancelar", "NoCotizacion", No)("Msg").ToString())
         Dim Pol = Poliza(No)
         Assert.Equal({"", "04" & Numero & "000000"}, {Pol("NoPoliza").ToString(), Pol("NoPrePoliza").ToString()})
-        Assert.Contains("Cancelacion Informacion ", Bitacora(No))
+        Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "Cancelacion" AndAlso r("Tipo").ToString() = "Informacion" AndAlso r("Mensaje").ToString() = "")
     End Sub
 
     <Fact>
     Public Sub AnIssueWithoutSerialNumberComesBackAndNothingIsStored()
-        Dim No = ListaParaEmitir(8, "Contado", Serie:="")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 8, "Contado", Serie:="")
         Assert.Equal("Falta Serie", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
         Assert.Equal("", Poliza(No)("NoPoliza").ToString())
-        Assert.Contains("Expedicion Aplicacion Falta Serie", Bitacora(No))
+        Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "Expedicion" AndAlso r("Tipo").ToString() = "Aplicacion" AndAlso r("Mensaje").ToString() = "Falta Serie")
     End Sub
 
 End Class

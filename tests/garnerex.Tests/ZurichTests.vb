@@ -47,8 +47,8 @@ Public Class ZurichJobTests
     ''' </summary>
     <Fact>
     Public Sub CotizandoGuardaCadaFormaDePagoDelPlan()
-        Dim No = FlujoAxaZurich.Cotiza("Amplia", "Anual")
-        Dim Filas = FlujoAxaZurich.Consulta("SELECT Cotizacion, Version, TipoPlan, TipoPago, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago, SubPago, ClaveAmis FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1 ORDER BY CotizacionID", No, 9).Rows.Cast(Of DataRow).ToList()
+        Dim No = Cotiza("Amplia", "Anual")
+        Dim Filas = Consulta("SELECT Cotizacion, Version, TipoPlan, TipoPago, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago, SubPago, ClaveAmis FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1 ORDER BY CotizacionID", No, 9).Rows.Cast(Of DataRow).ToList()
         Assert.Equal({"AA", "AS", "AT", "AM"}, Filas.Select(Function(r) r("Version").ToString()))
         Assert.Equal({"Anual", "Semestral", "Trimestral", "Mensual"}, Filas.Select(Function(r) r("TipoPago").ToString()))
         For Each r In Filas
@@ -57,20 +57,20 @@ Public Class ZurichJobTests
             Assert.Equal(CDec(r("TotalPagar")), CDec(r("PrimerPago")) + (Pagos - 1) * CDec(r("SubPago")))
             Assert.Equal({"Amplia", "7001"}, {r("TipoPlan").ToString(), r("ClaveAmis").ToString()})
         Next
-        Assert.Equal({"1", "2", "3", "4"}, FlujoAxaZurich.Consulta("SELECT Clave FROM PolizaCob WHERE Cotizacion = @p0 AND NoCotizacion = @p1 ORDER BY CoberturaID", Filas(0)("Cotizacion").ToString() & "A", No).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+        Assert.Equal({"1", "2", "3", "4"}, Consulta("SELECT Clave FROM PolizaCob WHERE Cotizacion = @p0 AND NoCotizacion = @p1 ORDER BY CoberturaID", Filas(0)("Cotizacion").ToString() & "A", No).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
     End Sub
 
     <Fact>
     Public Sub EmitiendoNumeraLaPolizaEImprimiendoTraePolizaYRecibo()
-        Dim No = FlujoAxaZurich.ListaParaEmitir(9, "PELJ850412AB1")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), 9)
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
-        Dim Pol = Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")
+        Dim Pol = Poliza(No)
         Assert.Matches("^1[0-9]{9}$", Pol("NoPoliza").ToString())
         Assert.EndsWith(Pol("NoPrePoliza").ToString(), Pol("NoPoliza").ToString())
 
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())
-        Dim Log = FlujoAxaZurich.Consulta("SELECT Evento, Tipo, Mensaje FROM PolizaLog WHERE NoCotizacion = @p0", No).Rows.Cast(Of DataRow)
-        Assert.Equal(2, Log.Count(Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin"))
+        Dim Log = Bitacora(No)
+        Assert.Equal(2, Log.Where(Function(r) r("Evento").ToString() = "RecuperaPdfs" AndAlso r("Mensaje").ToString() = "Fin").Count())
         Assert.DoesNotContain(Log, Function(r) r("Tipo").ToString() = "Error")
     End Sub
 
@@ -80,11 +80,11 @@ Public Class ZurichJobTests
     ''' </summary>
     <Fact>
     Public Sub UnaEmisionQueZurichRechazaVuelveYNoSeGuarda()
-        Dim No = FlujoAxaZurich.ListaParaEmitir(9, "")
+        Dim No = ListaParaEmitir(Cotiza("Amplia", "Anual"), 9, Rfc:="")
         Dim Msg = Servidor.Trabajo("Continuar", "NoCotizacion", No, "UrlOK", "http://127.0.0.1/pago_req.aspx")("Msg").ToString()
         Assert.StartsWith("rfc value", Msg)
-        Assert.Equal("", Servidor.Trabajo("PolizaDAO.Selecciona", "CotizacionID", No, "TipoDocumento", "Poliza")("Resultado")("NoPoliza").ToString())
-        Assert.Equal(1, FlujoAxaZurich.Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Evento = @p1 AND Tipo = @p2", No, "Expedicion", "Aplicacion").Rows.Count)
+        Assert.Equal("", Poliza(No)("NoPoliza").ToString())
+        Assert.Equal(1, Consulta("SELECT LogID FROM PolizaLog WHERE NoCotizacion = @p0 AND Evento = @p1 AND Tipo = @p2", No, "Expedicion", "Aplicacion").Rows.Count)
     End Sub
 
 End Class

@@ -17,7 +17,7 @@ Public Class Aba
 
     Public Function Atiende(Peticion As Peticion) As Object Implements IAseguradora.Atiende
         If Peticion.Ruta.StartsWith("/impresion/pdf") Then
-            Return PdfPoliza.Documento("ABA Seguros", "Poliza: " & Peticion.Valor("POL"), "Clave: " & Peticion.Valor("CLAVE"), "Inciso: " & Peticion.Valor("INCISO"))
+            Return Pdf("ABA Seguros", "Poliza: " & Peticion.Valor("POL"), "Clave: " & Peticion.Valor("CLAVE"), "Inciso: " & Peticion.Valor("INCISO"))
         End If
         If Peticion.Operacion <> "Entrada" Then Return Nothing
         Dim Operacion = Peticion.Accion.Split("/"c).Last()
@@ -81,12 +81,6 @@ Public Class Aba
                 Return Nothing
         End Select
         Return Salida
-    End Function
-
-    Private Function Requerido(Entrada As XElement, Nombre As String) As String
-        Dim Valor = Entrada.DescendantsAndSelf(Nombre).FirstOrDefault()?.Value
-        If String.IsNullOrEmpty(Valor) Then Throw New Falla("Falta " & Nombre & ".")
-        Return Valor
     End Function
 
     ''' <summary>

@@ -135,7 +135,7 @@ Public Class Afirme
         Dim Datos = JObject.Parse(Peticion.Requerido("json"))
         Dim Numero = CStr(Datos("numeroPoliza")), Id = CStr(Datos("idPoliza"))
         If String.IsNullOrEmpty(Numero) OrElse String.IsNullOrEmpty(Id) Then Throw New Falla("Falta numeroPoliza o idPoliza en imprimir.")
-        Return PdfPoliza.Documento("Seguros Afirme - Póliza " & Numero, {"Id de póliza: " & Id, "Carátula: " & CStr(Datos("caratula")), "Recibo: " & CStr(Datos("recibo"))})
+        Return Pdf("Seguros Afirme - Póliza " & Numero, {"Id de póliza: " & Id, "Carátula: " & CStr(Datos("caratula")), "Recibo: " & CStr(Datos("recibo"))})
     End Function
 
     ''' <summary>

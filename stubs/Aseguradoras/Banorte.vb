@@ -137,7 +137,7 @@ Public Class Banorte
     End Function
 
     Private Function Imprime(NumCotizacion As String) As JObject
-        Dim Pdf = PdfPoliza.Documento("Seguros Banorte - Cotización " & NumCotizacion, {"Póliza de la cotización " & NumCotizacion})
+        Dim Pdf = ContratoWcf.Pdf("Seguros Banorte - Cotización " & NumCotizacion, {"Póliza de la cotización " & NumCotizacion})
         Return New JObject(New JProperty("cotizacion", Convert.ToBase64String(Pdf)))
     End Function
 End Class

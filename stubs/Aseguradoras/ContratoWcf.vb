@@ -8,7 +8,8 @@ Imports System.Xml.Serialization
 ''' Part of the insurers' stand-in: what the Atlas, Latino, ANA and General de Seguros stand-ins
 ''' share. Request parts are read, and answers written, with the message types of the project's own
 ''' clients (garnerex.EL), so each answer has the shape its client reads. Also the car tariff they
-''' price with and the small PDF they print.
+''' price with, and what every insurer's stand-in may use: the small PDF they print, a required
+''' field of a document sent in the request, the card check and the amounts' format.
 ''' </summary>
 Public Module ContratoWcf
     ''' <summary>
@@ -159,9 +160,9 @@ Public Module ContratoWcf
 
     ''' <summary>
     ''' A one-page PDF carrying the title and lines given (Helvetica; characters outside Latin-1
-    ''' become "?").
+    ''' become "?"): every insurer's printed documents.
     ''' </summary>
-    Public Function Pdf(Titulo As String, Lineas As IEnumerable(Of String)) As Byte()
+    Public Function Pdf(Titulo As String, ParamArray Lineas As String()) As Byte()
         Dim Texto As New StringBuilder("BT /F1 16 Tf 50 780 Td (" & EscapaPdf(Titulo) & ") Tj /F1 11 Tf")
         For Each Linea In Lineas
             Texto.Append(" 0 -18 Td (" & EscapaPdf(Linea) & ") Tj")
@@ -208,6 +209,30 @@ Public Module ContratoWcf
         Dim Argumentos = Environment.GetCommandLineArgs()
         Dim Puerto = If(Argumentos.Length > 1, Argumentos(1), System.Configuration.ConfigurationManager.AppSettings("Puerto"))
         Return "http://127.0.0.1:" & If(String.IsNullOrEmpty(Puerto), "8085", Puerto)
+    End Function
+
+    ''' <summary>
+    ''' The text of the first element of this name at or under Nodo (a field of a document sent in
+    ''' the request), or a fault for the caller when it is missing or empty.
+    ''' </summary>
+    Public Function Requerido(Nodo As XElement, Nombre As String) As String
+        Dim Valor = Nodo.DescendantsAndSelf(Nombre).FirstOrDefault()?.Value
+        If String.IsNullOrEmpty(Valor) Then Throw New Falla("Falta " & Nombre & ".")
+        Return Valor
+    End Function
+
+    ''' <summary>
+    ''' Whether a card number of Minimo to Maximo digits passes the Luhn check.
+    ''' </summary>
+    Public Function Luhn(Numero As String, Minimo As Integer, Optional Maximo As Integer = Integer.MaxValue) As Boolean
+        If Numero.Length < Minimo OrElse Numero.Length > Maximo OrElse Not Numero.All(AddressOf Char.IsDigit) Then Return False
+        Dim Suma = 0
+        For i = 0 To Numero.Length - 1
+            Dim d = AscW(Numero(Numero.Length - 1 - i)) - 48
+            If i Mod 2 = 1 Then d = If(d * 2 > 9, d * 2 - 9, d * 2)
+            Suma += d
+        Next
+        Return Suma Mod 10 = 0
     End Function
 
     ''' <summary>

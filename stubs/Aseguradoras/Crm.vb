@@ -26,15 +26,15 @@ Public Class Crm
     Public Function Atiende(Peticion As Peticion) As Object Implements IAseguradora.Atiende
         Select Case Peticion.Operacion
             Case "RegCotizacion"
-                Return Resultado(Peticion, RegistraDocumento(Peticion, "Cotizacion"))
+                Return Peticion.Resultado(RegistraDocumento(Peticion, "Cotizacion"))
             Case "RegPoliza"
-                Return Resultado(Peticion, RegistraDocumento(Peticion, "Poliza"))
+                Return Peticion.Resultado(RegistraDocumento(Peticion, "Poliza"))
             Case "RegCaso"
                 Peticion.Requerido("User")
-                Return Resultado(Peticion, Registro("CASO-" & Peticion.Requerido("Tipo") & "-" & Folio(Peticion.Valor("User"), Peticion.Requerido("Descripcion")), Peticion))
+                Return Peticion.Resultado(Registro("CASO-" & Peticion.Requerido("Tipo") & "-" & Folio(Peticion.Valor("User"), Peticion.Requerido("Descripcion")), Peticion))
             Case "RegOT"
                 Peticion.Requerido("User")
-                Return Resultado(Peticion, Registro("OT-" & Peticion.Requerido("Tipo") & "-" & Folio(Peticion.Valor("User"), Peticion.Valor("Comentaros"), Peticion.Requerido("Nombre")), Peticion))
+                Return Peticion.Resultado(Registro("OT-" & Peticion.Requerido("Tipo") & "-" & Folio(Peticion.Valor("User"), Peticion.Valor("Comentaros"), Peticion.Requerido("Nombre")), Peticion))
             Case "CveAmis"
                 Return CveAmis(Peticion)
         End Select
@@ -129,9 +129,5 @@ Public Class Crm
 
     Private Function Codigo(Peticion As Peticion, ID As String, Cve As String) As XElement
         Return New XElement(Peticion.Nombre("CveAmisVO"), New XElement(Peticion.Nombre("ID"), ID), New XElement(Peticion.Nombre("Cve"), Cve))
-    End Function
-
-    Private Function Resultado(Peticion As Peticion, Texto As String) As XElement
-        Return New XElement(Peticion.Nombre(Peticion.Operacion & "Response"), New XElement(Peticion.Nombre(Peticion.Operacion & "Result"), Texto))
     End Function
 End Class

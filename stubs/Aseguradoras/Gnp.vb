@@ -19,37 +19,27 @@ Public Class Gnp
             ' /pdf/document/policy/intermediary: the addresses carry no query, since the print
             ' flow reads them out of XML whose "&amp;" it drops.
             Dim Partes = Peticion.Ruta.Split("/"c).Select(Function(p) Uri.UnescapeDataString(p)).ToArray()
-            Return PdfPoliza.Documento("GNP", "Documento: " & Partes(2), "Poliza: " & Partes(3), "Intermediario: " & If(Partes.Length > 4, Partes(4), ""))
+            Return ContratoWcf.Pdf("GNP", "Documento: " & Partes(2), "Poliza: " & Partes(3), "Intermediario: " & If(Partes.Length > 4, Partes(4), ""))
         End If
         If Peticion.Ruta.StartsWith("/pref/") Then Return Preferente(Peticion, Peticion.Ruta.Substring(6))
         Select Case Peticion.Operacion
             Case "Cotizar", "Emitir"
-                Return Resultado(Peticion, Version1(XElement.Parse(Peticion.Requerido("mixml")), Peticion.Operacion = "Emitir"))
+                Return Peticion.Resultado(Version1(XElement.Parse(Peticion.Requerido("mixml")), Peticion.Operacion = "Emitir"))
             Case "cotizarPoliza", "emitirPoliza"
                 Return New XElement(Peticion.Nombre(Peticion.Operacion & "Response"), Version3(Peticion))
             Case "ImpresionINFO"
                 Dim Solicitud = XElement.Parse(Peticion.Requerido("miXml"))
-                Return Resultado(Peticion, New XElement("Impresion", New XElement("URL", Pdf(Peticion, "poliza", Requerido(Solicitud, "numeroPoliza"), Solicitud.<Intermediario>.Value))))
+                Return Peticion.Resultado(New XElement("Impresion", New XElement("URL", Pdf(Peticion, "poliza", Requerido(Solicitud, "numeroPoliza"), Solicitud.<Intermediario>.Value))))
             Case "impresionRecibos"
                 Dim Solicitud = XElement.Parse(Peticion.Requerido("strXML"))
                 Dim Poliza = Requerido(Solicitud, "numeroPoliza")
-                Return Resultado(Peticion, New XElement("Recibos", New XElement("Recibo", New XElement("URLArchivo", Pdf(Peticion, "recibo", Poliza, Solicitud.<intermediario>.Value)))))
+                Return Peticion.Resultado(New XElement("Recibos", New XElement("Recibo", New XElement("URLArchivo", Pdf(Peticion, "recibo", Poliza, Solicitud.<intermediario>.Value)))))
         End Select
         Return Nothing
     End Function
 
-    Private Function Resultado(Peticion As Peticion, Contenido As XElement) As XElement
-        Return New XElement(Peticion.Nombre(Peticion.Operacion & "Response"), New XElement(Peticion.Nombre(Peticion.Operacion & "Result"), Contenido))
-    End Function
-
     Private Function Pdf(Peticion As Peticion, Documento As String, Poliza As String, Intermediario As String) As String
         Return ContratoWcf.Direccion() & "/gnp/pdf/" & Documento & "/" & Uri.EscapeDataString(Poliza) & "/" & Uri.EscapeDataString(If(Intermediario, ""))
-    End Function
-
-    Private Function Requerido(Nodo As XElement, Nombre As String) As String
-        Dim Valor = Nodo.Descendants(Nombre).FirstOrDefault()?.Value
-        If String.IsNullOrEmpty(Valor) Then Throw New Falla("Falta " & Nombre & ".")
-        Return Valor
     End Function
 
     ''' <summary>
@@ -199,7 +189,7 @@ Public Class Gnp
                 Dim Poliza = "5" & Qualitas.Folio(Cotizacion & Nombre)
                 Return New XElement("EMISION", New XElement("SOLICITUD", New XElement("NUM_POLIZA", Poliza), New XElement("NUM_COTIZACION", Cotizacion),
                                     New XElement("DOCUMENTOS", New XElement("DOCUMENTO", New XElement("BYTES_DOCUMENTO",
-                                        Convert.ToBase64String(PdfPoliza.Documento("GNP", "Poliza: " & Poliza, "Contratante: " & Nombre, "Prima total: " & Sol...<PRIMA_TOTAL>.Value)))))))
+                                        Convert.ToBase64String(ContratoWcf.Pdf("GNP", "Poliza: " & Poliza, "Contratante: " & Nombre, "Prima total: " & Sol...<PRIMA_TOTAL>.Value)))))))
             Case "cancelacion"
                 Return New XElement("CANCELACION", New XElement("POLIZA", Requerido(Sol, "POLIZA")), New XElement("ESTADO_POLIZA", "C"))
             Case "impresion"
@@ -207,7 +197,7 @@ Public Class Gnp
             Case "documento"
                 Dim Poliza = Requerido(Sol, "POLIZA")
                 Return New XElement("SOLICITUD", New XElement("DOCUMENTO", New XElement("CADENA_BINARIA",
-                                    Convert.ToBase64String(PdfPoliza.Documento("GNP", "Recibo de la poliza: " & Poliza, "Intermediario: " & Sol.<INTERMEDIARIO>.Value)))))
+                                    Convert.ToBase64String(ContratoWcf.Pdf("GNP", "Recibo de la poliza: " & Poliza, "Intermediario: " & Sol.<INTERMEDIARIO>.Value)))))
         End Select
         Return Nothing
     End Function

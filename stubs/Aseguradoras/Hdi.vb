@@ -63,19 +63,10 @@ Public Class Hdi
     ''' </summary>
     Private Function PaquetesExpress(Peticion As Peticion) As XElement
         Dim m = Peticion.Mensaje
-        Dim Errores As New List(Of String)
-        Dim Vehiculo = Hijo(m, "datosVehiculo")
-        Dim Modelo = Entero(Texto(Vehiculo, "idModelo"))
-        If Texto(Vehiculo, "idVehiculo") = "" Then Errores.Add("El vehículo (idVehiculo) es obligatorio.")
-        If Modelo <= 0 Then Errores.Add("El modelo del vehículo (idModelo) es obligatorio.")
-        Dim FormaPago = Entero(Texto(m, "idFormaPago"))
-        If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
-        Dim Lista = Hijos(Hijo(m, "paquetes"))
-        If Lista.Count = 0 Then Errores.Add("No se envió ningún paquete a tarificar.")
-
+        Dim Errores As New List(Of String), FormaPago As Integer, Valor As Decimal
+        Dim Lista = LeeCotizacion(m, "paquetes", Errores, FormaPago, Valor)
         Dim Paquetes As New XElement(ns + "Paquetes")
         If Errores.Count = 0 Then
-            Dim Valor = ValorAuto(Decimal_(Texto(m, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
             For Each Paquete In Lista
                 Dim Id = Entero(Texto(Paquete, "IdPaquete"))
                 If Plan(Id) = "" Then
@@ -108,19 +99,10 @@ Public Class Hdi
     ''' </summary>
     Private Function Paquetes(Peticion As Peticion) As XElement
         Dim m = Peticion.Mensaje
-        Dim Errores As New List(Of String)
-        Dim Vehiculo = Hijo(m, "datosVehiculo")
-        Dim Modelo = Entero(Texto(Vehiculo, "idModelo"))
-        If Texto(Vehiculo, "idVehiculo") = "" Then Errores.Add("El vehículo (idVehiculo) es obligatorio.")
-        If Modelo <= 0 Then Errores.Add("El modelo del vehículo (idModelo) es obligatorio.")
-        Dim FormaPago = Entero(Texto(m, "idFormaPago"))
-        If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
-        Dim Lista = Hijos(Hijo(m, "paquetesConCambios"))
-        If Lista.Count = 0 Then Errores.Add("No se envió ningún paquete a tarificar.")
-
+        Dim Errores As New List(Of String), FormaPago As Integer, Valor As Decimal
+        Dim Lista = LeeCotizacion(m, "paquetesConCambios", Errores, FormaPago, Valor)
         Dim ListaPaquetes As New XElement(ns + "ListaPaquetes")
         If Errores.Count = 0 Then
-            Dim Valor = ValorAuto(Decimal_(Texto(m, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
             For Each Paquete In Lista
                 Dim Id = Entero(Texto(Paquete, "Clave"))
                 If Plan(Id) = "" Then
@@ -144,6 +126,23 @@ Public Class Hdi
         If Errores.Count <> 0 Then ListaPaquetes.RemoveNodes()
         Return E("ObtenerPaquetesResponse",
                  E("InformacionPaquetes", ListaPaquetes, E("mensajes"), MensajesXml("errores", Errores)))
+    End Function
+
+    ''' <summary>
+    ''' What both quotes read and check alike: the vehicle (key and model), the payment form and the
+    ''' packages sent in the list named; the vehicle's value once nothing is missing.
+    ''' </summary>
+    Private Function LeeCotizacion(m As XElement, NombreLista As String, Errores As List(Of String), ByRef FormaPago As Integer, ByRef Valor As Decimal) As List(Of XElement)
+        Dim Vehiculo = Hijo(m, "datosVehiculo")
+        Dim Modelo = Entero(Texto(Vehiculo, "idModelo"))
+        If Texto(Vehiculo, "idVehiculo") = "" Then Errores.Add("El vehículo (idVehiculo) es obligatorio.")
+        If Modelo <= 0 Then Errores.Add("El modelo del vehículo (idModelo) es obligatorio.")
+        FormaPago = Entero(Texto(m, "idFormaPago"))
+        If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
+        Dim Lista = Hijos(Hijo(m, NombreLista))
+        If Lista.Count = 0 Then Errores.Add("No se envió ningún paquete a tarificar.")
+        If Errores.Count = 0 Then Valor = ValorAuto(Decimal_(Texto(m, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
+        Return Lista
     End Function
 
     ''' <summary>
@@ -219,12 +218,12 @@ Public Class Hdi
     ''' </summary>
     Private Function PolizaPdf(Peticion As Peticion, Accion As String) As XElement
         Dim NumeroPoliza = Peticion.Requerido("NumeroPoliza")
-        Dim Documento = PdfPoliza.Documento("HDI Seguros - Póliza de automóviles",
-                                            "Póliza: " & NumeroPoliza,
-                                            "Cotización: " & Peticion.Valor("Cotizacion"),
-                                            "Agencia: " & Peticion.Valor("Agencia"),
-                                            "Usuario: " & Peticion.Valor("usuario"),
-                                            If(Accion = "ObtenerPolizaYReciboPDF", "Con recibo de pago", If(Accion = "ObtenerPolizaSinRecibosPDF", "Sin recibos", "")))
+        Dim Documento = Pdf("HDI Seguros - Póliza de automóviles",
+                            "Póliza: " & NumeroPoliza,
+                            "Cotización: " & Peticion.Valor("Cotizacion"),
+                            "Agencia: " & Peticion.Valor("Agencia"),
+                            "Usuario: " & Peticion.Valor("usuario"),
+                            If(Accion = "ObtenerPolizaYReciboPDF", "Con recibo de pago", If(Accion = "ObtenerPolizaSinRecibosPDF", "Sin recibos", "")))
         Return E("ByteArrayMessage",
                  E("ByteArrayContract", E("ByteArray", Convert.ToBase64String(Documento)), E("RemainingBytes", 0)))
     End Function
@@ -297,7 +296,7 @@ Public Class Hdi
         If Errores.Count = 0 Then
             If InfoPago Is Nothing Then
                 Errores.Add("No se enviaron los datos de pago.")
-            ElseIf Not Luhn(Tarjeta) Then
+            ElseIf Not Luhn(Tarjeta, 13, 19) Then
                 Errores.Add("Tarjeta rechazada: el número de tarjeta no es válido.")
             ElseIf Not (Vence Like "####" AndAlso Entero(Left(Vence, 2)) >= 1 AndAlso Entero(Left(Vence, 2)) <= 12) Then
                 Errores.Add("Tarjeta rechazada: la fecha de vencimiento no es válida.")
@@ -526,17 +525,6 @@ Public Class Hdi
 
     Private Shared Function Num(d As Decimal) As String
         Return d.ToString("0.##", Mx)
-    End Function
-
-    Private Shared Function Luhn(Numero As String) As Boolean
-        If Not (Numero.Length >= 13 AndAlso Numero.Length <= 19 AndAlso Numero.All(AddressOf Char.IsDigit)) Then Return False
-        Dim Suma = 0
-        For i = 0 To Numero.Length - 1
-            Dim d = AscW(Numero(Numero.Length - 1 - i)) - 48
-            If i Mod 2 = 1 Then d = If(d * 2 > 9, d * 2 - 9, d * 2)
-            Suma += d
-        Next
-        Return Suma Mod 10 = 0
     End Function
 
 #End Region

@@ -25,7 +25,7 @@ Public Class Mapfre
             ' The issue reads its error under data; the quote and the charge read it at the top.
             Respuesta = If(Peticion.Operacion = "WS_TW_AEmite", <XML><data><%= Param %></data></XML>, <XML><%= Param %></XML>)
         End Try
-        Return New XElement(Peticion.Nombre(Peticion.Operacion & "Response"), New XElement(Peticion.Nombre(Peticion.Operacion & "Result"), Respuesta))
+        Return Peticion.Resultado(Respuesta)
     End Function
 
     ''' <summary>
@@ -70,10 +70,6 @@ Public Class Mapfre
         Return (Threading.Interlocked.Increment(Ultimo) Mod 100000000L).ToString("00000000")
     End Function
 
-    Private Function Dec(Valor As Decimal) As String
-        Return Valor.ToString("0.00", Globalization.CultureInfo.InvariantCulture)
-    End Function
-
     ''' <summary>
     ''' Prices the vehicle sent: a base that falls with the model's age, shared among the coverages
     ''' sent; the liability and medical items are priced from their sums. The agent's special
@@ -112,7 +108,7 @@ Public Class Mapfre
                                <COBERTURA><%= "COBERTURA " & c.@COD_COB %></COBERTURA>
                                <LIMMAXRESP><%= If(IsNumeric(Suma), Suma, "VALOR " & Suma) %></LIMMAXRESP>
                                <DEDUCIBLE><%= If(c.@COD_FRANQUICIA, "0") %></DEDUCIBLE>
-                               <PRIMAS><%= Dec(Prima) %></PRIMAS>
+                               <PRIMAS><%= Importe(Prima) %></PRIMAS>
                            </coberturas>)
         Next
         If Coberturas.Count = 0 Then Throw New Falla("La cotización no tiene coberturas.")
@@ -126,20 +122,20 @@ Public Class Mapfre
                    <data>
                        <cotizacion NUM_POLIZA=<%= "7" & Consecutivo() %>>
                            <Totales>
-                               <total_prima_neta><%= Dec(PrimaNeta) %></total_prima_neta>
-                               <total_derechos><%= Dec(Derechos) %></total_derechos>
-                               <total_recargos><%= Dec(Recargos) %></total_recargos>
-                               <total_iva><%= Dec(Iva) %></total_iva>
-                               <prima_total><%= Dec(Total) %></prima_total>
+                               <total_prima_neta><%= Importe(PrimaNeta) %></total_prima_neta>
+                               <total_derechos><%= Importe(Derechos) %></total_derechos>
+                               <total_recargos><%= Importe(Recargos) %></total_recargos>
+                               <total_iva><%= Importe(Iva) %></total_iva>
+                               <prima_total><%= Importe(Total) %></prima_total>
                            </Totales>
                            <FormaPago>
                                <Recibos>
-                                   <PrimaTotalPrimerRecibo><%= Dec(Primero) %></PrimaTotalPrimerRecibo>
+                                   <PrimaTotalPrimerRecibo><%= Importe(Primero) %></PrimaTotalPrimerRecibo>
                                    <RecibosAdicionales><%= Pagos - 1 %></RecibosAdicionales>
-                                   <PrimaTotalXReciboAdicional><%= Dec(Subsecuente) %></PrimaTotalXReciboAdicional>
+                                   <PrimaTotalXReciboAdicional><%= Importe(Subsecuente) %></PrimaTotalXReciboAdicional>
                                </Recibos>
                            </FormaPago>
-                           <Recibo><Comision><%= Dec(Math.Round(PrimaNeta * 0.1D, 2)) %></Comision></Recibo>
+                           <Recibo><Comision><%= Importe(Math.Round(PrimaNeta * 0.1D, 2)) %></Comision></Recibo>
                            <%= Coberturas %>
                        </cotizacion>
                    </data>
@@ -182,7 +178,7 @@ Public Class Mapfre
         Dim Autorizacion = Right(Tarjeta, 4) & CLng(Monto * 100 Mod 1000000).ToString("000000")
         Return <XML>
                    <param><result>true</result></param>
-                   <data><cobro NUM_AUTORIZACION=<%= Autorizacion %> NUM_REFERENCIA=<%= Referencia %> MONTO=<%= Dec(Monto) %>/></data>
+                   <data><cobro NUM_AUTORIZACION=<%= Autorizacion %> NUM_REFERENCIA=<%= Referencia %> MONTO=<%= Importe(Monto) %>/></data>
                </XML>
     End Function
 
@@ -191,6 +187,6 @@ Public Class Mapfre
     ''' </summary>
     Private Function Imprime(Partes As String()) As Byte()
         If Partes.Length < 4 OrElse Partes(2) = "" Then Throw New Falla("Falta la póliza a imprimir.")
-        Return PdfPoliza.Documento("MAPFRE - Póliza " & Partes(2), {If(Partes(3) = "referencia", "Pago referenciado", "Pago con tarjeta")})
+        Return Pdf("MAPFRE - Póliza " & Partes(2), {If(Partes(3) = "referencia", "Pago referenciado", "Pago con tarjeta")})
     End Function
 End Class

@@ -16,43 +16,35 @@ Public Class Qualitas
 
     Public Function Atiende(Peticion As Peticion) As Object Implements IAseguradora.Atiende
         If Peticion.Ruta.StartsWith("/pdf/") Then
-            Return PdfPoliza.Documento("Qualitas", "Documento: " & Peticion.Operacion, "Poliza: " & Peticion.Valor("poliza"),
+            Return Pdf("Qualitas", "Documento: " & Peticion.Operacion, "Poliza: " & Peticion.Valor("poliza"),
                                           "Ramo: " & Peticion.Valor("ramo"), "Agente: " & Peticion.Valor("agente"), "Negocio: " & Peticion.Valor("negocio"))
         End If
         Select Case Peticion.Operacion
             Case "obtenerNuevaEmision"
-                Return Resultado(Peticion, Movimientos(Peticion.Requerido("xmlEmision")).ToString(SaveOptions.DisableFormatting))
+                Return Peticion.Resultado(Movimientos(Peticion.Requerido("xmlEmision")).ToString(SaveOptions.DisableFormatting))
             Case "obtenerNuevaEmisionDXN"
                 Dim Emision = Movimientos(Peticion.Requerido("xmlEmision"))
                 Dim NoPoliza As String = Emision.<Movimiento>.@NoPoliza
-                Return Resultado(Peticion, Emision.ToString(SaveOptions.DisableFormatting) & "~" & Coleccion(XElement.Parse(Peticion.Requerido("xmlCobro")), NoPoliza).ToString(SaveOptions.DisableFormatting))
+                Return Peticion.Resultado(Emision.ToString(SaveOptions.DisableFormatting) & "~" & Coleccion(XElement.Parse(Peticion.Requerido("xmlCobro")), NoPoliza).ToString(SaveOptions.DisableFormatting))
             Case "CobroenLineaXML", "DomiciliacionenLineaXML"
-                Return New XElement(Peticion.Nombre(Peticion.Operacion & "Response"),
-                                    New XElement(Peticion.Nombre(Peticion.Operacion & "Result"), Cobro(XElement.Parse(Peticion.Requerido(If(Peticion.Operacion = "CobroenLineaXML", "strEntradaCobroenLinea", "strEntradaDomiciliacionenLinea"))))))
+                Return Peticion.Resultado(Cobro(XElement.Parse(Peticion.Requerido(If(Peticion.Operacion = "CobroenLineaXML", "strEntradaCobroenLinea", "strEntradaDomiciliacionenLinea")))))
             Case "RecuperaImpresionM15", "RecuperaImpresionPrueba"
                 Return Impresion(Peticion)
             Case "oplCollection"
                 Dim Solicitud = XElement.Parse(Peticion.Requerido("xml_collection"))
-                Return Resultado(Peticion, Coleccion(Solicitud, Solicitud.<Collection>.@NoPoliza).ToString(SaveOptions.DisableFormatting))
+                Return Peticion.Resultado(Coleccion(Solicitud, Solicitud.<Collection>.@NoPoliza).ToString(SaveOptions.DisableFormatting))
             Case "oplCancelation"
                 Dim Cancelacion = XElement.Parse(Peticion.Requerido("xml_cancelation")).<Cancelation>.First()
                 Dim Codigo = If(Cancelacion.@NoPoliza = "", "Falta NoPoliza", If(Cancelacion...<cuser>.Value = "", "Falta cuser", ""))
-                Return Resultado(Peticion, New XElement("oplCancelation", New XElement("Cancelation", New XAttribute("NoPoliza", Cancelacion.@NoPoliza),
+                Return Peticion.Resultado(New XElement("oplCancelation", New XElement("Cancelation", New XAttribute("NoPoliza", Cancelacion.@NoPoliza),
                                                                                         New XElement("Estatus", If(Codigo = "", "CANCELADA", "")), New XElement("CodigoError", Codigo))).ToString(SaveOptions.DisableFormatting))
             Case "getRefOpl"
                 Dim Poliza = XElement.Parse(Peticion.Requerido("xml_getpdfRefOpl"))...<poliza>.Value
                 If String.IsNullOrEmpty(Poliza) Then Throw New Falla("Falta poliza en getRefOpl.")
-                Return Resultado(Peticion, New XElement("oplCollection", New XElement("Collection", New XAttribute("NoPoliza", Poliza),
+                Return Peticion.Resultado(New XElement("oplCollection", New XElement("Collection", New XAttribute("NoPoliza", Poliza),
                                                                                       New XElement("referencia", "REF" & Poliza), New XElement("CodigoError", ""))).ToString(SaveOptions.DisableFormatting))
         End Select
         Return Nothing
-    End Function
-
-    ''' <summary>
-    ''' The operation's wrapped answer: its Response element holding its Result.
-    ''' </summary>
-    Private Function Resultado(Peticion As Peticion, Texto As String) As XElement
-        Return New XElement(Peticion.Nombre(Peticion.Operacion & "Response"), New XElement(Peticion.Nombre(Peticion.Operacion & "Result"), Texto))
     End Function
 
     ''' <summary>
@@ -160,7 +152,7 @@ Public Class Qualitas
             Codigo = "Falta NoPoliza"
         ElseIf Datos Is Nothing OrElse Datos.<number>.Value = "" Then
             Codigo = "Falta number"
-        ElseIf Not Luhn(Datos.<number>.Value) Then
+        ElseIf Not Luhn(Datos.<number>.Value, 12) Then
             Codigo = "Tarjeta rechazada"
         End If
         Return New XElement("oplCollection", New XElement("Collection", New XAttribute("NoPoliza", If(NoPoliza, "")),
@@ -179,7 +171,7 @@ Public Class Qualitas
         Dim Errores = If(Trans Is Nothing, "Falta Transaccion", If(String.IsNullOrEmpty(Tarjeta), "Falta NoTarjetaCredito", If(String.IsNullOrEmpty(Poliza), "Falta NoPoliza", "")))
         Dim Respuesta = New XElement("Transaccion", New XElement("Error", Errores))
         If Errores = "" Then
-            Dim Aprobada = Luhn(Tarjeta)
+            Dim Aprobada = Luhn(Tarjeta, 12)
             Respuesta.Add(New XElement("CENTEROFPAYMENTS",
                                        New XElement("cd_error", "00"),
                                        New XElement("response", If(Aprobada, "approved", "denied")),
@@ -187,17 +179,6 @@ Public Class Qualitas
                                        New XElement("foliocpagos", If(Aprobada, Folio(Poliza & Tarjeta), ""))))
         End If
         Return New XElement("Cobroenlinea", Respuesta)
-    End Function
-
-    Public Shared Function Luhn(Numero As String) As Boolean
-        If Numero.Length < 12 OrElse Not Numero.All(AddressOf Char.IsDigit) Then Return False
-        Dim Suma = 0
-        For i = 0 To Numero.Length - 1
-            Dim d = AscW(Numero(Numero.Length - 1 - i)) - 48
-            If i Mod 2 = 1 Then d = If(d * 2 > 9, d * 2 - 9, d * 2)
-            Suma += d
-        Next
-        Return Suma Mod 10 = 0
     End Function
 
     ''' <summary>
@@ -209,10 +190,10 @@ Public Class Qualitas
         Dim Datos = "?poliza=" & Uri.EscapeDataString(Peticion.Requerido("nPoliza")) & "&ramo=" & Uri.EscapeDataString(If(Peticion.Valor("Ramo"), "")) &
                     "&agente=" & Uri.EscapeDataString(Peticion.Requerido("NoAgente")) & "&negocio=" & Uri.EscapeDataString(If(Peticion.Valor("NoNegocio"), ""))
         Dim Urls = {"convenio", "recibos", "poliza"}.Select(Function(d) ContratoWcf.Direccion() & "/qualitas/pdf/" & d & ".pdf" & Datos).ToArray()
-        Return New XElement(Peticion.Nombre(Peticion.Operacion & "Response"),
-                            New XElement(Peticion.Nombre(Peticion.Operacion & "Result"), String.Join("|", Urls)),
-                            New XElement(Peticion.Nombre("URLPoliza"), Urls(2)),
-                            New XElement(Peticion.Nombre("URLRecibo"), Urls(1)),
-                            New XElement(Peticion.Nombre("URLTextos"), Urls(0)))
+        Dim Respuesta = Peticion.Resultado(String.Join("|", Urls))
+        Respuesta.Add(New XElement(Peticion.Nombre("URLPoliza"), Urls(2)),
+                      New XElement(Peticion.Nombre("URLRecibo"), Urls(1)),
+                      New XElement(Peticion.Nombre("URLTextos"), Urls(0)))
+        Return Respuesta
     End Function
 End Class

@@ -129,6 +129,14 @@ Public Class Peticion
     Public Function Nombre(Local As String) As XName
         Return If(Mensaje Is Nothing, XNamespace.None, Mensaje.Name.Namespace) + Local
     End Function
+
+    ''' <summary>
+    ''' The operation's wrapped answer: its Response element holding its Result, both in the
+    ''' request message's namespace.
+    ''' </summary>
+    Public Function Resultado(Contenido As Object) As XElement
+        Return New XElement(Nombre(Operacion & "Response"), New XElement(Nombre(Operacion & "Result"), Contenido))
+    End Function
 End Class
 
 ''' <summary>

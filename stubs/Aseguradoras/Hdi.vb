@@ -63,35 +63,23 @@ Public Class Hdi
     ''' </summary>
     Private Function PaquetesExpress(Peticion As Peticion) As XElement
         Dim m = Peticion.Mensaje
-        Dim Errores As New List(Of String), FormaPago As Integer, Valor As Decimal
-        Dim Lista = LeeCotizacion(m, "paquetes", Errores, FormaPago, Valor)
-        Dim Paquetes As New XElement(ns + "Paquetes")
-        If Errores.Count = 0 Then
-            For Each Paquete In Lista
-                Dim Id = Entero(Texto(Paquete, "IdPaquete"))
-                If Plan(Id) = "" Then
-                    Errores.Add("El paquete " & Id & " no existe.")
-                    Continue For
-                End If
+        Return Cotizacion(m, "paquetes", "IdPaquete", "ObtenerPaquetesExpressRespose", "Paquetes",
+            Function(Paquete, Id, FormaPago, Valor)
                 Dim Condiciones = Hijo(Hijo(Paquete, "ListaCondiciones"), "CondicionesTarificar")
                 Dim Configuracion = Hijo(Hijo(Paquete, "ListaConfiguraciones"), "ConfiguracionPaquete")
                 Dim Coberturas = CoberturasDelPlan(Plan(Id), Valor, Decimal_(Texto(Condiciones, "DeducibleDM")), Decimal_(Texto(Condiciones, "DeducibleRT")))
                 Dim t = Tarifica(Coberturas, Valor, Decimal_(Texto(Configuracion, "Descuento")), FormaPago, Decimal_(Texto(m, "IvaPorcentaje")))
-                Paquetes.Add(E("PaqueteCalculadoExpress",
-                               E("Clave", Id),
-                               E("Descripcion", Plan(Id)),
-                               E("Tarificaciones",
-                                 E("TarificacionExpress",
-                                   E("Coberturas", From c In t.Coberturas
-                                                   Select E("CoberturaCalculadaExpress", E("Clave", c.Clave), E("Regla", 0), E("Descripcion", c.Descripcion),
-                                                            E("SumaAsegurada", Num(c.SumaAsegurada)), E("Deducible", Num(c.Deducible)), E("PrimaNeta", Num(c.Prima)))),
-                                   t.TotalesXml("Totales"),
-                                   t.RecibosXml()))))
-            Next
-        End If
-        If Errores.Count <> 0 Then Paquetes.RemoveNodes()
-        Return E("ObtenerPaquetesExpressRespose",
-                 E("InformacionPaquetes", Paquetes, E("mensajes"), MensajesXml("errores", Errores)))
+                Return E("PaqueteCalculadoExpress",
+                         E("Clave", Id),
+                         E("Descripcion", Plan(Id)),
+                         E("Tarificaciones",
+                           E("TarificacionExpress",
+                             E("Coberturas", From c In t.Coberturas
+                                             Select E("CoberturaCalculadaExpress", E("Clave", c.Clave), E("Regla", 0), E("Descripcion", c.Descripcion),
+                                                      E("SumaAsegurada", Num(c.SumaAsegurada)), E("Deducible", Num(c.Deducible)), E("PrimaNeta", Num(c.Prima)))),
+                             t.TotalesXml("Totales"),
+                             t.RecibosXml())))
+            End Function)
     End Function
 
     ''' <summary>
@@ -99,16 +87,8 @@ Public Class Hdi
     ''' </summary>
     Private Function Paquetes(Peticion As Peticion) As XElement
         Dim m = Peticion.Mensaje
-        Dim Errores As New List(Of String), FormaPago As Integer, Valor As Decimal
-        Dim Lista = LeeCotizacion(m, "paquetesConCambios", Errores, FormaPago, Valor)
-        Dim ListaPaquetes As New XElement(ns + "ListaPaquetes")
-        If Errores.Count = 0 Then
-            For Each Paquete In Lista
-                Dim Id = Entero(Texto(Paquete, "Clave"))
-                If Plan(Id) = "" Then
-                    Errores.Add("El paquete " & Id & " no existe.")
-                    Continue For
-                End If
+        Return Cotizacion(m, "paquetesConCambios", "Clave", "ObtenerPaquetesResponse", "ListaPaquetes",
+            Function(Paquete, Id, FormaPago, Valor)
                 Dim Grupos = {"CoberturasObligatorias", "CoberturasObligatoriasOpcionales", "CoberturasOpcionales"}
                 Dim Enviadas = Grupos.Select(Function(g) CoberturasEnviadas(Hijo(Paquete, g), Valor)).ToList()
                 Dim t = Tarifica(Enviadas.SelectMany(Function(c) c).ToList(), Valor, Decimal_(Texto(Hijo(Paquete, "Ajuste"), "PorcentajeAjuste")), FormaPago, Decimal_(Texto(m, "IvaPorcentaje")))
@@ -120,29 +100,43 @@ Public Class Hdi
                     If i = 0 AndAlso Hijo(Paquete, "Vigencia") IsNot Nothing Then Paq.Add(E("Vigencia", Hijo(Paquete, "Vigencia").Elements()))
                 Next
                 Paq.Add(t.TotalesXml("Totales"), t.RecibosXml())
-                ListaPaquetes.Add(Paq)
-            Next
-        End If
-        If Errores.Count <> 0 Then ListaPaquetes.RemoveNodes()
-        Return E("ObtenerPaquetesResponse",
-                 E("InformacionPaquetes", ListaPaquetes, E("mensajes"), MensajesXml("errores", Errores)))
+                Return Paq
+            End Function)
     End Function
 
     ''' <summary>
-    ''' What both quotes read and check alike: the vehicle (key and model), the payment form and the
-    ''' packages sent in the list named; the vehicle's value once nothing is missing.
+    ''' What both quotes do alike: check the vehicle (key and model), the payment form and the
+    ''' packages sent in the list named, then price each package of a known plan (its code under
+    ''' NombreClave) with Precio, given the package, its code, the payment form and the vehicle's
+    ''' value. Any error empties the list of packages and comes back in errores.
     ''' </summary>
-    Private Function LeeCotizacion(m As XElement, NombreLista As String, Errores As List(Of String), ByRef FormaPago As Integer, ByRef Valor As Decimal) As List(Of XElement)
+    Private Function Cotizacion(m As XElement, NombreLista As String, NombreClave As String, Respuesta As String, NombrePaquetes As String,
+                                Precio As Func(Of XElement, Integer, Integer, Decimal, XElement)) As XElement
+        Dim Errores As New List(Of String)
         Dim Vehiculo = Hijo(m, "datosVehiculo")
         Dim Modelo = Entero(Texto(Vehiculo, "idModelo"))
         If Texto(Vehiculo, "idVehiculo") = "" Then Errores.Add("El vehículo (idVehiculo) es obligatorio.")
         If Modelo <= 0 Then Errores.Add("El modelo del vehículo (idModelo) es obligatorio.")
-        FormaPago = Entero(Texto(m, "idFormaPago"))
+        Dim FormaPago = Entero(Texto(m, "idFormaPago"))
         If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
         Dim Lista = Hijos(Hijo(m, NombreLista))
         If Lista.Count = 0 Then Errores.Add("No se envió ningún paquete a tarificar.")
-        If Errores.Count = 0 Then Valor = ValorAuto(Decimal_(Texto(m, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
-        Return Lista
+
+        Dim Paquetes As New XElement(ns + NombrePaquetes)
+        If Errores.Count = 0 Then
+            Dim Valor = ValorAuto(Decimal_(Texto(m, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
+            For Each Paquete In Lista
+                Dim Id = Entero(Texto(Paquete, NombreClave))
+                If Plan(Id) = "" Then
+                    Errores.Add("El paquete " & Id & " no existe.")
+                    Continue For
+                End If
+                Paquetes.Add(Precio(Paquete, Id, FormaPago, Valor))
+            Next
+        End If
+        If Errores.Count <> 0 Then Paquetes.RemoveNodes()
+        Return E(Respuesta,
+                 E("InformacionPaquetes", Paquetes, E("mensajes"), MensajesXml("errores", Errores)))
     End Function
 
     ''' <summary>

@@ -21,8 +21,8 @@ Public Class Zurich
             Case "COTIZACION_AUTOS_REQUEST" : Return Cotiza(Peticion, "COTIZACION_AUTOS_RESPONSE", Mx)
             Case "SOLICITUD_COT_AUTOS_REQ" : Return Cotiza(Peticion, "SOLICITUD_COT_AUTOS_RES", Com)
             Case "WSEmisionPolizaAutosReq" : Return Emite(Peticion)
-            Case "getWSImpresionPolizaAutos" : Return ImprimePoliza(Peticion)
-            Case "WSImpresionReciboReq" : Return ImprimeRecibo(Peticion)
+            Case "getWSImpresionPolizaAutos" : Return Imprime(Peticion, "getWSImpresionPolizaAutosResponse", "WSImpresionPolizaRes", "OK", "poliza", "Zurich - Póliza ")
+            Case "WSImpresionReciboReq" : Return Imprime(Peticion, "getWSImpresionrecibosAutosResponse", "WSImpresionReciboRes", "0", "recibo", "Zurich - Recibo de la póliza ")
         End Select
         Return Nothing
     End Function
@@ -105,18 +105,15 @@ Public Class Zurich
                             New XElement(Mx + "numPoliza", 1000000000L + Folio))
     End Function
 
-    Private Function ImprimePoliza(Peticion As Peticion) As XElement
+    ''' <summary>
+    ''' The print of the policy or of its receipt: the document (Elemento) in the answer Resultado,
+    ''' with code 0 and the message Ok; code 1 when no policy was sent.
+    ''' </summary>
+    Private Function Imprime(Peticion As Peticion, Respuesta As String, Resultado As String, Ok As String, Elemento As String, Titulo As String) As XElement
         Dim Poliza = Numero(Peticion.Valor("poliza"))
-        Dim Res As New XElement("WSImpresionPolizaRes", New XElement("codigoresp", If(Poliza = 0, 1, 0)), New XElement("mensage", If(Poliza = 0, "Póliza requerida", "OK")))
-        If Poliza <> 0 Then Res.Add(New XElement("poliza", Convert.ToBase64String(Pdf("Zurich - Póliza " & Poliza, {"Agente: " & Peticion.Valor("agente"), "Endoso: " & Peticion.Valor("endoso")}))))
-        Return New XElement("getWSImpresionPolizaAutosResponse", Res)
-    End Function
-
-    Private Function ImprimeRecibo(Peticion As Peticion) As XElement
-        Dim Poliza = Numero(Peticion.Valor("poliza"))
-        Dim Res As New XElement("WSImpresionReciboRes", New XElement("codigoresp", If(Poliza = 0, 1, 0)), New XElement("mensage", If(Poliza = 0, "Póliza requerida", "0")))
-        If Poliza <> 0 Then Res.Add(New XElement("recibo", Convert.ToBase64String(Pdf("Zurich - Recibo de la póliza " & Poliza, {"Agente: " & Peticion.Valor("agente"), "Endoso: " & Peticion.Valor("endoso")}))))
-        Return New XElement("getWSImpresionrecibosAutosResponse", Res)
+        Dim Res As New XElement(Resultado, New XElement("codigoresp", If(Poliza = 0, 1, 0)), New XElement("mensage", If(Poliza = 0, "Póliza requerida", Ok)))
+        If Poliza <> 0 Then Res.Add(New XElement(Elemento, Convert.ToBase64String(Pdf(Titulo & Poliza, {"Agente: " & Peticion.Valor("agente"), "Endoso: " & Peticion.Valor("endoso")}))))
+        Return New XElement(Respuesta, Res)
     End Function
 
     Private Shared Function Numero(Texto As String) As Decimal

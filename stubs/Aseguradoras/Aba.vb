@@ -53,7 +53,7 @@ Public Class Aba
             Case "CotizaAuto" : Salida = Cotiza(Entrada)
             Case "EmitePoliza" : Salida = Emite(Entrada)
             Case "ImpresionSegmentacion"
-                Salida = New XElement("IM", New XElement("PATHPDF", ContratoWcf.Direccion() & "/aba/impresion/pdf?POL=" & Uri.EscapeDataString(Requerido(Entrada, "POL")) &
+                Salida = New XElement("IM", New XElement("PATHPDF", Direccion & "/aba/impresion/pdf?POL=" & Uri.EscapeDataString(Requerido(Entrada, "POL")) &
                                                                    "&CLAVE=" & Uri.EscapeDataString(Entrada.<CLAVE>.Value) & "&INCISO=" & Entrada.<INCISO>.Value))
             Case "ObtenerMunicipioPorCP"
                 ' The municipality is the postal code's first three digits.

@@ -146,7 +146,7 @@ Public Class Ana
         Dim Poliza = t.Element("poliza")
         If Poliza Is Nothing OrElse CStr(Poliza.Attribute("id")) = "" Then Return "Falta el numero de poliza"
         Dim Id = CStr(Poliza.Attribute("id")) & If(CStr(Poliza.Attribute("endoso")) <> "", "-" & CStr(Poliza.Attribute("endoso")), "")
-        Poliza.SetAttributeValue("link", Direccion() & "/ana/documentos/" & Uri.EscapeDataString(Id) & ".pdf")
+        Poliza.SetAttributeValue("link", Direccion & "/ana/documentos/" & Uri.EscapeDataString(Id) & ".pdf")
         Return ""
     End Function
 End Class

@@ -202,16 +202,6 @@ Public Module ContratoWcf
     End Function
 
     ''' <summary>
-    ''' The stand-in's own address, for the links to the documents it prints: the port given as
-    ''' its first argument or its Puerto setting, as Programa reads them.
-    ''' </summary>
-    Public Function Direccion() As String
-        Dim Argumentos = Environment.GetCommandLineArgs()
-        Dim Puerto = If(Argumentos.Length > 1, Argumentos(1), System.Configuration.ConfigurationManager.AppSettings("Puerto"))
-        Return "http://127.0.0.1:" & If(String.IsNullOrEmpty(Puerto), "8085", Puerto)
-    End Function
-
-    ''' <summary>
     ''' The text of the first element of this name at or under Nodo (a field of a document sent in
     ''' the request), or a fault for the caller when it is missing or empty.
     ''' </summary>

@@ -39,7 +39,7 @@ Public Class Gnp
     End Function
 
     Private Function Pdf(Peticion As Peticion, Documento As String, Poliza As String, Intermediario As String) As String
-        Return ContratoWcf.Direccion() & "/gnp/pdf/" & Documento & "/" & Uri.EscapeDataString(Poliza) & "/" & Uri.EscapeDataString(If(Intermediario, ""))
+        Return Direccion & "/gnp/pdf/" & Documento & "/" & Uri.EscapeDataString(Poliza) & "/" & Uri.EscapeDataString(If(Intermediario, ""))
     End Function
 
     ''' <summary>

@@ -131,7 +131,7 @@ Public Class GralSeguros
         Return New emisionPolizaResponse With {.exito = True, .mensaje = "",
             .poliza = New poliza With {.poliza1 = Numero, .ramo = 1, .sucursal = 1, .numEndoso = 0, .tipoEndoso = 0},
             .listaDocumentos = Nombres.Select(Function(n, i) New SDTDocumentosSDTDocumentosItem With {.nombre = n,
-                .liga = Direccion() & "/gs/documentos/" & Numero & "-" & (i + 1) & ".pdf"}).ToArray()}
+                .liga = Direccion & "/gs/documentos/" & Numero & "-" & (i + 1) & ".pdf"}).ToArray()}
     End Function
 
     Private Function Documento(Peticion As Peticion) As Object

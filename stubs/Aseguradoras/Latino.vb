@@ -193,7 +193,7 @@ Public Class Latino
             Return Respuesta
         End If
         Dim Poliza = "15" & NumeroCotizacion.Substring(1).PadLeft(10, "0"c)
-        Dim Base = Direccion() & "/latino/caratula/"
+        Dim Base = Direccion & "/latino/caratula/"
         Respuesta.NumeroPoliza = Poliza
         Respuesta.Caratula = String.Join("|", Enumerable.Range(0, Documentos.Length).Select(Function(i) Base & Poliza & "-" & i & ".pdf"))
         Mensajes(Respuesta)

@@ -13,6 +13,11 @@ Imports System.Threading
 Public Module Programa
     Private ReadOnly Aseguradoras As New Dictionary(Of String, IAseguradora)(StringComparer.OrdinalIgnoreCase)
 
+    ''' <summary>
+    ''' The stand-in's own address (http://127.0.0.1:port), for the links to the documents it prints.
+    ''' </summary>
+    Public Direccion As String
+
     Public Sub Main(args As String())
         For Each Tipo In GetType(Programa).Assembly.GetTypes()
             If GetType(IAseguradora).IsAssignableFrom(Tipo) AndAlso Not Tipo.IsInterface AndAlso Not Tipo.IsAbstract Then
@@ -23,10 +28,11 @@ Public Module Programa
 
         Dim Puerto = If(args.Length > 0, args(0), ConfigurationManager.AppSettings("Puerto"))
         If String.IsNullOrEmpty(Puerto) Then Puerto = "8085"
+        Direccion = "http://127.0.0.1:" & Puerto
         Dim Escucha As New HttpListener()
-        Escucha.Prefixes.Add("http://127.0.0.1:" & Puerto & "/")
+        Escucha.Prefixes.Add(Direccion & "/")
         Escucha.Start()
-        Console.WriteLine("Aseguradoras escuchando en http://127.0.0.1:" & Puerto & "/ (" & String.Join(", ", Aseguradoras.Keys) & ")")
+        Console.WriteLine("Aseguradoras escuchando en " & Direccion & "/ (" & String.Join(", ", Aseguradoras.Keys) & ")")
         Do
             Dim Contexto = Escucha.GetContext()
             ThreadPool.QueueUserWorkItem(Sub() Atiende(Contexto))

@@ -17,7 +17,7 @@ Public Class Qualitas
     Public Function Atiende(Peticion As Peticion) As Object Implements IAseguradora.Atiende
         If Peticion.Ruta.StartsWith("/pdf/") Then
             Return Pdf("Qualitas", "Documento: " & Peticion.Operacion, "Poliza: " & Peticion.Valor("poliza"),
-                                          "Ramo: " & Peticion.Valor("ramo"), "Agente: " & Peticion.Valor("agente"), "Negocio: " & Peticion.Valor("negocio"))
+                          "Ramo: " & Peticion.Valor("ramo"), "Agente: " & Peticion.Valor("agente"), "Negocio: " & Peticion.Valor("negocio"))
         End If
         Select Case Peticion.Operacion
             Case "obtenerNuevaEmision"
@@ -37,12 +37,12 @@ Public Class Qualitas
                 Dim Cancelacion = XElement.Parse(Peticion.Requerido("xml_cancelation")).<Cancelation>.First()
                 Dim Codigo = If(Cancelacion.@NoPoliza = "", "Falta NoPoliza", If(Cancelacion...<cuser>.Value = "", "Falta cuser", ""))
                 Return Peticion.Resultado(New XElement("oplCancelation", New XElement("Cancelation", New XAttribute("NoPoliza", Cancelacion.@NoPoliza),
-                                                                                        New XElement("Estatus", If(Codigo = "", "CANCELADA", "")), New XElement("CodigoError", Codigo))).ToString(SaveOptions.DisableFormatting))
+                                                                                       New XElement("Estatus", If(Codigo = "", "CANCELADA", "")), New XElement("CodigoError", Codigo))).ToString(SaveOptions.DisableFormatting))
             Case "getRefOpl"
                 Dim Poliza = XElement.Parse(Peticion.Requerido("xml_getpdfRefOpl"))...<poliza>.Value
                 If String.IsNullOrEmpty(Poliza) Then Throw New Falla("Falta poliza en getRefOpl.")
                 Return Peticion.Resultado(New XElement("oplCollection", New XElement("Collection", New XAttribute("NoPoliza", Poliza),
-                                                                                      New XElement("referencia", "REF" & Poliza), New XElement("CodigoError", ""))).ToString(SaveOptions.DisableFormatting))
+                                                                                     New XElement("referencia", "REF" & Poliza), New XElement("CodigoError", ""))).ToString(SaveOptions.DisableFormatting))
         End Select
         Return Nothing
     End Function
@@ -189,7 +189,7 @@ Public Class Qualitas
     Private Function Impresion(Peticion As Peticion) As XElement
         Dim Datos = "?poliza=" & Uri.EscapeDataString(Peticion.Requerido("nPoliza")) & "&ramo=" & Uri.EscapeDataString(If(Peticion.Valor("Ramo"), "")) &
                     "&agente=" & Uri.EscapeDataString(Peticion.Requerido("NoAgente")) & "&negocio=" & Uri.EscapeDataString(If(Peticion.Valor("NoNegocio"), ""))
-        Dim Urls = {"convenio", "recibos", "poliza"}.Select(Function(d) ContratoWcf.Direccion() & "/qualitas/pdf/" & d & ".pdf" & Datos).ToArray()
+        Dim Urls = {"convenio", "recibos", "poliza"}.Select(Function(d) Direccion & "/qualitas/pdf/" & d & ".pdf" & Datos).ToArray()
         Dim Respuesta = Peticion.Resultado(String.Join("|", Urls))
         Respuesta.Add(New XElement(Peticion.Nombre("URLPoliza"), Urls(2)),
                       New XElement(Peticion.Nombre("URLRecibo"), Urls(1)),

@@ -17,7 +17,7 @@ Public Class Aba
 
     Public Function Atiende(Peticion As Peticion) As Object Implements IAseguradora.Atiende
         If Peticion.Ruta.StartsWith("/impresion/pdf") Then
-            Return PdfPoliza.Documento("ABA Seguros", "Poliza: " & Peticion.Valor("POL"), "Clave: " & Peticion.Valor("CLAVE"), "Inciso: " & Peticion.Valor("INCISO"))
+            Return Pdf("ABA Seguros", "Poliza: " & Peticion.Valor("POL"), "Clave: " & Peticion.Valor("CLAVE"), "Inciso: " & Peticion.Valor("INCISO"))
         End If
         If Peticion.Operacion <> "Entrada" Then Return Nothing
         Dim Operacion = Peticion.Accion.Split("/"c).Last()
@@ -53,7 +53,7 @@ Public Class Aba
             Case "CotizaAuto" : Salida = Cotiza(Entrada)
             Case "EmitePoliza" : Salida = Emite(Entrada)
             Case "ImpresionSegmentacion"
-                Salida = New XElement("IM", New XElement("PATHPDF", ContratoWcf.Direccion() & "/aba/impresion/pdf?POL=" & Uri.EscapeDataString(Requerido(Entrada, "POL")) &
+                Salida = New XElement("IM", New XElement("PATHPDF", Direccion & "/aba/impresion/pdf?POL=" & Uri.EscapeDataString(Requerido(Entrada, "POL")) &
                                                                    "&CLAVE=" & Uri.EscapeDataString(Entrada.<CLAVE>.Value) & "&INCISO=" & Entrada.<INCISO>.Value))
             Case "ObtenerMunicipioPorCP"
                 ' The municipality is the postal code's first three digits.
@@ -81,12 +81,6 @@ Public Class Aba
                 Return Nothing
         End Select
         Return Salida
-    End Function
-
-    Private Function Requerido(Entrada As XElement, Nombre As String) As String
-        Dim Valor = Entrada.DescendantsAndSelf(Nombre).FirstOrDefault()?.Value
-        If String.IsNullOrEmpty(Valor) Then Throw New Falla("Falta " & Nombre & ".")
-        Return Valor
     End Function
 
     ''' <summary>

@@ -63,44 +63,23 @@ Public Class Hdi
     ''' </summary>
     Private Function PaquetesExpress(Peticion As Peticion) As XElement
         Dim m = Peticion.Mensaje
-        Dim Errores As New List(Of String)
-        Dim Vehiculo = Hijo(m, "datosVehiculo")
-        Dim Modelo = Entero(Texto(Vehiculo, "idModelo"))
-        If Texto(Vehiculo, "idVehiculo") = "" Then Errores.Add("El vehículo (idVehiculo) es obligatorio.")
-        If Modelo <= 0 Then Errores.Add("El modelo del vehículo (idModelo) es obligatorio.")
-        Dim FormaPago = Entero(Texto(m, "idFormaPago"))
-        If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
-        Dim Lista = Hijos(Hijo(m, "paquetes"))
-        If Lista.Count = 0 Then Errores.Add("No se envió ningún paquete a tarificar.")
-
-        Dim Paquetes As New XElement(ns + "Paquetes")
-        If Errores.Count = 0 Then
-            Dim Valor = ValorAuto(Decimal_(Texto(m, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
-            For Each Paquete In Lista
-                Dim Id = Entero(Texto(Paquete, "IdPaquete"))
-                If Plan(Id) = "" Then
-                    Errores.Add("El paquete " & Id & " no existe.")
-                    Continue For
-                End If
+        Return Cotizacion(m, "paquetes", "IdPaquete", "ObtenerPaquetesExpressRespose", "Paquetes",
+            Function(Paquete, Id, FormaPago, Valor)
                 Dim Condiciones = Hijo(Hijo(Paquete, "ListaCondiciones"), "CondicionesTarificar")
                 Dim Configuracion = Hijo(Hijo(Paquete, "ListaConfiguraciones"), "ConfiguracionPaquete")
                 Dim Coberturas = CoberturasDelPlan(Plan(Id), Valor, Decimal_(Texto(Condiciones, "DeducibleDM")), Decimal_(Texto(Condiciones, "DeducibleRT")))
                 Dim t = Tarifica(Coberturas, Valor, Decimal_(Texto(Configuracion, "Descuento")), FormaPago, Decimal_(Texto(m, "IvaPorcentaje")))
-                Paquetes.Add(E("PaqueteCalculadoExpress",
-                               E("Clave", Id),
-                               E("Descripcion", Plan(Id)),
-                               E("Tarificaciones",
-                                 E("TarificacionExpress",
-                                   E("Coberturas", From c In t.Coberturas
-                                                   Select E("CoberturaCalculadaExpress", E("Clave", c.Clave), E("Regla", 0), E("Descripcion", c.Descripcion),
-                                                            E("SumaAsegurada", Num(c.SumaAsegurada)), E("Deducible", Num(c.Deducible)), E("PrimaNeta", Num(c.Prima)))),
-                                   t.TotalesXml("Totales"),
-                                   t.RecibosXml()))))
-            Next
-        End If
-        If Errores.Count <> 0 Then Paquetes.RemoveNodes()
-        Return E("ObtenerPaquetesExpressRespose",
-                 E("InformacionPaquetes", Paquetes, E("mensajes"), MensajesXml("errores", Errores)))
+                Return E("PaqueteCalculadoExpress",
+                         E("Clave", Id),
+                         E("Descripcion", Plan(Id)),
+                         E("Tarificaciones",
+                           E("TarificacionExpress",
+                             E("Coberturas", From c In t.Coberturas
+                                             Select E("CoberturaCalculadaExpress", E("Clave", c.Clave), E("Regla", 0), E("Descripcion", c.Descripcion),
+                                                      E("SumaAsegurada", Num(c.SumaAsegurada)), E("Deducible", Num(c.Deducible)), E("PrimaNeta", Num(c.Prima)))),
+                             t.TotalesXml("Totales"),
+                             t.RecibosXml())))
+            End Function)
     End Function
 
     ''' <summary>
@@ -108,25 +87,8 @@ Public Class Hdi
     ''' </summary>
     Private Function Paquetes(Peticion As Peticion) As XElement
         Dim m = Peticion.Mensaje
-        Dim Errores As New List(Of String)
-        Dim Vehiculo = Hijo(m, "datosVehiculo")
-        Dim Modelo = Entero(Texto(Vehiculo, "idModelo"))
-        If Texto(Vehiculo, "idVehiculo") = "" Then Errores.Add("El vehículo (idVehiculo) es obligatorio.")
-        If Modelo <= 0 Then Errores.Add("El modelo del vehículo (idModelo) es obligatorio.")
-        Dim FormaPago = Entero(Texto(m, "idFormaPago"))
-        If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
-        Dim Lista = Hijos(Hijo(m, "paquetesConCambios"))
-        If Lista.Count = 0 Then Errores.Add("No se envió ningún paquete a tarificar.")
-
-        Dim ListaPaquetes As New XElement(ns + "ListaPaquetes")
-        If Errores.Count = 0 Then
-            Dim Valor = ValorAuto(Decimal_(Texto(m, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
-            For Each Paquete In Lista
-                Dim Id = Entero(Texto(Paquete, "Clave"))
-                If Plan(Id) = "" Then
-                    Errores.Add("El paquete " & Id & " no existe.")
-                    Continue For
-                End If
+        Return Cotizacion(m, "paquetesConCambios", "Clave", "ObtenerPaquetesResponse", "ListaPaquetes",
+            Function(Paquete, Id, FormaPago, Valor)
                 Dim Grupos = {"CoberturasObligatorias", "CoberturasObligatoriasOpcionales", "CoberturasOpcionales"}
                 Dim Enviadas = Grupos.Select(Function(g) CoberturasEnviadas(Hijo(Paquete, g), Valor)).ToList()
                 Dim t = Tarifica(Enviadas.SelectMany(Function(c) c).ToList(), Valor, Decimal_(Texto(Hijo(Paquete, "Ajuste"), "PorcentajeAjuste")), FormaPago, Decimal_(Texto(m, "IvaPorcentaje")))
@@ -138,12 +100,43 @@ Public Class Hdi
                     If i = 0 AndAlso Hijo(Paquete, "Vigencia") IsNot Nothing Then Paq.Add(E("Vigencia", Hijo(Paquete, "Vigencia").Elements()))
                 Next
                 Paq.Add(t.TotalesXml("Totales"), t.RecibosXml())
-                ListaPaquetes.Add(Paq)
+                Return Paq
+            End Function)
+    End Function
+
+    ''' <summary>
+    ''' What both quotes do alike: check the vehicle (key and model), the payment form and the
+    ''' packages sent in the list named, then price each package of a known plan (its code under
+    ''' NombreClave) with Precio, given the package, its code, the payment form and the vehicle's
+    ''' value. Any error empties the list of packages and comes back in errores.
+    ''' </summary>
+    Private Function Cotizacion(m As XElement, NombreLista As String, NombreClave As String, Respuesta As String, NombrePaquetes As String,
+                                Precio As Func(Of XElement, Integer, Integer, Decimal, XElement)) As XElement
+        Dim Errores As New List(Of String)
+        Dim Vehiculo = Hijo(m, "datosVehiculo")
+        Dim Modelo = Entero(Texto(Vehiculo, "idModelo"))
+        If Texto(Vehiculo, "idVehiculo") = "" Then Errores.Add("El vehículo (idVehiculo) es obligatorio.")
+        If Modelo <= 0 Then Errores.Add("El modelo del vehículo (idModelo) es obligatorio.")
+        Dim FormaPago = Entero(Texto(m, "idFormaPago"))
+        If Exhibiciones(FormaPago) = 0 Then Errores.Add("La forma de pago " & FormaPago & " no existe.")
+        Dim Lista = Hijos(Hijo(m, NombreLista))
+        If Lista.Count = 0 Then Errores.Add("No se envió ningún paquete a tarificar.")
+
+        Dim Paquetes As New XElement(ns + NombrePaquetes)
+        If Errores.Count = 0 Then
+            Dim Valor = ValorAuto(Decimal_(Texto(m, "SumaAsegurada")), Modelo, Texto(Vehiculo, "idVehiculo"))
+            For Each Paquete In Lista
+                Dim Id = Entero(Texto(Paquete, NombreClave))
+                If Plan(Id) = "" Then
+                    Errores.Add("El paquete " & Id & " no existe.")
+                    Continue For
+                End If
+                Paquetes.Add(Precio(Paquete, Id, FormaPago, Valor))
             Next
         End If
-        If Errores.Count <> 0 Then ListaPaquetes.RemoveNodes()
-        Return E("ObtenerPaquetesResponse",
-                 E("InformacionPaquetes", ListaPaquetes, E("mensajes"), MensajesXml("errores", Errores)))
+        If Errores.Count <> 0 Then Paquetes.RemoveNodes()
+        Return E(Respuesta,
+                 E("InformacionPaquetes", Paquetes, E("mensajes"), MensajesXml("errores", Errores)))
     End Function
 
     ''' <summary>
@@ -219,12 +212,12 @@ Public Class Hdi
     ''' </summary>
     Private Function PolizaPdf(Peticion As Peticion, Accion As String) As XElement
         Dim NumeroPoliza = Peticion.Requerido("NumeroPoliza")
-        Dim Documento = PdfPoliza.Documento("HDI Seguros - Póliza de automóviles",
-                                            "Póliza: " & NumeroPoliza,
-                                            "Cotización: " & Peticion.Valor("Cotizacion"),
-                                            "Agencia: " & Peticion.Valor("Agencia"),
-                                            "Usuario: " & Peticion.Valor("usuario"),
-                                            If(Accion = "ObtenerPolizaYReciboPDF", "Con recibo de pago", If(Accion = "ObtenerPolizaSinRecibosPDF", "Sin recibos", "")))
+        Dim Documento = Pdf("HDI Seguros - Póliza de automóviles",
+                            "Póliza: " & NumeroPoliza,
+                            "Cotización: " & Peticion.Valor("Cotizacion"),
+                            "Agencia: " & Peticion.Valor("Agencia"),
+                            "Usuario: " & Peticion.Valor("usuario"),
+                            If(Accion = "ObtenerPolizaYReciboPDF", "Con recibo de pago", If(Accion = "ObtenerPolizaSinRecibosPDF", "Sin recibos", "")))
         Return E("ByteArrayMessage",
                  E("ByteArrayContract", E("ByteArray", Convert.ToBase64String(Documento)), E("RemainingBytes", 0)))
     End Function
@@ -297,7 +290,7 @@ Public Class Hdi
         If Errores.Count = 0 Then
             If InfoPago Is Nothing Then
                 Errores.Add("No se enviaron los datos de pago.")
-            ElseIf Not Luhn(Tarjeta) Then
+            ElseIf Not Luhn(Tarjeta, 13, 19) Then
                 Errores.Add("Tarjeta rechazada: el número de tarjeta no es válido.")
             ElseIf Not (Vence Like "####" AndAlso Entero(Left(Vence, 2)) >= 1 AndAlso Entero(Left(Vence, 2)) <= 12) Then
                 Errores.Add("Tarjeta rechazada: la fecha de vencimiento no es válida.")
@@ -526,17 +519,6 @@ Public Class Hdi
 
     Private Shared Function Num(d As Decimal) As String
         Return d.ToString("0.##", Mx)
-    End Function
-
-    Private Shared Function Luhn(Numero As String) As Boolean
-        If Not (Numero.Length >= 13 AndAlso Numero.Length <= 19 AndAlso Numero.All(AddressOf Char.IsDigit)) Then Return False
-        Dim Suma = 0
-        For i = 0 To Numero.Length - 1
-            Dim d = AscW(Numero(Numero.Length - 1 - i)) - 48
-            If i Mod 2 = 1 Then d = If(d * 2 > 9, d * 2 - 9, d * 2)
-            Suma += d
-        Next
-        Return Suma Mod 10 = 0
     End Function
 
 #End Region

@@ -998,6 +998,7 @@ Public Class sFuncionamientoPaginas
 
                                 End If
                         End Select
+                        Frase = "N"
                 End Select
 
                 If I = 4 Then

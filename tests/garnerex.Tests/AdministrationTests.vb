@@ -22,6 +22,7 @@ Public Class AdministrationTests
         Assert.Equal("un mil doscientos treinta y cuatro Pesos 56/100 M.N.", p.montoALetra("1234.56"))
         Assert.Equal("un millón Pesos 00/100 M.N.", p.montoALetra("1000000"))
         Assert.Equal("un millón cien mil Pesos 00/100 M.N.", p.montoALetra("1100000"))
+        Assert.Equal("veinte mil uno Pesos 00/100 M.N.", p.montoALetra("20001"))
         Assert.Equal("dos millones quinientos Pesos 00/100 M.N.", p.montoALetra("2000500"))
         Assert.Equal("ciento veintitres millones cuatrocientos cincuenta y seis mil setecientos ochenta y nueve Pesos 00/100 M.N.", p.montoALetra("123456789"))
         Assert.Equal("", p.montoALetra("1000000000"))

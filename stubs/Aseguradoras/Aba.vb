@@ -108,9 +108,15 @@ Public Class Aba
         {"42", "Asistencia legal"}, {"49", "Accidentes al Conductor"}, {"116", "Asistencia en Viaje"}, {"473", "RC Fallecimiento"}, {"552", "RC Extranjero"}, {"561", "RC Personas Obligatoria"}}
 
     ''' <summary>
+    ''' The packages offered, by the code that ObjAba.Paquete sends, and how each scales the damage
+    ''' and theft rates: 1 plus 25%, 2 in full, 3 and 460 without them.
+    ''' </summary>
+    Private Shared ReadOnly Escalas As New Dictionary(Of String, Decimal) From {{"1", 1.25D}, {"2", 1D}, {"3", 0D}, {"460", 0D}}
+
+    ''' <summary>
     ''' Rates each coverage sent (and names it): damage 3% and theft 1% of the sum (the commercial value from
-    ''' the model year when none is sent), every other coverage 0.05% of its sum; the package scales
-    ''' the damage and theft rates (1 plus 25%, 2 in full, 3 and 460 without them).
+    ''' the model year when none is sent), scaled by the package (Escalas), every other coverage 0.05%
+    ''' of its sum. A package not offered gets the service's fault.
     ''' </summary>
     Private Function Cotiza(Cot As XElement) As XElement
         Dim Inicio = Date.Parse(Requerido(Cot, "INIVIG"), CultureInfo.InvariantCulture)
@@ -122,7 +128,8 @@ Public Class Aba
         Dim Paq = Requerido(Inciso, "PAQ")
         Dim N = Pagos(Requerido(Cot, "FP"))
         Dim Comercial = Math.Round(300000D * CDec(Math.Pow(0.9, Math.Max(0, Inicio.Year - Modelo))), 0)
-        Dim Escala = If(Paq = "1", 1.25D, If(Paq = "2", 1D, 0D))
+        Dim Escala As Decimal
+        If Not Escalas.TryGetValue(Paq, Escala) Then Throw New Falla("El paquete " & Paq & " no existe.")
         Dim Descuento = Val(Inciso.<PD>.Value) / 100
 
         Dim PNeta = 0D

@@ -5,17 +5,19 @@ Imports System.Text
 ''' (CrmOT.asmx, CrmPol.asmx, AutosCat.asmx), for the clients in EL's wsCrmOT, wsCrmPol and
 ''' wsAutosCat. Registrations answer the CRM's XML (&lt;Registro Registrado="..."&gt;&lt;Error/&gt;)
 ''' with a number made from the data sent and the attachments received; CveAmis answers a
-''' version's codes, one per key family, made from the version id.
+''' version's codes from the catalog's own table, one per key family.
 ''' </summary>
 Public Class Crm
     Implements IAseguradora
 
     ''' <summary>
-    ''' Key families of a version's codes, as PolizaDAO.Selecciona looks them up: the AMIS key, one
-    ''' per insurer, then use, service and the two vehicle-type codes.
+    ''' The catalog: each version's codes by key family, as PolizaDAO.Selecciona looks them up (the
+    ''' AMIS key, one per insurer, then use, service and the two vehicle-type codes). It holds the
+    ''' sample version 1001 with the codes db/seed.sql gives it.
     ''' </summary>
-    Private Shared ReadOnly Familias As String() = {"AMI", "QUA", "ABA", "GNP", "ZUR", "AXA", "ATL", "HDI", "MAP", "GSE", "ANA", "AFI", "LAT", "BAN"}
-    Private Shared ReadOnly Atributos As String() = {"USO", "SER", "TV", "CV"}
+    Private Shared ReadOnly Versiones As New Dictionary(Of Long, (ID As String, Cve As String)()) From {
+        {1001, {("AMI", "12345"), ("QUA", "12345"), ("ABA", "5001"), ("GNP", "AUT010203"), ("ZUR", "7001"), ("AXA", "A1001"), ("ATL", "1001"), ("HDI", "3001"),
+                ("MAP", "1234501"), ("GSE", "2001"), ("ANA", "6001"), ("AFI", "8001"), ("LAT", "9001"), ("BAN", "1601"), ("USO", "1"), ("SER", "1"), ("TV", "1"), ("CV", "1")}}}
 
     Public ReadOnly Property Prefijo As String Implements IAseguradora.Prefijo
         Get
@@ -106,9 +108,7 @@ Public Class Crm
     End Function
 
     ''' <summary>
-    ''' A version's codes: the version id, five digits, for the AMIS key and every insurer; for use,
-    ''' service and the vehicle types, 1 for odd versions and 2 for even ones. A version id below 1
-    ''' names no version: the list comes back empty.
+    ''' A version's codes from the catalog (Versiones); a version it does not hold gets an empty list.
     ''' </summary>
     Private Function CveAmis(Peticion As Peticion) As XElement
         Peticion.Requerido("User")
@@ -116,12 +116,10 @@ Public Class Crm
         If Not Long.TryParse(Peticion.Requerido("VersionID"), VersionID) Then Throw New Falla("VersionID no es un número.")
         Dim Lista = Peticion.Nombre("CveAmisResult")
         Dim Resultado As New XElement(Lista)
-        If VersionID >= 1 Then
-            For Each Familia In Familias
-                Resultado.Add(Codigo(Peticion, Familia, VersionID.ToString("00000")))
-            Next
-            For Each Atributo In Atributos
-                Resultado.Add(Codigo(Peticion, Atributo, CStr(2 - VersionID Mod 2)))
+        Dim Codigos As (ID As String, Cve As String)() = Nothing
+        If Versiones.TryGetValue(VersionID, Codigos) Then
+            For Each c In Codigos
+                Resultado.Add(Codigo(Peticion, c.ID, c.Cve))
             Next
         End If
         Return New XElement(Peticion.Nombre("CveAmisResponse"), Resultado)

@@ -80,10 +80,13 @@ Public Class AbaJobTests
     End Sub
 
     <Fact>
-    Public Sub AQuoteWithAPaymentFormAbaHasNotComesBackAndNothingIsStored()
-        Dim No = Cotiza("Amplia", "Anual")
-        Assert.Empty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 1", No).Rows)
-        Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "Cotizar" AndAlso r("Tipo").ToString() = "Notificación" AndAlso r("Mensaje").ToString() = "Falta FP.")
+    Public Sub AQuoteWithAPaymentFormOrAPackageAbaHasNotComesBackAndNothingIsStored()
+        ' Limitada maps to no ABA package (ObjAba.Paquete sends 0).
+        For Each Caso In {("Amplia", "Anual", "Falta FP."), ("Limitada", "Semestral", "El paquete 0 no existe.")}
+            Dim No = Cotiza(Caso.Item1, Caso.Item2)
+            Assert.Empty(Consulta("SELECT CotizacionID FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 1", No).Rows)
+            Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "Cotizar" AndAlso r("Tipo").ToString() = "Notificación" AndAlso r("Mensaje").ToString() = Caso.Item3)
+        Next
     End Sub
 
 End Class

@@ -28,8 +28,9 @@ Public Class CrmJobTests
         Dim UrlWeb = Consulta("SELECT UrlWeb FROM Config").Rows(0)(0).ToString()
         Dim Codigos = CType(Servidor.Trabajo("ObteniendoCveAmis", "VersionID", "1001", "EndPoints", UrlWeb)("Resultado"), JArray)
         Assert.Equal(18, Codigos.Count)
-        Assert.Equal({"AMI", "01001"}, {Codigos(0)("ID").ToString(), Codigos(0)("Cve").ToString()})
-        Assert.Empty(CType(Servidor.Trabajo("ObteniendoCveAmis", "VersionID", "0", "EndPoints", UrlWeb)("Resultado"), JArray))
+        Assert.Equal({"AMI", "12345", "ABA", "5001"}, {Codigos(0)("ID").ToString(), Codigos(0)("Cve").ToString(), Codigos(2)("ID").ToString(), Codigos(2)("Cve").ToString()})
+        ' A version the catalog does not hold has no codes.
+        Assert.Empty(CType(Servidor.Trabajo("ObteniendoCveAmis", "VersionID", "999999", "EndPoints", UrlWeb)("Resultado"), JArray))
     End Sub
 
     <Fact>

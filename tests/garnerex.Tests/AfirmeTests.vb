@@ -42,8 +42,8 @@ Public Class AfirmeJobTests
         Dim Cot = Cotizacion(No, 11)
         Assert.True(CDec(Cot("PrimaNeta")) > 0)
         Assert.Equal(CDec(Cot("PrimaNeta")) + CDec(Cot("Recargo")) + CDec(Cot("Derecho")) + CDec(Cot("Impuesto")), CDec(Cot("TotalPagar")))
-        ' The quote id is the request's number; an annual payment is one receipt of the whole premium.
-        Assert.Equal(Right(No, 9), Cot("Cotizacion").ToString())
+        ' The quote id is the request's last nine digits as a number; an annual payment is one receipt of the whole premium.
+        Assert.Equal(CLng(Right(No, 9)).ToString(), Cot("Cotizacion").ToString())
         Dim Recibos = Consulta("SELECT PrimaTotal FROM PolizaRes WHERE Cotizacion = @p0", Cot("Cotizacion").ToString())
         Assert.Equal(1, Recibos.Rows.Count)
         Assert.Equal(CDec(Cot("TotalPagar")), CDec(Recibos.Rows(0)(0)))
@@ -57,7 +57,7 @@ Public Class AfirmeJobTests
         ListaParaEmitir(No, Enums.Aseguradora.Afirme)
         Assert.Equal("", Servidor.Trabajo("Emitiendo", "CotizacionID", No)("Resultado").ToString())
         Dim Pol = Poliza(No)
-        Assert.Equal({"11" & Right(No, 9), Right(No, 9)}, {Pol("NoPoliza").ToString(), Pol("NoPrePoliza").ToString()})
+        Assert.Equal({"11" & Right(No, 9), CLng(Right(No, 9)).ToString()}, {Pol("NoPoliza").ToString(), Pol("NoPrePoliza").ToString()})
         Assert.Equal(1, CInt(Pol("Status")))
 
         Assert.Equal("", Servidor.Trabajo("Imprimiendo", "CotizacionID", No)("Resultado").ToString())

@@ -1,8 +1,9 @@
 ''' <summary>
 ''' Enumerations shared by the loaders and the insurers' builders. Names that the files spell in
 ''' several ways stand as aliases of one value. Members stand in ascending order of value, each
-''' alias placed so that ToString, which the flow stores and sends, gives the first name (Amplia,
-''' Anual, Publico ...): Mono searches an enum's names in declaration order when they are sorted.
+''' alias placed so that ToString, which the flow stores and sends, gives the flow's name (Amplia,
+''' RespCivil, Anual, Publico ...): when they are sorted, Mono binary-searches an enum's values in
+''' declaration order, so the place of a name among its aliases decides whether it prints.
 ''' </summary>
 Public Class Enums
     ''' <summary>
@@ -44,18 +45,22 @@ Public Class Enums
 
     ''' <summary>
     ''' The first values follow the CRM service's TipoPlan (wsAutos) and the numbers ObjGnpPref
-    ''' reads: Limitada 1, Amplia 2, Plus 3, RC 4 ... Elite 13.
+    ''' reads: Limitada 1, Amplia 2, Plus 3, RespCivil 4 ... Elite 13.
     ''' </summary>
     Public Enum TipoPlan
         C = 0
+        L = Limitada
         Limitada = 1
+        A = Amplia
         Amplia = 2
         Amplio = Amplia
         Plus = 3
         Liability = RC
         RC = 4
         Responsabilidad_Civil = RC
+        RespCivil = RC
         ResponsabilidadCivil = RC
+        Responsabilidad = RC
         RC20 = 5
         RC20C = 6
         RC28 = 7
@@ -72,10 +77,11 @@ Public Class Enums
         PP2_Premium_Heavy = 18
         AmplioBasico = 19
         Basico = 20
+        Basica = Basico
         DanosTotales = 21
         T97 = 22
-        ResponsabilidadCivilPlus = RCPlus
         RCPlus = 23
+        ResponsabilidadCivilPlus = RCPlus
         Básica = 24
         CoberturasAdicionales = 25
         exceso_Responsabilidad_Civil_por_Muerte = 26

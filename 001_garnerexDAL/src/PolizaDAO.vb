@@ -857,12 +857,12 @@ Public Class PolizaDAO
             Dim strVehiculoTipo As Enums.TipoPlan
             Select Case TipoPlan
                 Case "" : strVehiculoTipo = Enums.TipoPlan.C
-                Case "Limitada" : strVehiculoTipo = Enums.TipoPlan.Limitada
-                Case "Amplia" : strVehiculoTipo = Enums.TipoPlan.Amplia
+                Case "Limitada" : strVehiculoTipo = Enums.TipoPlan.L
+                Case "Amplia" : strVehiculoTipo = Enums.TipoPlan.A
                 Case "Plus" : strVehiculoTipo = Enums.TipoPlan.Plus
                 Case "Elite" : strVehiculoTipo = Enums.TipoPlan.Elite
 
-                Case "RespCivil", "RC" : strVehiculoTipo = Enums.TipoPlan.RC
+                Case "RespCivil" : strVehiculoTipo = Enums.TipoPlan.RC
                 Case "RC20" : strVehiculoTipo = Enums.TipoPlan.RC20
                 Case "RC20c" : strVehiculoTipo = Enums.TipoPlan.RC20C
                 Case "RC28" : strVehiculoTipo = Enums.TipoPlan.RC28

@@ -195,9 +195,9 @@ Public Class ObjAxa
         Dim NumCot As Integer = 0
         Select Case Tipo
             Case garnerex.VO.Enums.TipoPlan.Amplia : NumCot = 8
-            Case garnerex.VO.Enums.TipoPlan.RC : NumCot = 5
+            Case garnerex.VO.Enums.TipoPlan.Responsabilidad : NumCot = 5
             Case garnerex.VO.Enums.TipoPlan.Amplisima : NumCot = 15
-            Case garnerex.VO.Enums.TipoPlan.Basico : NumCot = 4
+            Case garnerex.VO.Enums.TipoPlan.Basica : NumCot = 4
         End Select
 
         ' Any plan not listed above leaves NumCot at 0, and the one-slot array cannot hold the
@@ -217,7 +217,7 @@ Public Class ObjAxa
                 CovInfo(7) = Cobertura("RT", -1, General.CobRT)
                 CovInfo(8) = Cobertura("EDDP", -1, -1)
 
-            Case garnerex.VO.Enums.TipoPlan.RC
+            Case garnerex.VO.Enums.TipoPlan.Responsabilidad
                 CovInfo(5) = Cobertura("RT", -1, General.CobRT)
 
             Case garnerex.VO.Enums.TipoPlan.Amplisima
@@ -233,7 +233,7 @@ Public Class ObjAxa
                 CovInfo(14) = Cobertura("RBIE", 25000, 25)
                 CovInfo(15) = Cobertura("RCP", 3000000, -1)
 
-            Case garnerex.VO.Enums.TipoPlan.Basico
+            Case garnerex.VO.Enums.TipoPlan.Basica
 
         End Select
 
@@ -487,9 +487,9 @@ Public Class ObjAxa
         Paquete = ""
         Select Case Tipo
             Case garnerex.VO.Enums.TipoPlan.Amplia : Paquete = "AM"
-            Case garnerex.VO.Enums.TipoPlan.RC : Paquete = "ES"
+            Case garnerex.VO.Enums.TipoPlan.Responsabilidad : Paquete = "ES"
             Case garnerex.VO.Enums.TipoPlan.Amplisima : Paquete = "AP"
-            Case garnerex.VO.Enums.TipoPlan.Basico : Paquete = "BA"
+            Case garnerex.VO.Enums.TipoPlan.Basica : Paquete = "BA"
         End Select
 
     End Function

@@ -44,8 +44,8 @@ Public Class Gnp
 
     ''' <summary>
     ''' Net premium: the value sent, or a commercial value from the model year (300,000 less 10% a
-    ''' year), at 4% for AMPLIA, 4.5% PLUS, 2.5% LIMITADA and 1% RC; a surcharge of 1.5% of the net a
-    ''' payment after the first; a 600 policy fee with the first receipt; 16% VAT.
+    ''' year), at 4% for AMPLIA, 4.5% PLUS, 2.5% LIMITADA and 1% RC (RESPCIVIL); a surcharge of
+    ''' 1.5% of the net a payment after the first; a 600 policy fee with the first receipt; 16% VAT.
     ''' </summary>
     Public Class Tarifa
         Public PrimaNeta, Recargo, Derecho, Iva, Total, PrimerPago, Subsecuente As Decimal
@@ -58,7 +58,7 @@ Public Class Gnp
                 Case "AMPLIA" : Tasa = 0.04D
                 Case "PLUS" : Tasa = 0.045D
                 Case "LIMITADA" : Tasa = 0.025D
-                Case "RC" : Tasa = 0.01D
+                Case "RC", "RESPCIVIL" : Tasa = 0.01D
                 Case Else : Throw New Falla("Paquete " & Paquete & " no valido.")
             End Select
             Me.Pagos = Pagos

@@ -94,7 +94,7 @@ Public Class AxaJobTests
                      Consulta("SELECT Clave FROM PolizaCob WHERE Cotizacion = @p0 AND NoCotizacion = @p1 ORDER BY CoberturaID", Axa("Cotizacion"), No).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
 
         Dim Linea = Cotizacion(No, 41)
-        Assert.Equal({"RC", "Anual"}, {Linea("TipoPlan").ToString(), Linea("TipoPago").ToString()})
+        Assert.Equal({"RespCivil", "Anual"}, {Linea("TipoPlan").ToString(), Linea("TipoPago").ToString()})
         Assert.True(CDec(Linea("TotalPagar")) > 0)
     End Sub
 

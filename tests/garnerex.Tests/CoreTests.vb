@@ -44,7 +44,7 @@ Public Class EnumsTests
 
     <Fact>
     Public Sub AliasesKeepTheNamesTheFlowStores()
-        Assert.Equal("Amplia Limitada RC", String.Join(" ", Enums.TipoPlan.Amplio.ToString, Enums.TipoPlan.Limitada.ToString, Enums.TipoPlan.Liability.ToString))
+        Assert.Equal("Limitada Amplia RespCivil", String.Join(" ", Enums.TipoPlan.L.ToString, Enums.TipoPlan.A.ToString, Enums.TipoPlan.Responsabilidad.ToString))
         Assert.Equal("Anual Semestral Mensual", String.Join(" ", Enums.FormaPago.AnuaPAgoUni.ToString, Enums.FormaPago.SemiAnual.ToString, Enums.FormaPago.Mensualizado.ToString))
         Assert.Equal("Factura Publico", String.Join(" ", Enums.SumaAsegurada.Valor.ToString, Enums.SumaAsegurada.InvalidoConMoto.ToString))
         Assert.Equal("Efectivo Qualitas AxaEsp", String.Join(" ", Enums.ModoPago.Contado.ToString, Enums.Aseguradora.Quality.ToString, Enums.Aseguradora.AXA_EMPRESARIAL.ToString))

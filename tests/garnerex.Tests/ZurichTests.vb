@@ -43,21 +43,25 @@ Public Class ZurichJobTests
 
     ''' <summary>
     ''' The plan asked for is stored with every payment form Zurich prices, under the folio plus the
-    ''' first letters of plan and form; the first and later payments add up to the total.
+    ''' first letters of plan and form; the first and later payments add up to the total. RC is
+    ''' stored under its package's name, RespCivil.
     ''' </summary>
     <Fact>
     Public Sub CotizandoGuardaCadaFormaDePagoDelPlan()
-        Dim No = Cotiza("Amplia", "Anual")
-        Dim Filas = Consulta("SELECT Cotizacion, Version, TipoPlan, TipoPago, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago, SubPago, ClaveAmis FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1 ORDER BY CotizacionID", No, 9).Rows.Cast(Of DataRow).ToList()
-        Assert.Equal({"AA", "AS", "AT", "AM"}, Filas.Select(Function(r) r("Version").ToString()))
-        Assert.Equal({"Anual", "Semestral", "Trimestral", "Mensual"}, Filas.Select(Function(r) r("TipoPago").ToString()))
-        For Each r In Filas
-            Dim Pagos = {1, 2, 4, 12}(Filas.IndexOf(r))
-            Assert.Equal(CDec(r("PrimaNeta")) + CDec(r("Recargo")) + CDec(r("Derecho")) + CDec(r("Impuesto")), CDec(r("TotalPagar")))
-            Assert.Equal(CDec(r("TotalPagar")), CDec(r("PrimerPago")) + (Pagos - 1) * CDec(r("SubPago")))
-            Assert.Equal({"Amplia", "7001"}, {r("TipoPlan").ToString(), r("ClaveAmis").ToString()})
+        For Each Caso In {("Amplia", "Amplia", {"1", "2", "3", "4"}), ("RC", "RespCivil", {"3", "4"})}
+            Dim No = Cotiza(Caso.Item1, "Anual")
+            Dim Filas = Consulta("SELECT Cotizacion, Version, TipoPlan, TipoPago, PrimaNeta, Recargo, Derecho, Impuesto, TotalPagar, PrimerPago, SubPago, ClaveAmis FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = @p1 ORDER BY CotizacionID", No, 9).Rows.Cast(Of DataRow).ToList()
+            Dim Letra = Caso.Item2.Substring(0, 1)
+            Assert.Equal({"A", "S", "T", "M"}.Select(Function(f) Letra & f), Filas.Select(Function(r) r("Version").ToString()))
+            Assert.Equal({"Anual", "Semestral", "Trimestral", "Mensual"}, Filas.Select(Function(r) r("TipoPago").ToString()))
+            For Each r In Filas
+                Dim Pagos = {1, 2, 4, 12}(Filas.IndexOf(r))
+                Assert.Equal(CDec(r("PrimaNeta")) + CDec(r("Recargo")) + CDec(r("Derecho")) + CDec(r("Impuesto")), CDec(r("TotalPagar")))
+                Assert.Equal(CDec(r("TotalPagar")), CDec(r("PrimerPago")) + (Pagos - 1) * CDec(r("SubPago")))
+                Assert.Equal({Caso.Item2, "7001"}, {r("TipoPlan").ToString(), r("ClaveAmis").ToString()})
+            Next
+            Assert.Equal(Caso.Item3, Consulta("SELECT Clave FROM PolizaCob WHERE Cotizacion = @p0 AND NoCotizacion = @p1 ORDER BY CoberturaID", Filas(0)("Cotizacion").ToString() & Letra, No).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
         Next
-        Assert.Equal({"1", "2", "3", "4"}, Consulta("SELECT Clave FROM PolizaCob WHERE Cotizacion = @p0 AND NoCotizacion = @p1 ORDER BY CoberturaID", Filas(0)("Cotizacion").ToString() & "A", No).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
     End Sub
 
     <Fact>

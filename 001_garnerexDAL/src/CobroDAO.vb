@@ -35,7 +35,9 @@ Public Class CobroDAO
             Cobro.DatosTarjetahabiente = New VO.DatosTarjetahabienteClass
 
             Dim oClass = New EL.ObjRecibo
-            EL.PolizaAuto.Instancia().SeleccionaRec(CotizacionID, oClass, "", 0)
+            If Not EL.PolizaAuto.Instancia().SeleccionaRec(CotizacionID, oClass, msg, 0) Then
+                Return False
+            End If
 
             Dim NoTarjeta = oClass._NoTarjeta
             Dim CodSeguridad = oClass._CodSeguridad

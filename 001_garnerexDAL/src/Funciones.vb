@@ -33,20 +33,22 @@ Public Module Funciones
             End If
 
 
-            ' Used only as the PDF file name. For example, insurer 7 gives "P007" followed by
-            ' "9284" zero-padded to 20 characters.
-            Dim NoPoliza = "P" & Asegurdoraid.ToString.PadLeft(3, "0") & "9284".PadLeft(20, "0")
+            ' Used only as the PDF file name, the one Registro.EnvioPoliza attaches. For example,
+            ' insurer 7 and "COT123" give "P007" followed by the stored "P123" zero-padded to 20
+            ' characters.
+            Dim NoPoliza = "P" & Asegurdoraid.ToString.PadLeft(3, "0") & NoCotizacion.Replace("COT", "P").PadLeft(20, "0")
 
             ' The stored number differs from the file name above. For example, "COT123" becomes
             ' "P123".
             Dim NewPoliza = NoCotizacion.Replace("COT", "P")
             EL.Generico.Instancia().Actualiza("Update Poliza Set NoPoliza = '" & NewPoliza.Replace("'", "''") & "', status = 1 " & _
                                             "WHere NoCotizacion = '" & NoCotizacion.Replace("'", "''") & "' ", "AdmonConnectionString", False)
-            ' A receipt failure is dropped here, so the download and redirect still run.
+            ' A receipt failure returns "" with the text in Msg, skipping the download and redirect.
             Try
-                EL.Funciones.GeneraRecibos(NoCotizacion, Asegurdoraid, "", "", "")
+                If Not EL.Funciones.GeneraRecibos(NoCotizacion, Asegurdoraid, "", "", "") Then Throw New Exception("No se pudieron generar los recibos.")
             Catch ex As Exception
-
+                Msg = ex.Message
+                Return ""
             End Try
             Dim WebClient As New System.Net.WebClient()
             ' Saves to Msg & NoPoliza, so Msg must end with a path separator or file prefix.

@@ -32,6 +32,7 @@ Public Class Cancelacionesx
                 Dim Doc As XDocument = XDocument.Parse(Response2)
                 Doc.Save(_FileTar & "CanQualitasOplResp-" & ObjPol.Code & ".xml")
             Catch ex As Exception
+                Throw
             End Try
             ' The pre-policy number becomes the policy number and the document type becomes
             ' PreEmision before the request is built, so CotizacionQualitas builds a pre-issue
@@ -59,13 +60,16 @@ Public Class Cancelacionesx
             End Try
 
             If Error_ <> "" Then
-                ErrorMsg = OnErrorX(Evento.Emision, TipoMensaje.PeticionConError, Aseguradora.Qualitas, CotizacionID, Error_, "", False)
+                ErrorMsg = OnErrorX(Evento.Cancelacion, TipoMensaje.PeticionConError, Aseguradora.Qualitas, CotizacionID, Error_, "", False)
             Else
                 ChildE = (doc3.Root.Elements("Movimiento")).FirstOrDefault()
                 NoPrePoliza = ChildE.Attribute("NoPoliza")
             End If
         Catch ex As Exception
-            ErrorMsg = OnErrorX(Evento.Emision, TipoMensaje.PolizaExcepcion, Aseguradora.Qualitas, CotizacionID, ex.Message, "", False)
+            ErrorMsg = OnErrorX(Evento.Cancelacion, TipoMensaje.PolizaExcepcion, Aseguradora.Qualitas, CotizacionID, ex.Message, "", False)
+        Finally
+            CierraCliente(Instanciaqt)
+            CierraCliente(InstacianOplq)
         End Try
 
         ' The record is updated only on success. It becomes PreEmitida with the policy number
@@ -148,4 +152,16 @@ Public Class Cancelacionesx
         Return ""
 
     End Function
+
+    Private Sub CierraCliente(ByVal Cliente As System.ServiceModel.ICommunicationObject)
+        Try
+            If Cliente.State = System.ServiceModel.CommunicationState.Faulted Then
+                Cliente.Abort()
+            Else
+                Cliente.Close()
+            End If
+        Catch ex As Exception
+            Cliente.Abort()
+        End Try
+    End Sub
 End Class

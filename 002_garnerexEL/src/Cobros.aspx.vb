@@ -146,6 +146,8 @@ Public Class Cobros
             End If
             ObjPol.NoPoliza = ""
             ObjPol.TipoDocumento = Enums.TipoDocumento.Remesa
+            ' A failed cancellation is logged above; as in CobroQualitasOPL, the issue and charge go on.
+            msg = ""
         End If
         Dim LreqE As XElement
         Dim DocRespE As XDocument
@@ -186,15 +188,15 @@ Public Class Cobros
 
             If msgE1 <> "" Then
                 If msg2 = "Procedure 'getCollection' not present" Then
-                    LResp = DocReq.Root.Elements("Movimiento").FirstOrDefault
-                    NoPoliza = LResp.Attribute("NoPoliza")
+                    LResp = If(DocReq Is Nothing, Nothing, DocReq.Root.Elements("Movimiento").FirstOrDefault)
+                    NoPoliza = If(LResp Is Nothing, "", CStr(LResp.Attribute("NoPoliza")))
                 Else
-                    LResp = DocResp.Root.Elements("Collection").FirstOrDefault
-                    NoPoliza = LResp.Attribute("NoPoliza")
+                    LResp = If(DocResp Is Nothing, Nothing, DocResp.Root.Elements("Collection").FirstOrDefault)
+                    NoPoliza = If(LResp Is Nothing, "", CStr(LResp.Attribute("NoPoliza")))
 
                 End If
-                LResp = DocReq.Root.Elements("Movimiento").FirstOrDefault
-                NoPrePol = LResp.Attribute("NoPoliza")
+                LResp = If(DocReq Is Nothing, Nothing, DocReq.Root.Elements("Movimiento").FirstOrDefault)
+                NoPrePol = If(LResp Is Nothing, "", CStr(LResp.Attribute("NoPoliza")))
 
                 Dim ObjP As New ObjPoliza
                 ObjP._Status = Enums.Estatus.Inicio
@@ -399,7 +401,7 @@ Public Class Cobros
 
                 If msgP <> "" Then
                     Lresp = DocResp.Root.Elements("Collection").FirstOrDefault
-                    NoPoliza = Lresp.Attribute("NoPoliza")
+                    If Lresp IsNot Nothing Then NoPoliza = Lresp.Attribute("NoPoliza")
 
                     Dim ObjP As New ObjPoliza
                     ObjP._Status = Enums.Estatus.Inicio
@@ -501,7 +503,7 @@ Public Class Cobros
 
                 If msgP <> "" Then
                     Lresp = DocResp.Root.Elements("Collection").FirstOrDefault
-                    NoPoliza = Lresp.Attribute("NoPoliza")
+                    If Lresp IsNot Nothing Then NoPoliza = Lresp.Attribute("NoPoliza")
 
                     Dim ObjP As New ObjPoliza
                     ObjP._Status = Enums.Estatus.Inicio

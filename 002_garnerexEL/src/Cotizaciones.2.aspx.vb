@@ -79,7 +79,7 @@ Partial Public Class Cotizaciones
                     Dim DeduciblesCobertura As String = ListCoberturas(i).Elements("Deducible").FirstOrDefault
                     ' The deductible arrives as a whole percentage: 5 becomes 0.05 and is shown as
                     ' "5%".
-                    If IsNumeric(DeduciblesCobertura) Then DeduciblesCobertura = CDec(CDbl(DeduciblesCobertura) / 100).ToString("#%")
+                    If IsNumeric(DeduciblesCobertura) Then DeduciblesCobertura = CDec(CDbl(DeduciblesCobertura) / 100).ToString("0%")
                     Dim PrimaCobertura As String = ListCoberturas(i).Elements("Prima").FirstOrDefault
                     If IsNumeric(PrimaCobertura) Then PrimaCobertura = CDec(PrimaCobertura).ToString("c")
                     CoberturasCal(NumPresupuesto, CotizacionID, AseguradoraID, NumCobertura, TComCobert, 0, SumaAsegCob, 0, DeduciblesCobertura, 0, PrimaCobertura, 0, 0, 0, 0, 0, 0)
@@ -88,6 +88,7 @@ Partial Public Class Cotizaciones
                 Resultado = OnErrorX(Evento.EjecutarHragmentoDeCodigo, TipoMensaje.MensajeReporte, Aseguradora.Qualitas, CotizacionID, CodError, ObjPoliza.TipoPlan.ToString, True)
             End If
         Catch ex As Exception
+            ClienteCotizacion.Abort()
             Resultado = OnErrorX(Evento.EjecutarHragmentoDeCodigo, TipoMensaje.Mensaje, Aseguradora.Qualitas, CotizacionID, ex.Message,, True)
         End Try
 

@@ -123,6 +123,11 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             TError = Funciones.OnErrorX(Evento.Cotizar, TipoMensaje.Sistema, Aseguradora.Aba, CotizacionID, ex.Message, "", True)
         End Try
+        Try
+            pAseguradora.Close()
+        Catch
+            pAseguradora.Abort()
+        End Try
         ' TError is "" only when no error path set it.
         CotizaAba = TError
     End Function
@@ -154,10 +159,11 @@ Partial Public Class Cotizaciones
                 Funciones.OnErrorX(Evento.Cotizar, TipoMensaje.Técnico, Aseguradora.Gnp, CotizacionID, "Fin", "", True)
                 resultado = cadenaXML.OuterXml
             Catch
+                Throw
             End Try
 
-            ' Any failure in the call above is dropped by the empty Catch. resultado then stays
-            ' Nothing, so this Parse throws and the outer handler reports it as a system error.
+            ' Any failure in the call above is rethrown, so the outer handler reports its own
+            ' message as a system error and this Parse is not reached.
             xmlResultado = XDocument.Parse(resultado)
             xmlResultado.Save(Funciones._FileTar & "CotizacionGnpRes-" & ObjPoliza.Code & ".xml")
             ' A root named "Errores" marks a rejected quote. The description may sit under
@@ -225,9 +231,9 @@ Partial Public Class Cotizaciones
                             strD = 0
                         End If
                         If IsNumeric(Deducible) Then
-                            ' Dividing by 100 and then formatting with "#%" (which multiplies by
+                            ' Dividing by 100 and then formatting with "0%" (which multiplies by
                             ' 100) turns 5 into "5%".
-                            Deducible = CType(Deducible / 100, Decimal).ToString("#%")
+                            Deducible = CType(Deducible / 100, Decimal).ToString("0%")
                         End If
                         Dim prima As String = oCobertura.Elements("Prima").FirstOrDefault
                         If IsNumeric(prima) Then
@@ -241,6 +247,11 @@ Partial Public Class Cotizaciones
             End If
         Catch ex As Exception
             TError = Funciones.OnErrorX(Evento.Cotizar, TipoMensaje.Sistema, Aseguradora.Gnp, CotizacionID, ex.Message, "", True)
+        End Try
+        Try
+            pAseguradora.Close()
+        Catch
+            pAseguradora.Abort()
         End Try
         CotizaGnp = TError
     End Function
@@ -286,7 +297,7 @@ Partial Public Class Cotizaciones
                     Dim strD As String = oCobertura.<DEDUCIBLE>.Value
                     Dim SumaA As String = If(IsNumeric(strSA), CDec(strSA).ToString("c"), strSA)
                     ' The deductible travels as a percentage, so 5 is shown as "5%".
-                    Dim Ded As String = If(IsNumeric(strD), CDec(strD / 100).ToString("#%"), strD)
+                    Dim Ded As String = If(IsNumeric(strD), CDec(strD / 100).ToString("0%"), strD)
                     Dim prima As String = oCobertura.<PRIMA>.Value
                     If IsNumeric(prima) Then prima = CDec(prima).ToString("c")
                     CoberturasCal(NumCotizacion, CotizacionID, AseguradoraID, oCobertura.<CVE_COBERTURA>.Value, oCobertura.<DESC_COBERTURA>.Value, If(IsNumeric(strSA), CDec(strSA), 0), SumaA, If(IsNumeric(strD), CDec(strD), 0), Ded, 0, prima, 0, 0, 0, 0, 0, 0)

@@ -40,8 +40,9 @@ Partial Public Class Cotizaciones
 
                 mensaje = ResponseS.mensaje
             Catch ex As Exception
-                ' A failed call is logged here, and the response checks below still run.
+                ' A failed call is logged here, and its error code is returned.
                 ErrorNo = Funciones.OnErrorX(VO.Enums.Evento.Cotizar, VO.Enums.TipoMensaje.ErrorCatch, VO.Enums.Aseguradora.Zurich, CotizacionID, ex.Message)
+                Return ErrorNo
             End Try
 
             ' In VB, Nothing compares equal to "", so only a non-empty message counts as a
@@ -99,12 +100,11 @@ Partial Public Class Cotizaciones
                                 SumaAsegurada = CDec(SumaAsegurada).ToString("c")
                             End If
                             ' The percentage arrives as a whole number. Dividing by 100 undoes the
-                            ' scaling done by "#%", so 5 gives "5%". A fraction is rounded to a
-                            ' whole percent, and zero prints as "%" alone because "#" writes no
-                            ' digit for zero.
+                            ' scaling done by "0%", so 5 gives "5%" and zero gives "0%". A fraction
+                            ' is rounded to a whole percent.
                             Dim Deducibles As String = CDec(ResponseS.PAQUETE(p).COBERTURA(c).porcentaje_deducible)
                             If IsNumeric(Deducibles) Then
-                                Deducibles = CDec(CDbl(Deducibles) / 100).ToString("#%")
+                                Deducibles = CDec(CDbl(Deducibles) / 100).ToString("0%")
                             End If
                             Dim Prima As String = ResponseS.PAQUETE(p).COBERTURA(c).prima
                             If IsNumeric(Prima) Then
@@ -123,6 +123,12 @@ Partial Public Class Cotizaciones
 
         Catch ex2 As Exception
             ErrorNo = Funciones.OnErrorX(VO.Enums.Evento.Cotizar, VO.Enums.TipoMensaje.ErrorCatch, VO.Enums.Aseguradora.Zurich, CotizacionID, ex2.Message)
+        Finally
+            Try
+                sr.Close()
+            Catch
+                sr.Abort()
+            End Try
         End Try
         Return ErrorNo
     End Function
@@ -196,7 +202,7 @@ Partial Public Class Cotizaciones
                     End If
                     Dim Ded As String = Coberturas(d).<Deducible>.FirstOrDefault
                     If IsNumeric(Ded) Then
-                        Ded = CDec(CDbl(Ded) / 100).ToString("#%")
+                        Ded = CDec(CDbl(Ded) / 100).ToString("0%")
                     End If
                     Dim Prima As String = Coberturas(d).<Prima>.FirstOrDefault
                     If IsNumeric(Prima) Then
@@ -209,6 +215,12 @@ Partial Public Class Cotizaciones
             End If
         Catch ex As Exception
             ErrorNo = Funciones.OnErrorX(VO.Enums.Evento.Cotizar, VO.Enums.TipoMensaje.ErrorCatch, VO.Enums.Aseguradora.Qualitas, CotizacionID, ex.Message)
+        Finally
+            Try
+                sr.Close()
+            Catch
+                sr.Abort()
+            End Try
         End Try
         CotizaQualitasRC = ErrorNo
 
@@ -314,7 +326,7 @@ Partial Public Class Cotizaciones
                             DedP = 0
                         End If
                         If IsNumeric(Ded) Then
-                            Ded = CDec(CDbl(Ded) / 100).ToString("#%")
+                            Ded = CDec(CDbl(Ded) / 100).ToString("0%")
                         End If
                         Dim Prima As String = Response.issuanceDetails(0).vehicleInfo(0).riskCoverageInfo(cc).premium
                         If IsNumeric(Prima) Then

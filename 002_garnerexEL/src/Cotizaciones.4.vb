@@ -39,16 +39,17 @@ Partial Public Class Cotizaciones
                 Respuesta = OnErrorX(0, 3, 9, CotizacionID, ex.Message)
             End Try
 
-            ' Both XML files are written even when the call failed, named by the policy code.
+            ' The request file is written even when the call failed, the response file only when
+            ' a response came back; both are named by the policy code.
             Dim z01 = New Serializar
             z01.GenXML(Cot, "CotizacionZurichReq-" & Obj.Code)
             Dim z02 = New Serializar
-            z02.GenXML(CotR, "CotizacionZurichRes-" & Obj.Code)
+            If CotR IsNot Nothing Then z02.GenXML(CotR, "CotizacionZurichRes-" & Obj.Code)
 
             ' Any non-empty message from the insurer counts as a rejection.
             If Rf <> "" Then
                 Respuesta = OnErrorX(0, 2, 9, CotizacionID, Rf, Obj.TipoPlan.ToString())
-            Else
+            ElseIf CotR IsNot Nothing Then
                 Dim K As String = CotR.folio_cotizacion
                 For i As Integer = 0 To CotR.PAQUETE.Length - 1
                     Dim Paquete As Integer = CInt(CStr(CotR.PAQUETE(i).id_paquete))
@@ -90,7 +91,7 @@ Partial Public Class Cotizaciones
                                 Dim D As String = CDec(CotR.PAQUETE(i).COBERTURA(i2).porcentaje_deducible)
                                 ' The insurer sends whole percentages: 5 becomes 0.05 and prints
                                 ' as "5%".
-                                If IsNumeric(D) Then D = CDec(D / 100).ToString("#%")
+                                If IsNumeric(D) Then D = CDec(D / 100).ToString("0%")
                                 Dim P As String = CDec(CotR.PAQUETE(i).COBERTURA(i2).prima)
                                 If IsNumeric(P) Then P = CDec(P).ToString("c")
                                 ' Coverages are keyed by folio plus package initial only, so they
@@ -105,6 +106,12 @@ Partial Public Class Cotizaciones
             End If
         Catch ex As Exception
             Respuesta = OnErrorX(0, 3, 9, CotizacionID, ex.Message)
+        Finally
+            Try
+                If WS.State <> CommunicationState.Faulted Then WS.Close() Else WS.Abort()
+            Catch
+                WS.Abort()
+            End Try
         End Try
 
         ' An empty string means no error was recorded.

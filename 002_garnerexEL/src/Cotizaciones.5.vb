@@ -38,6 +38,7 @@ Partial Public Class Cotizaciones
                 End If
             Catch ex As Exception
                 Res = Funciones.OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Cotizacion, VO.Enums.Aseguradora.Latino, CotizacionID, ex.Message)
+                Return Res
             End Try
 
             Dim LatinoRes As New Serializar()
@@ -116,6 +117,12 @@ Partial Public Class Cotizaciones
             End If 'ERRORES
         Catch ex As Exception
             Res = Funciones.OnErrorX(Enums.Evento.Cotizacion, Enums.TipoMensaje.Cotizacion, Enums.Aseguradora.Latino, CotizacionID, ex.Message)
+        Finally
+            Try
+                Client.Close()
+            Catch
+                Client.Abort()
+            End Try
         End Try
         Return Res
     End Function
@@ -208,9 +215,9 @@ Partial Public Class Cotizaciones
                             Dim DedDed As String = CStr(CDec(CoberturasAtlas.Deducible))
                             If IsNumeric(DedDed) Then
                                 ' Deducible arrives in percent points: 5 becomes 0.05 and prints
-                                ' as "5%". The "#%" format shows whole percents only, so 2.5
-                                ' prints as "3%" and zero prints as a bare "%".
-                                DedDed = CDec(CDbl(DedDed) / 100).ToString("#%")
+                                ' as "5%". The "0%" format shows whole percents only, so 2.5
+                                ' prints as "3%" and zero prints as "0%".
+                                DedDed = CDec(CDbl(DedDed) / 100).ToString("0%")
                             End If
 
                             Dim PrimaNSit As String = CStr(CDec(CoberturasAtlas.Prima))
@@ -285,7 +292,7 @@ Partial Public Class Cotizaciones
         End If
 
         Try
-            Dim BDAdmon As New SqlConnection(General.strAdmonConnection)
+            Using BDAdmon As New SqlConnection(General.strAdmonConnection)
             BDAdmon.Open()
             Dim columnas As String = "CotN, VerN, Version, Cotizacion, NoCotizacion, AseguradoraID, TipoPlan, TipoPago, SumaAsegurada, PrimaNeta, Recargo, Derecho, Descuento, Impuesto, TotalPagar, PrimerPago, SubPago, Comision, ClaveAmis"
             Dim values As String = "@CotN, @VerN, @Version, @Cotizacion, @NoCotizacion, @AseguradoraID, @TipoPlan, @TipoPago, @SumaAsegurada"
@@ -314,6 +321,7 @@ Partial Public Class Cotizaciones
             insertSql.Parameters.AddWithValue("@ClaveAmis", If(ClaveAmis, ""))
             insertSql.ExecuteNonQuery()
             BDAdmon.Close()
+            End Using
         Catch ex As Exception
             ' Failures are logged under Evento.Cached with the numeric AseguradoraID, not under
             ' the insurer-specific quotation event.
@@ -329,7 +337,7 @@ Partial Public Class Cotizaciones
     Public Function CoberturasCal(Cotizacion As String, CotizacionID As String, AseguradoraID As Long, Clave As String, Descripcion As String, SumaAsegurada As Decimal, SaDesc As String, Deducible As Decimal, DedDesc As String, PrimaNeta As Decimal, PriDesc As String, Impuesto As Decimal, TotalPagar As Decimal, Recargo As Decimal, Derecho As Decimal, Descuento As Decimal, Bonificacion As Decimal) As String
         Dim Res As String = ""
         Try
-            Dim BDAdmon As New SqlConnection(General.strAdmonConnection)
+            Using BDAdmon As New SqlConnection(General.strAdmonConnection)
             BDAdmon.Open()
             Dim columnas As String = "NoCotizacion, Cotizacion, Clave, Descripcion, SumaAsegurada, SaDesc, Deducible, DedDesc, PrimaNeta, Impuesto, TotalPagar, Recargo, Derecho, Descuento, Bonificacion, PriDesc"
             Dim values As String = "@NoCotizacion, @Cotizacion, @Clave, @Descripcion, @SumaAsegurada, @SaDesc, @Deducible, @DedDesc, @PrimaNeta, @Impuesto, @TotalPagar, @Recargo, @Derecho, @Descuento, @Bonificacion, @PriDesc"
@@ -354,6 +362,7 @@ Partial Public Class Cotizaciones
             insertSql.Parameters.AddWithValue("@PriDesc", Microsoft.VisualBasic.Left(PriDesc, 20))
             insertSql.ExecuteNonQuery()
             BDAdmon.Close()
+            End Using
         Catch ex As Exception
             Res = Funciones.OnErrorX(VO.Enums.Evento.Cached, VO.Enums.TipoMensaje.Cotizacion, AseguradoraID, CotizacionID, ex.Message)
         End Try
@@ -366,7 +375,7 @@ Partial Public Class Cotizaciones
     Public Function RecibosCal(Cotizacion As String, CotizacionID As String, AseguradoraID As Long, Fecha_Inicial As Date, Fecha_Final As Date, PrimaNeta As Decimal, Impuesto As Decimal, Recargo As Decimal, Derecho As Decimal, PrimaTotal As Decimal, Comision As Decimal, Descuento As Decimal) As String
         Dim Res As String = ""
         Try
-            Dim BDAdmon As New SqlConnection(General.strAdmonConnection)
+            Using BDAdmon As New SqlConnection(General.strAdmonConnection)
             BDAdmon.Open()
             Dim columnas As String = "NoCotizacion, Cotizacion, Fecha_Inicial, Fecha_Final, PrimaNeta, Impuesto, Recargo, Derecho, PrimaTotal, Comision, Descuento"
             Dim values As String = "@NoCotizacion, @Cotizacion, @Fecha_Inicial, @Fecha_Final, @PrimaNeta, @Impuesto, @Recargo, @Derecho, @PrimaTotal, @Comision, @Descuento"
@@ -386,6 +395,7 @@ Partial Public Class Cotizaciones
             insertSql.Parameters.AddWithValue("@Descuento", Descuento)
             insertSql.ExecuteNonQuery()
             BDAdmon.Close()
+            End Using
         Catch ex As Exception
             Res = Funciones.OnErrorX(VO.Enums.Evento.Cached, VO.Enums.TipoMensaje.Cotizacion, AseguradoraID, CotizacionID, ex.Message)
         End Try

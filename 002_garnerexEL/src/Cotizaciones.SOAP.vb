@@ -4,6 +4,7 @@ Imports System.Data.SqlClient
 Imports System.Web
 Imports System.Linq
 Imports System.Net
+Imports System.ServiceModel
 Imports System.Web.Script.Serialization
 Imports System.Web.UI.WebControls
 Imports System.Xml
@@ -102,10 +103,10 @@ Partial Public Class Cotizaciones
                     Dim LIMMAXRESP As String = coberturas(count).Elements("LIMMAXRESP").FirstOrDefault()
                     If IsNumeric(LIMMAXRESP) Then LIMMAXRESP = CDec(LIMMAXRESP).ToString("c")
                     Dim DEDUCIBLE As String = coberturas(count).Elements("DEDUCIBLE").FirstOrDefault()
-                    ' Dividing by 100 lets the "#%" format show the insurer's figure as a whole
+                    ' Dividing by 100 lets the "0%" format show the insurer's figure as a whole
                     ' percentage. For example, "5" becomes 0.05 and shows as "5%". Fractions are
-                    ' rounded to a whole number, and zero shows as "%".
-                    If IsNumeric(DEDUCIBLE) Then DEDUCIBLE = CDec(DEDUCIBLE / 100).ToString("#%")
+                    ' rounded to a whole number, and zero shows as "0%".
+                    If IsNumeric(DEDUCIBLE) Then DEDUCIBLE = CDec(DEDUCIBLE / 100).ToString("0%")
                     Dim PRIMAS As String = coberturas(count).Elements("PRIMAS").FirstOrDefault()
                     If IsNumeric(PRIMAS) Then PRIMAS = CDec(PRIMAS).ToString("c")
                     CoberturasCal(Idcotiza, CotizacionID, AseguradoraID, COD_COB, COBERTURA, 0, LIMMAXRESP, 0, DEDUCIBLE, 0, PRIMAS, 0, 0, 0, 0, 0, 0)
@@ -115,6 +116,8 @@ Partial Public Class Cotizaciones
             ' Parse, conversion and service failures are logged as exceptions, and the logger's
             ' text becomes the return value. Anything already stored stays stored.
             ERR = Funciones.OnErrorX(VO.Enums.Evento.Integracion, VO.Enums.TipoMensaje.Excepcion, VO.Enums.Aseguradora.Mapfre, CotizacionID, ex.Message, "", True)
+        Finally
+            CerrarCliente(ws)
         End Try
         ' An empty string means the quote and its coverages were stored.
         Return ERR
@@ -178,7 +181,7 @@ Partial Public Class Cotizaciones
                     Dim SumaAsegurada As String = Coberturas(count).Elements("SumaAsegurada").FirstOrDefault()
                     If IsNumeric(SumaAsegurada) Then SumaAsegurada = CDec(SumaAsegurada).ToString("c")
                     Dim DEDUCIBLE As String = Coberturas(count).Elements("Deducible").FirstOrDefault()
-                    If IsNumeric(DEDUCIBLE) Then DEDUCIBLE = CDec(DEDUCIBLE / 100).ToString("#%")
+                    If IsNumeric(DEDUCIBLE) Then DEDUCIBLE = CDec(DEDUCIBLE / 100).ToString("0%")
                     Dim PrimaNetas As String = Coberturas(count).Elements("PrimaNeta").FirstOrDefault()
                     If IsNumeric(PrimaNetas) Then PrimaNetas = CDec(PrimaNetas).ToString("c")
 
@@ -187,7 +190,20 @@ Partial Public Class Cotizaciones
             End If
         Catch ex As Exception
             ERR = Funciones.OnErrorX(VO.Enums.Evento.Integracion, VO.Enums.TipoMensaje.Excepcion, VO.Enums.Aseguradora.Axa, CotizacionID, ex.Message, "", True)
+        Finally
+            CerrarCliente(ws)
         End Try
         Return ERR
     End Function
+    Private Sub CerrarCliente(ByVal cliente As ICommunicationObject)
+        If cliente.State = CommunicationState.Opened Then
+            Try
+                cliente.Close()
+            Catch
+                cliente.Abort()
+            End Try
+        Else
+            cliente.Abort()
+        End If
+    End Sub
 End Class

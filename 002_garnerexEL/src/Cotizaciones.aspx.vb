@@ -105,10 +105,10 @@ Partial Public Class Cotizaciones
                             ' separators.
                             If IsNumeric(SA) Then SA = CDec(SA).ToString("c")
                             Ded = CStr(CDec(coberturas.Deducible))
-                            ' The insurer sends the deductible in whole percent, and "#%"
+                            ' The insurer sends the deductible in whole percent, and "0%"
                             ' multiplies by 100 again. Example: 5 becomes 0.05, which prints as
                             ' "5%".
-                            If IsNumeric(Ded) Then Ded = CDec(CDbl(Ded) / 100).ToString("#%")
+                            If IsNumeric(Ded) Then Ded = CDec(CDbl(Ded) / 100).ToString("0%")
                             Prima = CStr(CDec(coberturas.Prima))
                             If IsNumeric(Prima) Then Prima = CDec(Prima).ToString("c")
                             CoberturasCal(NumCotiza, CotizacionID, AseguradoraID, _
@@ -430,7 +430,7 @@ Partial Public Class Cotizaciones
                     Dim SumaAsegurada As String = coberturas(i).Attribute("sa").Value
                     If IsNumeric(SumaAsegurada) Then SumaAsegurada = CDec(SumaAsegurada).ToString("c")
                     Dim Deducible As String = coberturas(i).Attribute("ded").Value
-                    If IsNumeric(Deducible) Then Deducible = CDec(CDbl(Deducible) / 100).ToString("#%")
+                    If IsNumeric(Deducible) Then Deducible = CDec(CDbl(Deducible) / 100).ToString("0%")
                     Dim PrimaCob As String = coberturas(i).Attribute("pma").Value
                     If IsNumeric(PrimaCob) Then PrimaCob = CDec(PrimaCob).ToString("c")
                     If Not IsNumeric(PrimaCob) Then PrimaCob = 0
@@ -443,6 +443,16 @@ Partial Public Class Cotizaciones
             End If
         Catch ex As Exception
             Return OnErrorX(Evento.RespuestaWS, TipoMensaje.Error, Aseguradora.ANA, CotizacionID, ex.Message, "", True)
+        Finally
+            If wsAna.State = CommunicationState.Faulted Then
+                wsAna.Abort()
+            Else
+                Try
+                    wsAna.Close()
+                Catch
+                    wsAna.Abort()
+                End Try
+            End If
         End Try
         Return MsgError
     End Function

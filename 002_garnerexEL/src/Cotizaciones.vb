@@ -99,9 +99,9 @@ Partial Public Class Cotizaciones
                 Dim sumaAsegC As String = CoberturasX(i).Elements("SumaAsegurada").FirstOrDefault
                 If IsNumeric(sumaAsegC) Then sumaAsegC = CDec(sumaAsegC).ToString("c")
                 Dim deduc As String = CoberturasX(i).Elements("Deducible").FirstOrDefault
-                ' Deducible arrives as a whole percent, and "#%" multiplies by 100 again. For
+                ' Deducible arrives as a whole percent, and "0%" multiplies by 100 again. For
                 ' example, 5 becomes 0.05 and prints as "5%".
-                If IsNumeric(deduc) Then deduc = CDec(deduc / 100).ToString("#%")
+                If IsNumeric(deduc) Then deduc = CDec(deduc / 100).ToString("0%")
                 Dim _Prima As String = CoberturasX(i).Elements("Prima").FirstOrDefault
                 If IsNumeric(_Prima) Then _Prima = CDec(_Prima).ToString("c")
                 Dim _Comis As Decimal = 0
@@ -129,6 +129,8 @@ Partial Public Class Cotizaciones
 
         Catch ex As Exception
             Response = OnErrorX(Evento.Cotizacion, TipoMensaje.Excepcion, Aseguradora.Qualitas, CotizacionID, ex.Message, "", True)
+        Finally
+            CerrarCliente(cliente)
         End Try
 
         Return Response
@@ -154,7 +156,7 @@ Partial Public Class Cotizaciones
             ' The request is serialized before the call so it is on disk even if the call throws.
             Serial.GenXML(CotizaConfig, "CotizacionGnpReq-" & Obj.Code)
 
-            ' The inner Catch records a failed call without leaving the method. Execution then
+            ' The inner Catch records a failed call and returns its text. A successful call then
             ' continues into the checks below.
             Try
                 OnErrorX(Evento.Cotizacion, TipoMensaje.Peticion, Aseguradora.GnpOs, CotizacionID, "Inicio", "", True)
@@ -167,6 +169,7 @@ Partial Public Class Cotizaciones
 
             Catch ex As Exception
                 Response = OnErrorX(Evento.Cotizacion, TipoMensaje.Excepcion, Aseguradora.GnpOs, CotizacionID, ex.Message, "", True)
+                Return Response
             End Try
             '---------------Errores Validadores
             If Not message = "" Then
@@ -262,6 +265,8 @@ Partial Public Class Cotizaciones
 
         Catch ex As Exception
             Response = OnErrorX(Evento.Cotizacion, TipoMensaje.Excepcion, Aseguradora.Gnp, CotizacionID, ex.Message, "", True)
+        Finally
+            CerrarCliente(cliente)
         End Try
         Return Response
     End Function

@@ -130,22 +130,28 @@ Public Class conexion
         End If
     End Function
     Private Sub setDBSystem()
+        Dim archivosTemp As New List(Of String)
         Try
             Dim c As New conexion(1, "admoniam", "DB_ROOT_PASSWORD", "root")
             HttpContext.Current.Session("conexion") = c
             Dim copiaDB As String = "admoniam"
             Dim pasta As String = claveEmpresa
             Dim dbBkFile As String = AppDomain.CurrentDomain.BaseDirectory() & "anexos\db_bk\bk_" & copiaDB & ".sql"
-            sFuncionamientoPaginas.ejecuta.ejecutaArchivoBat(generaBackupkDBBatFile(c.dbUser, c.dbPsw, copiaDB, dbBkFile), Nothing)
+            archivosTemp.Add(dbBkFile)
+            Dim batBk As String = generaBackupkDBBatFile(c.dbUser, c.dbPsw, copiaDB, dbBkFile)
+            archivosTemp.Add(batBk)
+            sFuncionamientoPaginas.ejecuta.ejecutaArchivoBat(batBk, Nothing)
             generico.Instancia.crearBaseDatos(pasta)
-            sFuncionamientoPaginas.ejecuta.ejecutaArchivoBat(generaRestoreDBBatFile(c.dbUser, c.dbPsw, pasta, dbBkFile), Nothing)
+            Dim batRestore As String = generaRestoreDBBatFile(c.dbUser, c.dbPsw, pasta, dbBkFile)
+            archivosTemp.Add(batRestore)
+            sFuncionamientoPaginas.ejecuta.ejecutaArchivoBat(batRestore, Nothing)
             generico.Instancia.asignaUsuarioDB(pasta, dbUser, dbPsw)
             c = New conexion(idEmpresa, pasta, dbPsw, dbUser)
             HttpContext.Current.Session("conexion") = c
             generico.Instancia.comando("delete from " & c.claveEmpresa & ".cat_empleados", "AdmonConnectionString", False)
             generico.Instancia.comando("delete from " & c.claveEmpresa & ".cat_usuarios", "AdmonConnectionString", False)
             generico.Instancia.comando("delete from " & c.claveEmpresa & ".log_errores", "AdmonConnectionString", False)
-            For Each r As DataRow In generico.Instancia.Selecciona("select table_name from information_schema.tables where table_schema='" & pasta & "' and (table_name like 't_%' or table_name like 'cont_%')", "procesosConnectionString", False).Rows
+            For Each r As DataRow In generico.Instancia.Selecciona("select table_name from information_schema.tables where table_schema='" & pasta & "' and (table_name like 't!_%' escape '!' or table_name like 'cont!_%' escape '!')", "procesosConnectionString", False).Rows
                 generico.Instancia.comando("delete from " & c.claveEmpresa & "." & r("table_name"), "AdmonConnectionString", False)
             Next
             Dim rol As New oRoles
@@ -166,7 +172,16 @@ Public Class conexion
                 generico.Instancia.Inserta("INSERT INTO " & c.claveEmpresa & ".T_020 (id_002,id)VALUES(" & rol.id & "," & r("id") & ")", "procesosConnectionString", False)
             Next
         Catch ex As Exception
+            HttpContext.Current.Session("conexion") = New conexion(idEmpresa, claveEmpresa, dbPsw, dbUser)
             generico.Instancia.Inserta("insert into dralemex.log_errores (mensaje,url,stackTrace)values('" & Replace(ex.Message, "'", "''") & "','iMeya','" & Replace(ex.StackTrace, "'", "''") & "')", "procesosConnectionString", False)
+            Throw
+        Finally
+            For Each f As String In archivosTemp
+                Try
+                    If IO.File.Exists(f) Then IO.File.Delete(f)
+                Catch
+                End Try
+            Next
         End Try
     End Sub
     Private Function generaBackupkDBBatFile(user As String, psw As String, dbName As String, archio_BK As String) As String

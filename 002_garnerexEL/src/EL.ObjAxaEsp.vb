@@ -154,9 +154,9 @@ Public Class ObjAxaEsp
                                       <Edad><%= Obj.Asegurado.Edad %></Edad>
                                       <Ocupacion><%= Obj.Asegurado.Adicionales.Ocupacion %></Ocupacion>
                                       <CalleNumero><%= Obj.Asegurado.Direccion.Calle.Replace(".", "").Replace(",", "") & " " & Obj.Asegurado.Direccion.NoExt & " " & Obj.Asegurado.Direccion.NoInt %></CalleNumero>
-                                      <Colonia><%= Left(Obj.Contratante.Direccion.Colonia, 20) %></Colonia>
+                                      <Colonia><%= Left(Obj.Asegurado.Direccion.Colonia, 20) %></Colonia>
                                       <Poblacion><%= Obj.Asegurado.Direccion.Municipio %></Poblacion>
-                                      <ClaveEstado><%= CInt(Obj.Contratante.Direccion.CveEstado5) %></ClaveEstado>
+                                      <ClaveEstado><%= CInt(Obj.Asegurado.Direccion.CveEstado5) %></ClaveEstado>
                                       <ClavePoblacion>0</ClavePoblacion>
                                       <CodigoPostal><%= Obj.Asegurado.Direccion.CodigoPostal %></CodigoPostal>
                                       <Amparar>NO</Amparar>
@@ -175,9 +175,9 @@ Public Class ObjAxaEsp
         Dim a As Integer = 0
         Select Case tp
             Case VO.Enums.TipoPlan.Anual
-                a = 2
+                a = 12
             Case VO.Enums.TipoPlan.Mensual
-                a = 6
+                a = 1
             Case VO.Enums.TipoPlan.Trimestral
                 a = 3
         End Select

@@ -42,10 +42,13 @@ Public Module Funciones
         ' The value returned is the one read before this increment; the next caller gets NextRec +
         ' 1.
         SqlCnn.Open()
-        Dim cmd As New SqlCommand("UPDATE CodSecNum SET NextRec = NextRec + 1 WHERE (Type = @Type) ", SqlCnn)
-        cmd.Parameters.AddWithValue("@Type", NumberSeq)
-        cmd.ExecuteNonQuery()
-        SqlCnn.Close()
+        Try
+            Dim cmd As New SqlCommand("UPDATE CodSecNum SET NextRec = NextRec + 1 WHERE (Type = @Type) ", SqlCnn)
+            cmd.Parameters.AddWithValue("@Type", NumberSeq)
+            cmd.ExecuteNonQuery()
+        Finally
+            SqlCnn.Close()
+        End Try
         ' Each '#' in the stored format becomes '0' so the number is zero-padded. For example
         ' NextRec 42 with format "######" returns "000042". NextRec must fit an Integer for CInt.
         fmt = fmt.Replace("#", "0")
@@ -389,11 +392,12 @@ Public Module Funciones
 
         ' Rejects a serial already on another policy that is not in status 3 or 4, has a real
         ' number (not empty or "."), and is still in force on this start date. Any error in the
-        ' query is swallowed and the quote passes.
+        ' query fails the validation with a message.
         Try
             Dim dt As DataTable = generico.Instancia().Selecciona("SELECT NoPoliza, Aseguradora, Fecha_Expedicion FROM Poliza WHERE (NoSerie = '" & Replace(NoSerie, "'", "''") & "') AND (Status NOT IN (3,4)) AND (NoPoliza NOT IN ('', '.')) AND (Fecha_Final-1 >= '" & Format(FechaInicial, "yyyyMMdd") & "') ", "AdmonConnectionString", False)
             If dt.Rows.Count Then Return "El no de Serie ya existe en la Poliza: " & dt.Rows(0)("NoPoliza").ToString & ", de la Aseguradora: " & dt.Rows(0)("Aseguradora").ToString & ", con fecha de Emision: " & CDate(dt.Rows(0)("Fecha_Expedicion").ToString).ToString("dd/MM/yyyy") & "."
         Catch ex As Exception
+            Return "No se pudo verificar el no de Serie: " & ex.Message
         End Try
 
         Return ""
@@ -475,10 +479,9 @@ Public Module Funciones
     End Function
 
     ''' <summary>
-    ''' Writes the receipt schedule for a quote and logs the outcome. It always returns True, and
-    ''' any exception text only reaches the log message, so callers cannot tell from the result
-    ''' whether receipts were written. AseguradoraID is ByRef and is overwritten from the policy
-    ''' row.
+    ''' Writes the receipt schedule for a quote and logs the outcome. It returns False when a step
+    ''' failed, and the exception text only reaches the log message. AseguradoraID is ByRef and is
+    ''' overwritten from the policy row.
     ''' </summary>
     Public Function GeneraRecibos(ByVal RecID As String, ByRef AseguradoraID As Integer, Optional ByVal NoAutorizacion As String = "", Optional ByVal NoRecibo As String = "", Optional ByVal NoPoliza As String = "") As Boolean
         Dim cont As Integer
@@ -523,6 +526,7 @@ Public Module Funciones
             Dim ReciboID As Long
             Dim R As ObjRecibo
             sqlCnn.Open()
+            Try
 
             ' Anual and Contado produce a single Status 1 receipt due on VencimientoPago. Its cost
             ' is the total minus Expedicion rather than a Utilidad share.
@@ -603,7 +607,9 @@ Public Module Funciones
                 Costo = Costo / 1.16D
             Catch ex As Exception : End Try
 
-            sqlCnn.Close()
+            Finally
+                sqlCnn.Close()
+            End Try
 
         Catch ex As Exception
             m = ex.Message()
@@ -617,7 +623,7 @@ Public Module Funciones
                      ._Mensaje = m
                  }
         PolizaAuto.Instancia().InsertaL(o, "")
-        Return True
+        Return m = ""
     End Function
 
     ''' <summary>
@@ -635,7 +641,7 @@ Public Module Funciones
             xe = <Mensajes></Mensajes>
             xe.Add("")
             Dim xe_Msj As XElement
-            xe_Msj = <Mensaje Evento=<%= af %> Aseguradora=<%= Aseguradora %> Poliza=<%= Poliza %> Fecha=<%= Today.ToString("dd-MM-yyyy") %> Hora=<%= TimeOfDay.ToString("hh:mm") %> IP=""></Mensaje>
+            xe_Msj = <Mensaje Evento=<%= af %> Aseguradora=<%= Aseguradora %> Poliza=<%= Poliza %> Fecha=<%= Today.ToString("dd-MM-yyyy") %> Hora=<%= TimeOfDay.ToString("HH:mm") %> IP=""></Mensaje>
 
             Dim xe_Tipo As XElement = <Tipo></Tipo>
             xe_Tipo.Value = Tipo.ToString
@@ -673,7 +679,10 @@ Public Module Funciones
                 Try
                     ' The mail goes out on its own thread so the caller does not wait on SMTP.
                     Dim t As New System.Threading.Thread(Sub()
-                                                             ErrEmail(ae, af)
+                                                             Try
+                                                                 ErrEmail(ae, af)
+                                                             Catch exT As Exception
+                                                             End Try
                                                          End Sub)
                     t.Start()
                 Catch ex As Exception
@@ -818,7 +827,7 @@ Public Module Funciones
         Dim SendEmail As String = "procesos.web@correo.example"
         Dim To_val As String = "soporte1@empresa.example;soporte2@empresa.example;soporte3@empresa.example;soporte4@empresa.example"
         Dim strCC As String = "usuario@correo.example"
-        Dim EnableSsl As Boolean = False
+        Dim EnableSsl As Boolean = True
         Dim SmtpPort As Integer = 587          'default = 25;
 
         Dim eMessage As New MailMessage

@@ -672,9 +672,8 @@ Public Module General
     ''' <summary>
     ''' Sets the shared coverage fields for the configured client and plan. Nothing is reset first,
     ''' so any field a branch does not assign keeps its start-up value or the value left by an
-    ''' earlier call. For example, after an ANCA call with plan C sets CobMC to 100000, a later ANCA
-    ''' call with another plan still sees 100000. These fields are shared by every caller in the
-    ''' process.
+    ''' earlier call. The ANCA branch resets CobMC to 0 before checking the plan. These fields are
+    ''' shared by every caller in the process.
     ''' </summary>
     Public Sub xCoberturas(ByVal TP As garnerex.VO.Enums.TipoPlan)
         ' Only the first four characters of Config are compared, so any value that starts with the
@@ -728,6 +727,7 @@ Public Module General
                 CobRExt = 3000000 '(debe ser 3,000,000 
                 CobPL = 3000000
                 CobRCE = 150000 'debe ser 150,000
+                CobMC = 0
                 ' Plan C raises CobSA and CobGM and lowers CobDM and CobRT from the values just
                 ' set. Plan T only clears CobRExt.
                 If TP = garnerex.VO.Enums.TipoPlan.C_Plan_C Then
@@ -1037,17 +1037,16 @@ Public Module General
             Exit Function
         End If
         While Not siguiente
-            ' Each step adds one year to the previous anniversary, not to the birth date. For a
-            ' birth on 29 February, DateAdd gives 28 February in a common year, and every later
-            ' anniversary stays on the 28th. The year is then counted on 28 February even in leap
-            ' years.
-            If (DateAdd("YYYY", 1, edadNac) > Today) Then
+            ' Each anniversary is counted from the birth date, not from the previous anniversary.
+            ' For a birth on 29 February, DateAdd gives 28 February only in common years; in leap
+            ' years the anniversary stays on the 29th.
+            If (DateAdd("YYYY", Edad + 1, FechaNac) > Today) Then
                 siguiente = True
                 Exit While
             End If
             ' The loop runs once per full year, so its cost grows with the age.
             Edad = Edad + 1
-            edadNac = DateAdd("YYYY", 1, edadNac)
+            edadNac = DateAdd("YYYY", Edad, FechaNac)
         End While
         siguiente = False
         While Not siguiente

@@ -60,13 +60,12 @@ Public Class Impresiones
                 Dim PathPDFTar As String = PathPDF.Value.ToString
                 Dim myWebClient1 As New WebClient
                 Funciones.OnErrorX(VO.Enums.Evento.RecuperaPdfs, VO.Enums.TipoMensaje.Bitacora, VO.Enums.Aseguradora.ABA, CotizacionID, "Inicio", "", True)
-                ' A failed download is tried once more with every "https" in the URL replaced by
-                ' "http", including any in the path or query. A second failure goes to the outer
-                ' catch.
+                ' A failed download is tried once more with the same URL. A second failure goes to
+                ' the outer catch.
                 Try
                     myWebClient1.DownloadFile(PathPDFTar, Server.MapPath("PolizasTmp/P001" & ObjPol.NoPoliza.PadLeft(20, "0") & ".PDF"))
                 Catch ex As Exception
-                    myWebClient1.DownloadFile(PathPDFTar.Replace("https", "http"), Server.MapPath("PolizasTmp/P001" & ObjPol.NoPoliza.PadLeft(20, "0") & ".PDF"))
+                    myWebClient1.DownloadFile(PathPDFTar, Server.MapPath("PolizasTmp/P001" & ObjPol.NoPoliza.PadLeft(20, "0") & ".PDF"))
                 End Try
                 Funciones.OnErrorX(VO.Enums.Evento.RecuperaPdfs, VO.Enums.TipoMensaje.Bitacora, VO.Enums.Aseguradora.ABA, CotizacionID, "Fin", "", True)
             End If
@@ -133,7 +132,9 @@ Public Class Impresiones
             If CaratulaFD <> "" Then
                 myWebClient2.DownloadFile(CaratulaFD, Server.MapPath("PolizasTmp/T008" & ObjPol.NoPoliza.PadLeft(20, "0") & ".PDF"))
             End If
-            myWebClient2.DownloadFile(ConvenioFD, Server.MapPath("PolizasTmp/C008" & ObjPol.NoPoliza.PadLeft(20, "0") & ".PDF"))
+            If ConvenioFD <> "" Then
+                myWebClient2.DownloadFile(ConvenioFD, Server.MapPath("PolizasTmp/C008" & ObjPol.NoPoliza.PadLeft(20, "0") & ".PDF"))
+            End If
             Funciones.OnErrorX(VO.Enums.Evento.RecuperaPdfs, VO.Enums.TipoMensaje.Bitacora, VO.Enums.Aseguradora.Qualitas, CotizacionID, "Fin", "", True)
         Catch ex As Exception
             sError = Funciones.OnErrorX(VO.Enums.Evento.Impresion, VO.Enums.TipoMensaje.Error, VO.Enums.Aseguradora.Qualitas, CotizacionID, ex.Message, "", False)
@@ -368,8 +369,8 @@ Public Class Impresiones
                 ' A Url equal to the literal "sFTP" switches every document to DownSftp. Any other
                 ' value is used as a prefix joined directly to the remote file name.
                 If ObjPol.Config.Atlas.Url = "sFTP" Then
-                    ' DownSftp swallows its own errors, so a failed SFTP transfer leaves no file
-                    ' and logs nothing, and the method carries on.
+                    ' A failed SFTP transfer throws out of DownSftp into the outer catch, which
+                    ' logs it.
                     DownSftp(Server.MapPath("PolizasTmp/P003" & ObjPol.NoPoliza.PadLeft(20, "0") & ".PDF"), FileName(WS1.DetResp(0).Ruta_A))
                 Else
                     myWebClient1.DownloadFile(ObjPol.Config.Atlas.Url & FileName(WS1.DetResp(0).Ruta_A), Server.MapPath("PolizasTmp/P003" & ObjPol.NoPoliza.PadLeft(20, "0") & ".PDF"))
@@ -421,8 +422,7 @@ Public Class Impresiones
 
     ''' <summary>
     ''' This downloads one remote file into localFileName and always returns "". A missing remote
-    ''' file writes nothing. Every exception is swallowed, so callers cannot tell success from
-    ''' failure.
+    ''' file writes nothing. Every exception is passed on to the caller.
     ''' </summary>
     Public Function DownSftp(ByVal localFileName As String, ByVal remoteFileName As String) As String
         Dim sftpHost As String = "secureaccess.segurosatlas.com.mx"
@@ -456,6 +456,7 @@ Public Class Impresiones
             End Using
         Catch ex As Exception
             Dim Ew As Exception = ex
+            Throw
         End Try
         Return ""
     End Function
@@ -877,9 +878,10 @@ Public Class Impresiones
         ' response for this CotizacionID.
         If Str = "" Then
             Dim serializer As XmlSerializer = New XmlSerializer(GetType(garnerex.EL.LatCotiza.Respuesta))
-            Dim reader As StreamReader = New StreamReader(_FileTar & "EmisionLatinoRes-" & CotizacionID & ".xml")
-            Dim RespWs As garnerex.EL.LatCotiza.Respuesta = DirectCast(serializer.Deserialize(reader), garnerex.EL.LatCotiza.Respuesta)
-            Str = RespWs.Caratula
+            Using reader As StreamReader = New StreamReader(_FileTar & "EmisionLatinoRes-" & CotizacionID & ".xml")
+                Dim RespWs As garnerex.EL.LatCotiza.Respuesta = DirectCast(serializer.Deserialize(reader), garnerex.EL.LatCotiza.Respuesta)
+                Str = RespWs.Caratula
+            End Using
         End If
         Str = Str.Replace(" | ", "|")
         ' This strips the numeric labels 1 to 8 in front of each URL. For example,

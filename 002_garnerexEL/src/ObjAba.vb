@@ -114,6 +114,8 @@ Public Class ObjAba
         Catch ex As FaultException(Of aCatalogo.Error)
             ' In a VB string literal "\n" is a backslash followed by n, not a newline.
             ErrorWS = String.Format("Ocurrio un error en el WCF:\n Mensaje: {0}\n :: Origen: {1}\n Stack: {2}", ex.Detail.Mensaje, ex.Detail.Origen, ex.Detail.StackTrace)
+        Finally
+            CerrarCliente(WS)
         End Try
 
         Dim ValResp As String = ""
@@ -129,7 +131,7 @@ Public Class ObjAba
 
             ValResp = ObjMUN.Value.ToString
 
-            Dim conn As New SqlConnection(strAdmonConnection)
+            Using conn As New SqlConnection(strAdmonConnection)
             conn.Open()
             ' Every CodPostal row with this postal code gets the same municipality code. An
             ' unknown postal code updates zero rows without error.
@@ -138,6 +140,7 @@ Public Class ObjAba
             cmd1.Parameters.AddWithValue("@cp", If(CP, ""))
             cmd1.ExecuteNonQuery()
             conn.Close()
+            End Using
         End If
 
         Return ValResp
@@ -229,7 +232,11 @@ Public Class ObjAba
             Dim ObjCadena As String = ObjXML.ToString()
 
             Dim WS As New aConsulta.PCConsultasClient(Bindings(Obj.Config.Aba.EndPointCon, 300), EndPoint(Obj.Config.Aba.EndPointCon))
-            Resp = WS.ConsultaPersonas(TokenCon(Obj), ObjCadena)
+            Try
+                Resp = WS.ConsultaPersonas(TokenCon(Obj), ObjCadena)
+            Finally
+                CerrarCliente(WS)
+            End Try
 
             ObjDoc = XDocument.Parse(Resp)
 
@@ -318,7 +325,11 @@ Public Class ObjAba
                     Dim ObjCadena As String = ObjXML.ToString()
 
                     Dim WS As New aRegistro.PCRegistroClient(Bindings(Obj.Config.Aba.EndPointReg, 300), EndPoint(Obj.Config.Aba.EndPointReg))
-                    Resp = WS.ConsultaRegistraPersona(TokenReg(Obj), ObjCadena)
+                    Try
+                        Resp = WS.ConsultaRegistraPersona(TokenReg(Obj), ObjCadena)
+                    Finally
+                        CerrarCliente(WS)
+                    End Try
 
                     ObjDoc = XDocument.Parse(Resp)
 
@@ -370,7 +381,11 @@ Public Class ObjAba
                         Dim ObjCadena As String = ObjXML.ToString()
 
                         Dim WS As New aRegistro.PCRegistroClient(Bindings(Obj.Config.Aba.EndPointReg, 300), EndPoint(Obj.Config.Aba.EndPointReg))
-                        Resp = WS.RegistraDireccionPersona(TokenReg(Obj), ObjCadena)
+                        Try
+                            Resp = WS.RegistraDireccionPersona(TokenReg(Obj), ObjCadena)
+                        Finally
+                            CerrarCliente(WS)
+                        End Try
 
                         ObjDoc = XDocument.Parse(Resp)
 
@@ -402,7 +417,11 @@ Public Class ObjAba
                         Dim ObjCadena As String = ObjXML.ToString()
 
                         Dim WS As New aConsulta.PCConsultasClient(Bindings(Obj.Config.Aba.EndPointCon, 300), EndPoint(Obj.Config.Aba.EndPointCon))
-                        Resp = WS.ConsultaDireccionesPersona(TokenCon(Obj), ObjCadena)
+                        Try
+                            Resp = WS.ConsultaDireccionesPersona(TokenCon(Obj), ObjCadena)
+                        Finally
+                            CerrarCliente(WS)
+                        End Try
 
                         ObjDoc = XDocument.Parse(Resp)
 
@@ -606,7 +625,7 @@ Public Class ObjAba
                 Dim ObjPROP As XElement = New XElement("PROPID") : ObjPROP.Value = xxCont.PID
                 Dim ObjPROPDIR As XElement = New XElement("PROPDIRID") : ObjPROPDIR.Value = xxCont.DID
                 Dim ObjPROPTRAN As XElement = Nothing
-                If xxAseg.TID <> 0 Then
+                If xxCont.TID <> 0 Then
                     ObjPROPTRAN = New XElement("PROPTRANID") : ObjPROPTRAN.Value = xxCont.TID
                 End If
                 ' When the contracting party has the same PID as the insured, only the ASEG
@@ -701,5 +720,18 @@ Public Class ObjAba
         tk.password = ObjPoliza.Config.Aba.Pass
         Return tk
     End Function
+
+    Private Sub CerrarCliente(ByVal Cliente As ICommunicationObject)
+        If Cliente Is Nothing Then Return
+        Try
+            If Cliente.State = CommunicationState.Faulted Then
+                Cliente.Abort()
+            Else
+                Cliente.Close()
+            End If
+        Catch
+            Cliente.Abort()
+        End Try
+    End Sub
 
 End Class

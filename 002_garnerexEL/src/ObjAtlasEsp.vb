@@ -35,7 +35,11 @@ Public Class ObjAtlasEsp
 
         Dim cliente As New atImprime.WS_ImpresionesImplClient(Funciones.Bindings(Obj.Config.Atlas.EndPointImp, 300), Funciones.EndPoint(Obj.Config.Atlas.EndPointImp))
         Dim Poliza = ""
-        Return cliente.WS_Impres_atlas(Datos)
+        Try
+            Return cliente.WS_Impres_atlas(Datos)
+        Finally
+            If cliente.State = System.ServiceModel.CommunicationState.Faulted Then cliente.Abort() Else cliente.Close()
+        End Try
     End Function
 
     Public Function DetImpresion(ByVal Obj As PolizaVO, IdImp As Integer) As atImprime.DetImpres()
@@ -106,7 +110,11 @@ Public Class ObjAtlasEsp
 
         Dim cliente As New atCotiza.WSSegAtlasImplClient(Funciones.Bindings(Obj.Config.Atlas.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Atlas.EndPointCot))
         Dim Poliza = ""
-        Return cliente.WS_atlas_emisor(PolEmis)
+        Try
+            Return cliente.WS_atlas_emisor(PolEmis)
+        Finally
+            If cliente.State = System.ServiceModel.CommunicationState.Faulted Then cliente.Abort() Else cliente.Close()
+        End Try
     End Function
 
     Public Function Control(NoCotizacion As String, Cotizacion As String) As String
@@ -149,7 +157,11 @@ Public Class ObjAtlasEsp
         ' Quoting passes TimeMaxCot to Funciones.Bindings, while issue and print pass 300.
         Dim cliente As New atCotiza.WSSegAtlasImplClient(Funciones.Bindings(Obj.Config.Atlas.EndPointCot, TimeMaxCot), Funciones.EndPoint(Obj.Config.Atlas.EndPointCot))
         Dim Cotizacion = ""
-        Return cliente.WS_atlas_cotiza(PolCot)
+        Try
+            Return cliente.WS_atlas_cotiza(PolCot)
+        Finally
+            If cliente.State = System.ServiceModel.CommunicationState.Faulted Then cliente.Abort() Else cliente.Close()
+        End Try
     End Function
 
     ''' <summary>

@@ -74,7 +74,6 @@ Public Class ObjAxa
         Info.issuePolicyInfo = Poliza(Obj, Coti)
         Info.issuePolicyInfo.issuanceRiskInfo = Vehiculo(Obj)
         Info.issuePolicyInfo.issuanceCustomerInfo = Personas(Obj)
-        If Coti <> "" Then Info.issuePolicyInfo.issuanceCardInfo = Tarjeta(Obj)
         Info.issuePolicyInfo.issuanceAgentInfo = Agente(Obj)
         Info.quickQuoteInfo = Cotiza(Obj.TipoPlan, Obj.FormaPago)
         InfoReq.issuance = Info
@@ -84,6 +83,7 @@ Public Class ObjAxa
 
         Dim Ser As New Serializar
         Ser.GenXML(InfoReq, Le)
+        If Coti <> "" Then Info.issuePolicyInfo.issuanceCardInfo = Tarjeta(Obj)
 
         Return ClienteBancs(Obj, 6000000).getIssuanceDetails(InfoReq)
     End Function
@@ -283,7 +283,7 @@ Public Class ObjAxa
 
         ' Local gender letters are mapped: H becomes M and M becomes F. Any other value passes
         ' through unchanged.
-        Dim Sex As String = Obj.Asegurado.Genero
+        Dim Sex As String = If(Tipo = "C", Obj.Contratante.Genero, Obj.Asegurado.Genero)
         Select Case Sex
             Case "H" : Sex = "M"
             Case "M" : Sex = "F"

@@ -323,9 +323,11 @@ Public Class ObjAxaInd
                 Dim Pay As XElement
                 Dim Pag As XElement = RS.Elements("Poliza").FirstOrDefault
                 ' PagoAxa writes both its error text and, on success, the token into Referencia,
-                ' not into Msg. Msg only receives the generic text below when it is still empty.
+                ' not into Msg. On failure that error text is copied into Msg, and the generic text
+                ' below is used only when Msg is still empty.
                 Pay = PagoAxa(Obj.Code, Obj.Asegurado.Correo, Referencia)
                 If IsNothing(Pay) Then
+                    If Msg = "" Then Msg = Referencia
                     If Msg = "" Then Msg = "Ocurrio un error inesperado, favor de volver a intentar."
                     ' Returning here skips the Update below, so the stored Referencia is left as
                     ' it was.
@@ -340,9 +342,11 @@ Public Class ObjAxaInd
             Referencia = "No Pagado"
         End If
         ' When ModoPago is Aplicado and fewer than three payments exist, Referencia is still ""
-        ' and an empty reference is written.
-        generico.Instancia.Actualiza("Update Poliza Set Referencia = '" & Replace(Referencia, "'", "''") & "' " &
+        ' and the stored reference is left as it was.
+        If Referencia <> "" Then
+            generico.Instancia.Actualiza("Update Poliza Set Referencia = '" & Replace(Referencia, "'", "''") & "' " &
                                         " Where NoCotizacion = '" & Replace(Obj.Code, "'", "''") & "'", "AdmonConnectionString", False)
+        End If
         Return RS
     End Function
     Public Function PagoAxa(ByVal NoCotizacion As String, ByVal Correo As String, ByRef Msg As String) As XElement
@@ -350,8 +354,7 @@ Public Class ObjAxaInd
         Dim paterno As String, materno As String, nombre As String
         Dim tt As New garnerex.EL.ObjRecibo
         PolizaAuto.Instancia.SeleccionaRec(NoCotizacion, tt, "", 0)
-        ' When no receipt row is found, the card fields stay Nothing, but a token is still
-        ' requested with them.
+        ' When no receipt row is found, no token is requested and Nothing is returned.
         If tt.Count <> 0 Then
             Cod = tt._CodBanco
             NoTarjeta = tt._NoTarjeta
@@ -359,10 +362,10 @@ Public Class ObjAxaInd
             Vencimiento = tt._Vencimiento
             ' The name is split on single spaces after periods are removed. So "JUAN C. PEREZ
             ' LOPEZ" gives four parts: nombre "JUAN C", paterno "PEREZ", materno "LOPEZ". Double
-            ' spaces create empty parts and raise the count. Only two parts is rejected. One part,
-            ' or six or more, falls through and leaves the name fields as Nothing.
+            ' spaces create empty parts and raise the count. One or two parts is rejected. Six or
+            ' more give nombre every part but the last two, which are paterno and materno.
             Select Case Titular.Split(CChar(" ")).Count
-                Case 2
+                Case 1, 2
                     Msg = "El Titular debe de tener Nombre y dos Apellidos."
                     Return Nothing
                 Case 3
@@ -377,7 +380,15 @@ Public Class ObjAxaInd
                     nombre = Titular.Split(CChar(" "))(0) & " " & Titular.Split(CChar(" "))(1)
                     paterno = Titular.Split(CChar(" "))(2) & " " & Titular.Split(CChar(" "))(3)
                     materno = Titular.Split(CChar(" "))(4)
+                Case Else
+                    Dim Partes = Titular.Split(CChar(" "))
+                    nombre = String.Join(" ", Partes, 0, Partes.Length - 2)
+                    paterno = Partes(Partes.Length - 2)
+                    materno = Partes(Partes.Length - 1)
             End Select
+        Else
+            Msg = "No se encontraron los datos de pago."
+            Return Nothing
         End If
         Dim paytk As New Axa.obj.Cobro
         ' Appending the local time as HHmmss gives each payment attempt its own quote reference

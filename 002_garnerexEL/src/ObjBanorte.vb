@@ -195,7 +195,7 @@ Public Class ObjBanorte
         ReqBanorte.contratante = New obj.Cliente With {
             .tipoPersona = If(Obj.Contratante.TpoPersona = "F", "FÍSICA", "MORAL"),
             .rfc = Obj.Contratante.Rfc,
-            .FechaNacimiento = Format(Obj.Contratante.FechaNacimiento, "yyyy-MM-dd hh:mm:ss"),
+            .FechaNacimiento = Format(Obj.Contratante.FechaNacimiento, "yyyy-MM-dd HH:mm:ss"),
             .curp = "",
             .nombre = Obj.Contratante.Nombres,
             .apellidoPaterno = Obj.Contratante.ApellidoPat,
@@ -220,7 +220,7 @@ Public Class ObjBanorte
         ReqBanorte.asegurado = New obj.Cliente With {
             .tipoPersona = If(Obj.Asegurado.TpoPersona = "F", "FÍSICA", "MORAL"),
             .rfc = Obj.Asegurado.Rfc,
-            .FechaNacimiento = Format(Obj.Asegurado.FechaNacimiento, "yyyy-MM-dd hh:mm:ss"),
+            .FechaNacimiento = Format(Obj.Asegurado.FechaNacimiento, "yyyy-MM-dd HH:mm:ss"),
             .curp = "",
             .nombre = Obj.Asegurado.Nombres,
             .apellidoPaterno = Obj.Asegurado.ApellidoPat,
@@ -246,7 +246,7 @@ Public Class ObjBanorte
             .gerenteComercial = "",
             .sucursal = "",
             .numEmpleado = Obj.Config.Banorte.Agente,
-            .fechaInicioVigencia = Format(Obj.FechaInicio, "yyyy-MM-dd hh:mm:ss"),
+            .fechaInicioVigencia = Format(Obj.FechaInicio, "yyyy-MM-dd HH:mm:ss"),
             .horaInicioVigencia = 0
         }
         ReqBanorte.conductoCobro = If(Obj.ModoPago = 1, Cobro, Cobro)

@@ -257,11 +257,11 @@ Public Class ObjGnpV1
 
     Public Function codigoPostal(ByVal Obj As PolizaVO) As EL.goCotiza.CodigoPostal
         Dim rq As New EL.goCotiza.CodigoPostal
-        ' Postal code, state and colonia come from the insured's address, while street and numbers
-        ' come from the contractor's.
-        rq.cp = Obj.Asegurado.Direccion.CodigoPostal
-        rq.estado = Obj.Asegurado.Direccion.CveEstado5
-        rq.colonia = Obj.Asegurado.Direccion.Colonia
+        ' Postal code, state and colonia come from the contractor's address, like street and
+        ' numbers.
+        rq.cp = Obj.Contratante.Direccion.CodigoPostal
+        rq.estado = Obj.Contratante.Direccion.CveEstado5
+        rq.colonia = Obj.Contratante.Direccion.Colonia
 
         Return rq
     End Function
@@ -293,7 +293,7 @@ Public Class ObjGnpV1
 
     Public Function RepresentanteLegal(ByVal Obj As PolizaVO) As EL.goCotiza.RepresentanteLegal
         Dim rq As New EL.goCotiza.RepresentanteLegal
-        rq.nombre = Obj.Asegurado.Adicionales.ApodLegal
+        rq.nombre = Obj.Contratante.Adicionales.ApodLegal
         Return rq
     End Function
 

@@ -22,7 +22,11 @@ Public Class ObjGralSeguros
 
         Dim Entrar As New gsCotiza.CotizacionEmisionWSClient(Funciones.Bindings(Obj.Config.GralSeguros.EndPointCot, General.TimeMaxCot), Funciones.EndPoint(Obj.Config.GralSeguros.EndPointCot))
         Dim Resultado As String = ""
-        Return Entrar.generarCotizacion(Req)
+        Try
+            Return Entrar.generarCotizacion(Req)
+        Finally
+            Cerrar(Entrar)
+        End Try
     End Function
     Public Function EmisionGralSeguros(Obj As PolizaVO) As gsCotiza.emisionPolizaResponse
 
@@ -45,7 +49,11 @@ Public Class ObjGralSeguros
         ' General.TimeMaxCot.
         Dim Entrar As New gsCotiza.CotizacionEmisionWSClient(Funciones.Bindings(Obj.Config.GralSeguros.EndPointCot, 300), Funciones.EndPoint(Obj.Config.GralSeguros.EndPointCot))
         Dim Resultado As String = ""
-        Return Entrar.emitirCotizacion(Req)
+        Try
+            Return Entrar.emitirCotizacion(Req)
+        Finally
+            Cerrar(Entrar)
+        End Try
     End Function
 
     ''' <summary>
@@ -226,7 +234,11 @@ Public Class ObjGralSeguros
         Dim entrar As New gsToken.AutenticacionWSClient(Funciones.Bindings(Obj.Config.GralSeguros.EndPointTok, 300), Funciones.EndPoint(Obj.Config.GralSeguros.EndPointTok))
         Dim prueba As String = ""
 
-        Return (entrar.obtenerToken(Ass))
+        Try
+            Return (entrar.obtenerToken(Ass))
+        Finally
+            Cerrar(entrar)
+        End Try
 
     End Function
     ''' <summary>
@@ -243,8 +255,12 @@ Public Class ObjGralSeguros
             Dim entrar As New gsToken.AutenticacionWSClient(Funciones.Bindings(Obj.Config.GralSeguros.EndPointTok, 300), Funciones.EndPoint(Obj.Config.GralSeguros.EndPointTok))
             Dim prueba As String = ""
             Dim R As gsToken.responseAutenticacion
-            R = entrar.obtenerToken(Ass)
-            Tok = R.token
+            Try
+                R = entrar.obtenerToken(Ass)
+                Tok = R.token
+            Finally
+                Cerrar(entrar)
+            End Try
 
         Catch ex As Exception
             Tok = Tokens(Obj).token
@@ -252,5 +268,17 @@ Public Class ObjGralSeguros
 
         Return Tok
     End Function
+
+    Private Sub Cerrar(Cli As System.ServiceModel.ICommunicationObject)
+        Try
+            If Cli.State = System.ServiceModel.CommunicationState.Faulted Then
+                Cli.Abort()
+            Else
+                Cli.Close()
+            End If
+        Catch
+            Cli.Abort()
+        End Try
+    End Sub
 
 End Class

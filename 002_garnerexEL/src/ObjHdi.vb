@@ -58,7 +58,13 @@ Public Class ObjHdi
         Zx.GenXML(ObjPaquetes, "CotizacionHdiSalp-" & ObjPoliza.Code)
         Zx.GenXML(ObjComplemento, "CotizacionHdiSalv-" & ObjPoliza.Code)
 
-        Result = ws.ObtenerPaquetesExpress(SumaAsegurada, ObjPoliza.Config.Hdi.Agencia, Nothing, SumAsg, TipoPersona, Ciudad(ObjPoliza.Asegurado.Direccion.CodCiudad), ObjComplemento, ObjPoliza.Asegurado.Direccion.CodEstado, FormaPago, ObjPaquetes, ObjPoliza.Config.Hdi.User)
+        Try
+            Result = ws.ObtenerPaquetesExpress(SumaAsegurada, ObjPoliza.Config.Hdi.Agencia, Nothing, SumAsg, TipoPersona, Ciudad(ObjPoliza.Asegurado.Direccion.CodCiudad), ObjComplemento, ObjPoliza.Asegurado.Direccion.CodEstado, FormaPago, ObjPaquetes, ObjPoliza.Config.Hdi.User)
+            ws.Close()
+        Catch
+            ws.Abort()
+            Throw
+        End Try
         Return Result
     End Function
     ''' <summary>
@@ -263,7 +269,9 @@ Public Class ObjHdi
             Version = ObjTipo.CamVersion
             TransmisionID = ObjTipo.TabTipoTransmision
             Tipo = ObjTipo.TabTipoVehiculo
+            ws.Close()
         Catch ex As Exception
+            ws.Abort()
             Result = ex.Message
         End Try
 
@@ -591,7 +599,13 @@ Public Class ObjHdi
         End If
         Dim Zx As New garnerex.EL.Serializar
         Zx.GenXML(ObjPaquetes, "CotizacionHdiReq-" & ObjPoliza.Code)
-        Result = ws.ObtenerPaquetes(ObjPaquetes)
+        Try
+            Result = ws.ObtenerPaquetes(ObjPaquetes)
+            ws.Close()
+        Catch
+            ws.Abort()
+            Throw
+        End Try
         Return Result
     End Function
     ''' <summary>

@@ -1,4 +1,5 @@
 Imports garnerex.EL.LatCotiza
+Imports System.ServiceModel
 Public Class ObjLatino
     ''' <summary>
     ''' These fixed values are sent in every quote and issue request. Only the values read from
@@ -140,6 +141,10 @@ Public Class ObjLatino
         ' This must run after Cliente, because the address lookup and registration are keyed by
         ' the client key returned there.
         Datos.ClaveDomicilio = Domicilio(Obj, Cliente, MSG)
+        If Datos.ClaveDomicilio = "" Then
+            If MSG = "" Then MSG = "Error en el Domicilio."
+            Return Nothing
+        End If
 
 
         Datos.datosAuto = Auto(Obj)
@@ -188,6 +193,14 @@ Public Class ObjLatino
         Domicilio(0) = New LatCotiza.Domicilio With {.Activo = True, .Calle = Obj.Asegurado.Direccion.Calle, .ClaveColonia = CInt(Obj.Asegurado.Direccion.CodColonia), .CodigoPostal = Obj.Asegurado.Direccion.CodigoPostal, .NumeroExterior = Obj.Asegurado.Direccion.NoExt, .NumeroInterior = Obj.Asegurado.Direccion.NoInt}
         Dim Cliente As New LatCotiza.Cliente
         Try
+            Dim RFC As String = Obj.Asegurado.Rfc.ToUpper
+            Cliente.ClaveCliente = ""
+            Cliente.Nombre = If(Obj.Asegurado.TpoPersona = "F", Obj.Asegurado.Nombres, Obj.Asegurado.RazonSoc).ToUpper
+            Cliente.ApellidoPaterno = If(Obj.Asegurado.TpoPersona = "F", Obj.Asegurado.ApellidoPat, "").ToUpper
+            Cliente.ApellidoMaterno = If(Obj.Asegurado.TpoPersona = "F", Obj.Asegurado.ApellidoMat, "").ToUpper
+            Cliente.SIGLA_RFC = RFC.Substring(0, If(RFC.Length = 13, 4, 3))
+            Cliente.FECHA_RFC = RFC.Substring(If(RFC.Length = 13, 4, 3), 6)
+            Cliente.HOMO_RFC = RFC.Substring(If(RFC.Length = 13, 10, 9), 3)
 
             Dim r As LatCotiza.RespuestaObtenerCliente = ws.ObtenerClientes(New LatCotiza.DatosCliente With {.credenciales = otraClase.Credencial(Obj), .cliente = Cliente})
             'Buscar Cliente
@@ -196,12 +209,13 @@ Public Class ObjLatino
             Next
 
             Cliente.FechaNacimiento = Format(Obj.Asegurado.FechaNacimiento, "dd/MM/yyyy")
+            Cliente.TipoPersona = If(Obj.Asegurado.TpoPersona = "F", 1, 2)
             Cliente.domicilios = Domicilio
 
             Select Case MSG
                 Case ""
-                    ' With no messages from the lookup, the first client returned is used.
-                    NumCliente = r.Clientes(0).ClaveCliente
+                    ' With no messages from the lookup, the first client whose RFC parts all match is used.
+                    NumCliente = (From p In r.Clientes Where p.SIGLA_RFC = Cliente.SIGLA_RFC And p.FECHA_RFC = Cliente.FECHA_RFC And p.HOMO_RFC = Cliente.HOMO_RFC Select p.ClaveCliente).FirstOrDefault
                 Case "NO SE ENCONTRO NINGUN RESULTADO"
                     MSG = ""
                     Dim Agr = ws.AgregarCliente(New LatCotiza.DatosCliente With {.credenciales = otraClase.Credencial(Obj), .cliente = Cliente})
@@ -216,6 +230,8 @@ Public Class ObjLatino
 
         Catch ex As Exception
             Return Nothing
+        Finally
+            Cerrar(ws)
         End Try
 
         Cliente.ClaveCliente = NumCliente
@@ -263,7 +279,10 @@ Public Class ObjLatino
             End Select
 
         Catch ex As Exception
+            MSG = ex.Message
             Return Nothing
+        Finally
+            Cerrar(ws)
         End Try
 
         Return NumDom
@@ -338,10 +357,23 @@ Public Class ObjLatino
 
         Catch ex As Exception
             Return Nothing
+        Finally
+            Cerrar(ws)
         End Try
 
         Return NumCliente
     End Function
 
+    Private Sub Cerrar(ByVal ws As CotizadorLatinoClient)
+        Try
+            If ws.State = CommunicationState.Faulted Then
+                ws.Abort()
+            Else
+                ws.Close()
+            End If
+        Catch
+            ws.Abort()
+        End Try
+    End Sub
 
 End Class

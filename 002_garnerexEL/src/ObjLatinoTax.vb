@@ -268,7 +268,10 @@ Public Class ObjLatinoTax
                 Case Else
             End Select
         Catch ex As Exception
+            MSG = ex.Message
             Return Nothing
+        Finally
+            Cerrar(ConfClientSOAP)
         End Try
     End Function
 
@@ -343,9 +346,23 @@ Public Class ObjLatinoTax
             End Select
         Catch ex As Exception
             Return Nothing
+        Finally
+            Cerrar(ConfClientSOAP)
         End Try
 
     End Function
+
+    Private Sub Cerrar(canal As ICommunicationObject)
+        Try
+            If canal.State = CommunicationState.Faulted Then
+                canal.Abort()
+            Else
+                canal.Close()
+            End If
+        Catch
+            canal.Abort()
+        End Try
+    End Sub
 
 #End Region
 

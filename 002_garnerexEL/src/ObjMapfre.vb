@@ -15,6 +15,11 @@ Public Class ObjMapfre
         ' "9005"; state "15" with no municipio gives "15999".
         Return CInt(Obj.Asegurado.Direccion.CodEstado) & ciudad.PadLeft(3, "0")
     End Function
+    Private Function CodCdaDir(CodEstado As String, CodCiudad As String, CodMunicipio As String) As String
+        Dim ciudad As String = If(CodEstado = "9" OrElse CodEstado = "09", CodCiudad, CodMunicipio)
+        If (ciudad = "") Then ciudad = "999"
+        Return CInt(CodEstado) & ciudad.PadLeft(3, "0")
+    End Function
     ''' <summary>
     ''' Builds the SEGURIDAD block that opens both the quote and the issue requests. User and
     ''' password come from Obj.Config.Mapfre on every call.
@@ -472,9 +477,8 @@ Public Class ObjMapfre
             Obj.Contratante.ApellidoPat = ""
             Obj.Contratante.ApellidoMat = ""
         End If
-        ' COD_PROV is always built from the insured's address through CodCda, even in the holder's
-        ' node.
-        Dim Nodo As XElement = <<%= Etiqueta %> COD_PROV=<%= CodCda(Obj) %>
+        ' COD_PROV is built from the holder's own address, with the same rule as CodCda.
+        Dim Nodo As XElement = <<%= Etiqueta %> COD_PROV=<%= CodCdaDir(Obj.Contratante.Direccion.CodEstado, Obj.Contratante.Direccion.CodCiudad, Obj.Contratante.Direccion.CodMunicipio) %>
                                    COD_ESTADO=<%= CInt(Obj.Contratante.Direccion.CodEstado) %>
                                    COD_DOCUM=<%= Obj.Contratante.Rfc %>
                                    MODIFICADO=<%= "N" %>
@@ -483,7 +487,7 @@ Public Class ObjMapfre
                                    TLF_NUMERO=<%= Obj.Contratante.Direccion.Telefono %>
                                    COD_POSTAL=<%= Obj.Contratante.Direccion.CodigoPostal %>
                                    FEC_NACIMIENTO=<%= Format(Obj.Contratante.FechaNacimiento, "dd/MM/yyyy") %>
-                                   MCA_SEXO=<%= Genero(Obj.Asegurado.Genero) %>
+                                   MCA_SEXO=<%= Genero(Obj.Contratante.Genero) %>
                                    COD_LOCALIDAD=<%= CInt(Obj.Contratante.Direccion.CodEstado) & "0" & Obj.Contratante.Direccion.CodCiudad %>
                                    NOM_DOMICILIO1=<%= Obj.Contratante.Direccion.Calle & " " & Obj.Contratante.Direccion.NoExt & " " & Obj.Contratante.Direccion.NoInt %>
                                    NOM_DOMICILIO3=<%= Obj.Contratante.Direccion.Colonia %>

@@ -261,9 +261,10 @@ Public Class ObjQtasEsp
             If Obj.SumaAsegurada = Enums.SumaAsegurada.ComercialLimitada Then
                 Ded = 1
                 Sum = Convert.ToInt32(Obj.Vehiculo.Valor)
+            Else
+                Ded = 7
+                Sum = 140000
             End If
-            Ded = 7
-            Sum = 140000
 
             oElement.Add(Cobertura("01", Sum, Ded, 2, 0),
                          Cobertura("03", Sum, Ded, 5, 0),

@@ -403,9 +403,9 @@ Public Class ObjZuch
     ' "GFLEX". Configs starting with "GFLE" get coverage 823 here; all others get 886.
     If Left(General.Config, 4) = Left("GFLEX", 4) Then bi = 823
 
-    Dim b As zEmite.BIENES_ASEGS_X_COB_Type() = New zEmite.BIENES_ASEGS_X_COB_Type(1) {}
+    Dim b As zEmite.BIENES_ASEGS_X_COB_Type() = New zEmite.BIENES_ASEGS_X_COB_Type(0) {}
     Dim bx As zEmite.BIENES_ASEGS_X_COB_Type = New zEmite.BIENES_ASEGS_X_COB_Type
-    Dim bb As zEmite.ITEM_ASEG_Type() = New zEmite.ITEM_ASEG_Type(1) {}
+    Dim bb As zEmite.ITEM_ASEG_Type() = New zEmite.ITEM_ASEG_Type(0) {}
     Dim bt As zEmite.ITEM_ASEG_Type = New zEmite.ITEM_ASEG_Type
 
     bt.desc_itemAseg = "Accidentes al Conductor"

@@ -48,7 +48,7 @@ Public Class Registro
     End Function
 
     Public Function RegistroPoliza(CotizacionID As String, ObjPoliza As VO.PolizaVO) As String
-        If (ObjPoliza.Config.EndPointCrmOt.Contains("http") = False) Then Return ""
+        If (ObjPoliza.Config.EndPointCrmPol.Contains("http") = False) Then Return ""
         Dim ObjWs As New wsCrmPol.CrmPolSoapClient(Bindings(ObjPoliza.Config.EndPointCrmPol), EndPoint(ObjPoliza.Config.EndPointCrmPol))
         Dim strMsgError As String = ""
         Dim ObjLog As ObjLog
@@ -100,7 +100,8 @@ Public Class Registro
             .Poliza = Poliza,
             .Recibo = Recibo,
             .CerIndividual = CerIndividual,
-            .CerRC = CerRC
+            .CerRC = CerRC,
+            .Otro = Otro
         }
         Return objDoc
     End Function
@@ -136,7 +137,7 @@ Public Class Registro
             Respuesta = ObjWs.RegOT(User, Tpo, Comentarios, Nombre, Anexos(Anexo, Cont))
             OnErrorX(VO.Enums.Evento.WebService, VO.Enums.TipoMensaje.Informativo, 0, CotizacionID, "Fin",, True)
             Parse = XDocument.Parse(Respuesta)
-            Parse.Save(_FileTar & "RegistroOTResp-" & Comentarios & ".xml")
+            Parse.Save(_FileTar & "RegistroOTResp-" & NombreArchivo(Comentarios) & ".xml")
             XmlAseguradora = Parse.Root.Elements("Error").FirstOrDefault()
             msgError = XmlAseguradora.Value.ToString()
             If (msgError <> "") Then
@@ -178,7 +179,7 @@ Public Class Registro
             Respuesta = ObjWs.RegCaso(User, Tpo, Descripcion, Anexos(Anexo, Cont))
             OnErrorX(VO.Enums.Evento.WebService, VO.Enums.TipoMensaje.Informativo, 0, CotizacionID, "Fin",, True)
             Parse = XDocument.Parse(Respuesta)
-            Parse.Save(_FileTar & "RegistroCasoResp-" & Descripcion & ".xml")
+            Parse.Save(_FileTar & "RegistroCasoResp-" & NombreArchivo(Descripcion) & ".xml")
             XmlAseguradora = Parse.Root.Elements("Error").FirstOrDefault()
             msgError = XmlAseguradora.Value.ToString()
             If (msgError <> "") Then
@@ -282,7 +283,7 @@ Public Class Registro
             If (NoPoliza <> "") Then
                 If My.Computer.FileSystem.FileExists(archivoP & NoPoliza) Then archivoRec = archivoRec & ";" & archivoP & NoPoliza
             End If
-            Dim mail As New Net.Mail.MailMessage()
+            Using mail As New Net.Mail.MailMessage()
             mail.From = New Net.Mail.MailAddress(smtp_from, DisplayName, System.Text.Encoding.UTF8)
 
             Dim Tos() As String = Subject.Split(CChar(Char.MinValue), CChar(";"))
@@ -319,6 +320,7 @@ Public Class Registro
             OnErrorX(VO.Enums.Evento.EnvióEmail, VO.Enums.TipoMensaje.Informativo, 0, CotizacionID, "Inicio",, True)
             SmptClient.Send(mail)
             OnErrorX(VO.Enums.Evento.EnvióEmail, VO.Enums.TipoMensaje.Informativo, 0, CotizacionID, "Fin",, True)
+            End Using
 
         Catch ex As Exception
             strMsgError = ex.Message
@@ -368,7 +370,8 @@ Public Class Registro
 
             End With
         Catch ex As Exception
-
+            OnErrorX(VO.Enums.Evento.Contratacion, VO.Enums.TipoMensaje.Error, 0, NoCotizacion, ex.Message, , False)
+            Throw
         End Try
 
 
@@ -378,6 +381,14 @@ Public Class Registro
     Private Shared Function DentroDeCarpeta(basePath As String, filePath As String) As Boolean
         Dim raiz As String = IO.Path.GetFullPath(basePath).TrimEnd(IO.Path.DirectorySeparatorChar, IO.Path.AltDirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
         Return IO.Path.GetFullPath(filePath).StartsWith(raiz, StringComparison.OrdinalIgnoreCase)
+    End Function
+
+    Private Shared Function NombreArchivo(Texto As String) As String
+        Dim Resultado As String = If(Texto, "")
+        For Each c As Char In IO.Path.GetInvalidFileNameChars()
+            Resultado = Resultado.Replace(c, "_"c)
+        Next
+        Return Resultado
     End Function
 
     Public Function GetFile(filePath As String) As Byte()

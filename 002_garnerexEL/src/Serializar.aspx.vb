@@ -7,10 +7,11 @@ Public Class Serializar
     Inherits System.Web.UI.Page
 
     Public Function GenXML(obj As Object, Name As String)
-        Dim _StreamWrite As New StreamWriter(Funciones._FileTar & Name & ".xml")
-        Dim _mXMLs As New XmlSerializer(obj.[GetType]())
-        _mXMLs.Serialize(_StreamWrite, obj)
-        _StreamWrite.Close()
+        Using _StreamWrite As New StreamWriter(Funciones._FileTar & Name & ".xml")
+            Dim _mXMLs As New XmlSerializer(obj.[GetType]())
+            _mXMLs.Serialize(_StreamWrite, obj)
+            _StreamWrite.Close()
+        End Using
         Return ""
     End Function
 

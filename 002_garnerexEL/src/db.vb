@@ -76,7 +76,7 @@ Public Class db
                         Else
                             If dv.Columns(index).DataType Is GetType(Date) Then
                                 drv(index) = Now()
-                            Else
+                            ElseIf dv.Columns(index).DataType Is GetType(String) Then
                                 drv(index) = ""
                             End If
                         End If
@@ -136,7 +136,9 @@ Public Class db
         If dbName.Length > 16 Then
             dbName = dbName.Substring(0, 16)
         End If
-        db.ejecuta.comando("CREATE DATABASE IF NOT EXISTS " & escapaIdentificador(dbName) & ";")
+        If db.ejecuta.comando("CREATE DATABASE IF NOT EXISTS " & escapaIdentificador(dbName) & ";") Then
+            Throw New InvalidOperationException("No se pudo crear la base de datos " & dbName)
+        End If
 
         Return dbName
     End Function
@@ -150,14 +152,18 @@ Public Class db
             grantCmd &= " ON " & escapaIdentificador(dbName) & ".*"
             grantCmd &= " TO '" & escapaCadena(usr) & "'@'localhost'"
             grantCmd &= " IDENTIFIED BY '" & escapaCadena(psw) & "';"
-            db.ejecuta.comando(grantCmd)
+            If db.ejecuta.comando(grantCmd) Then
+                Throw New InvalidOperationException("No se pudieron asignar permisos al usuario " & usr)
+            End If
             db.ejecuta.comando("FLUSH PRIVILEGES")
 
             grantCmd = " GRANT SELECT"
             grantCmd &= " ON JALRILIA_PROCESOS.*"
             grantCmd &= " TO '" & escapaCadena(usr) & "'@'localhost'"
             grantCmd &= " IDENTIFIED BY '" & escapaCadena(psw) & "';"
-            db.ejecuta.comando(grantCmd)
+            If db.ejecuta.comando(grantCmd) Then
+                Throw New InvalidOperationException("No se pudieron asignar permisos al usuario " & usr)
+            End If
             db.ejecuta.comando("FLUSH PRIVILEGES")
         End If
 
@@ -199,13 +205,13 @@ Public Class db
 
         Select Case t
             Case db.tc.Updates
-                Return "call ejecutaSentencia('" & qry.Replace("'", "\'").Replace("\\", "\") & "','U');"
+                Return "call ejecutaSentencia('" & qry.Replace("\", "\\").Replace("'", "\'") & "','U');"
             Case db.tc.Deletes
-                Return "call ejecutaSentencia('" & qry.Replace("'", "\'").Replace("\\", "\") & "','D');"
+                Return "call ejecutaSentencia('" & qry.Replace("\", "\\").Replace("'", "\'") & "','D');"
             Case db.tc.Inserts
-                Return "call ejecutaSentencia('" & qry.Replace("'", "\'").Replace("\\", "\") & "','I');"
+                Return "call ejecutaSentencia('" & qry.Replace("\", "\\").Replace("'", "\'") & "','I');"
             Case db.tc.Selects
-                Return "call ejecutaSentencia('" & qry.Replace("'", "\'").Replace("\\", "\") & "','S');"
+                Return "call ejecutaSentencia('" & qry.Replace("\", "\\").Replace("'", "\'") & "','S');"
         End Select
         Return Nothing
     End Function

@@ -129,7 +129,7 @@ Public Class generico
     End Function
     Public Function comando(ByVal cmdString As String, Optional strConnection As String = "AdmonConnectionString", Optional mayusculas As Boolean = False) As Boolean
         Try
-            Dim con As New MySql.Data.MySqlClient.MySqlConnection(Configuration.ConfigurationManager.ConnectionStrings(strConnection).ToString)
+            Using con As New MySql.Data.MySqlClient.MySqlConnection(Configuration.ConfigurationManager.ConnectionStrings(strConnection).ToString)
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(IIf(mayusculas, cmdString.ToUpper, cmdString), con)
 
             con.Open()
@@ -137,6 +137,7 @@ Public Class generico
             If Not cmd.CommandText.ToUpper.Contains("LOG_ERRORES") AndAlso Not cmd.CommandText.ToUpper.Contains("LOG_USUARIOS") AndAlso Not cmd.CommandText.ToUpper.Contains(" IDENTIFIED BY ") Then ultimasModificaciones &= cmd.CommandText.Trim(";") & ";"
             con.Close()
             Return False
+            End Using
         Catch ex As Exception
             Return True
         End Try
@@ -174,13 +175,13 @@ Public Class generico
     Public Function consultaConSTP(ByVal qry As String, ByVal t As tc) As String
         Select Case t
             Case tc.Updates
-                Return "call JALRILIA_ADMON.ejecutaSentencia('" & qry.Replace("'", "\'").Replace("\\", "\") & "','U');"
+                Return "call JALRILIA_ADMON.ejecutaSentencia('" & qry.Replace("\", "\\").Replace("'", "\'") & "','U');"
             Case tc.Deletes
-                Return "call JALRILIA_ADMON.ejecutaSentencia('" & qry.Replace("'", "\'").Replace("\\", "\") & "','D');"
+                Return "call JALRILIA_ADMON.ejecutaSentencia('" & qry.Replace("\", "\\").Replace("'", "\'") & "','D');"
             Case tc.Inserts
-                Return "call JALRILIA_ADMON.ejecutaSentencia('" & qry.Replace("'", "\'").Replace("\\", "\") & "','I');"
+                Return "call JALRILIA_ADMON.ejecutaSentencia('" & qry.Replace("\", "\\").Replace("'", "\'") & "','I');"
             Case tc.Selects
-                Return "call JALRILIA_ADMON.ejecutaSentencia('" & qry.Replace("'", "\'").Replace("\\", "\") & "','S');"
+                Return "call JALRILIA_ADMON.ejecutaSentencia('" & qry.Replace("\", "\\").Replace("'", "\'") & "','S');"
         End Select
         Return Nothing
     End Function
@@ -214,13 +215,13 @@ Public Class generico
             cmd &= " ON `" & dbName.Replace("`", "``") & "`.*"
             cmd &= " TO '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(usr) & "'@'localhost'"
             cmd &= " IDENTIFIED BY '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(psw) & "';"
-            Instancia.comando(cmd, "AdmonConnectionString", False)
+            If Instancia.comando(cmd, "AdmonConnectionString", False) Then Throw New Exception("No se pudieron asignar los permisos al usuario.")
             Instancia.comando("FLUSH PRIVILEGES", "AdmonConnectionString", False)
             cmd = " GRANT SELECT"
             cmd &= " ON JALRILIA_PROCESOS.*"
             cmd &= " TO '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(usr) & "'@'localhost'"
             cmd &= " IDENTIFIED BY '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(psw) & "';"
-            Instancia.comando(cmd, "AdmonConnectionString", False)
+            If Instancia.comando(cmd, "AdmonConnectionString", False) Then Throw New Exception("No se pudieron asignar los permisos al usuario.")
             Instancia.comando("FLUSH PRIVILEGES", "AdmonConnectionString", False)
         End If
         Return usr
@@ -228,7 +229,7 @@ Public Class generico
     Public Function crearBaseDatos(ByVal dbName As String) As String
         dbName = dbName.Replace("  ", " ").Replace(" ", "_")
         If dbName.Length > 16 Then dbName = dbName.Substring(0, 16)
-        Instancia.comando("CREATE DATABASE IF NOT EXISTS `" & dbName.Replace("`", "``") & "`;", "AdmonConnectionString", False)
+        If Instancia.comando("CREATE DATABASE IF NOT EXISTS `" & dbName.Replace("`", "``") & "`;", "AdmonConnectionString", False) Then Throw New Exception("No se pudo crear la base de datos.")
         Return dbName
     End Function
 #End Region

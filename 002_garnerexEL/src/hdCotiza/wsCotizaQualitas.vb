@@ -8,8 +8,8 @@ Namespace hdCotiza
     ''' </summary>
     Public Class ObtenerMarcas
         ''' <summary>
-        ''' Never throws. On any failure it returns the brands read so far, which may be an empty
-        ''' list.
+        ''' On any failure the exception is passed to the caller instead of returning the brands
+        ''' read so far.
         ''' </summary>
         Public Shared Function getMarcas(ByVal canal As Integer, ByVal idMoneda As Integer) As qMarcaCotizacion
             Dim marcas As New qMarcaCotizacion
@@ -21,16 +21,17 @@ Namespace hdCotiza
                 DT = Connection.getDTrsNvIntra(strSQL)
 
                 ' There is no Nothing check here. A Nothing table throws at .Rows, and the Catch
-                ' turns that into an empty result.
+                ' passes that to the caller.
                 For Each Row As DataRow In DT.Rows
                     marca = New qMarcaCotizacion.qMarca
                     ' Column values are converted implicitly. A DBNull or non-numeric value throws
-                    ' and ends the loop, but rows already added stay in the result.
+                    ' and ends the loop, and the error is passed to the caller.
                     marca.idMarca = Row("marcaid")
                     marca.nombre = Row("marca")
                     marcas.lstMarcas.Add(marca)
                 Next
             Catch ex As Exception
+                Throw
 
             End Try
 
@@ -42,8 +43,7 @@ Namespace hdCotiza
     ''' </summary>
     Public Class ObtenerTipos
         ''' <summary>
-        ''' Unlike the other lookups, this one never returns an empty list because of an exception.
-        ''' See the Catch below.
+        ''' An exception is passed to the caller. See the Catch below.
         ''' </summary>
         Public Shared Function getTipos(ByVal canal As Integer, ByVal idMoneda As Integer, ByVal idMarca As Integer) As qTipoCotizacion
             Dim tipos As New qTipoCotizacion
@@ -57,7 +57,7 @@ Namespace hdCotiza
                 Dim DT As New DataTable
                 DT = Connection.getDTrsNvIntra(strSQL)
                 ' A Nothing table yields an empty list without raising an exception, so the
-                ' fallback below does not run.
+                ' Catch below does not run.
                 If Not DT Is Nothing Then
                     For Each Row As DataRow In DT.Rows
                         tipo = New qTipoCotizacion.qTipo
@@ -67,14 +67,8 @@ Namespace hdCotiza
                     Next
                 End If
             Catch ex As Exception
-                ' Any exception, including one partway through the rows, appends types 1 to 50
-                ' named "Tipo 1" to "Tipo 50" after whatever rows were already added.
-                For i = 1 To 50
-                    tipo = New qTipoCotizacion.qTipo
-                    tipo.idTipo = i
-                    tipo.nombre = "Tipo " & i
-                    tipos.lstTipos.Add(tipo)
-                Next
+                ' Any exception, including one partway through the rows, is passed to the caller.
+                Throw
             End Try
 
             Return tipos
@@ -85,7 +79,7 @@ Namespace hdCotiza
     ''' </summary>
     Public Class ObtenerVersiones
         ''' <summary>
-        ''' Never throws. On failure the caller gets the versions read so far.
+        ''' On failure the exception is passed to the caller.
         ''' </summary>
         Public Shared Function getVersiones(ByVal canal As Integer, ByVal idMoneda As Integer, ByVal idMarca As Integer, ByVal idTipo As Integer) As qVersionCotizacion
             Dim versiones As New qVersionCotizacion
@@ -111,6 +105,7 @@ Namespace hdCotiza
                     Next
                 End If
             Catch ex As Exception
+                Throw
 
             End Try
 
@@ -122,7 +117,7 @@ Namespace hdCotiza
     ''' </summary>
     Public Class ObtenerAgentes
         ''' <summary>
-        ''' Never throws. A Nothing table or a bad column value leaves the list empty or partial.
+        ''' A Nothing table or a bad column value raises an exception that is passed to the caller.
         ''' </summary>
         Public Shared Function getAgentes(ByVal canal As Integer) As qAgenteCotizacion
             Dim agentes As New qAgenteCotizacion
@@ -144,6 +139,7 @@ Namespace hdCotiza
                     agentes.lstAgentes.Add(agente)
                 Next
             Catch ex As Exception
+                Throw
 
             End Try
 

@@ -51,7 +51,7 @@ Public Class sFuncionamientoDB
     Public Function timeObjToMysqlTime(tiempo As TimeSpan) As String
         Dim mensajeTotal As String = tiempo.ToString
         Dim mens1 As String() = mensajeTotal.Split(".")
-        If mens1.Length = 1 Then
+        If mens1.Length = 1 OrElse mens1(0).Contains(":") Then
             Return mensajeTotal
         Else
             Dim mens2 As String() = mens1(1).Split(":")

@@ -17,11 +17,10 @@ Namespace zImprime
         Private wSImpresionPolizaReqField As wsImpresionPolizaReq
 
         ''' <summary>
-        ''' No Form is given here, so this child element is written qualified in the type's
-        ''' namespace, while the fields inside wsImpresionPolizaReq are written unqualified. Leaving
-        ''' it Nothing omits the child element.
+        ''' This child element is written unqualified, like the fields inside wsImpresionPolizaReq.
+        ''' Leaving it Nothing omits the child element.
         ''' </summary>
-        <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
         Public Property WSImpresionPolizaReq() As wsImpresionPolizaReq
             Get
                 Return Me.wSImpresionPolizaReqField

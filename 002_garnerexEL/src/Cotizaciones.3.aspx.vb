@@ -82,7 +82,7 @@ Partial Public Class Cotizaciones
                     Dim DeducibleCobertura As String = listdCobertura(sre).Elements("Deducible").FirstOrDefault
                     ' The deductible arrives as a whole percentage. Dividing by 100 offsets the
                     ' percent format's own scaling, so 10 becomes "10%".
-                    If IsNumeric(DeducibleCobertura) Then : DeducibleCobertura = CDec(DeducibleCobertura / 100).ToString("#%") : End If
+                    If IsNumeric(DeducibleCobertura) Then : DeducibleCobertura = CDec(DeducibleCobertura / 100).ToString("0%") : End If
                     Dim PrimaNetaCobertura As String = listdCobertura(sre).Elements("PrimaNeta").FirstOrDefault
                     If IsNumeric(PrimaNetaCobertura) Then : PrimaNetaCobertura = CDec(PrimaNetaCobertura).ToString("c") : End If
                     ' This response gives no coverage key and the numeric columns are left at 0,
@@ -92,6 +92,7 @@ Partial Public Class Cotizaciones
 
             End If
         Catch ex As Exception
+            ServiceAxaInd.Abort()
             ' The log entry is tagged AxaInd, while the start, end and on-screen messages use Axa.
             Errores = OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Log, VO.Enums.Aseguradora.AxaInd, CotizacionID, ex.Message, "", True)
         End Try
@@ -129,6 +130,7 @@ Partial Public Class Cotizaciones
                 If Trim(Mensajes) = "El producto no aplica Valor Convenio;" Then Mensajes = ""
             Catch ex As Exception
                 Errores = OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Log, VO.Enums.Aseguradora.Latino, CotizacionID, ex.Message, "", True)
+                Return Errores
             End Try
             Dim SerRes As New Serializar
             SerRes.GenXML(Resp, "CotizacionLatinoRes-" & Obj.Code)
@@ -195,6 +197,8 @@ Partial Public Class Cotizaciones
             End If
         Catch ex As Exception
             Errores = OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Log, VO.Enums.Aseguradora.Latino, CotizacionID, ex.Message, "", True)
+        Finally
+            CerrarCliente(ServiceLatino)
         End Try
         Return Errores
     End Function

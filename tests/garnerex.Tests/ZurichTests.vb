@@ -61,6 +61,8 @@ Public Class ZurichJobTests
                 Assert.Equal({Caso.Item2, "7001"}, {r("TipoPlan").ToString(), r("ClaveAmis").ToString()})
             Next
             Assert.Equal(Caso.Item3, Consulta("SELECT Clave FROM PolizaCob WHERE Cotizacion = @p0 AND NoCotizacion = @p1 ORDER BY CoberturaID", Filas(0)("Cotizacion").ToString() & Letra, No).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+            ' Civil liability (clave 3) has no deductible: its text is "0%", not a bare "%".
+            Assert.Equal("0%", Consulta("SELECT DedDesc FROM PolizaCob WHERE Cotizacion = @p0 AND NoCotizacion = @p1 AND Clave = '3'", Filas(0)("Cotizacion").ToString() & Letra, No).Rows(0)(0).ToString())
         Next
     End Sub
 

@@ -59,7 +59,11 @@ Public Class ObjAtlas
 
 
         Dim response2 As String = ""
-        Return ServiceIMP.WS_Impres_atlas(ListARIMP)
+        Try
+            Return ServiceIMP.WS_Impres_atlas(ListARIMP)
+        Finally
+            If ServiceIMP.State = System.ServiceModel.CommunicationState.Faulted Then ServiceIMP.Abort() Else ServiceIMP.Close()
+        End Try
 
 
     End Function
@@ -119,7 +123,11 @@ Public Class ObjAtlas
         XML.GenXML(Emision, "EmisionAtlasReq-" & Obj.Code)
         Dim service As New Modelo.WSSegAtlasImplClient(Funciones.Bindings(Obj.Config.Atlas.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Atlas.EndPointCot))
         Dim response As String = ""
-        Return service.WS_atlas_emisor(Emision)
+        Try
+            Return service.WS_atlas_emisor(Emision)
+        Finally
+            If service.State = System.ServiceModel.CommunicationState.Faulted Then service.Abort() Else service.Close()
+        End Try
     End Function
 
 
@@ -157,7 +165,11 @@ Public Class ObjAtlas
         ' fixed 300.
         Dim service As New Modelo.WSSegAtlasImplClient(Funciones.Bindings(Obj.Config.Atlas.EndPointCot, General.TimeMaxCot), Funciones.EndPoint(Obj.Config.Atlas.EndPointCot))
         Dim response As String = ""
-        Return service.WS_atlas_cotiza(Cotiza)
+        Try
+            Return service.WS_atlas_cotiza(Cotiza)
+        Finally
+            If service.State = System.ServiceModel.CommunicationState.Faulted Then service.Abort() Else service.Close()
+        End Try
     End Function
     Public Function Paquete(ByVal Tipo As TipoPlan, ByVal clave As String) As Integer
         Dim plan As Integer = 0

@@ -74,6 +74,8 @@ Public Class Emisiones
 
         Catch ex As Exception
             Msg = OnErrorX(Enums.Evento.Expedicion, Enums.TipoMensaje.Sistema, Enums.Aseguradora.Abastos, CotizacionID, ex.Message, "", False)
+        Finally
+            If Cliente.State = ServiceModel.CommunicationState.Faulted Then Cliente.Abort() Else Cliente.Close()
         End Try
 
         If Msg = "" Then

@@ -65,6 +65,15 @@ Public Class AxaTests
         Assert.False(r.invoiceAgreedValueSpecified Or r.invoiceDateSpecified)
     End Sub
 
+    ''' <summary>
+    ''' The business line's term runs twelve months for a yearly plan, one for a monthly one.
+    ''' </summary>
+    <Fact>
+    Public Sub LaVigenciaDeLaLineaDeNegociosSigueAlPlan()
+        Dim o As New ObjAxaEsp
+        Assert.Equal({12, 1, 3}, {o.Meses(Enums.TipoPlan.Anual), o.Meses(Enums.TipoPlan.Mensual), o.Meses(Enums.TipoPlan.Trimestral)})
+    End Sub
+
     Private Function Poliza(Suma As Enums.SumaAsegurada, Modelo As String) As PolizaVO
         Return New PolizaVO With {
             .SumaAsegurada = Suma, .TipoPlan = Enums.TipoPlan.Amplia,

@@ -49,6 +49,12 @@ Public Class BanorteTests
         Assert.Equal("PUBLICO LOCAL", New ObjBanorte().EmisionBanorte(Taxi).nombreServicio)
     End Sub
 
+    <Fact>
+    Public Sub IssueSendsMidnightDatesOnTheTwentyFourHourClock()
+        Dim Req = New ObjBanorte().EmisionBanorte(Poliza())
+        Assert.Equal({"2026-01-01 00:00:00", "1985-03-04 00:00:00"}, {Req.emision.fechaInicioVigencia, Req.asegurado.FechaNacimiento})
+    End Sub
+
 End Class
 
 ''' <summary>

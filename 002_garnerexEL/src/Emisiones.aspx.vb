@@ -926,6 +926,12 @@ Public Class Emisiones
 
         Catch ex As Exception
             Msg = OnErrorX(Enums.Evento.Expedicion, Enums.TipoMensaje.Sistema, Enums.Aseguradora.HDI, CotizacionID, ex.Message, "", False)
+        Finally
+            Try
+                If Cliente.State <> CommunicationState.Faulted Then Cliente.Close() Else Cliente.Abort()
+            Catch
+                Cliente.Abort()
+            End Try
         End Try
 
         ' The receipt is stored before the policy row. If Recibo throws, Msg is set and the policy
@@ -1561,6 +1567,12 @@ Public Class Emisiones
 
         Catch ex As Exception
             Msg = OnErrorX(Enums.Evento.Expedicion, Enums.TipoMensaje.Sistema, Enums.Aseguradora.HDI, CotizacionID, ex.Message, "", False)
+        Finally
+            Try
+                If Cliente.State <> CommunicationState.Faulted Then Cliente.Close() Else Cliente.Abort()
+            Catch
+                Cliente.Abort()
+            End Try
         End Try
 
         Try
@@ -1944,6 +1956,12 @@ Public Class Emisiones
 
         Catch ex As Exception
             Msg = OnErrorX(Enums.Evento.Expedicion, Enums.TipoMensaje.Sistema, Enums.Aseguradora.LatinoAmericano, CotizacionID, ex.Message, "", False)
+        Finally
+            Try
+                If Cliente.State <> CommunicationState.Faulted Then Cliente.Close() Else Cliente.Abort()
+            Catch
+                Cliente.Abort()
+            End Try
         End Try
 
         If Msg = "" Then
@@ -2076,6 +2094,12 @@ Public Class Emisiones
 
         Catch ex As Exception
             Msg = OnErrorX(Enums.Evento.Expedicion, Enums.TipoMensaje.Sistema, Enums.Aseguradora.LatinoAmericano, CotizacionID, ex.Message, "", False)
+        Finally
+            Try
+                If Cliente.State <> CommunicationState.Faulted Then Cliente.Close() Else Cliente.Abort()
+            Catch
+                Cliente.Abort()
+            End Try
         End Try
 
         If Msg = "" Then

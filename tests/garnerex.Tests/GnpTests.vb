@@ -23,6 +23,11 @@ Public Class GnpTests
         Assert.Equal({"00000375207404", "T", "0000000333"}, {Req.numeroCaratula, Req.formaPago, Req.paquetes(0).clavePaquete})
         Assert.Equal({"ABC", "12", "XY", "34", "02", "01"}, {Req.vehiculo.tipoVehiculo, Req.vehiculo.armadora, Req.vehiculo.carroceria, Req.vehiculo.versionVehiculo, Req.vehiculo.tipoValorVehiculo, Req.vehiculo.usoVehiculo})
         Assert.Equal("00000375212255", New ObjGnpV1().CotizacionGnp(Poliza(Enums.TipoPlan.Amplio, Enums.FormaPago.Anual, "2019")).numeroCaratula)
+        ' The contractor's domicile carries the contractor's own postal code, state and colonia.
+        Dim Dos = Poliza(Enums.TipoPlan.RC, Enums.FormaPago.Anual, "2020")
+        Dos.Contratante.Direccion = New DireccionClass With {.CodigoPostal = "64000", .CveEstado5 = "19", .Colonia = "Centro", .Calle = "Dos"}
+        Dim Cp = New ObjGnpV1().Domicilio(Dos).codigoPostal
+        Assert.Equal({"64000", "19", "Centro"}, {Cp.cp, Cp.estado, Cp.colonia})
     End Sub
 
     <Fact>

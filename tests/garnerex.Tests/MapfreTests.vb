@@ -46,6 +46,10 @@ Public Class MapfreTests
         Assert.Equal("LORA850304AB1", Emi.<DATOS_POLIZA>.@COD_DOCUM)
         Assert.Equal("S1", Campo(Emi.<DATOS_VARIABLES44>.Single(), "NUM_SERIE"))
         Assert.Equal({"CONTRATANTE", "CONDUCTOR", "BENEFICIARIO", "YO"}, Emi.<TERCEROS>.Elements().Select(Function(t) t.Name.LocalName))
+        ' A holder living in another state is placed by the holder's own address.
+        Dim Otro = Poliza(Enums.TipoPlan.Amplia, Enums.FormaPago.Anual, "1234507")
+        Otro.Contratante.Direccion = New DireccionClass With {.CodEstado = "19", .CodMunicipio = "39", .CodCiudad = "1", .CodigoPostal = "64000", .Calle = "Dos", .NoExt = "2", .NoInt = ""}
+        Assert.Equal("19039", M.Contratante(Otro, "CONTRATANTE").@COD_PROV)
         Assert.Empty(M.CotizacionMapfre(Poliza(Enums.TipoPlan.Amplia, Enums.FormaPago.Anual, "1234507")).<DATA>.<COTIZACION>.<TERCEROS>)
     End Sub
 

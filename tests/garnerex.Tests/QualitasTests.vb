@@ -36,6 +36,11 @@ Public Class QualitasTests
         For Each Caso In {(Enums.FormaPago.Anual, "A"), (Enums.FormaPago.Semestral, "S"), (Enums.FormaPago.Trimestral, "T"), (Enums.FormaPago.Contado, "C")}
             Assert.Equal(Caso.Item2, Movimiento(New ObjQtas, Enums.TipoPlan.Amplia, Caso.Item1).<DatosGenerales>.<FormaPago>.Value)
         Next
+        ' A commercial-limited sum insures the vehicle's value (TipoSuma 1), not the fixed 140000.
+        Dim Limitada = Poliza(Enums.TipoPlan.Amplia, Enums.FormaPago.Anual)
+        Limitada.SumaAsegurada = Enums.SumaAsegurada.ComercialLimitada
+        Dim Danos = New ObjQtas().CotizacionQualitas(Limitada)...<Coberturas>.First(Function(c) c.@NoCobertura = "01")
+        Assert.Equal({"250000", "1"}, {Danos.<SumaAsegurada>.Value, Danos.<TipoSuma>.Value})
     End Sub
 
     <Fact>

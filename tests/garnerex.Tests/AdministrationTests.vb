@@ -78,6 +78,13 @@ Public Class AdministrationJobsTests
     End Sub
 
     <Fact>
+    Public Sub UsuarioGuardaUnaContrasenaConApostrofo()
+        Dim u As New oUsuario With {.nombre = "u" & Sufijo, .psw = "cla've", .idrol = 1, .idEstatus = oUsuario.tiposEstatus.Activo}
+        u.id = sUsuario.ejecuta.inserta(u)
+        Assert.Equal("cla've", CType(sUsuario.ejecuta.selecciona(u.id), oUsuario).psw)
+    End Sub
+
+    <Fact>
     Public Sub RolSeCreaCambiaYBorra()
         Dim r As New oRoles With {.rol = "r" & Sufijo, .descripcion = "uno"}
         r.id = sRoles.ejecuta.inserta(r)

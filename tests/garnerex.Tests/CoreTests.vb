@@ -34,6 +34,19 @@ Public Class CoreTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub XCoberturasGivesAncaNoMCOutsidePlanC()
+        Dim saved = General.Config
+        Try
+            General.Config = "ANCA"
+            General.xCoberturas(Enums.TipoPlan.C_Plan_C)
+            General.xCoberturas(Enums.TipoPlan.Amplia)
+            Assert.Equal(0, General.CobMC)
+        Finally
+            General.Config = saved
+        End Try
+    End Sub
+
 End Class
 
 ''' <summary>

@@ -152,16 +152,4 @@ Public Class Cancelacionesx
         Return ""
 
     End Function
-
-    Private Sub CierraCliente(ByVal Cliente As System.ServiceModel.ICommunicationObject)
-        Try
-            If Cliente.State = System.ServiceModel.CommunicationState.Faulted Then
-                Cliente.Abort()
-            Else
-                Cliente.Close()
-            End If
-        Catch ex As Exception
-            Cliente.Abort()
-        End Try
-    End Sub
 End Class

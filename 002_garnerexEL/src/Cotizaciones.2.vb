@@ -123,11 +123,7 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             TError = Funciones.OnErrorX(Evento.Cotizar, TipoMensaje.Sistema, Aseguradora.Aba, CotizacionID, ex.Message, "", True)
         End Try
-        Try
-            pAseguradora.Close()
-        Catch
-            pAseguradora.Abort()
-        End Try
+        CierraCliente(pAseguradora)
         ' TError is "" only when no error path set it.
         CotizaAba = TError
     End Function
@@ -248,11 +244,7 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             TError = Funciones.OnErrorX(Evento.Cotizar, TipoMensaje.Sistema, Aseguradora.Gnp, CotizacionID, ex.Message, "", True)
         End Try
-        Try
-            pAseguradora.Close()
-        Catch
-            pAseguradora.Abort()
-        End Try
+        CierraCliente(pAseguradora)
         CotizaGnp = TError
     End Function
 

@@ -198,7 +198,7 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             Errores = OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Log, VO.Enums.Aseguradora.Latino, CotizacionID, ex.Message, "", True)
         Finally
-            CerrarCliente(ServiceLatino)
+            CierraCliente(ServiceLatino)
         End Try
         Return Errores
     End Function

@@ -124,11 +124,7 @@ Partial Public Class Cotizaciones
         Catch ex2 As Exception
             ErrorNo = Funciones.OnErrorX(VO.Enums.Evento.Cotizar, VO.Enums.TipoMensaje.ErrorCatch, VO.Enums.Aseguradora.Zurich, CotizacionID, ex2.Message)
         Finally
-            Try
-                sr.Close()
-            Catch
-                sr.Abort()
-            End Try
+            CierraCliente(sr)
         End Try
         Return ErrorNo
     End Function
@@ -216,11 +212,7 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             ErrorNo = Funciones.OnErrorX(VO.Enums.Evento.Cotizar, VO.Enums.TipoMensaje.ErrorCatch, VO.Enums.Aseguradora.Qualitas, CotizacionID, ex.Message)
         Finally
-            Try
-                sr.Close()
-            Catch
-                sr.Abort()
-            End Try
+            CierraCliente(sr)
         End Try
         CotizaQualitasRC = ErrorNo
 

@@ -107,11 +107,7 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             Respuesta = OnErrorX(0, 3, 9, CotizacionID, ex.Message)
         Finally
-            Try
-                If WS.State <> CommunicationState.Faulted Then WS.Close() Else WS.Abort()
-            Catch
-                WS.Abort()
-            End Try
+            CierraCliente(WS)
         End Try
 
         ' An empty string means no error was recorded.

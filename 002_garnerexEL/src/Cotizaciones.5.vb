@@ -118,11 +118,7 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             Res = Funciones.OnErrorX(Enums.Evento.Cotizacion, Enums.TipoMensaje.Cotizacion, Enums.Aseguradora.Latino, CotizacionID, ex.Message)
         Finally
-            Try
-                Client.Close()
-            Catch
-                Client.Abort()
-            End Try
+            CierraCliente(Client)
         End Try
         Return Res
     End Function

@@ -4,7 +4,6 @@ Imports System.Data.SqlClient
 Imports System.Web
 Imports System.Linq
 Imports System.Net
-Imports System.ServiceModel
 Imports System.Web.Script.Serialization
 Imports System.Web.UI.WebControls
 Imports System.Xml
@@ -117,7 +116,7 @@ Partial Public Class Cotizaciones
             ' text becomes the return value. Anything already stored stays stored.
             ERR = Funciones.OnErrorX(VO.Enums.Evento.Integracion, VO.Enums.TipoMensaje.Excepcion, VO.Enums.Aseguradora.Mapfre, CotizacionID, ex.Message, "", True)
         Finally
-            CerrarCliente(ws)
+            CierraCliente(ws)
         End Try
         ' An empty string means the quote and its coverages were stored.
         Return ERR
@@ -191,19 +190,8 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             ERR = Funciones.OnErrorX(VO.Enums.Evento.Integracion, VO.Enums.TipoMensaje.Excepcion, VO.Enums.Aseguradora.Axa, CotizacionID, ex.Message, "", True)
         Finally
-            CerrarCliente(ws)
+            CierraCliente(ws)
         End Try
         Return ERR
     End Function
-    Private Sub CerrarCliente(ByVal cliente As ICommunicationObject)
-        If cliente.State = CommunicationState.Opened Then
-            Try
-                cliente.Close()
-            Catch
-                cliente.Abort()
-            End Try
-        Else
-            cliente.Abort()
-        End If
-    End Sub
 End Class

@@ -444,15 +444,7 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             Return OnErrorX(Evento.RespuestaWS, TipoMensaje.Error, Aseguradora.ANA, CotizacionID, ex.Message, "", True)
         Finally
-            If wsAna.State = CommunicationState.Faulted Then
-                wsAna.Abort()
-            Else
-                Try
-                    wsAna.Close()
-                Catch
-                    wsAna.Abort()
-                End Try
-            End If
+            CierraCliente(wsAna)
         End Try
         Return MsgError
     End Function

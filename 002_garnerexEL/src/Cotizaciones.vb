@@ -130,7 +130,7 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             Response = OnErrorX(Evento.Cotizacion, TipoMensaje.Excepcion, Aseguradora.Qualitas, CotizacionID, ex.Message, "", True)
         Finally
-            CerrarCliente(cliente)
+            CierraCliente(cliente)
         End Try
 
         Return Response
@@ -266,7 +266,7 @@ Partial Public Class Cotizaciones
         Catch ex As Exception
             Response = OnErrorX(Evento.Cotizacion, TipoMensaje.Excepcion, Aseguradora.Gnp, CotizacionID, ex.Message, "", True)
         Finally
-            CerrarCliente(cliente)
+            CierraCliente(cliente)
         End Try
         Return Response
     End Function

@@ -75,7 +75,7 @@ Public Class Emisiones
         Catch ex As Exception
             Msg = OnErrorX(Enums.Evento.Expedicion, Enums.TipoMensaje.Sistema, Enums.Aseguradora.Abastos, CotizacionID, ex.Message, "", False)
         Finally
-            If Cliente.State = ServiceModel.CommunicationState.Faulted Then Cliente.Abort() Else Cliente.Close()
+            CierraCliente(Cliente)
         End Try
 
         If Msg = "" Then
@@ -927,11 +927,7 @@ Public Class Emisiones
         Catch ex As Exception
             Msg = OnErrorX(Enums.Evento.Expedicion, Enums.TipoMensaje.Sistema, Enums.Aseguradora.HDI, CotizacionID, ex.Message, "", False)
         Finally
-            Try
-                If Cliente.State <> CommunicationState.Faulted Then Cliente.Close() Else Cliente.Abort()
-            Catch
-                Cliente.Abort()
-            End Try
+            CierraCliente(Cliente)
         End Try
 
         ' The receipt is stored before the policy row. If Recibo throws, Msg is set and the policy
@@ -1568,11 +1564,7 @@ Public Class Emisiones
         Catch ex As Exception
             Msg = OnErrorX(Enums.Evento.Expedicion, Enums.TipoMensaje.Sistema, Enums.Aseguradora.HDI, CotizacionID, ex.Message, "", False)
         Finally
-            Try
-                If Cliente.State <> CommunicationState.Faulted Then Cliente.Close() Else Cliente.Abort()
-            Catch
-                Cliente.Abort()
-            End Try
+            CierraCliente(Cliente)
         End Try
 
         Try
@@ -1957,11 +1949,7 @@ Public Class Emisiones
         Catch ex As Exception
             Msg = OnErrorX(Enums.Evento.Expedicion, Enums.TipoMensaje.Sistema, Enums.Aseguradora.LatinoAmericano, CotizacionID, ex.Message, "", False)
         Finally
-            Try
-                If Cliente.State <> CommunicationState.Faulted Then Cliente.Close() Else Cliente.Abort()
-            Catch
-                Cliente.Abort()
-            End Try
+            CierraCliente(Cliente)
         End Try
 
         If Msg = "" Then
@@ -2095,11 +2083,7 @@ Public Class Emisiones
         Catch ex As Exception
             Msg = OnErrorX(Enums.Evento.Expedicion, Enums.TipoMensaje.Sistema, Enums.Aseguradora.LatinoAmericano, CotizacionID, ex.Message, "", False)
         Finally
-            Try
-                If Cliente.State <> CommunicationState.Faulted Then Cliente.Close() Else Cliente.Abort()
-            Catch
-                Cliente.Abort()
-            End Try
+            CierraCliente(Cliente)
         End Try
 
         If Msg = "" Then

@@ -927,6 +927,21 @@ Public Module Funciones
         Return endp
     End Function
 
+    ''' <summary>
+    ''' Closes a service client after its call; one that faulted, or whose Close fails, is aborted.
+    ''' </summary>
+    Public Sub CierraCliente(ByVal Cliente As ICommunicationObject)
+        Try
+            If Cliente.State = CommunicationState.Faulted Then
+                Cliente.Abort()
+            Else
+                Cliente.Close()
+            End If
+        Catch
+            Cliente.Abort()
+        End Try
+    End Sub
+
     Public Function AutoNuevo(ByVal Año As Integer) As Boolean
         ' A model year after the current one also counts as new.
         If Año >= Today.Year Then

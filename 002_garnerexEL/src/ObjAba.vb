@@ -115,7 +115,7 @@ Public Class ObjAba
             ' In a VB string literal "\n" is a backslash followed by n, not a newline.
             ErrorWS = String.Format("Ocurrio un error en el WCF:\n Mensaje: {0}\n :: Origen: {1}\n Stack: {2}", ex.Detail.Mensaje, ex.Detail.Origen, ex.Detail.StackTrace)
         Finally
-            CerrarCliente(WS)
+            CierraCliente(WS)
         End Try
 
         Dim ValResp As String = ""
@@ -235,7 +235,7 @@ Public Class ObjAba
             Try
                 Resp = WS.ConsultaPersonas(TokenCon(Obj), ObjCadena)
             Finally
-                CerrarCliente(WS)
+                CierraCliente(WS)
             End Try
 
             ObjDoc = XDocument.Parse(Resp)
@@ -328,7 +328,7 @@ Public Class ObjAba
                     Try
                         Resp = WS.ConsultaRegistraPersona(TokenReg(Obj), ObjCadena)
                     Finally
-                        CerrarCliente(WS)
+                        CierraCliente(WS)
                     End Try
 
                     ObjDoc = XDocument.Parse(Resp)
@@ -384,7 +384,7 @@ Public Class ObjAba
                         Try
                             Resp = WS.RegistraDireccionPersona(TokenReg(Obj), ObjCadena)
                         Finally
-                            CerrarCliente(WS)
+                            CierraCliente(WS)
                         End Try
 
                         ObjDoc = XDocument.Parse(Resp)
@@ -420,7 +420,7 @@ Public Class ObjAba
                         Try
                             Resp = WS.ConsultaDireccionesPersona(TokenCon(Obj), ObjCadena)
                         Finally
-                            CerrarCliente(WS)
+                            CierraCliente(WS)
                         End Try
 
                         ObjDoc = XDocument.Parse(Resp)
@@ -720,18 +720,5 @@ Public Class ObjAba
         tk.password = ObjPoliza.Config.Aba.Pass
         Return tk
     End Function
-
-    Private Sub CerrarCliente(ByVal Cliente As ICommunicationObject)
-        If Cliente Is Nothing Then Return
-        Try
-            If Cliente.State = CommunicationState.Faulted Then
-                Cliente.Abort()
-            Else
-                Cliente.Close()
-            End If
-        Catch
-            Cliente.Abort()
-        End Try
-    End Sub
 
 End Class

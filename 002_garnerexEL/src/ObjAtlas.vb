@@ -62,7 +62,7 @@ Public Class ObjAtlas
         Try
             Return ServiceIMP.WS_Impres_atlas(ListARIMP)
         Finally
-            If ServiceIMP.State = System.ServiceModel.CommunicationState.Faulted Then ServiceIMP.Abort() Else ServiceIMP.Close()
+            CierraCliente(ServiceIMP)
         End Try
 
 
@@ -126,7 +126,7 @@ Public Class ObjAtlas
         Try
             Return service.WS_atlas_emisor(Emision)
         Finally
-            If service.State = System.ServiceModel.CommunicationState.Faulted Then service.Abort() Else service.Close()
+            CierraCliente(service)
         End Try
     End Function
 
@@ -168,7 +168,7 @@ Public Class ObjAtlas
         Try
             Return service.WS_atlas_cotiza(Cotiza)
         Finally
-            If service.State = System.ServiceModel.CommunicationState.Faulted Then service.Abort() Else service.Close()
+            CierraCliente(service)
         End Try
     End Function
     Public Function Paquete(ByVal Tipo As TipoPlan, ByVal clave As String) As Integer

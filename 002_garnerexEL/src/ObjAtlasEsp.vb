@@ -38,7 +38,7 @@ Public Class ObjAtlasEsp
         Try
             Return cliente.WS_Impres_atlas(Datos)
         Finally
-            If cliente.State = System.ServiceModel.CommunicationState.Faulted Then cliente.Abort() Else cliente.Close()
+            CierraCliente(cliente)
         End Try
     End Function
 
@@ -113,7 +113,7 @@ Public Class ObjAtlasEsp
         Try
             Return cliente.WS_atlas_emisor(PolEmis)
         Finally
-            If cliente.State = System.ServiceModel.CommunicationState.Faulted Then cliente.Abort() Else cliente.Close()
+            CierraCliente(cliente)
         End Try
     End Function
 
@@ -160,7 +160,7 @@ Public Class ObjAtlasEsp
         Try
             Return cliente.WS_atlas_cotiza(PolCot)
         Finally
-            If cliente.State = System.ServiceModel.CommunicationState.Faulted Then cliente.Abort() Else cliente.Close()
+            CierraCliente(cliente)
         End Try
     End Function
 

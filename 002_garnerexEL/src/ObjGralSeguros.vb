@@ -25,7 +25,7 @@ Public Class ObjGralSeguros
         Try
             Return Entrar.generarCotizacion(Req)
         Finally
-            Cerrar(Entrar)
+            CierraCliente(Entrar)
         End Try
     End Function
     Public Function EmisionGralSeguros(Obj As PolizaVO) As gsCotiza.emisionPolizaResponse
@@ -52,7 +52,7 @@ Public Class ObjGralSeguros
         Try
             Return Entrar.emitirCotizacion(Req)
         Finally
-            Cerrar(Entrar)
+            CierraCliente(Entrar)
         End Try
     End Function
 
@@ -237,7 +237,7 @@ Public Class ObjGralSeguros
         Try
             Return (entrar.obtenerToken(Ass))
         Finally
-            Cerrar(entrar)
+            CierraCliente(entrar)
         End Try
 
     End Function
@@ -259,7 +259,7 @@ Public Class ObjGralSeguros
                 R = entrar.obtenerToken(Ass)
                 Tok = R.token
             Finally
-                Cerrar(entrar)
+                CierraCliente(entrar)
             End Try
 
         Catch ex As Exception
@@ -268,17 +268,5 @@ Public Class ObjGralSeguros
 
         Return Tok
     End Function
-
-    Private Sub Cerrar(Cli As System.ServiceModel.ICommunicationObject)
-        Try
-            If Cli.State = System.ServiceModel.CommunicationState.Faulted Then
-                Cli.Abort()
-            Else
-                Cli.Close()
-            End If
-        Catch
-            Cli.Abort()
-        End Try
-    End Sub
 
 End Class

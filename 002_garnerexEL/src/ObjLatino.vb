@@ -1,5 +1,4 @@
 Imports garnerex.EL.LatCotiza
-Imports System.ServiceModel
 Public Class ObjLatino
     ''' <summary>
     ''' These fixed values are sent in every quote and issue request. Only the values read from
@@ -231,7 +230,7 @@ Public Class ObjLatino
         Catch ex As Exception
             Return Nothing
         Finally
-            Cerrar(ws)
+            CierraCliente(ws)
         End Try
 
         Cliente.ClaveCliente = NumCliente
@@ -282,7 +281,7 @@ Public Class ObjLatino
             MSG = ex.Message
             Return Nothing
         Finally
-            Cerrar(ws)
+            CierraCliente(ws)
         End Try
 
         Return NumDom
@@ -358,22 +357,10 @@ Public Class ObjLatino
         Catch ex As Exception
             Return Nothing
         Finally
-            Cerrar(ws)
+            CierraCliente(ws)
         End Try
 
         Return NumCliente
     End Function
-
-    Private Sub Cerrar(ByVal ws As CotizadorLatinoClient)
-        Try
-            If ws.State = CommunicationState.Faulted Then
-                ws.Abort()
-            Else
-                ws.Close()
-            End If
-        Catch
-            ws.Abort()
-        End Try
-    End Sub
 
 End Class

@@ -271,7 +271,7 @@ Public Class ObjLatinoTax
             MSG = ex.Message
             Return Nothing
         Finally
-            Cerrar(ConfClientSOAP)
+            CierraCliente(ConfClientSOAP)
         End Try
     End Function
 
@@ -347,22 +347,10 @@ Public Class ObjLatinoTax
         Catch ex As Exception
             Return Nothing
         Finally
-            Cerrar(ConfClientSOAP)
+            CierraCliente(ConfClientSOAP)
         End Try
 
     End Function
-
-    Private Sub Cerrar(canal As ICommunicationObject)
-        Try
-            If canal.State = CommunicationState.Faulted Then
-                canal.Abort()
-            Else
-                canal.Close()
-            End If
-        Catch
-            canal.Abort()
-        End Try
-    End Sub
 
 #End Region
 

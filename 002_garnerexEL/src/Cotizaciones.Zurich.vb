@@ -29,14 +29,14 @@ Partial Public Class Cotizaciones
             Dim CotR
             Dim Rf As String
             Try
-                OnErrorX(0, 5, 9, CotizacionID, "Inicio")
+                OnErrorX(Enums.Evento.Cotizacion, Enums.TipoMensaje.ErrorWS, Enums.Aseguradora.Zurich, CotizacionID, "Inicio")
                 CotR = WS.getWSCotizacionAutos(Cot)
-                OnErrorX(0, 5, 9, CotizacionID, "Fin")
+                OnErrorX(Enums.Evento.Cotizacion, Enums.TipoMensaje.ErrorWS, Enums.Aseguradora.Zurich, CotizacionID, "Fin")
                 Rf = CotR.mensaje
             Catch ex As Exception
                 ' Execution continues after a failed call. Respuesta keeps this message unless a
                 ' later error replaces it.
-                Respuesta = OnErrorX(0, 3, 9, CotizacionID, ex.Message)
+                Respuesta = OnErrorX(Enums.Evento.Cotizacion, Enums.TipoMensaje.Errores, Enums.Aseguradora.Zurich, CotizacionID, ex.Message)
             End Try
 
             ' The request file is written even when the call failed, the response file only when
@@ -48,7 +48,7 @@ Partial Public Class Cotizaciones
 
             ' Any non-empty message from the insurer counts as a rejection.
             If Rf <> "" Then
-                Respuesta = OnErrorX(0, 2, 9, CotizacionID, Rf, Obj.TipoPlan.ToString())
+                Respuesta = OnErrorX(Enums.Evento.Cotizacion, Enums.TipoMensaje.Error, Enums.Aseguradora.Zurich, CotizacionID, Rf, Obj.TipoPlan.ToString())
             ElseIf CotR IsNot Nothing Then
                 Dim K As String = CotR.folio_cotizacion
                 For i As Integer = 0 To CotR.PAQUETE.Length - 1
@@ -105,7 +105,7 @@ Partial Public Class Cotizaciones
                 Next
             End If
         Catch ex As Exception
-            Respuesta = OnErrorX(0, 3, 9, CotizacionID, ex.Message)
+            Respuesta = OnErrorX(Enums.Evento.Cotizacion, Enums.TipoMensaje.Errores, Enums.Aseguradora.Zurich, CotizacionID, ex.Message)
         Finally
             CierraCliente(WS)
         End Try

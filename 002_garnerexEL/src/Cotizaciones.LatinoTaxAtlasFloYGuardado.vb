@@ -289,34 +289,34 @@ Partial Public Class Cotizaciones
 
         Try
             Using BDAdmon As New SqlConnection(General.strAdmonConnection)
-            BDAdmon.Open()
-            Dim columnas As String = "CotN, VerN, Version, Cotizacion, NoCotizacion, AseguradoraID, TipoPlan, TipoPago, SumaAsegurada, PrimaNeta, Recargo, Derecho, Descuento, Impuesto, TotalPagar, PrimerPago, SubPago, Comision, ClaveAmis"
-            Dim values As String = "@CotN, @VerN, @Version, @Cotizacion, @NoCotizacion, @AseguradoraID, @TipoPlan, @TipoPago, @SumaAsegurada"
-            Dim insertSql As New SqlCommand("INSERT INTO PolizaCot (" & columnas & ") VALUES (" & values & ", @PrimaNeta, @Recargo, @Derecho, @Descuento, @Impuesto, @TotalPagar, @PrimerPago, @SubPago, @Comision, @ClaveAmis) ", BDAdmon)
-            insertSql.Parameters.AddWithValue("@CotN", If(CotN, ""))
-            insertSql.Parameters.AddWithValue("@VerN", If(VerN, ""))
-            insertSql.Parameters.AddWithValue("@Version", If(Version, ""))
-            insertSql.Parameters.AddWithValue("@Cotizacion", If(Cotizacion, ""))
-            ' NoCotizacion receives our CotizacionID, and Cotizacion receives the insurer's quote
-            ' number.
-            insertSql.Parameters.AddWithValue("@NoCotizacion", If(CotizacionID, ""))
-            ' AseguradoraID is sent as text, not as an integer parameter.
-            insertSql.Parameters.AddWithValue("@AseguradoraID", CStr(AseguradoraID))
-            insertSql.Parameters.AddWithValue("@TipoPlan", If(TipoPlan, ""))
-            insertSql.Parameters.AddWithValue("@TipoPago", If(FormaPago, ""))
-            insertSql.Parameters.AddWithValue("@SumaAsegurada", If(SumaAsegurada, ""))
-            insertSql.Parameters.AddWithValue("@PrimaNeta", PrimaNeta)
-            insertSql.Parameters.AddWithValue("@Recargo", Recargo)
-            insertSql.Parameters.AddWithValue("@Derecho", Derecho)
-            insertSql.Parameters.AddWithValue("@Descuento", Descuento)
-            insertSql.Parameters.AddWithValue("@Impuesto", Impuesto)
-            insertSql.Parameters.AddWithValue("@TotalPagar", TotalPagar)
-            insertSql.Parameters.AddWithValue("@PrimerPago", PrimerPago)
-            insertSql.Parameters.AddWithValue("@SubPago", SubPago)
-            insertSql.Parameters.AddWithValue("@Comision", Comision)
-            insertSql.Parameters.AddWithValue("@ClaveAmis", If(ClaveAmis, ""))
-            insertSql.ExecuteNonQuery()
-            BDAdmon.Close()
+                BDAdmon.Open()
+                Dim columnas As String = "CotN, VerN, Version, Cotizacion, NoCotizacion, AseguradoraID, TipoPlan, TipoPago, SumaAsegurada, PrimaNeta, Recargo, Derecho, Descuento, Impuesto, TotalPagar, PrimerPago, SubPago, Comision, ClaveAmis"
+                Dim values As String = "@CotN, @VerN, @Version, @Cotizacion, @NoCotizacion, @AseguradoraID, @TipoPlan, @TipoPago, @SumaAsegurada"
+                Dim insertSql As New SqlCommand("INSERT INTO PolizaCot (" & columnas & ") VALUES (" & values & ", @PrimaNeta, @Recargo, @Derecho, @Descuento, @Impuesto, @TotalPagar, @PrimerPago, @SubPago, @Comision, @ClaveAmis) ", BDAdmon)
+                insertSql.Parameters.AddWithValue("@CotN", If(CotN, ""))
+                insertSql.Parameters.AddWithValue("@VerN", If(VerN, ""))
+                insertSql.Parameters.AddWithValue("@Version", If(Version, ""))
+                insertSql.Parameters.AddWithValue("@Cotizacion", If(Cotizacion, ""))
+                ' NoCotizacion receives our CotizacionID, and Cotizacion receives the insurer's quote
+                ' number.
+                insertSql.Parameters.AddWithValue("@NoCotizacion", If(CotizacionID, ""))
+                ' AseguradoraID is sent as text, not as an integer parameter.
+                insertSql.Parameters.AddWithValue("@AseguradoraID", CStr(AseguradoraID))
+                insertSql.Parameters.AddWithValue("@TipoPlan", If(TipoPlan, ""))
+                insertSql.Parameters.AddWithValue("@TipoPago", If(FormaPago, ""))
+                insertSql.Parameters.AddWithValue("@SumaAsegurada", If(SumaAsegurada, ""))
+                insertSql.Parameters.AddWithValue("@PrimaNeta", PrimaNeta)
+                insertSql.Parameters.AddWithValue("@Recargo", Recargo)
+                insertSql.Parameters.AddWithValue("@Derecho", Derecho)
+                insertSql.Parameters.AddWithValue("@Descuento", Descuento)
+                insertSql.Parameters.AddWithValue("@Impuesto", Impuesto)
+                insertSql.Parameters.AddWithValue("@TotalPagar", TotalPagar)
+                insertSql.Parameters.AddWithValue("@PrimerPago", PrimerPago)
+                insertSql.Parameters.AddWithValue("@SubPago", SubPago)
+                insertSql.Parameters.AddWithValue("@Comision", Comision)
+                insertSql.Parameters.AddWithValue("@ClaveAmis", If(ClaveAmis, ""))
+                insertSql.ExecuteNonQuery()
+                BDAdmon.Close()
             End Using
         Catch ex As Exception
             ' Failures are logged under Evento.Cached with the numeric AseguradoraID, not under
@@ -334,30 +334,30 @@ Partial Public Class Cotizaciones
         Dim Res As String = ""
         Try
             Using BDAdmon As New SqlConnection(General.strAdmonConnection)
-            BDAdmon.Open()
-            Dim columnas As String = "NoCotizacion, Cotizacion, Clave, Descripcion, SumaAsegurada, SaDesc, Deducible, DedDesc, PrimaNeta, Impuesto, TotalPagar, Recargo, Derecho, Descuento, Bonificacion, PriDesc"
-            Dim values As String = "@NoCotizacion, @Cotizacion, @Clave, @Descripcion, @SumaAsegurada, @SaDesc, @Deducible, @DedDesc, @PrimaNeta, @Impuesto, @TotalPagar, @Recargo, @Derecho, @Descuento, @Bonificacion, @PriDesc"
-            Dim insertSql As New SqlCommand("INSERT INTO PolizaCob (" & columnas & ") VALUES (" & values & ") ", BDAdmon)
-            insertSql.Parameters.AddWithValue("@NoCotizacion", If(CotizacionID, ""))
-            insertSql.Parameters.AddWithValue("@Cotizacion", If(Cotizacion, ""))
-            insertSql.Parameters.AddWithValue("@Clave", If(Clave, ""))
-            ' Left turns Nothing into "" and cuts longer text to the column width without warning.
-            ' The limit is 80 characters here and 20 for SaDesc, DedDesc and PriDesc.
-            insertSql.Parameters.AddWithValue("@Descripcion", Microsoft.VisualBasic.Left(Descripcion, 80))
-            insertSql.Parameters.AddWithValue("@SumaAsegurada", SumaAsegurada)
-            insertSql.Parameters.AddWithValue("@SaDesc", Microsoft.VisualBasic.Left(SaDesc, 20))
-            insertSql.Parameters.AddWithValue("@Deducible", Deducible)
-            insertSql.Parameters.AddWithValue("@DedDesc", Microsoft.VisualBasic.Left(DedDesc, 20))
-            insertSql.Parameters.AddWithValue("@PrimaNeta", PrimaNeta)
-            insertSql.Parameters.AddWithValue("@Impuesto", Impuesto)
-            insertSql.Parameters.AddWithValue("@TotalPagar", TotalPagar)
-            insertSql.Parameters.AddWithValue("@Recargo", Recargo)
-            insertSql.Parameters.AddWithValue("@Derecho", Derecho)
-            insertSql.Parameters.AddWithValue("@Descuento", Descuento)
-            insertSql.Parameters.AddWithValue("@Bonificacion", Bonificacion)
-            insertSql.Parameters.AddWithValue("@PriDesc", Microsoft.VisualBasic.Left(PriDesc, 20))
-            insertSql.ExecuteNonQuery()
-            BDAdmon.Close()
+                BDAdmon.Open()
+                Dim columnas As String = "NoCotizacion, Cotizacion, Clave, Descripcion, SumaAsegurada, SaDesc, Deducible, DedDesc, PrimaNeta, Impuesto, TotalPagar, Recargo, Derecho, Descuento, Bonificacion, PriDesc"
+                Dim values As String = "@NoCotizacion, @Cotizacion, @Clave, @Descripcion, @SumaAsegurada, @SaDesc, @Deducible, @DedDesc, @PrimaNeta, @Impuesto, @TotalPagar, @Recargo, @Derecho, @Descuento, @Bonificacion, @PriDesc"
+                Dim insertSql As New SqlCommand("INSERT INTO PolizaCob (" & columnas & ") VALUES (" & values & ") ", BDAdmon)
+                insertSql.Parameters.AddWithValue("@NoCotizacion", If(CotizacionID, ""))
+                insertSql.Parameters.AddWithValue("@Cotizacion", If(Cotizacion, ""))
+                insertSql.Parameters.AddWithValue("@Clave", If(Clave, ""))
+                ' Left turns Nothing into "" and cuts longer text to the column width without warning.
+                ' The limit is 80 characters here and 20 for SaDesc, DedDesc and PriDesc.
+                insertSql.Parameters.AddWithValue("@Descripcion", Microsoft.VisualBasic.Left(Descripcion, 80))
+                insertSql.Parameters.AddWithValue("@SumaAsegurada", SumaAsegurada)
+                insertSql.Parameters.AddWithValue("@SaDesc", Microsoft.VisualBasic.Left(SaDesc, 20))
+                insertSql.Parameters.AddWithValue("@Deducible", Deducible)
+                insertSql.Parameters.AddWithValue("@DedDesc", Microsoft.VisualBasic.Left(DedDesc, 20))
+                insertSql.Parameters.AddWithValue("@PrimaNeta", PrimaNeta)
+                insertSql.Parameters.AddWithValue("@Impuesto", Impuesto)
+                insertSql.Parameters.AddWithValue("@TotalPagar", TotalPagar)
+                insertSql.Parameters.AddWithValue("@Recargo", Recargo)
+                insertSql.Parameters.AddWithValue("@Derecho", Derecho)
+                insertSql.Parameters.AddWithValue("@Descuento", Descuento)
+                insertSql.Parameters.AddWithValue("@Bonificacion", Bonificacion)
+                insertSql.Parameters.AddWithValue("@PriDesc", Microsoft.VisualBasic.Left(PriDesc, 20))
+                insertSql.ExecuteNonQuery()
+                BDAdmon.Close()
             End Using
         Catch ex As Exception
             Res = Funciones.OnErrorX(VO.Enums.Evento.Cached, VO.Enums.TipoMensaje.Cotizacion, AseguradoraID, CotizacionID, ex.Message)
@@ -372,25 +372,25 @@ Partial Public Class Cotizaciones
         Dim Res As String = ""
         Try
             Using BDAdmon As New SqlConnection(General.strAdmonConnection)
-            BDAdmon.Open()
-            Dim columnas As String = "NoCotizacion, Cotizacion, Fecha_Inicial, Fecha_Final, PrimaNeta, Impuesto, Recargo, Derecho, PrimaTotal, Comision, Descuento"
-            Dim values As String = "@NoCotizacion, @Cotizacion, @Fecha_Inicial, @Fecha_Final, @PrimaNeta, @Impuesto, @Recargo, @Derecho, @PrimaTotal, @Comision, @Descuento"
-            Dim insertSql As New SqlCommand("INSERT INTO PolizaRes (" & columnas & ") VALUES (" & values & ") ", BDAdmon)
-            insertSql.Parameters.AddWithValue("@NoCotizacion", If(CotizacionID, ""))
-            insertSql.Parameters.AddWithValue("@Cotizacion", If(Cotizacion, ""))
-            ' Dates are sent as unseparated yyyyMMdd text, which SQL Server reads the same under
-            ' any language setting. The time of day is dropped.
-            insertSql.Parameters.AddWithValue("@Fecha_Inicial", Format(Fecha_Inicial, "yyyyMMdd"))
-            insertSql.Parameters.AddWithValue("@Fecha_Final", Format(Fecha_Final, "yyyyMMdd"))
-            insertSql.Parameters.AddWithValue("@PrimaNeta", PrimaNeta)
-            insertSql.Parameters.AddWithValue("@Impuesto", Impuesto)
-            insertSql.Parameters.AddWithValue("@Recargo", Recargo)
-            insertSql.Parameters.AddWithValue("@Derecho", Derecho)
-            insertSql.Parameters.AddWithValue("@PrimaTotal", PrimaTotal)
-            insertSql.Parameters.AddWithValue("@Comision", Comision)
-            insertSql.Parameters.AddWithValue("@Descuento", Descuento)
-            insertSql.ExecuteNonQuery()
-            BDAdmon.Close()
+                BDAdmon.Open()
+                Dim columnas As String = "NoCotizacion, Cotizacion, Fecha_Inicial, Fecha_Final, PrimaNeta, Impuesto, Recargo, Derecho, PrimaTotal, Comision, Descuento"
+                Dim values As String = "@NoCotizacion, @Cotizacion, @Fecha_Inicial, @Fecha_Final, @PrimaNeta, @Impuesto, @Recargo, @Derecho, @PrimaTotal, @Comision, @Descuento"
+                Dim insertSql As New SqlCommand("INSERT INTO PolizaRes (" & columnas & ") VALUES (" & values & ") ", BDAdmon)
+                insertSql.Parameters.AddWithValue("@NoCotizacion", If(CotizacionID, ""))
+                insertSql.Parameters.AddWithValue("@Cotizacion", If(Cotizacion, ""))
+                ' Dates are sent as unseparated yyyyMMdd text, which SQL Server reads the same under
+                ' any language setting. The time of day is dropped.
+                insertSql.Parameters.AddWithValue("@Fecha_Inicial", Format(Fecha_Inicial, "yyyyMMdd"))
+                insertSql.Parameters.AddWithValue("@Fecha_Final", Format(Fecha_Final, "yyyyMMdd"))
+                insertSql.Parameters.AddWithValue("@PrimaNeta", PrimaNeta)
+                insertSql.Parameters.AddWithValue("@Impuesto", Impuesto)
+                insertSql.Parameters.AddWithValue("@Recargo", Recargo)
+                insertSql.Parameters.AddWithValue("@Derecho", Derecho)
+                insertSql.Parameters.AddWithValue("@PrimaTotal", PrimaTotal)
+                insertSql.Parameters.AddWithValue("@Comision", Comision)
+                insertSql.Parameters.AddWithValue("@Descuento", Descuento)
+                insertSql.ExecuteNonQuery()
+                BDAdmon.Close()
             End Using
         Catch ex As Exception
             Res = Funciones.OnErrorX(VO.Enums.Evento.Cached, VO.Enums.TipoMensaje.Cotizacion, AseguradoraID, CotizacionID, ex.Message)

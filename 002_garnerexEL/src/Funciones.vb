@@ -528,84 +528,84 @@ Public Module Funciones
             sqlCnn.Open()
             Try
 
-            ' Anual and Contado produce a single Status 1 receipt due on VencimientoPago. Its cost
-            ' is the total minus Expedicion rather than a Utilidad share.
-            If TipoPago = "Anual" Or TipoPago = "Contado" Then
-                Precio = TotalPagar
-                Costo = TotalPagar - Expedicion
+                ' Anual and Contado produce a single Status 1 receipt due on VencimientoPago. Its cost
+                ' is the total minus Expedicion rather than a Utilidad share.
+                If TipoPago = "Anual" Or TipoPago = "Contado" Then
+                    Precio = TotalPagar
+                    Costo = TotalPagar - Expedicion
 
-                sqlCmd = New SqlCommand("INSERT INTO PolizaRec (NoCotizacion, Fecha_Vencimiento, Precio, Costo, Status) VALUES (@RecID, '" & VencimientoPago & "', '" & Precio & "', '" & Costo & "', '" & 1 & "') ", sqlCnn)
-                sqlCmd.Parameters.AddWithValue("@RecID", RecID)
-                sqlCmd.ExecuteNonQuery()
+                    sqlCmd = New SqlCommand("INSERT INTO PolizaRec (NoCotizacion, Fecha_Vencimiento, Precio, Costo, Status) VALUES (@RecID, '" & VencimientoPago & "', '" & Precio & "', '" & Costo & "', '" & 1 & "') ", sqlCnn)
+                    sqlCmd.Parameters.AddWithValue("@RecID", RecID)
+                    sqlCmd.ExecuteNonQuery()
 
-            Else
-                Precio = PrimerPago
-                Costo = PrimerPago - (PrimerPago * Utilidad)
-                Dim cantF As Integer
-                Dim cantP As Integer
+                Else
+                    Precio = PrimerPago
+                    Costo = PrimerPago - (PrimerPago * Utilidad)
+                    Dim cantF As Integer
+                    Dim cantP As Integer
 
-                Select Case TipoPago
-                    Case "Mensual"
-                        cantF = 1
-                        cantP = 11
-                    Case "Semestral"
-                        cantF = 6
-                        cantP = 1
-                    Case "Trimestral"
-                        cantF = 3
-                        cantP = 3
-                End Select
+                    Select Case TipoPago
+                        Case "Mensual"
+                            cantF = 1
+                            cantP = 11
+                        Case "Semestral"
+                            cantF = 6
+                            cantP = 1
+                        Case "Trimestral"
+                            cantF = 3
+                            cantP = 3
+                    End Select
 
-                ' In instalment plans the first receipt is due today and is the only one with
-                ' Status 1. Its cost keeps the Utilidad share, so with PrimerPago 1000 and
-                ' Utilidad 0.1 the Costo is 900.
-                sqlCmd = New SqlCommand("INSERT INTO PolizaRec (NoCotizacion, Fecha_Vencimiento, Precio, Costo, Status) VALUES (@RecID, '" & Format(Today.AddDays(0), "yyyyMMdd") & "', '" & Precio & "', '" & Costo & "', '" & 1 & "') ", sqlCnn)
-                sqlCmd.Parameters.AddWithValue("@RecID", RecID)
-                sqlCmd.ExecuteNonQuery()
-                ' cantP receipts follow, each cantF months after the last. Mensual gives 12
-                ' receipts in all, Semestral 2 (the second at +6 months), Trimestral 4 (at +3, +6
-                ' and +9 months). Any other TipoPago leaves both at 0, so only the first receipt
-                ' is written.
-                For i = 1 To cantP
-                    mSeg += cantF
-                    Dim cmd As New SqlCommand("INSERT INTO PolizaRec (NoCotizacion, Fecha_Vencimiento, Precio, Costo, Status) VALUES (@RecID, '" & Format(Today.AddMonths(mSeg), "yyyyMMdd") & "', '" & SubPago & "', '" & SubPago - (SubPago * Utilidad) & "', '" & 0 & "') ", sqlCnn)
-                    cmd.Parameters.AddWithValue("@RecID", RecID)
-                    cmd.ExecuteNonQuery()
-                Next
-            End If
+                    ' In instalment plans the first receipt is due today and is the only one with
+                    ' Status 1. Its cost keeps the Utilidad share, so with PrimerPago 1000 and
+                    ' Utilidad 0.1 the Costo is 900.
+                    sqlCmd = New SqlCommand("INSERT INTO PolizaRec (NoCotizacion, Fecha_Vencimiento, Precio, Costo, Status) VALUES (@RecID, '" & Format(Today.AddDays(0), "yyyyMMdd") & "', '" & Precio & "', '" & Costo & "', '" & 1 & "') ", sqlCnn)
+                    sqlCmd.Parameters.AddWithValue("@RecID", RecID)
+                    sqlCmd.ExecuteNonQuery()
+                    ' cantP receipts follow, each cantF months after the last. Mensual gives 12
+                    ' receipts in all, Semestral 2 (the second at +6 months), Trimestral 4 (at +3, +6
+                    ' and +9 months). Any other TipoPago leaves both at 0, so only the first receipt
+                    ' is written.
+                    For i = 1 To cantP
+                        mSeg += cantF
+                        Dim cmd As New SqlCommand("INSERT INTO PolizaRec (NoCotizacion, Fecha_Vencimiento, Precio, Costo, Status) VALUES (@RecID, '" & Format(Today.AddMonths(mSeg), "yyyyMMdd") & "', '" & SubPago & "', '" & SubPago - (SubPago * Utilidad) & "', '" & 0 & "') ", sqlCnn)
+                        cmd.Parameters.AddWithValue("@RecID", RecID)
+                        cmd.ExecuteNonQuery()
+                    Next
+                End If
 
-            ' Picks the first Status 1 receipt for this quote, which becomes receipt 1 in
-            ' PolizaAuto.Recibo. If receipts were already generated for this quote, the first of
-            ' several rows is used.
-            da = New SqlDataAdapter("SELECT ReciboID FROM PolizaRec WHERE (NoCotizacion = @RecID AND Status = 1)", strAdmonConnection)
-            da.SelectCommand.Parameters.AddWithValue("@RecID", RecID)
-            ds.Clear()
-            da.Fill(ds, "PolizaRec")
-            ReciboID = CLng(ds.Tables("PolizaRec").Rows(0)("ReciboID").ToString)
-            R = New ObjRecibo
-            R._NoAutorizacion = NoAutorizacion
-            R._NoRecibo = NoRecibo
+                ' Picks the first Status 1 receipt for this quote, which becomes receipt 1 in
+                ' PolizaAuto.Recibo. If receipts were already generated for this quote, the first of
+                ' several rows is used.
+                da = New SqlDataAdapter("SELECT ReciboID FROM PolizaRec WHERE (NoCotizacion = @RecID AND Status = 1)", strAdmonConnection)
+                da.SelectCommand.Parameters.AddWithValue("@RecID", RecID)
+                ds.Clear()
+                da.Fill(ds, "PolizaRec")
+                ReciboID = CLng(ds.Tables("PolizaRec").Rows(0)("ReciboID").ToString)
+                R = New ObjRecibo
+                R._NoAutorizacion = NoAutorizacion
+                R._NoRecibo = NoRecibo
 
-            R.ID = ReciboID
-            R._Importe = Precio
-            PolizaAuto.Instancia().Recibo(RecID, 1, R, "")
-            If Not NoPoliza = "" Then
-                Dim PolizaEmi As ObjPoliza 'Actualiza en Activación
+                R.ID = ReciboID
+                R._Importe = Precio
+                PolizaAuto.Instancia().Recibo(RecID, 1, R, "")
+                If Not NoPoliza = "" Then
+                    Dim PolizaEmi As ObjPoliza 'Actualiza en Activación
+                    Try
+                        PolizaEmi = New ObjPoliza
+                        PolizaEmi._NoPoliza = NoPoliza
+
+                        ' A successful update clears m, so the log entry carries no text; on failure m
+                        ' holds the reason from ActualizaE or the exception.
+                        If PolizaAuto.Instancia().ActualizaE(RecID, PolizaEmi, m) = True Then m = ""
+                    Catch ex As Exception
+                        m = ex.Message
+                    End Try
+                End If
                 Try
-                    PolizaEmi = New ObjPoliza
-                    PolizaEmi._NoPoliza = NoPoliza
-
-                    ' A successful update clears m, so the log entry carries no text; on failure m
-                    ' holds the reason from ActualizaE or the exception.
-                    If PolizaAuto.Instancia().ActualizaE(RecID, PolizaEmi, m) = True Then m = ""
-                Catch ex As Exception
-                    m = ex.Message
-                End Try
-            End If
-            Try
-                Precio = Precio / 1.16D
-                Costo = Costo / 1.16D
-            Catch ex As Exception : End Try
+                    Precio = Precio / 1.16D
+                    Costo = Costo / 1.16D
+                Catch ex As Exception : End Try
 
             Finally
                 sqlCnn.Close()

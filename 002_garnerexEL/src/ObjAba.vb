@@ -132,14 +132,14 @@ Public Class ObjAba
             ValResp = ObjMUN.Value.ToString
 
             Using conn As New SqlConnection(strAdmonConnection)
-            conn.Open()
-            ' Every CodPostal row with this postal code gets the same municipality code. An
-            ' unknown postal code updates zero rows without error.
-            Dim cmd1 As New SqlCommand("UPDATE CodPostal SET id_asenta_cpmun = @mun WHERE (d_codigo = @cp ) ", conn)
-            cmd1.Parameters.AddWithValue("@mun", ValResp)
-            cmd1.Parameters.AddWithValue("@cp", If(CP, ""))
-            cmd1.ExecuteNonQuery()
-            conn.Close()
+                conn.Open()
+                ' Every CodPostal row with this postal code gets the same municipality code. An
+                ' unknown postal code updates zero rows without error.
+                Dim cmd1 As New SqlCommand("UPDATE CodPostal SET id_asenta_cpmun = @mun WHERE (d_codigo = @cp ) ", conn)
+                cmd1.Parameters.AddWithValue("@mun", ValResp)
+                cmd1.Parameters.AddWithValue("@cp", If(CP, ""))
+                cmd1.ExecuteNonQuery()
+                conn.Close()
             End Using
         End If
 

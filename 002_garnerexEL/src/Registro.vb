@@ -284,42 +284,42 @@ Public Class Registro
                 If My.Computer.FileSystem.FileExists(archivoP & NoPoliza) Then archivoRec = archivoRec & ";" & archivoP & NoPoliza
             End If
             Using mail As New Net.Mail.MailMessage()
-            mail.From = New Net.Mail.MailAddress(smtp_from, DisplayName, System.Text.Encoding.UTF8)
+                mail.From = New Net.Mail.MailAddress(smtp_from, DisplayName, System.Text.Encoding.UTF8)
 
-            Dim Tos() As String = Subject.Split(CChar(Char.MinValue), CChar(";"))
-            For Each Correo As String In Tos
-                mail.To.Add(New Net.Mail.MailAddress(Correo))
-            Next
-
-
-            Dim Debug As Boolean = False
-            If (CCO <> "") Then
-                Dim CCOs() As String = CCO.Split(CChar(Char.MinValue), CChar(";"))
-                For Each Correo As String In CCOs
-                    mail.Bcc.Add(New Net.Mail.MailAddress(Correo))
+                Dim Tos() As String = Subject.Split(CChar(Char.MinValue), CChar(";"))
+                For Each Correo As String In Tos
+                    mail.To.Add(New Net.Mail.MailAddress(Correo))
                 Next
 
-            End If
-            mail.Subject = "Contratación de Póliza de Auto"
-            mail.SubjectEncoding = System.Text.Encoding.UTF8
-            mail.Body = strCuerpoMensaje
-            mail.IsBodyHtml = True
-            mail.Priority = Net.Mail.MailPriority.Normal
+
+                Dim Debug As Boolean = False
+                If (CCO <> "") Then
+                    Dim CCOs() As String = CCO.Split(CChar(Char.MinValue), CChar(";"))
+                    For Each Correo As String In CCOs
+                        mail.Bcc.Add(New Net.Mail.MailAddress(Correo))
+                    Next
+
+                End If
+                mail.Subject = "Contratación de Póliza de Auto"
+                mail.SubjectEncoding = System.Text.Encoding.UTF8
+                mail.Body = strCuerpoMensaje
+                mail.IsBodyHtml = True
+                mail.Priority = Net.Mail.MailPriority.Normal
 
 
-            Dim Files() As String = archivoRec.Split(CChar(Char.MinValue), CChar(";"))
-            For Each File As String In Files
-                mail.Attachments.Add(New Net.Mail.Attachment(File))
-            Next
-            Dim SmptClient As New Net.Mail.SmtpClient
-            SmptClient.Credentials = New System.Net.NetworkCredential(smtp_user, smtp_pass)
-            SmptClient.Host = smtp_host
-            SmptClient.Port = smtp_port
-            SmptClient.EnableSsl = smtp_ssl
+                Dim Files() As String = archivoRec.Split(CChar(Char.MinValue), CChar(";"))
+                For Each File As String In Files
+                    mail.Attachments.Add(New Net.Mail.Attachment(File))
+                Next
+                Dim SmptClient As New Net.Mail.SmtpClient
+                SmptClient.Credentials = New System.Net.NetworkCredential(smtp_user, smtp_pass)
+                SmptClient.Host = smtp_host
+                SmptClient.Port = smtp_port
+                SmptClient.EnableSsl = smtp_ssl
 
-            OnErrorX(VO.Enums.Evento.EnvióEmail, VO.Enums.TipoMensaje.Informativo, 0, CotizacionID, "Inicio",, True)
-            SmptClient.Send(mail)
-            OnErrorX(VO.Enums.Evento.EnvióEmail, VO.Enums.TipoMensaje.Informativo, 0, CotizacionID, "Fin",, True)
+                OnErrorX(VO.Enums.Evento.EnvióEmail, VO.Enums.TipoMensaje.Informativo, 0, CotizacionID, "Inicio",, True)
+                SmptClient.Send(mail)
+                OnErrorX(VO.Enums.Evento.EnvióEmail, VO.Enums.TipoMensaje.Informativo, 0, CotizacionID, "Fin",, True)
             End Using
 
         Catch ex As Exception

@@ -130,13 +130,13 @@ Public Class generico
     Public Function comando(ByVal cmdString As String, Optional strConnection As String = "AdmonConnectionString", Optional mayusculas As Boolean = False) As Boolean
         Try
             Using con As New MySql.Data.MySqlClient.MySqlConnection(Configuration.ConfigurationManager.ConnectionStrings(strConnection).ToString)
-            Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(IIf(mayusculas, cmdString.ToUpper, cmdString), con)
+                Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(IIf(mayusculas, cmdString.ToUpper, cmdString), con)
 
-            con.Open()
-            cmd.ExecuteNonQuery()
-            If Not cmd.CommandText.ToUpper.Contains("LOG_ERRORES") AndAlso Not cmd.CommandText.ToUpper.Contains("LOG_USUARIOS") AndAlso Not cmd.CommandText.ToUpper.Contains(" IDENTIFIED BY ") Then ultimasModificaciones &= cmd.CommandText.Trim(";") & ";"
-            con.Close()
-            Return False
+                con.Open()
+                cmd.ExecuteNonQuery()
+                If Not cmd.CommandText.ToUpper.Contains("LOG_ERRORES") AndAlso Not cmd.CommandText.ToUpper.Contains("LOG_USUARIOS") AndAlso Not cmd.CommandText.ToUpper.Contains(" IDENTIFIED BY ") Then ultimasModificaciones &= cmd.CommandText.Trim(";") & ";"
+                con.Close()
+                Return False
             End Using
         Catch ex As Exception
             Return True

@@ -1,5 +1,5 @@
 -- Administration databases (MariaDB), worked out from the queries of the administration services
--- in 002_garnerexEL/src: sUsuario, sRoles, sMonedas, sAdjuntos, sErrorApp, sCatalogo, sCatalogos,
+-- in garnerexEL: sUsuario, sRoles, sMonedas, sAdjuntos, sErrorApp, sCatalogo, sCatalogos,
 -- sGenerica, sFuncionamientoPaginas, generico, db and Dralemex/almacen.
 --
 -- admonConnectionStrings (and Dralemex.Admon.Objetos.strConnectionAdmoniam) opens JALRILIA_ADMON;

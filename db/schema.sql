@@ -1,6 +1,6 @@
 -- The SQL Server side of the back end (AdmonConnectionString), as MariaDB tables: what the
 -- stand-in in stubs/SqlServer hands the statements to. Worked out from the program's queries
--- (001_garnerexDAL, 002_garnerexEL). Every column has a default, as the program inserts a few
+-- (garnerexDAL, garnerexEL). Every column has a default, as the program inserts a few
 -- columns and reads the others back: text '', numbers 0, dates 1900-01-01.
 -- Loaded by db/setup.sh; running it again keeps the tables and their rows.
 

@@ -23,25 +23,12 @@ Public Class CoreTests
             Assert.Equal({10, 3, 5, 500000, 3000000}, {General.CobSA, General.CobDM, General.CobRT, General.CobGM, General.CobRCL})
             Assert.Equal(3, General.Hdiv)
             General.xCoberturas(Enums.TipoPlan.T_Plan_T)
-            Assert.Equal({0, 5, 10, 300000, 0}, {General.CobSA, General.CobDM, General.CobRT, General.CobGM, General.CobRExt})
+            Assert.Equal({0, 5, 10, 300000, 0, 0}, {General.CobSA, General.CobDM, General.CobRT, General.CobGM, General.CobRExt, General.CobMC})
 
             General.Config = "BRIVALIO"
             General.xCoberturas(Enums.TipoPlan.Amplia)
             Assert.Equal({5, 10, 500000, 200000}, {General.CobDM, General.CobRT, General.CobRCBP, General.CobMC})
             Assert.Equal(2, General.Axav)
-        Finally
-            General.Config = saved
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub XCoberturasGivesAncaNoMCOutsidePlanC()
-        Dim saved = General.Config
-        Try
-            General.Config = "ANCA"
-            General.xCoberturas(Enums.TipoPlan.C_Plan_C)
-            General.xCoberturas(Enums.TipoPlan.Amplia)
-            Assert.Equal(0, General.CobMC)
         Finally
             General.Config = saved
         End Try

@@ -1,24 +1,22 @@
 Public Class ObjMapfre
     Function CodCda(Obj As garnerex.VO.PolizaVO) As String
+        Return CodCda(Obj.Asegurado.Direccion)
+    End Function
+    Function CodCda(Direccion As garnerex.VO.DireccionClass) As String
         Dim ciudad As String = ""
-        Select Case (Obj.Asegurado.Direccion.CodEstado)
+        Select Case (Direccion.CodEstado)
             ' State 9 takes the city code; every other state takes the municipio code. If the
             ' chosen code is empty, "999" is used.
             Case "9", "09"
-                ciudad = Obj.Asegurado.Direccion.CodCiudad
+                ciudad = Direccion.CodCiudad
             Case Else
-                ciudad = Obj.Asegurado.Direccion.CodMunicipio
+                ciudad = Direccion.CodMunicipio
         End Select
         If (ciudad = "") Then ciudad = "999"
         ' CodEstado goes through CInt, so a leading zero is dropped and a non-numeric value
         ' throws. The city part is padded to three digits. Example: state "09" with city "5" gives
         ' "9005"; state "15" with no municipio gives "15999".
-        Return CInt(Obj.Asegurado.Direccion.CodEstado) & ciudad.PadLeft(3, "0")
-    End Function
-    Private Function CodCdaDir(CodEstado As String, CodCiudad As String, CodMunicipio As String) As String
-        Dim ciudad As String = If(CodEstado = "9" OrElse CodEstado = "09", CodCiudad, CodMunicipio)
-        If (ciudad = "") Then ciudad = "999"
-        Return CInt(CodEstado) & ciudad.PadLeft(3, "0")
+        Return CInt(Direccion.CodEstado) & ciudad.PadLeft(3, "0")
     End Function
     ''' <summary>
     ''' Builds the SEGURIDAD block that opens both the quote and the issue requests. User and
@@ -477,8 +475,8 @@ Public Class ObjMapfre
             Obj.Contratante.ApellidoPat = ""
             Obj.Contratante.ApellidoMat = ""
         End If
-        ' COD_PROV is built from the holder's own address, with the same rule as CodCda.
-        Dim Nodo As XElement = <<%= Etiqueta %> COD_PROV=<%= CodCdaDir(Obj.Contratante.Direccion.CodEstado, Obj.Contratante.Direccion.CodCiudad, Obj.Contratante.Direccion.CodMunicipio) %>
+        ' COD_PROV is built from the holder's own address through CodCda.
+        Dim Nodo As XElement = <<%= Etiqueta %> COD_PROV=<%= CodCda(Obj.Contratante.Direccion) %>
                                    COD_ESTADO=<%= CInt(Obj.Contratante.Direccion.CodEstado) %>
                                    COD_DOCUM=<%= Obj.Contratante.Rfc %>
                                    MODIFICADO=<%= "N" %>

@@ -45,7 +45,10 @@ Public Module Funciones
                                             "WHere NoCotizacion = '" & NoCotizacion.Replace("'", "''") & "' ", "AdmonConnectionString", False)
             ' A receipt failure returns "" with the text in Msg, skipping the download and redirect.
             Try
-                If Not EL.Funciones.GeneraRecibos(NoCotizacion, Asegurdoraid, "", "", "") Then Throw New Exception("No se pudieron generar los recibos.")
+                If Not EL.Funciones.GeneraRecibos(NoCotizacion, Asegurdoraid, "", "", "") Then
+                    Msg = "No se pudieron generar los recibos."
+                    Return ""
+                End If
             Catch ex As Exception
                 Msg = ex.Message
                 Return ""

@@ -146,7 +146,8 @@ Partial Public Class Cotizaciones
 #Region "Cotizador Gralseguros"
 
     ''' <summary>
-    ''' Requests a General de Seguros quote and stores one quote row per package and payment form.
+    ''' Requests a General de Seguros quote and stores the row of the package and payment form that
+    ''' an issue sends for the requested plan and payment form (ObjGralSeguros.Paquete and FPago).
     ''' Receipt amounts are derived from the total and the divisor.
     ''' </summary>
     Public Function CotizaGralSeguros(CotizacionID As String, AseguradoraID As Integer, ObjPoliza As PolizaVO) As String
@@ -173,20 +174,10 @@ Partial Public Class Cotizaciones
 
                 For i As Integer = 0 To vTemporal.paquetes.Length - 1
                     ojtem = vTemporal.paquetes(i)
-                    Select Case ojtem.id
-                        Case CInt(VO.Enums.Paquete.EXPRESS)
-                        Case CInt(VO.Enums.Paquete.BASICO)
-                        Case CInt(VO.Enums.Paquete.BASICO_RC)
-                        Case CInt(VO.Enums.Paquete.AMPLIA)
-                    End Select
+                    If ojtem.id <> o.Paquete(ObjPoliza.TipoPlan) Then Continue For
                     For j As Integer = 0 To ojtem.formasPagoDTO.Length - 1
                         Tpago = ojtem.formasPagoDTO(j)
-                        Select Case Tpago.idFormaPago
-                            Case CInt(VO.Enums.FormaPago.ANUAL)
-                            Case CInt(VO.Enums.FormaPago.SEMESTRAL)
-                            Case CInt(VO.Enums.FormaPago.TRIMESTRAL)
-                            Case CInt(VO.Enums.FormaPago.MENSUAL)
-                        End Select
+                        If Tpago.idFormaPago <> o.FPago(ObjPoliza.FormaPago) Then Continue For
                         Dim Divisor As Integer = Tpago.divisor
                         Dim FactorRec As Decimal = Tpago.recargo
                         Dim PMAtot As Decimal = Tpago.primaTotal
@@ -212,8 +203,6 @@ Partial Public Class Cotizaciones
                         Dim Desglo As Decimal = ppp
                         Dim Subsec As Decimal = ppp
 
-                        ' One row is stored for every package and payment form returned, all under
-                        ' the same NumCotiza.
                         CotizacionCal(NumCotiza, CotizacionID, AseguradoraID, CDec(PMAtot), CDec(Desglo), CDec(Subsec),
                                     ObjPoliza.TipoPlan.ToString, ObjPoliza.FormaPago.ToString, ObjPoliza.SumaAsegurada.ToString,
                                     CDec(pneta), CDec(porcrecargo), CDec(gastos), CDec(desc), CDec(iva), CDec(exento),

@@ -47,13 +47,15 @@ End Class
 Public Class GralSegurosJobTests
 
     <Fact>
-    Public Sub CotizandoStoresEveryPackageAndPaymentForm()
+    Public Sub CotizandoStoresTheRequestedPackageAndPaymentForm()
         Dim No = Cotiza("Amplia", "Semestral")
-        Dim Filas = Consulta("SELECT Cotizacion, TotalPagar, PrimerPago, SubPago FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 2", No).Rows.Cast(Of DataRow).ToList()
-        ' Four packages, four payment forms each, all under the insurer's one quote number.
-        Assert.Equal(16, Filas.Count)
-        Assert.Single(Filas.Select(Function(r) r("Cotizacion").ToString()).Distinct())
-        Assert.All(Filas, Sub(r) Assert.True(CDec(r("TotalPagar")) > 0 AndAlso CDec(r("PrimerPago")) = CDec(r("SubPago"))))
+        Assert.Equal("", Servidor.Trabajo("Cotizando", "CotizacionID", No, "TipoPlan", "Limitada", "FormaPago", "Semestral", "SumaAsegurada", "Comercial")("Resultado").ToString())
+        Dim Filas = Consulta("SELECT TipoPlan, TipoPago, TotalPagar, PrimerPago, SubPago FROM PolizaCot WHERE NoCotizacion = @p0 AND AseguradoraID = 2 ORDER BY CotizacionID", No).Rows.Cast(Of DataRow).ToList()
+        ' One row for each plan asked for, of its own package: Amplia's carries the damage cover
+        ' that Limitada's lacks. Semestral is two receipts of half the total each.
+        Assert.Equal({"Amplia", "Limitada"}, Filas.Select(Function(r) r("TipoPlan").ToString()))
+        Assert.True(CDec(Filas(0)("TotalPagar")) > CDec(Filas(1)("TotalPagar")))
+        Assert.All(Filas, Sub(r) Assert.True(r("TipoPago").ToString() = "Semestral" AndAlso CDec(r("PrimerPago")) = CDec(r("SubPago")) AndAlso Math.Abs(CDec(r("PrimerPago")) * 2 - CDec(r("TotalPagar"))) <= 0.01D))
     End Sub
 
     <Fact>

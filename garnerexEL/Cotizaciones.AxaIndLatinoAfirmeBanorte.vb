@@ -139,8 +139,8 @@ Partial Public Class Cotizaciones
             Else
                 Dim IdCotizacion As String = Resp.IDCotizacionWCF
                 Dim NumReferencia As String = Resp.NumeroReferencia
-                ' A failure while registering with Guardar leaves the pre-policy number unset. The
-                ' premiums and coverages below are still saved.
+                ' A failure while registering with Guardar, or while keeping its number, is logged
+                ' and returned, and nothing of the quote is saved.
                 Try
                     With ServiceLatino
                         Dim Datos As New LatCotiza.DatosGuardar
@@ -158,9 +158,11 @@ Partial Public Class Cotizaciones
                         ' The insurer's quote number is kept as the pre-policy number. Status 0
                         ' and an empty policy number mean no policy has been issued.
                         Dim ObjPol As New ObjPoliza With {._Status = 0, ._NoPoliza = "", ._NoPrePoliza = NumCotizacion}
-                        PolizaAuto.Instancia().ActualizaE(CotizacionID, ObjPol, Errores)
+                        If Not PolizaAuto.Instancia().ActualizaE(CotizacionID, ObjPol, Errores) Then Return OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Log, VO.Enums.Aseguradora.Latino, CotizacionID, Errores, "", True)
                     End With
                 Catch ex As Exception
+                    Errores = OnErrorX(VO.Enums.Evento.Cotizacion, VO.Enums.TipoMensaje.Log, VO.Enums.Aseguradora.Latino, CotizacionID, ex.Message, "", True)
+                    Return Errores
                 End Try
                 ' The annual total is the default. Semestral, trimestral and mensual replace it
                 ' with the total for that payment form.
@@ -180,9 +182,8 @@ Partial Public Class Cotizaciones
                 Dim GastoE As Decimal = 0
                 Dim IvaT As Decimal = CDec(Resp.Iva)
                 ' The reference number is split at 19 characters, with the first 19 in one field
-                ' and the rest in the next. A reference shorter than 19 makes Right throw, which
-                ' the outer handler logs.
-                CotizacionCal(IdCotizacion, CotizacionID, AseguradoraID, PrimaTotalT, PrimaTotal, PrimaSub, Obj.TipoPlan.ToString, Obj.FormaPago.ToString, Obj.SumaAsegurada.ToString, PrimaNetaT, RecargosT, DerechosT, GastoE, IvaT, 0, Obj.Vehiculo.Latino.Clave, "", Left(NumReferencia, 19), Right(NumReferencia, Len(NumReferencia) - 19))
+                ' and the rest, empty for a shorter reference, in the next.
+                CotizacionCal(IdCotizacion, CotizacionID, AseguradoraID, PrimaTotalT, PrimaTotal, PrimaSub, Obj.TipoPlan.ToString, Obj.FormaPago.ToString, Obj.SumaAsegurada.ToString, PrimaNetaT, RecargosT, DerechosT, GastoE, IvaT, 0, Obj.Vehiculo.Latino.Clave, "", Left(NumReferencia, 19), Mid(NumReferencia, 20))
                 For Each Cobertura As LatCotiza.CoberturaAmparada In Resp.Coberturas
                     Dim ClaveCobertura As String = Cobertura.Clave
                     Dim NombreCobertura As String = Cobertura.Descripcion

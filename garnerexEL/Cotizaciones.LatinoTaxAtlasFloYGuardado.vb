@@ -77,8 +77,10 @@ Partial Public Class Cotizaciones
                     PolizaLatino._Status = Enums.Status.Cotizada
                     PolizaLatino._NoPoliza = ""
                     PolizaLatino._NoPrePoliza = NoCotizacion
-                    PolizaAuto.Instancia.ActualizaE(CotizacionID, PolizaLatino, Res)
+                    If Not PolizaAuto.Instancia.ActualizaE(CotizacionID, PolizaLatino, Res) Then Return Funciones.OnErrorX(Enums.Evento.Cotizacion, Enums.TipoMensaje.Cotizacion, Enums.Aseguradora.Latino, CotizacionID, Res)
                 Catch ex As Exception
+                    Res = Funciones.OnErrorX(Enums.Evento.Cotizacion, Enums.TipoMensaje.Cotizacion, Enums.Aseguradora.Latino, CotizacionID, ex.Message)
+                    Return Res
                 End Try
                 '---- Fin del Guardar
 

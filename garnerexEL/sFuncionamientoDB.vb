@@ -31,13 +31,14 @@ Public Class sFuncionamientoDB
     End Function
 
     ''' <summary>
-    ''' Expects "day/month/year hour:minute:second". An " a.m." or " p.m." suffix is removed and no
-    ''' 12 hours are added.
+    ''' Expects "day/month/year hour:minute:second". An " a.m." or " p.m." suffix reads the hour on a
+    ''' 12-hour clock: 12 a.m. is midnight, and a p.m. hour gets 12 hours added (12 p.m. is noon).
     ''' </summary>
     Public Function dateMySqlDateToObj(MySqlDate As String) As Date
         Dim fecha As Date
         Dim fecha1 As String() = MySqlDate.Replace(" a.m.", "").Replace(" p.m.", "").Split(" ")(0).Split("/")
         Dim fecha2 As String() = MySqlDate.Replace(" a.m.", "").Replace(" p.m.", "").Split(" ")(1).Split(":")
+        If MySqlDate.Contains(" a.m.") OrElse MySqlDate.Contains(" p.m.") Then fecha2(0) = fecha2(0) Mod 12 + IIf(MySqlDate.Contains(" p.m."), 12, 0)
 
         fecha = New Date(fecha1(2), fecha1(1), fecha1(0), fecha2(0), fecha2(1), fecha2(2))
 

@@ -35,7 +35,8 @@ Public Class AdministrationTests
         Assert.Equal("2024-3-5 9:7:3", f.dateObjToMySqlDate(d))
         Assert.Equal("2024-3-5", f.dateObjToMySqlDate(d, False))
         Assert.Equal("2024-03-05", f.FormatdateObj_dd_mm_yyyy_to_yyyy_mm_dd("05/03/2024"))
-        Assert.Equal(New Date(2024, 3, 5, 9, 7, 3), f.dateMySqlDateToObj("05/03/2024 09:07:03 p.m."))
+        Assert.Equal(New Date(2024, 3, 5, 21, 7, 3), f.dateMySqlDateToObj("05/03/2024 09:07:03 p.m."))
+        Assert.Equal(New Date(2024, 3, 5, 0, 30, 0), f.dateMySqlDateToObj("05/03/2024 12:30:00 a.m."))
         Assert.Equal("26:03:04", f.timeObjToMysqlTime(New TimeSpan(1, 2, 3, 4)))
         Assert.Equal("02:03:04", f.timeObjToMysqlTime(New TimeSpan(2, 3, 4)))
     End Sub

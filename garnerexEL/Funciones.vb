@@ -738,7 +738,7 @@ Public Module Funciones
 
         Dim strSmtpServer As String = "smtp.gmail.com"
         Dim NetUserName As String = "usuario@correo.example"
-        Dim NetPassword As String = "<SMTP_PASSWORD>"
+        Dim NetPassword As String = System.Configuration.ConfigurationManager.AppSettings("smtp_pass_cotizar").ToString
         Dim SendEmail As String = "usuario@correo.example"
         Dim To_val As String = "contacto1@cliente.example"
         Dim strCC As String = "contacto2@cliente.example"
@@ -823,7 +823,7 @@ Public Module Funciones
         Dim App As String = dt.Rows(0)("App").ToString
         Dim strSmtpServer As String = "mail.correo.example"
         Dim NetUserName As String = "procesos.web@correo.example"
-        Dim NetPassword As String = "<SMTP_PASSWORD>"
+        Dim NetPassword As String = System.Configuration.ConfigurationManager.AppSettings("smtp_pass_emitir").ToString
         Dim SendEmail As String = "procesos.web@correo.example"
         Dim To_val As String = "soporte1@empresa.example;soporte2@empresa.example;soporte3@empresa.example;soporte4@empresa.example"
         Dim strCC As String = "usuario@correo.example"

@@ -33,7 +33,7 @@ Public Class generico
             OrElse strQuery.Trim.ToUpper.StartsWith("UPDATE ") _
             OrElse (strQuery.Trim.ToUpper.StartsWith("CALL ") AndAlso (strQuery.Trim.Trim(";").ToUpper.EndsWith("'I')") _
             OrElse strQuery.Trim.Trim(";").ToUpper.EndsWith("'D')") OrElse strQuery.Trim.Trim(";").ToUpper.EndsWith("'U')"))) Then
-            If Not strQuery.ToUpper.Contains("LOG_ERRORES") AndAlso Not strQuery.ToUpper.Contains("LOG_USUARIOS") Then ultimasModificaciones &= strQuery.Trim(";") & ";"
+            If Not strQuery.ToUpper.Contains("LOG_ERRORES") AndAlso Not strQuery.ToUpper.Contains("LOG_USUARIOS") Then SyncLock Me : ultimasModificaciones &= strQuery.Trim(";") & ";" : End SyncLock
         End If
         Return limpiarDbNUll(dv.Table)
     End Function
@@ -48,7 +48,7 @@ Public Class generico
             dts.UpdateCommand = dts.UpdateCommand.ToUpper
         End If
         dts.Update()
-        If Not strQuery.ToUpper.Contains("LOG_ERRORES") AndAlso Not strQuery.ToUpper.Contains("LOG_USUARIOS") Then ultimasModificaciones &= strQuery.Trim(";") & ";"
+        If Not strQuery.ToUpper.Contains("LOG_ERRORES") AndAlso Not strQuery.ToUpper.Contains("LOG_USUARIOS") Then SyncLock Me : ultimasModificaciones &= strQuery.Trim(";") & ";" : End SyncLock
     End Sub
     Public Sub Inserta(ByVal strQuery As String, Optional ByVal strconection As String = "AdmonConnectionString", Optional toUpper As Boolean = False)
         Dim dts As New SqlDataSource
@@ -60,7 +60,7 @@ Public Class generico
             dts.InsertCommand = dts.InsertCommand.ToUpper
         End If
         dts.Insert()
-        If Not strQuery.ToUpper.Contains("LOG_ERRORES") AndAlso Not strQuery.ToUpper.Contains("LOG_USUARIOS") Then ultimasModificaciones &= strQuery.Trim(";") & ";"
+        If Not strQuery.ToUpper.Contains("LOG_ERRORES") AndAlso Not strQuery.ToUpper.Contains("LOG_USUARIOS") Then SyncLock Me : ultimasModificaciones &= strQuery.Trim(";") & ";" : End SyncLock
     End Sub
 
     Public Sub Elimina(ByVal strQuery As String, Optional ByVal strconection As String = "AdmonConnectionString", Optional toUpper As Boolean = False)
@@ -73,7 +73,7 @@ Public Class generico
             dts.DeleteCommand = dts.DeleteCommand.ToUpper
         End If
         dts.Delete()
-        If Not strQuery.ToUpper.Contains("LOG_ERRORES") AndAlso Not strQuery.ToUpper.Contains("LOG_USUARIOS") Then ultimasModificaciones &= strQuery.Trim(";") & ";"
+        If Not strQuery.ToUpper.Contains("LOG_ERRORES") AndAlso Not strQuery.ToUpper.Contains("LOG_USUARIOS") Then SyncLock Me : ultimasModificaciones &= strQuery.Trim(";") & ";" : End SyncLock
     End Sub
     Protected Function limpiarDbNUll(dv As DataTable) As DataTable
         Dim salida As New DataTable
@@ -134,7 +134,7 @@ Public Class generico
 
                 con.Open()
                 cmd.ExecuteNonQuery()
-                If Not cmd.CommandText.ToUpper.Contains("LOG_ERRORES") AndAlso Not cmd.CommandText.ToUpper.Contains("LOG_USUARIOS") AndAlso Not cmd.CommandText.ToUpper.Contains(" IDENTIFIED BY ") Then ultimasModificaciones &= cmd.CommandText.Trim(";") & ";"
+                If Not cmd.CommandText.ToUpper.Contains("LOG_ERRORES") AndAlso Not cmd.CommandText.ToUpper.Contains("LOG_USUARIOS") AndAlso Not cmd.CommandText.ToUpper.Contains(" IDENTIFIED BY ") Then SyncLock Me : ultimasModificaciones &= cmd.CommandText.Trim(";") & ";" : End SyncLock
                 con.Close()
                 Return False
             End Using
@@ -158,7 +158,7 @@ Public Class generico
             cmd.Transaction = tran
             cmd.ExecuteNonQuery()
             tran.Commit()
-            ultimasModificaciones &= cmd.CommandText.Trim(";") & ";"
+            SyncLock Me : ultimasModificaciones &= cmd.CommandText.Trim(";") & ";" : End SyncLock
             Return False
         Catch ex As Exception
             If tran IsNot Nothing Then tran.Rollback()

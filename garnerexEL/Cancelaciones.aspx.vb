@@ -31,6 +31,8 @@ Public Class Cancelacionesx
                 OnErrorX(Evento.Cancelacion, TipoMensaje.Peticion, Aseguradora.Qualitas, CotizacionID, "Fin", "", True)
                 Dim Doc As XDocument = XDocument.Parse(Response2)
                 Doc.Save(_FileTar & "CanQualitasOplResp-" & ObjPol.Code & ".xml")
+                ' A refused cancellation ends here with its CodigoError, before the pre-policy is quoted.
+                If Doc.Root.<Cancelation>.<CodigoError>.Value <> "" Then Throw New Exception(Doc.Root.<Cancelation>.<CodigoError>.Value)
             Catch ex As Exception
                 Throw
             End Try
@@ -129,11 +131,13 @@ Public Class Cancelacionesx
                 vgEstado = Child.Value.ToString()
 
                 ' Only state "C" marks the record as cancelled. Any other state leaves the record
-                ' unchanged and reports no error.
+                ' unchanged and is reported as an error.
                 If vgEstado = "C" Then
                     Dim Emision As New ObjPoliza
                     Emision._Status = Estatus.Cancelada
                     PolizaAuto.Instancia.ActualizaE(CotizacionID, Emision, str)
+                Else
+                    str = OnErrorX(Evento.Cancelacion, TipoMensaje.PeticionConError, Aseguradora.Gnp, CotizacionID, "La poliza no fue cancelada, ESTADO_POLIZA: " & vgEstado, "", False)
                 End If
             End If
         Catch ex As Exception
@@ -148,8 +152,7 @@ Public Class Cancelacionesx
         Log._Tipo = TipoMensaje.Informacion
         Log._Mensaje = str
         PolizaAuto.Instancia.InsertaL(Log, strError)
-        ' This always returns an empty string, so callers get the error text only through the log.
-        Return ""
+        Return str
 
     End Function
 End Class

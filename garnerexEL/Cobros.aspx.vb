@@ -9,6 +9,16 @@ Public Class Cobros
     Inherits System.Web.UI.Page
 
 #Region "Bancs"
+    ''' <summary>
+    ''' The copy of a charge request kept on disk: the card number shows only its last four digits
+    ''' and the security code is left empty.
+    ''' </summary>
+    Private Function Enmascara(ByVal Req As XElement, ByVal Numero As String, ByVal Codigo As String) As XElement
+        Dim Copia As New XElement(Req)
+        For Each Nodo In Copia.Descendants(Numero).ToList() : Nodo.Value = Right(Nodo.Value, 4).PadLeft(Nodo.Value.Length, "*"c) : Next
+        For Each Nodo In Copia.Descendants(Codigo).ToList() : Nodo.Value = "" : Next
+        Return Copia
+    End Function
     Public Function CobroQualitas(ByVal CotizacionID As String, ByVal ObjCobro As VO.CobroVO, ByVal ObjPol As VO.PolizaVO) As String
         Dim ObjE As New qCobra.ServiceSoapClient(CType(Funciones.Bindings(ObjPol.Config.Qualitas.EndPointCob, 300), System.ServiceModel.Channels.Binding), Funciones.EndPoint(ObjPol.Config.Qualitas.EndPointCob))
         Dim NoPoliza, msgE, msg, MsgAux As String
@@ -23,7 +33,7 @@ Public Class Cobros
             End Select
             Dim ObjQ As New ObjQtas
             Dim LreqCobro As XElement = ObjQ.CobroQualitas(ObjCobro, ObjPol, dTpoTrans)
-            LreqCobro.Save(Funciones._FileTar & "CobroQualitasReq-" & ObjPol.Code & ".xml")
+            Enmascara(LreqCobro, "NoTarjetaCredito", "CodigoSeguridad").Save(Funciones._FileTar & "CobroQualitasReq-" & ObjPol.Code & ".xml")
 
             Dim Lresp As XElement
             Dim Doc As XDocument
@@ -122,6 +132,8 @@ Public Class Cobros
                     Funciones.OnErrorX(Enums.Evento.CanPrePoliza, Enums.TipoMensaje.Inicio, Enums.Aseguradora.Qualitas, CotizacionID, "Inicio", "", True)
                     RespCan = ObjF.oplCancelation(Lreq.ToString)
                     Funciones.OnErrorX(Enums.Evento.CanPrePoliza, Enums.TipoMensaje.Inicio, Enums.Aseguradora.Qualitas, CotizacionID, "Fin", "", True)
+                    msgP = XDocument.Parse(RespCan).Root.<Cancelation>.<CodigoError>.Value
+                    If msgP <> "" Then Throw New Exception(msgP)
                     Funciones.OnErrorX(Enums.Evento.CanPrePoliza, Enums.TipoMensaje.Inicio, Enums.Aseguradora.Qualitas, CotizacionID, "Inicio", "", True)
                     RespCan = ObjE.obtenerNuevaEmision(LreqCot.ToString)
                     Funciones.OnErrorX(Enums.Evento.CanPrePoliza, Enums.TipoMensaje.Inicio, Enums.Aseguradora.Qualitas, CotizacionID, "Fin", "", True)
@@ -164,7 +176,7 @@ Public Class Cobros
                 LreqE.Save(Funciones._FileTar & "EmisionQualitasOplReq-" & ObjPol.Code & ".xml")
 
                 Lreq2 = ObjQ.CobroOpl(ObjCobro, ObjPol)
-                Lreq2.Save(Funciones._FileTar & "CobroQualitasOplReq-" & ObjPol.Code & ".xml")
+                Enmascara(Lreq2, "number", "cvv-csc").Save(Funciones._FileTar & "CobroQualitasOplReq-" & ObjPol.Code & ".xml")
 
                 Funciones.OnErrorX(Enums.Evento.EnviarCobro, Enums.TipoMensaje.Inicio, Enums.Aseguradora.Qualitas, CotizacionID, "Inicio", "", True)
                 msg2 = ObjE.obtenerNuevaEmisionDXN(LreqE.ToString, Lreq2.ToString)
@@ -384,7 +396,7 @@ Public Class Cobros
             If msgP = "" Then
                 ObjPol.NoPoliza = NoPoliza
                 Lreq = ObjQ.CobroOpl(ObjCobro, ObjPol)
-                Lreq.Save(Funciones._FileTar & "CobroQualitasOplReq-" & ObjPol.Code & ".xml")
+                Enmascara(Lreq, "number", "cvv-csc").Save(Funciones._FileTar & "CobroQualitasOplReq-" & ObjPol.Code & ".xml")
 
 
                 Try

@@ -1846,11 +1846,10 @@ Public Class Emisiones
                         'Validación de Collection
                         Try
                             ' The collection's NoPoliza replaces the trimmed emission number
-                            ' whether or not the collection failed. If the Collection node is
-                            ' missing, the exception is swallowed and NoPoliza keeps the trimmed
-                            ' value.
+                            ' whether or not the collection failed. If the call threw or the
+                            ' Collection node is missing, NoPoliza keeps the trimmed value.
                             ParentNode = RespQs.Root.Elements(XName.Get("Collection", "")).FirstOrDefault
-                            NoPoliza = ParentNode.Attribute("NoPoliza")
+                            If ParentNode IsNot Nothing Then NoPoliza = ParentNode.Attribute("NoPoliza")
                             ' A collection error records the policy as issued first and only then
                             ' sets Msg. The update at the end is therefore skipped, and the error
                             ' is returned.

@@ -113,11 +113,18 @@ Public Class QualitasJobTests
         Assert.Equal("", Servidor.Trabajo("Cobrando", "CotizacionID", No, "Url", "http://127.0.0.1/pago")("Resultado").ToString())
         Assert.Equal(2, CInt(Poliza(No)("Status")))
         Assert.Contains(Bitacora(No), Function(r) r("Evento").ToString() = "EnviarCobro" AndAlso r("Tipo").ToString() = "Info" AndAlso r("Mensaje").ToString() = "")
+        ' The request kept in the web's Tarifas folder shows the card's last four digits and no security code.
+        Dim Web = If(Environment.GetEnvironmentVariable("GARNEREX_WEB"), IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "web")))
+        Dim Guardada = XElement.Load(IO.Path.Combine(Web, "Tarifas", "CobroQualitasReq-" & No & ".xml"))
+        Assert.Equal({"************1111", ""}, {Guardada...<NoTarjetaCredito>.Value, Guardada...<CodigoSeguridad>.Value})
     End Sub
 
     <Fact>
-    Public Sub CancelarTakesThePolicyBackToAPrePolicy()
+    Public Sub CancelarRefusesAQuoteNotIssuedAndTakesAPolicyBackToAPrePolicy()
         Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 8, "Contado")
+        ' Not issued yet: the insurer refuses the cancellation, its message comes back and the row keeps no pre-policy.
+        Assert.Equal("Falta NoPoliza", Servidor.Trabajo("Cancelar", "NoCotizacion", No)("Msg").ToString())
+        Assert.Equal("", Poliza(No)("NoPrePoliza").ToString())
         Servidor.Trabajo("Emitiendo", "CotizacionID", No)
         Dim Numero = Poliza(No)("NoPoliza").ToString()
         Assert.Equal("", Servidor.Trabajo("Cancelar", "NoCotizacion", No)("Msg").ToString())

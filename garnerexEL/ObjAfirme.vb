@@ -223,6 +223,15 @@ Public Class ObjAfirme
     End Function
 
     ''' <summary>
+    ''' The token that a catalogue call sends; a failed token request throws with its error text.
+    ''' </summary>
+    Private Function TokenCatalogo(ByVal Obj As PolizaVO) As String
+        Dim Tkn As String = ""
+        If Not Token(Obj, Tkn) Then Throw New Exception(Tkn)
+        Return Tkn
+    End Function
+
+    ''' <summary>
     ''' Always returns 0. The value is passed as the client id in the quote request.
     ''' </summary>
     Public Function BuscarCliente() As Decimal
@@ -345,7 +354,7 @@ Public Class ObjAfirme
     Public Function getListBancos(ByVal Obj As PolizaVO) As String
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return Service.getListBancos(CStr(Token(Obj, "")))
+        Return Service.getListBancos(TokenCatalogo(Obj))
     End Function
 
     ''' <summary>
@@ -355,31 +364,31 @@ Public Class ObjAfirme
     Public Function getListTiposTarjeta(ByVal Obj As PolizaVO) As Decimal
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return CDec(Service.getListTiposTarjeta(CStr(Token(Obj, ""))))
+        Return CDec(Service.getListTiposTarjeta(TokenCatalogo(Obj)))
     End Function
 
     Public Function getListAgentes(ByVal Obj As PolizaVO) As Integer
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return CInt(Service.getListAgentes(CStr(Token(Obj, ""))))
+        Return CInt(Service.getListAgentes(TokenCatalogo(Obj)))
     End Function
 
     Public Function getListColonias(ByVal Obj As PolizaVO, ByVal Cp As String) As String
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return Service.getListColonias(Cp, CStr(Token(Obj, "")))
+        Return Service.getListColonias(Cp, TokenCatalogo(Obj))
     End Function
 
     Public Function getListEstados(ByVal Obj As PolizaVO) As String
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return Service.getListEstados(Obj.Config.Afirme.Negocio, CStr(Token(Obj, "")))
+        Return Service.getListEstados(Obj.Config.Afirme.Negocio, TokenCatalogo(Obj))
     End Function
 
     Public Function getListEstilos(ByVal Obj As PolizaVO, ByVal idTcMarcaVehiculo As Decimal) As String
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return Service.getListEstilos(idTcMarcaVehiculo, CStr(Token(Obj, "")))
+        Return Service.getListEstilos(idTcMarcaVehiculo, TokenCatalogo(Obj))
     End Function
 
     ''' <summary>
@@ -389,7 +398,7 @@ Public Class ObjAfirme
     Public Function getListTiposPoliza(ByVal Obj As PolizaVO) As Decimal
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return CDec(Service.getListTiposPoliza(getListProductos(Obj), CStr(Token(Obj, ""))))
+        Return CDec(Service.getListTiposPoliza(getListProductos(Obj), TokenCatalogo(Obj)))
     End Function
 
     Public Function getListFormasDePago(ByVal Obj As PolizaVO) As String
@@ -397,13 +406,13 @@ Public Class ObjAfirme
         Dim Peticion As String = ""
         ' Makes five token requests and five service calls, because it depends on the policy-type
         ' chain.
-        Return Service.getListFormasDePago(getListTiposPoliza(Obj), CStr(Token(Obj, "")))
+        Return Service.getListFormasDePago(getListTiposPoliza(Obj), TokenCatalogo(Obj))
     End Function
 
     Public Function getListLineasNegocio(ByVal Obj As PolizaVO) As Decimal
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return CDec(Service.getListLineasNegocio(getListTiposPoliza(Obj), CStr(Token(Obj, ""))))
+        Return CDec(Service.getListLineasNegocio(getListTiposPoliza(Obj), TokenCatalogo(Obj)))
     End Function
 
     Public Function getListMarcas(ByVal Obj As PolizaVO) As String
@@ -411,38 +420,38 @@ Public Class ObjAfirme
         Dim Peticion As String = ""
         ' Makes six token requests and six service calls: business lines, which go through the
         ' policy-type chain, and then the brands call itself.
-        Return Service.getListMarcas(getListLineasNegocio(Obj), CStr(Token(Obj, "")))
+        Return Service.getListMarcas(getListLineasNegocio(Obj), TokenCatalogo(Obj))
     End Function
 
     Public Function getListMunicipios(ByVal Obj As PolizaVO) As String
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        ' The states reply string is passed on as the state argument for the towns call.
-        Return Service.getListMunicipios(getListEstados(Obj), CStr(Token(Obj, "")))
+        ' The insured's state, in the form that cotizar and emitir send it.
+        Return Service.getListMunicipios(Obj.Asegurado.Direccion.CodEstado & "000", TokenCatalogo(Obj))
     End Function
 
     Public Function getListNegocios(ByVal Obj As PolizaVO) As Int64
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return CLng(Service.getListNegocios(getListAgentes(Obj), CStr(Token(Obj, ""))))
+        Return CLng(Service.getListNegocios(getListAgentes(Obj), TokenCatalogo(Obj)))
     End Function
 
     Public Function getListPaquetes(ByVal Obj As PolizaVO) As String
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return Service.getListPaquetes(getListLineasNegocio(Obj), CStr(Token(Obj, "")))
+        Return Service.getListPaquetes(getListLineasNegocio(Obj), TokenCatalogo(Obj))
     End Function
 
     Public Function getListProductos(ByVal Obj As PolizaVO) As Int64
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return CLng(Service.getListProductos(getListNegocios(Obj), CStr(Token(Obj, ""))))
+        Return CLng(Service.getListProductos(getListNegocios(Obj), TokenCatalogo(Obj)))
     End Function
 
     Public Function getListTiposUso(ByVal Obj As PolizaVO) As Int64
         Dim Service = New AfCotiza.CotizacionAutoIndividualClient(Funciones.Bindings(Obj.Config.Afirme.EndPointCot, 300), Funciones.EndPoint(Obj.Config.Afirme.EndPointCot))
         Dim Peticion As String = ""
-        Return CLng(Service.getListTiposUso(getListLineasNegocio(Obj), CStr(Token(Obj, ""))))
+        Return CLng(Service.getListTiposUso(getListLineasNegocio(Obj), TokenCatalogo(Obj)))
     End Function
 
     ''' <summary>

@@ -140,8 +140,8 @@ Public Class ObjHdi
         If ObjPoliza.ModoPago <> Enums.ModoPago.Menual Then
             DC.InformacionPago = InfoPago(ObjPoliza)
         End If
-        ' Coverage detail is only sent when General.Hdiv is not 1.
-        If General.Hdiv <> 1 Then DC.PaqueteCoberturas = PaqCoberturas(ObjPoliza)
+        ' Coverage detail, for PaqueteEmitir's package, is only sent when General.Hdiv is not 1.
+        If General.Hdiv <> 1 Then DC.PaqueteCoberturas = PaqCoberturas(ObjPoliza, DC.PaqueteEmitir.IdPaquete)
 
         Return DC
     End Function
@@ -656,15 +656,15 @@ Public Class ObjHdi
         Dim Result As New hdCotiza.Coberturas
         Select Case tc
             Case TipoCobertura.Obligatoria
-                ' Daños Materiales goes only to packages 19 and 23. Robo Total goes to 19, 21, 23
-                ' and 24, not to 22 or 25. Codes outside 19 to 25, such as 814, get only the
-                ' coverages added for every package.
+                ' Daños Materiales goes only to the Amplia packages (19, 23, 814, 817). Robo Total
+                ' also goes to the Limitada ones (21, 24, 815, 818), not to 22, 25, 816 or 819.
+                ' Other codes, such as 0, get only the coverages added for every package.
                 Select Case Paquete
-                    Case 19, 23 'autos y pick ups
+                    Case 19, 23, 814, 817 'autos y pick ups
                         Result.Add(Cobertura(233, "Daños Materiales", 0, General.CobDM))
                 End Select
                 Select Case Paquete
-                    Case 19, 21, 23, 24 'autos y pick ups
+                    Case 19, 21, 23, 24, 814, 815, 817, 818 'autos y pick ups
                         Result.Add(Cobertura(236, "Robo Total", 0, General.CobRT))
                 End Select
                 Result.Add(Cobertura(253, "Responsabilidad Civil (Límite Único y Co", General.CobRC, 0))

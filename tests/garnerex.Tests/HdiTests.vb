@@ -77,6 +77,17 @@ Public Class HdiTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The packages of the settings outside ANCA, CAEM and WILL (814 to 819) carry the coverages of
+    ''' their plan as 19 to 25 do, so the issue's coverage detail under PaqueteEmitir's code keeps them.
+    ''' </summary>
+    <Fact>
+    Public Sub EachSettingsPackagesCarryTheirPlansCoverages()
+        Dim o As New ObjHdi
+        Dim Claves = Function(p As Integer) o.Coberturas(p, ObjHdi.TipoCobertura.Obligatoria).Select(Function(c) c.Clave).ToArray()
+        Assert.Equal({19, 21, 22, 23, 24, 25}.Select(Claves), {814, 815, 816, 817, 818, 819}.Select(Claves))
+    End Sub
+
 End Class
 
 ''' <summary>

@@ -121,7 +121,9 @@ Public Class conexion
         Dim oSQL As New SqlDataSource
         oSQL.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("procesosConnectionString").ConnectionString
         oSQL.ProviderName = System.Configuration.ConfigurationManager.ConnectionStrings("procesosConnectionString").ProviderName
-        oSQL.SelectCommand = sFuncionamientoPaginas.ejecuta.quitarQueryInjection("select id,idEmpresa,dbUser,dbPsw,serverIp from cat_conexion where claveEmpresa='" & claveEmpresa & "'").ToUpper
+        oSQL.SelectCommand = sFuncionamientoPaginas.ejecuta.quitarQueryInjection("select id,idEmpresa,dbUser,dbPsw,serverIp from cat_conexion where claveEmpresa=@claveEmpresa").ToUpper
+        oSQL.SelectParameters.Add("claveEmpresa", claveEmpresa)
+        oSQL.CancelSelectOnNullParameter = False
         Dim dvConexion As DataView = oSQL.Select(DataSourceSelectArguments.Empty)
         If dvConexion.Table.Rows.Count > 0 AndAlso generico.Instancia.existeBD(claveEmpresa) Then
             Return New conexion(dvConexion.Table.Rows(0)("id"), dvConexion.Table.Rows(0)("idEmpresa"), claveEmpresa, dvConexion.Table.Rows(0)("dbPsw"), dvConexion.Table.Rows(0)("dbUser"), dvConexion.Table.Rows(0)("serverIp"))

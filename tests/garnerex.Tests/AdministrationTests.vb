@@ -122,6 +122,11 @@ Public Class AdministrationJobsTests
     End Sub
 
     <Fact>
+    Public Sub ConexionSeBuscaPorUnaClaveConApostrofo()
+        Assert.Null(EL.Dralemex.conexion.getConexion("d'" & Sufijo))
+    End Sub
+
+    <Fact>
     Public Sub UnidadDeMedidaSeGuardaYSeNombra()
         Dim id = sCatalogos.ejecuta.setUnidadMedida("kilo" & Sufijo, "peso", EL.Dralemex.sDralemex.tipoUnidadesMedicion.peso)
         Assert.Equal(("KILO" & Sufijo).ToUpper, sGenerica.ejecuta.setUnidadMedida(id))

@@ -551,15 +551,15 @@ Public Class sFuncionamientoPaginas
         Dim proporcionDestino As Double = Double.Parse(newBmp.Width) / Double.Parse(newBmp.Height)
 
         'se aplica el procesamiento si la imagen excede los limites
-        If (proporcionDestino <= 1 And newBmp.Width > width) Then
+        If (proporcionDestino > width / height And newBmp.Width > width) Then
 
-            'La proporcion esperada es menor o igual a 1, se dimensiona por el ancho
+            'La proporcion es mayor que la de los limites, se dimensiona por el ancho
             anchoDestino = width
             altoDestino = anchoDestino / proporcionDestino
 
-        ElseIf (proporcionDestino > 1 And newBmp.Height > height) Then
+        ElseIf (proporcionDestino <= width / height And newBmp.Height > height) Then
 
-            'La proporcion esperada es mayo a 1, por lo tanto se dimesniona por el alto
+            'La proporcion es menor o igual a la de los limites, por lo tanto se dimensiona por el alto
             altoDestino = height
             anchoDestino = altoDestino * proporcionDestino
 
@@ -607,7 +607,7 @@ Public Class sFuncionamientoPaginas
         If (Not (gv.HeaderRow) Is Nothing) Then
             PrepareControlForExport(gv.HeaderRow)
             For c = 0 To gv.HeaderRow.Cells.Count - 1
-                If (Not gv.Columns(c).Visible) Then
+                If (Not CType(gv.HeaderRow.Cells(c), DataControlFieldCell).ContainingField.Visible) Then
                     columnIndiciesToRemove.Add(c)
                 End If
                 gv.HeaderRow.Cells(c).Style("background-color") = "#A7A9AC"
@@ -1054,6 +1054,8 @@ Public Class sFuncionamientoPaginas
 
             Dim outputReader As StreamReader = proceso.StandardOutput
             Dim inputWriter As StreamWriter = proceso.StandardInput
+            Dim salida As Task(Of String) = outputReader.ReadToEndAsync()
+            Dim errores As Task(Of String) = proceso.StandardError.ReadToEndAsync()
 
             While (lectorArchivo.Peek() <> -1)
                 inputWriter.WriteLine(lectorArchivo.ReadLine())
@@ -1067,6 +1069,7 @@ Public Class sFuncionamientoPaginas
             inputWriter.WriteLine(String.Format(exitCommand, batchDir))
             inputWriter.WriteLine("EXIT")
             proceso.WaitForExit()
+            Task.WaitAll(salida, errores)
             proceso.Close()
             inputWriter.Close()
             outputReader.Close()

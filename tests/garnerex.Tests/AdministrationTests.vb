@@ -3,7 +3,7 @@ Imports Xunit
 
 ''' <summary>
 ''' Rules of the administration helpers that need no database: amounts in words, the MySQL date
-''' conversions and the query cleaning.
+''' conversions, the query cleaning and the image resize.
 ''' </summary>
 Public Class AdministrationTests
 
@@ -55,6 +55,24 @@ Public Class AdministrationTests
         Dim p = sFuncionamientoPaginas.ejecuta()
         Assert.Equal("select id from cat_conexion where claveEmpresa='a' OR 1=1 '", p.quitarQueryInjection("select id from cat_conexion where claveEmpresa='a' OR 1=1 --'"))
         Assert.Equal("select 1  from t", p.quitarQueryInjection("select 1 /**/ from t"))
+    End Sub
+
+    <Fact>
+    Public Sub ImagenRedimensionadaCabeEnElAnchoYEnElAlto()
+        Dim Bitmap = Type.GetType("System.Drawing.Bitmap, System.Drawing, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")
+        Dim Ruta = IO.Path.GetTempFileName()
+        For Each m In {({400, 200, 100, 50}), ({200, 400, 50, 100})}
+            Using Origen As New IO.MemoryStream
+                Dim Imagen As Object = Activator.CreateInstance(Bitmap, m(0), m(1))
+                Imagen.Save(Origen, Imagen.RawFormat)
+                Origen.Position = 0
+                sFuncionamientoPaginas.ejecuta().guardarImagenRedimencioada(Ruta, Origen, 100, 100)
+            End Using
+            Dim Resultado As Object = Activator.CreateInstance(Bitmap, Ruta)
+            Assert.Equal({m(2), m(3)}, {CInt(Resultado.Width), CInt(Resultado.Height)})
+            Resultado.Dispose()
+        Next
+        IO.File.Delete(Ruta)
     End Sub
 
 End Class

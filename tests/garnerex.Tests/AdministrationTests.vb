@@ -60,18 +60,16 @@ Public Class AdministrationTests
 
     <Fact>
     Public Sub ImagenRedimensionadaCabeEnElAnchoYEnElAlto()
-        Dim Bitmap = Type.GetType("System.Drawing.Bitmap, System.Drawing, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")
         Dim Ruta = IO.Path.GetTempFileName()
         For Each m In {({400, 200, 100, 50}), ({200, 400, 50, 100})}
-            Using Origen As New IO.MemoryStream
-                Dim Imagen As Object = Activator.CreateInstance(Bitmap, m(0), m(1))
-                Imagen.Save(Origen, Imagen.RawFormat)
+            Using Origen As New IO.MemoryStream, Imagen As New Drawing.Bitmap(m(0), m(1))
+                Imagen.Save(Origen, Drawing.Imaging.ImageFormat.Png)
                 Origen.Position = 0
                 sFuncionamientoPaginas.ejecuta().guardarImagenRedimencioada(Ruta, Origen, 100, 100)
             End Using
-            Dim Resultado As Object = Activator.CreateInstance(Bitmap, Ruta)
-            Assert.Equal({m(2), m(3)}, {CInt(Resultado.Width), CInt(Resultado.Height)})
-            Resultado.Dispose()
+            Using Resultado As New Drawing.Bitmap(Ruta)
+                Assert.Equal({m(2), m(3)}, {Resultado.Width, Resultado.Height})
+            End Using
         Next
         IO.File.Delete(Ruta)
     End Sub

@@ -122,9 +122,10 @@ Public Class QualitasJobTests
     <Fact>
     Public Sub CancelarRefusesAQuoteNotIssuedAndTakesAPolicyBackToAPrePolicy()
         Dim No = ListaParaEmitir(Cotiza("Amplia", "Semestral"), 8, "Contado")
-        ' Not issued yet: the insurer refuses the cancellation, its message comes back and the row keeps no pre-policy.
+        ' Not issued yet: the insurer refuses the cancellation, its message comes back and the row keeps its quote's number.
+        Dim Cotizada = Poliza(No)("NoPrePoliza").ToString()
         Assert.Equal("Falta NoPoliza", Servidor.Trabajo("Cancelar", "NoCotizacion", No)("Msg").ToString())
-        Assert.Equal("", Poliza(No)("NoPrePoliza").ToString())
+        Assert.Equal(Cotizada, Poliza(No)("NoPrePoliza").ToString())
         Servidor.Trabajo("Emitiendo", "CotizacionID", No)
         Dim Numero = Poliza(No)("NoPoliza").ToString()
         Assert.Equal("", Servidor.Trabajo("Cancelar", "NoCotizacion", No)("Msg").ToString())
